@@ -1,0 +1,57 @@
+Partial Class WinPumperPal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblDailyPumpingUnitSL As System.Windows.Forms.Label
+    Friend WithEvents lblDailyPumpingUnitPumpDia As System.Windows.Forms.Label
+    Friend WithEvents lblDailyPumpingUnitPumpDepth As System.Windows.Forms.Label
+    Friend WithEvents m_bsWellheadPumpingUnitReason As System.Windows.Forms.BindingSource
+    Friend WithEvents TextEdit1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPumpingUnitDriverFuel As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cboStatusStatus As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cboStatusProdMethod As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cboStatusReason2 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents cboStatusReason1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents txtCompressorComments As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents txtWelltestComments As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents btnLeasesOrWells As System.Windows.Forms.Button
+    Friend WithEvents txtTicketComments As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cboTicketType As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents tsShowGridTotal As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents grdRunTickets As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvRunTicket As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colTankNumber As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTicketType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTicketNumber As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOpenGauge As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCloseGauge As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colBbls As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTicketDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridView4 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnLeaseAlpha As System.Windows.Forms.Button
+    Friend WithEvents tsUnCheckAllLeases As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsHelpDesk As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsEmailSupport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsChangeRegistration As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnAllWells As System.Windows.Forms.Button
+    Friend WithEvents tsAutomaticAutofill As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents txtSealOff As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DailyTicketBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents txtSealOn As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblEquipGasMeterNote As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtBHP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblBHP As System.Windows.Forms.Label
+    Friend WithEvents Reason2LookupTableAdapter As WinPumperPal_DataAccessPkg.DSWinPumperPalTableAdapters.Reason2LookupTableAdapter
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Reason2LookupTableAdapter1 As WinPumperPal_DataAccessPkg.DSWinPumperPalTableAdapters.Reason2LookupTableAdapter
+    Friend WithEvents rgMeterType As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents m_bsDailyOilMeter As System.Windows.Forms.BindingSource
+    Friend WithEvents chkDailyOilMeterUseOdometer As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtStatusBHP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblStatusBHP As System.Windows.Forms.Label
+    Friend WithEvents colBHP As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents tsBackupSpecifyLocation As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cboTransporter As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents m_bsTransporterLookup As System.Windows.Forms.BindingSource
+    Friend WithEvents lblTransporter As System.Windows.Forms.Label
+End Class

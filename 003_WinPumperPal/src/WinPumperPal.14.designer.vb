@@ -1,0 +1,51 @@
+Partial Class WinPumperPal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grpEquipGasMeter2 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboEquipGasMeter2Calc As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents cboEquipGasMeter2Use As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents cboEquipGasMeter2Type As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtEquipGasMeter2Coefficient As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents grpGasMeter2 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblGasMeter2ChartType As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter2Coefficient As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter2Coefficient2 As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter2ChartType2 As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter2Differential As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter2LinePres As System.Windows.Forms.Label
+    Friend WithEvents txtGasMeter2Differential As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtGasMeter2LinePres As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents grpEquipGasMeter3 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboEquipGasMeter3Calc As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents cboEquipGasMeter3Use As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents cboEquipGasMeter3Type As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtEquipGasMeter3Coefficient As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter2Use As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter2Use2 As System.Windows.Forms.Label
+    Friend WithEvents txtGasMeter2Rate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblGasMeter2Rate2 As System.Windows.Forms.Label
+    Friend WithEvents grpGasMeter3 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblGasMeter3Use As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter3Use2 As System.Windows.Forms.Label
+    Friend WithEvents txtGasMeter3Rate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblGasMeter3Rate2 As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter3ChartType As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter3Coefficient As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter3Coefficient2 As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter3ChartType2 As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter3Differential As System.Windows.Forms.Label
+    Friend WithEvents lblGasMeter3LinePres As System.Windows.Forms.Label
+    Friend WithEvents txtGasMeter3Differential As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtGasMeter3LinePres As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents pnlTnkGauges As System.Windows.Forms.Panel
+    Friend WithEvents pnlLACT As System.Windows.Forms.Panel
+    Friend WithEvents txtTktMtrFactor As DevExpress.XtraEditors.TextEdit
+End Class

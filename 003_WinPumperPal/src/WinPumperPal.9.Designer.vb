@@ -1,0 +1,56 @@
+Partial Class WinPumperPal
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents grpEquipWell As System.Windows.Forms.GroupBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents pnlEquipNotes As System.Windows.Forms.Panel
+    Friend WithEvents grpEquipNotes As System.Windows.Forms.GroupBox
+    Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents grpEquipOther As System.Windows.Forms.GroupBox
+    Friend WithEvents txtDehydrator As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents chkEquipGasMeterCalcCoef As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents m_bsEquipmentCompressor As System.Windows.Forms.BindingSource
+    Friend WithEvents m_bsEquipmentPumpingUnit As System.Windows.Forms.BindingSource
+    Friend WithEvents m_bsEquipmentPlunger As System.Windows.Forms.BindingSource
+    Friend WithEvents m_bsEquipmentSubPump As System.Windows.Forms.BindingSource
+    Friend WithEvents m_bsEquipmentWell As System.Windows.Forms.BindingSource
+    Friend WithEvents pnlEquipmentPlunger As System.Windows.Forms.Panel
+    Friend WithEvents btnAddPlunger As System.Windows.Forms.Button
+    Friend WithEvents cboEquipmentPlungerDate As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnSaveDataCollected As System.Windows.Forms.Button
+    Friend WithEvents btnSaveGasMeter As System.Windows.Forms.Button
+    Friend WithEvents btnAddGasMeter As System.Windows.Forms.Button
+    Friend WithEvents cboEquipDateGasMeter As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEquipDateGasMeter As System.Windows.Forms.Label
+    Friend WithEvents grpEquipTanks As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSaveTanks As System.Windows.Forms.Button
+    Friend WithEvents btnAddTanks As System.Windows.Forms.Button
+    Friend WithEvents cboEquipDateTanks As System.Windows.Forms.ComboBox
+    Friend WithEvents lblEquipDateTanks As System.Windows.Forms.Label
+    Friend WithEvents grpEquipPlunger As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSavePlunger As System.Windows.Forms.Button
+    Friend WithEvents btnDeletePlunger As System.Windows.Forms.Button
+    Friend WithEvents txtEquipPlunger As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents PlungerLubricatorMemoEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents PlungerMemoEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents PlungerMaintenanceMemoEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents PlungerNotesMemoEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents PlungerBottomHoleAssemblyMemoEdit As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents grpEquipPumpingUnitDriver As System.Windows.Forms.GroupBox
+    Friend WithEvents txtPumpingUnitDriverFuelRate As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPumpingUnitDriverMaxRPM As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPumpingUnitDriverHP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPumpingUnitDriverModel As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPumpingUnitDriverMake As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents cboEquipPumpingUnitDriverType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtPumpingUnitTubingSize As DevExpress.XtraEditors.TextEdit
+End Class

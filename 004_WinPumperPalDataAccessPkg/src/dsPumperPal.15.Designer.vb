@@ -1,0 +1,561 @@
+Partial Public Class dsPumperPal
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class EquipmentDataCollectedRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableEquipmentDataCollected As EquipmentDataCollectedDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEquipDatCompressorOrderNull()
+            Me(Me.tableEquipmentDataCollected.EquipDatCompressorOrderColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEquipDatPlungerOrderNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentDataCollected.EquipDatPlungerOrderColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEquipDatPlungerOrderNull()
+            Me(Me.tableEquipmentDataCollected.EquipDatPlungerOrderColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEquipDatDehydratorOrderNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentDataCollected.EquipDatDehydratorOrderColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEquipDatDehydratorOrderNull()
+            Me(Me.tableEquipmentDataCollected.EquipDatDehydratorOrderColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEquipDatWellTestOrderNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentDataCollected.EquipDatWellTestOrderColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEquipDatWellTestOrderNull()
+            Me(Me.tableEquipmentDataCollected.EquipDatWellTestOrderColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEquipDatStatusOrderNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentDataCollected.EquipDatStatusOrderColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEquipDatStatusOrderNull()
+            Me(Me.tableEquipmentDataCollected.EquipDatStatusOrderColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEquipDatOtherOrderNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentDataCollected.EquipDatOtherOrderColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEquipDatOtherOrderNull()
+            Me(Me.tableEquipmentDataCollected.EquipDatOtherOrderColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWelltestOilReqNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentDataCollected.WelltestOilReqColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWelltestOilReqNull()
+            Me(Me.tableEquipmentDataCollected.WelltestOilReqColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWelltestWaterReqNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentDataCollected.WelltestWaterReqColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWelltestWaterReqNull()
+            Me(Me.tableEquipmentDataCollected.WelltestWaterReqColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsWelltestGasReqNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentDataCollected.WelltestGasReqColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetWelltestGasReqNull()
+            Me(Me.tableEquipmentDataCollected.WelltestGasReqColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEquipDatWaterMeterNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentDataCollected.EquipDatWaterMeterColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEquipDatWaterMeterNull()
+            Me(Me.tableEquipmentDataCollected.EquipDatWaterMeterColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsEquipDatWaterMeterOrderNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentDataCollected.EquipDatWaterMeterOrderColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetEquipDatWaterMeterOrderNull()
+            Me(Me.tableEquipmentDataCollected.EquipDatWaterMeterOrderColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class EquipmentGasMeterRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableEquipmentGasMeter As EquipmentGasMeterDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableEquipmentGasMeter = CType(Me.Table,EquipmentGasMeterDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PropertyNumber() As String
+            Get
+                Return CType(Me(Me.tableEquipmentGasMeter.PropertyNumberColumn),String)
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.PropertyNumberColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property _Date() As Date
+            Get
+                Return CType(Me(Me.tableEquipmentGasMeter.DateColumn),Date)
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.DateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property GasMeterType() As String
+            Get
+                Return CType(Me(Me.tableEquipmentGasMeter.GasMeterTypeColumn),String)
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.GasMeterTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property GasCoefficient() As Single
+            Get
+                Try 
+                    Return CType(Me(Me.tableEquipmentGasMeter.GasCoefficientColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GasCoefficient' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.GasCoefficientColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MeterNo() As String
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.MeterNoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MeterNo' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.MeterNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TapType() As String
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.TapTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TapType' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.TapTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TubeDia() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.TubeDiaColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TubeDia' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.TubeDiaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property GasPlateSize() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.GasPlateSizeColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GasPlateSize' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.GasPlateSizeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PresBase() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.PresBaseColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PresBase' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.PresBaseColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TempBase() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.TempBaseColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TempBase' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.TempBaseColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property PatmAdd() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.PatmAddColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PatmAdd' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.PatmAddColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LPRange() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.LPRangeColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LPRange' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.LPRangeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property DiffRange() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.DiffRangeColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DiffRange' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.DiffRangeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Modified() As Date
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.ModifiedColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Modified' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.ModifiedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property User() As String
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.UserColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'User' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.UserColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property TempAvg() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.TempAvgColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TempAvg' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.TempAvgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CheckMeter() As Boolean
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.CheckMeterColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CheckMeter' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.CheckMeterColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property GasGravity() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.GasGravityColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GasGravity' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.GasGravityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property LinePres() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.LinePresColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LinePres' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.LinePresColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property Diff() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.DiffColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Diff' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.DiffColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CalcCoefficient() As Boolean
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.CalcCoefficientColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CalcCoefficient' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.CalcCoefficientColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MolePctN2() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.MolePctN2Column),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MolePctN2' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.MolePctN2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MolePctCO2() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.MolePctCO2Column),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MolePctCO2' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.MolePctCO2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property MolePctH2S() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.MolePctH2SColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'MolePctH2S' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.MolePctH2SColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property BTUFactor() As Single
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.BTUFactorColumn),Single)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BTUFactor' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.BTUFactorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property CalcType() As String
+            Get
+                Try
+                    Return CType(Me(Me.tableEquipmentGasMeter.CalcTypeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CalcType' in table 'EquipmentGasMeter' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableEquipmentGasMeter.CalcTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsGasCoefficientNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentGasMeter.GasCoefficientColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetGasCoefficientNull()
+            Me(Me.tableEquipmentGasMeter.GasCoefficientColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsMeterNoNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentGasMeter.MeterNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub SetMeterNoNull()
+            Me(Me.tableEquipmentGasMeter.MeterNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function IsTapTypeNull() As Boolean
+            Return Me.IsNull(Me.tableEquipmentGasMeter.TapTypeColumn)
+        End Function
+        
+    End Class
+    
+End Class
