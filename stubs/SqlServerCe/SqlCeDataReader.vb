@@ -10,6 +10,10 @@ Namespace System.Data.SqlServerCe
         Private ReadOnly m_objInner As SqliteDataReader
         Private ReadOnly m_objCommand As SqliteCommand
         Private m_arrTypes() As Type
+        ' The first row of the result is read ahead, so that a column SQLite gives no declared type (an
+        ' expression such as Max([Date])) takes the type of its first value; Read then hands it on.
+        Private m_blnFirstRead As Boolean
+        Private m_blnFirstPending As Boolean
 
         Friend Sub New(inner As SqliteDataReader, command As SqliteCommand)
             m_objInner = inner
@@ -17,15 +21,28 @@ Namespace System.Data.SqlServerCe
             prvReadTypes()
         End Sub
 
-        ' The .NET type of each column, from its declared type; Nothing where SQLite's own type stands.
+        ' The .NET type of each column, from its declared type, or a date for an expression whose first value
+        ' is a stored date; Nothing where SQLite's own type stands.
         Private Sub prvReadTypes()
+            m_blnFirstPending = False
             If m_objInner.IsClosed Then
                 m_arrTypes = New Type() {}
                 Return
             End If
             ReDim m_arrTypes(m_objInner.FieldCount - 1)
+            Try
+                m_blnFirstRead = m_objInner.Read()
+            Catch ex As SqliteException
+                Throw SqlCeException.From(ex)
+            End Try
+            m_blnFirstPending = True
             For i As Integer = 0 To m_objInner.FieldCount - 1
-                m_arrTypes(i) = SqlCeDialect.TypeOfDeclared(m_objInner.GetDataTypeName(i))
+                Dim strDeclared As String = m_objInner.GetDataTypeName(i)
+                m_arrTypes(i) = SqlCeDialect.TypeOfDeclared(strDeclared)
+                If String.IsNullOrEmpty(strDeclared) AndAlso m_blnFirstRead AndAlso Not m_objInner.IsDBNull(i) AndAlso
+                   SqlCeDialect.IsStoredDate(m_objInner.GetValue(i)) Then
+                    m_arrTypes(i) = GetType(Date)
+                End If
             Next
         End Sub
 
@@ -63,6 +80,10 @@ Namespace System.Data.SqlServerCe
         End Function
 
         Public Overrides Function Read() As Boolean
+            If m_blnFirstPending Then
+                m_blnFirstPending = False
+                Return m_blnFirstRead
+            End If
             Try
                 Return m_objInner.Read()
             Catch ex As SqliteException

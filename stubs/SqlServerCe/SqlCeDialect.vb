@@ -3,6 +3,7 @@
 '   dates      TEXT 'yyyy-MM-dd HH:mm:ss' (DateTime parameters, and quoted 'M/d/yyyy[ h:mm[:ss] [AM|PM]]' or
 '              'yyyy-MM-dd' literals in SQL text), read back as Date for datetime columns;
 '   booleans   INTEGER 0/1, read back as Boolean for bit columns;
+'              (so is an expression without declared type whose first value is a stored date, e.g. Max([Date]));
 '   real       REAL, read back as Single; float as Double; int as Integer;
 '   text       columns made by CREATE/ALTER TABLE compare without regard to case (COLLATE NOCASE).
 ' Translated: TOP (n) / TOP n (to LIMIT n), LEN (length), one-argument isnull(x) ((x) IS NULL), + beside a
@@ -122,6 +123,13 @@ Namespace System.Data.SqlServerCe
                 Return "'" & DateText(dtm) & "'"
             End If
             Return quoted
+        End Function
+
+        ' Whether a value read from SQLite is a date in its stored form.
+        Friend Function IsStoredDate(value As Object) As Boolean
+            Dim dtm As Date
+            Return TypeOf value Is String AndAlso
+                   Date.TryParseExact(CStr(value), DateFormat, CultureInfo.InvariantCulture, DateTimeStyles.None, dtm)
         End Function
 
         Friend Function DateText(value As Date) As String
