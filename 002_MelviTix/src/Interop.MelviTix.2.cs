@@ -164,7 +164,7 @@ namespace MelviTix
     [TypeLibType(2)]
     [ClassInterface(ClassInterfaceType.None)]
     [ComImport]
-    public class UpdFileClass :
+    public partial class UpdFileClass :
         IUpdFile,
         UpdFile
     {
@@ -196,7 +196,7 @@ namespace MelviTix
     [ClassInterface(ClassInterfaceType.None)]
     [ComImport]
     [TypeLibType(2)]
-    public class UpdFilesClass :
+    public partial class UpdFilesClass :
         IUpdFiles,
         UpdFiles,
         System.Collections.IEnumerable
@@ -317,15 +317,14 @@ namespace MelviTix
     }
 
     /// <summary>
-    /// ComSourceInterfaces ties this class to the event interface so .NET event subscriptions
-    /// become connection-point sinks.
+    /// Not a COM object here: every member hands on to the server that the constructor creates
+    /// (Interop.MelviTix.3.cs).
     /// </summary>
     [Guid("49A09BDC-BD7B-4669-B8C5-22005A62E847")]
     [TypeLibType(2)]
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces(typeof(_IwodAppUpdateComEvents))]
-    [ComImport]
-    public class solmenixAppUpdateComClass :
+    public partial class solmenixAppUpdateComClass :
         IwodAppUpdateCom,
         solmenixAppUpdateCom,
         _IwodAppUpdateComEvents_Event
@@ -334,52 +333,42 @@ namespace MelviTix
         /// Both arguments are optional VARIANTs; leaving them out passes a missing value so the
         /// component can fall back to its own settings.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(2)]
-        public virtual extern void Check([Optional, In, MarshalAs(UnmanagedType.Struct)] object URL, [Optional, In, MarshalAs(UnmanagedType.Struct)] object Visible);
+        public virtual void Check([Optional, In, MarshalAs(UnmanagedType.Struct)] object URL, [Optional, In, MarshalAs(UnmanagedType.Struct)] object Visible) { server.Check(URL, Visible); }
 
-        [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(14)]
-        public virtual extern void Cancel();
+        public virtual void Cancel() { server.Cancel(); }
 
-        [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(19)]
-        public virtual extern void Clear();
+        public virtual void Clear() { server.Clear(); }
 
         /// <summary>
         /// DispId -552 is the standard About box identifier.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(-552)]
-        public virtual extern void About();
+        public virtual void About() { server.About(); }
 
-        [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(4)]
-        public virtual extern void Download();
+        public virtual void Download() { server.Download(); }
 
         /// <summary>
         /// DialogText is indexed by a VARIANT, so the index may be any type the component accepts;
         /// getter and setter share DispId 20.
         /// </summary>
-        [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(20)]
-        public virtual extern void set_DialogText([MarshalAs(UnmanagedType.Struct), In] object Index, [In, MarshalAs(UnmanagedType.BStr)] string pVal);
+        public virtual void set_DialogText([MarshalAs(UnmanagedType.Struct), In] object Index, [In, MarshalAs(UnmanagedType.BStr)] string pVal) { server.set_DialogText(Index, pVal); }
 
-        [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(20)]
         [return: MarshalAs(UnmanagedType.BStr)]
-        public virtual extern string get_DialogText([MarshalAs(UnmanagedType.Struct), In] object Index);
+        public virtual string get_DialogText([MarshalAs(UnmanagedType.Struct), In] object Index) { return server.get_DialogText(Index); }
 
-        [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(41)]
-        public virtual extern void RestartApp();
+        public virtual void RestartApp() { server.RestartApp(); }
 
-        [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(10)]
-        public virtual extern void Reset();
+        public virtual void Reset() { server.Reset(); }
 
-        [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(5)]
-        public virtual extern void Update();
+        public virtual void Update() { server.Update(); }
     }
 }
