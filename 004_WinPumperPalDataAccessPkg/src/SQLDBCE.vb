@@ -193,6 +193,72 @@ Public Class SqlDBCE
         Return RecordsAffected
     End Function
 
+    'execute supplied sql query and return the results as one table
+    Function ExecuteDt(ByVal SQL As String) As DataTable
+        Return Execute3(SQL)
+    End Function
+
+    'execute supplied sql query with its parameters and return the results as one table
+    Function ExecuteDtWithParameters(ByVal SQL As String, ByVal Parameters() As SqlCeParameter) As DataTable
+        ClearErrors()
+        Dim da As SqlCeDataAdapter
+        Dim dt As DataTable
+        Dim DtReturn As DataTable = Nothing
+
+        Try
+            result = OpenConnection()
+            If result = False Then Return Nothing 'If database doesn't open then stop here
+
+            cmd = New SqlCeCommand
+            cmd.CommandText = SQL
+            cmd.Connection = cn
+            For Each p As SqlCeParameter In Parameters
+                cmd.Parameters.Add(p)
+            Next
+            dt = New DataTable()
+            da = New SqlCeDataAdapter(cmd)
+            da.Fill(dt)
+            DtReturn = dt
+        Catch ex As SqlCeException
+            _ErrorException = ex
+            If _ThrowErrors Then Throw ex
+        End Try
+        Return DtReturn
+    End Function
+
+    'execute supplied query and return number of records affected
+    'KeepConnectionOpen leaves the connection open for the caller's next statements
+    Function ExecuteNonQuery(ByVal SqlQuery As String, ByVal KeepConnectionOpen As Boolean) As Integer
+        Return ExecuteNonQueryWithParameters(SqlQuery, New SqlCeParameter() {}, KeepConnectionOpen)
+    End Function
+
+    'execute supplied query with its parameters and return number of records affected
+    Function ExecuteNonQueryWithParameters(ByVal SqlQuery As String, ByVal Parameters() As SqlCeParameter, ByVal KeepConnectionOpen As Boolean) As Integer
+        ClearErrors()
+        Dim RecordsAffected As Integer = 0
+
+        Try
+            result = OpenConnection()
+            If result = False Then Return 0 'If database doesn't open then stop here
+
+            cmd = New SqlCeCommand
+            cmd.CommandText = SqlQuery
+            cmd.Connection = cn
+            For Each p As SqlCeParameter In Parameters
+                cmd.Parameters.Add(p)
+            Next
+            RecordsAffected = cmd.ExecuteNonQuery
+
+        Catch ex As SqlCeException
+            _ErrorException = ex
+            If _ThrowErrors Then Throw ex
+        Finally
+            If Not KeepConnectionOpen Then CloseConnection()
+        End Try
+
+        Return RecordsAffected
+    End Function
+
     'execute supplied query and return one value (field value)
     Function ExecuteScalar(ByVal SqlQuery As String) As Object
         ClearErrors()
@@ -390,6 +456,52 @@ Public Class SqlDBCE
         End Try
         Return dt
     End Function
+    'true when the current database holds a table of that name
+    Function TableExists(ByVal TableName As String) As Boolean
+        ClearErrors()
+        Dim bExists As Boolean = False
+
+        Try
+            result = OpenConnection()
+            If result = False Then Return False 'If database doesn't open then stop here
+
+            cmd = New SqlCeCommand
+            cmd.CommandText = "SELECT COUNT(*) FROM INFORMATION_SCHEMA.TABLES WHERE TABLE_NAME = @TableName"
+            cmd.Connection = cn
+            cmd.Parameters.Add(New SqlCeParameter("@TableName", TableName))
+            bExists = CInt(cmd.ExecuteScalar) > 0
+        Catch ex As SqlCeException
+            _ErrorException = ex
+            If _ThrowErrors Then Throw ex
+        End Try
+        Return bExists
+    End Function
+
+    'returns an adapter on all rows of the table, with the insert, update and delete commands
+    'built from its primary key
+    Function GetDa(ByVal TableName As String) As SqlCeDataAdapter
+        ClearErrors()
+        Dim da As SqlCeDataAdapter = Nothing
+
+        Try
+            result = OpenConnection()
+            If result = False Then Return Nothing 'If database doesn't open then stop here
+
+            cmd = New SqlCeCommand
+            cmd.CommandText = "SELECT * FROM [" & TableName & "]"
+            cmd.Connection = cn
+            da = New SqlCeDataAdapter(cmd)
+            Dim cb As New SqlCeCommandBuilder(da)
+            da.InsertCommand = cb.GetInsertCommand
+            da.UpdateCommand = cb.GetUpdateCommand
+            da.DeleteCommand = cb.GetDeleteCommand
+        Catch ex As SqlCeException
+            _ErrorException = ex
+            If _ThrowErrors Then Throw ex
+        End Try
+        Return da
+    End Function
+
     Function GetPrimaryKeys(ByVal TableName As String) As DataTable
         Dim dt As DataTable = Nothing
         Try
