@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Module SqlDBCE3
 
 
-    Public Function GetDt(ByVal s As WinPumperPal.SqlDBCE, _
+    Public Function GetDt(ByVal s As WinPumperPal_DataAccessPkg.SqlDBCE, _
              ByVal sSql As String, _
             Optional ByVal sParameterName1 As String = "", _
             Optional ByVal oParameterValue1 As Object = Nothing, _
@@ -44,7 +44,7 @@ Module SqlDBCE3
 
 
     End Function
-    Public Function RunNonQuery(ByVal s As WinPumperPal.SqlDBCE, _
+    Public Function RunNonQuery(ByVal s As WinPumperPal_DataAccessPkg.SqlDBCE, _
                 ByVal sSql As String, _
                ByVal sParameterName1 As String, _
                ByVal oParameterValue1 As Object, ByRef sErrMsg As String, _
@@ -93,7 +93,7 @@ Module SqlDBCE3
     End Function
 
 
-    Public Function GetDr(ByVal s As WinPumperPal.SqlDBCE, _
+    Public Function GetDr(ByVal s As WinPumperPal_DataAccessPkg.SqlDBCE, _
           ByVal sSql As String, _
          ByVal sParameterName1 As String, _
          ByVal oParameterValue1 As Object, _
@@ -136,7 +136,7 @@ Module SqlDBCE3
 
 
     End Function
-    Public Function UpdateDataTable(ByVal dt As Datatable, ByVal s As WinPumperPal.SqlDBCE, ByVal sTableName As String, ByRef sErrors As String, Optional ByVal bInsertOnly As Boolean = True) As Boolean
+    Public Function UpdateDataTable(ByVal dt As Datatable, ByVal s As WinPumperPal_DataAccessPkg.SqlDBCE, ByVal sTableName As String, ByRef sErrors As String, Optional ByVal bInsertOnly As Boolean = True) As Boolean
 
 
         Dim dtModel As New DataTable
