@@ -15,7 +15,7 @@ Public Class RouteDatabase
         ConnectionString = "Data Source=" & FileSpec
         Dim creator As New SqlCEDatabaseCreator()
         creator.CommandSeparator = "GO" & vbCrLf
-        If Not creator.Create(FileSpec, ScriptFileSpec()) Then Throw New Exception(creator.ErrorsLog)
+        If Not creator.Create(FileSpec, prvScriptFileSpec()) Then Throw New Exception(creator.ErrorsLog)
     End Sub
 
     Private Shared Function prvScriptFileSpec() As String
