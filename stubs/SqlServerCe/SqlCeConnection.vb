@@ -67,6 +67,11 @@ Namespace System.Data.SqlServerCe
             Dim objInner As New SqliteConnection(objBuilder.ConnectionString)
             Try
                 objInner.Open()
+                ' SQL Server Compact enforces a database's foreign keys and their cascades; SQLite only when asked.
+                Using objPragma As SqliteCommand = objInner.CreateCommand()
+                    objPragma.CommandText = "PRAGMA foreign_keys = ON"
+                    objPragma.ExecuteNonQuery()
+                End Using
             Catch ex As SqliteException
                 objInner.Dispose()
                 Throw SqlCeException.From(ex)
