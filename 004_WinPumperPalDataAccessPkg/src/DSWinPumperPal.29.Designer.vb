@@ -5609,8 +5609,8 @@ Partial Public Class DSWinPumperPal
             Me.columnDisplayMember = New Global.System.Data.DataColumn("DisplayMember", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDisplayMember)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLookupCode}, true))
+            Me.columnLookupCode.AllowDBNull = false
             Me.columnLookupCode.Unique = true
-            Me.columnLookupCode.AllowDBNull = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -5817,8 +5817,8 @@ Partial Public Class DSWinPumperPal
             Me.columnDisplayMember = New Global.System.Data.DataColumn("DisplayMember", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDisplayMember)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLookupCode}, true))
+            Me.columnLookupCode.AllowDBNull = false
             Me.columnLookupCode.Unique = true
-            Me.columnLookupCode.AllowDBNull = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -1665,11 +1665,7 @@ Partial Public Class DSWinPumperPal
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property LookupCode() As String
             Get
-                Try 
-                    Return CType(Me(Me.tableReason2Lookup.LookupCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LookupCode' in table 'Reason2Lookup' is DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableReason2Lookup.LookupCodeColumn),String)
             End Get
             Set
                 Me(Me.tableReason2Lookup.LookupCodeColumn) = value
@@ -1690,18 +1686,6 @@ Partial Public Class DSWinPumperPal
                 Me(Me.tableReason2Lookup.DisplayMemberColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsLookupCodeNull() As Boolean
-            Return Me.IsNull(Me.tableReason2Lookup.LookupCodeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetLookupCodeNull()
-            Me(Me.tableReason2Lookup.LookupCodeColumn) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -1736,11 +1720,7 @@ Partial Public Class DSWinPumperPal
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property LookupCode() As String
             Get
-                Try 
-                    Return CType(Me(Me.tableReason2LookupStatus.LookupCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LookupCode' in table 'Reason2LookupStatus' is DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableReason2LookupStatus.LookupCodeColumn),String)
             End Get
             Set
                 Me(Me.tableReason2LookupStatus.LookupCodeColumn) = value
@@ -1761,18 +1741,6 @@ Partial Public Class DSWinPumperPal
                 Me(Me.tableReason2LookupStatus.DisplayMemberColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsLookupCodeNull() As Boolean
-            Return Me.IsNull(Me.tableReason2LookupStatus.LookupCodeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetLookupCodeNull()
-            Me(Me.tableReason2LookupStatus.LookupCodeColumn) = Global.System.Convert.DBNull
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
