@@ -21,6 +21,7 @@ Public Class SqlDBCETests
     Public Sub ExecuteDtWithParametersComparesTheDateParameterWithStoredDates()
         Using route As New RouteDatabase()
             Dim sdb As New SqlDBCE(route.ConnectionString)
+            sdb.ExecuteNonQuery("INSERT INTO Lease (PropertyNumber, SortOrder) VALUES ('P1', 1)", False)
             For Each sDate As String In {"07/01/2009", "08/01/2009", "09/01/2009"}
                 sdb.ExecuteNonQuery("INSERT INTO EquipmentCompressor (PropertyNumber, [Date]) VALUES ('P1', '" & sDate & "')", False)
             Next
@@ -40,6 +41,7 @@ Public Class SqlDBCETests
     Public Sub GetDaWritesNewChangedAndDeletedRowsByTheTablesKey()
         Using route As New RouteDatabase()
             Dim sdb As New SqlDBCE(route.ConnectionString)
+            sdb.ExecuteNonQuery("INSERT INTO Lease (PropertyNumber, SortOrder) VALUES ('P1', 1)", False)
             Dim da As SqlCeDataAdapter = sdb.GetDa("Daily")
             Dim dt As New DataTable
             da.FillSchema(dt, SchemaType.Mapped)
