@@ -177,7 +177,7 @@ Partial Public Class WinPumperPal
         End Try
     End Sub
 
-    Private Sub m_tbMain_Selected(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageEventArgs)
+    Private Sub m_tbMain_Selected(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageEventArgs) Handles m_tbMain.Selected
         Dim nCurRow As Integer
         ' The page indexes 0 to 6 must match the order of the pages in m_tbMain.
         ' m_tbMain_Deselecting uses the same numbering.
@@ -252,7 +252,7 @@ Partial Public Class WinPumperPal
         End Select
     End Sub
 
-    Private Sub m_tbMain_Deselecting(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageCancelEventArgs)
+    Private Sub m_tbMain_Deselecting(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageCancelEventArgs) Handles m_tbMain.Deselecting
         Select Case m_tbMain.SelectedTabPageIndex
             Case 0 'Daily tab
                 'SelectedGridRow set in prvDailyDeselected method
@@ -564,7 +564,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub m_dtpBeginDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub m_dtpBeginDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles m_dtpBeginDate.Validating
         ' A future begin date is reset to dtmNow and focus is held, but the end date sync and
         ' prvBeginDate_ValueChanged still run below.
         If m_dtpBeginDate.Value.Date > Now.Date Then
@@ -583,7 +583,7 @@ Partial Public Class WinPumperPal
         End Try
     End Sub
 
-    Private Sub m_dtpEndDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub m_dtpEndDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles m_dtpEndDate.Validating
         ' A future end date stops here, so the begin date and prvEndDate_ValueChanged are left
         ' untouched.
         If m_dtpEndDate.Value.Date > Now.Date Then
@@ -602,7 +602,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub m_bsDailySummary_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub m_bsDailySummary_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_bsDailySummary.CurrentChanged
         Try
             'Do not reload form after this is called
             If Not m_bCreatingDailySummary And Not m_bIsDailyChangingDate And Not m_bIsDailySummarySelected _
@@ -613,14 +613,14 @@ Partial Public Class WinPumperPal
             ErrMsg(ex, sApp)
         End Try
     End Sub
-    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         Try
             prvBtnNext_Click()
         Catch ex As Exception
             ErrMsg(ex, sApp)
         End Try
     End Sub
-    Private Sub btnPrevious_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnPrevious_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrevious.Click
         Try
             prvBtnPrevious_Click()
 

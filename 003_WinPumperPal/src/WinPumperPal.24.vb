@@ -339,7 +339,7 @@ Partial Public Class WinPumperPal
 #End Region
 
 #Region "Leases"
-    Private Sub m_btnAddLease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_btnAddLease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_btnAddLease.Click
         Try
             prvAddLease_Click()
         Catch ex As Exception
@@ -347,7 +347,7 @@ Partial Public Class WinPumperPal
         End Try
     End Sub
 
-    Private Sub m_btnSaveLease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_btnSaveLease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_btnSaveLease.Click
         Try
             prvSaveLease()
         Catch ex As Exception
@@ -355,7 +355,7 @@ Partial Public Class WinPumperPal
         End Try
     End Sub
 
-    Private Sub m_btnDeleteLease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub m_btnDeleteLease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_btnDeleteLease.Click
         Try
             prvDeleteLease_Click()
         Catch ex As Exception
@@ -367,22 +367,22 @@ Partial Public Class WinPumperPal
 	''' Each lease navigation button moves the lease position, then repaints cboLeaseSummary so it
 	''' shows the new lease.
 	''' </summary>
-	Private Sub btnLeaseFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnLeaseFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeaseFirst.Click
         prvFirstLease()
         cboLeaseSummary.Refresh()
     End Sub
 
-    Private Sub btnLeaseUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLeaseUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeaseUp.Click
         prvUpLease()
         cboLeaseSummary.Refresh()
     End Sub
 
-    Private Sub btnLeaseDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLeaseDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeaseDown.Click
         prvDownLease()
         cboLeaseSummary.Refresh()
     End Sub
 
-    Private Sub btnLeaseLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLeaseLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeaseLast.Click
         prvLastLease()
         cboLeaseSummary.Refresh()
     End Sub
@@ -847,17 +847,17 @@ Partial Public Class WinPumperPal
 #End Region
 
 #Region "Top Menus"
-    Private Sub btnOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOptions.Click
         ' The menu opens at an offset from the button's top-left corner: 125 pixels to the left
         ' and 30 pixels down.
         cmOptions.Show(btnOptions, -125, 30)
     End Sub
 
-    Private Sub tsChangePropertyNumber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsChangePropertyNumber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsChangePropertyNumber.Click
         prvChangePropertyNumber()
     End Sub
 
-    Private Sub tsChangePumperNumber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsChangePumperNumber_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsChangePumperNumber.Click
         ' Changes the pumper number, saves it, and restarts the application against a data file
         ' named from the company and new number.
         Dim sNewFileSpec As String, dfrm As dfrmChangePumperNumber, drCompany As DSWinPumperPal.CompanyRow, sCompanyName As String
@@ -895,7 +895,7 @@ Partial Public Class WinPumperPal
     ''' Changes the company name, saves it, and restarts the application against a data file named
     ''' from the new name and the pumper number.
     ''' </summary>
-    Private Sub tsChangeCompanyName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsChangeCompanyName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsChangeCompanyName.Click
         Dim sNewFileSpec As String, dfrm As dfrmChangeCompanyName, iPumperNumber As Integer
         Dim drCompany As DSWinPumperPal.CompanyRow
 
@@ -930,11 +930,11 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub tsCheckForUpdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsCheckForUpdates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsCheckForUpdates.Click
         prvCheckForUpdates()
     End Sub
 
-    Private Sub tsDatabaseMaintenance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsDatabaseMaintenance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsDatabaseMaintenance.Click
         Dim db As SqlDBCE
 
         db = New SqlDBCE(sConnString)
@@ -950,11 +950,11 @@ Partial Public Class WinPumperPal
         db.CloseConnection()
     End Sub
 
-    Private Sub tsSendRoute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsSendRoute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsSendRoute.Click
         prvSendRoute()
     End Sub
 
-    Private Sub tsRetrieveRoute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsRetrieveRoute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsRetrieveRoute.Click
         Try
             prvSaveAll()
             ' A backup is taken before retrieving a route. A failure in the save or the backup is
@@ -968,7 +968,7 @@ Partial Public Class WinPumperPal
         prvRetrieveRoute()
     End Sub
 
-    Private Sub tsChangeRoute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsChangeRoute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsChangeRoute.Click
         Try
             prvSaveAll()
         Catch ex As Exception
@@ -979,7 +979,7 @@ Partial Public Class WinPumperPal
         prvChangeRoute()
     End Sub
 
-    Private Sub tsTransferLeases_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsTransferLeases_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsTransferLeases.Click
         Dim ds As DSWinPumperPalReports, taLeases As DSWinPumperPalReportsTableAdapters.ReportLeaseLookupTableAdapter
 
         ' The whole transfer, including the save, is skipped when bDB is False.
@@ -1011,7 +1011,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub tsCreateRoute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsCreateRoute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsCreateRoute.Click
         Try
             prvCreateRoute()
         Catch ex As Exception
@@ -1019,15 +1019,15 @@ Partial Public Class WinPumperPal
         End Try
     End Sub
 
-    Private Sub tsTechnicalSupportInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsTechnicalSupportInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsTechnicalSupportInfo.Click
         dfrmTechSupport.ShowDialog()
     End Sub
 
-    Private Sub tsRemoteSupport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsRemoteSupport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsRemoteSupport.Click
         Run(sAppFolder & "CERemoteSupport.exe")
     End Sub
 
-    Private Sub tsSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsSettings.Click
         Dim dfrm As dfrmSettings, drCompany As DSWinPumperPal.CompanyRow
 
         dfrm = New dfrmSettings
@@ -1036,16 +1036,16 @@ Partial Public Class WinPumperPal
         dfrm.ShowDialog()
     End Sub
 
-    Private Sub tsShortcutKeys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsShortcutKeys_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsShortcutKeys.Click
         ' Opens the keyboard shortcut topic directly rather than the table of contents.
         Help.ShowHelp(Me, sHelpFileSpec, HelpNavigator.Topic, "keyboardshortcuts.htm")
     End Sub
 
-    Private Sub tsHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsHelp.Click
         Help.ShowHelp(Me, sHelpFileSpec, HelpNavigator.TableOfContents)
     End Sub
 
-    Private Sub tsAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsAbout.Click
         Dim sMoreInfo As String = ""
 
         ' Text between percent signs is passed to the dialog exactly as written. Nothing in this
@@ -1067,7 +1067,7 @@ Partial Public Class WinPumperPal
         dlg = Nothing
     End Sub
 
-    Private Sub tsBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBackup.Click
         ' prvBackup's Boolean result picks the message. Both outcomes use an information box.
         If prvBackup(sLastRoute, sBackupFolder, True, sTemp, iBackupsToRetain) = True Then
             InfoMsg("Backup Successful", sApp)

@@ -611,7 +611,7 @@ Partial Public Class WinPumperPal
         Debug.Print(ActiveControl.Name)
     End Sub
 
-    Private Sub m_dtpBeginDate_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub m_dtpBeginDate_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_dtpBeginDate.CloseUp
         ' A future begin date is rejected and replaced with today.
         If m_dtpBeginDate.Value.Date > Now.Date Then
             ErrMsg("Begin date can not be after today", sApp)

@@ -70,7 +70,7 @@ Partial Public Class WinPumperPal
 
 #Region " Other code "
 
-    Private Sub m_dtpEndDate_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub m_dtpEndDate_CloseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_dtpEndDate.CloseUp
 
         ' A future end date is reset to dtmNow before the range is checked.
         If m_dtpEndDate.Value.Date > Now.Date Then
@@ -101,7 +101,7 @@ Partial Public Class WinPumperPal
         prvReportEndDateValidation()
     End Sub
 
-    Private Sub tsRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsRestore.Click
 
         ' Pending edits are saved first so the backup taken next includes them. The backup is made
         ' before the restore dialog can replace the current data.
@@ -114,7 +114,7 @@ Partial Public Class WinPumperPal
 
     End Sub
 
-    Private Sub tsSetDateForTesting_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub tsSetDateForTesting_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsSetDateForTesting.Click
         r = YesNoQuestionMsg("Want to set date for testing", "", MessageBoxDefaultButton.Button1)
         Select Case r
             Case System.Windows.Forms.DialogResult.Yes
@@ -147,7 +147,7 @@ Partial Public Class WinPumperPal
         Application.Exit()
     End Sub
 
-    Private Sub tsCheckForEquipRecords_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsCheckForEquipRecords_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsCheckForEquipRecords.Click
         'check if equipment gasmeter record exists if not add one
         Dim sEquip As String
         Dim dtEquipGasMeter As DataTable
@@ -363,13 +363,13 @@ Partial Public Class WinPumperPal
     Private Sub gvWelltest_InitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs)
     End Sub
 
-    Private Sub tsTeamViewer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsTeamViewer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsTeamViewer.Click
         ' The tool is started from the program's own folder.
         Util.Run(sAppFolder & "TeamViewerQS.exe")
     End Sub
 
 
-    Private Sub tsSupremo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsSupremo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsSupremo.Click
         Util.Run(sAppFolder & "Supremo.exe")
     End Sub
 End Class

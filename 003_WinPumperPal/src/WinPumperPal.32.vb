@@ -10,7 +10,7 @@ Partial Public Class WinPumperPal
     ''' merges each file's rows into the Daily table. An unlock or connect failure jumps to
     ''' LeaseExit, so the FTP session log is still saved and the connection closed.
     ''' </summary>
-    Private Sub tsLoadSCADA_Click(sender As Object, e As EventArgs)
+    Private Sub tsLoadSCADA_Click(sender As Object, e As EventArgs) Handles tsLoadSCADA.Click
 
         Dim frmView As New frmLogViewer
         Dim sParm(1) As System.Data.SqlServerCe.SqlCeParameter
@@ -455,7 +455,7 @@ Exit1:
     ''' Repeats the prompt until a numeric value of at least 3 is entered or the dialog is
     ''' cancelled. Retention is applied only after a valid entry.
     ''' </summary>
-    Private Sub tsRollOff_Click(sender As Object, e As EventArgs)
+    Private Sub tsRollOff_Click(sender As Object, e As EventArgs) Handles tsRollOff.Click
         Dim sMsg As String
         Dim sTitle As String
         Dim bOk As Boolean = False
