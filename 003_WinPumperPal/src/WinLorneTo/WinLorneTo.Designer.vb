@@ -1,8 +1,8 @@
 Imports WinPumperPal
 Imports System.Windows.Forms
 
-Namespace Global.WinLorneTo
-Partial Class WinLorneTo
+Namespace Global.WinPumperPal
+Partial Class WinPumperPal
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
@@ -36,16 +36,17 @@ Partial Class WinLorneTo
     Friend WithEvents Label246 As System.Windows.Forms.Label
     Friend WithEvents txtLACTMeterFactor As System.Windows.Forms.TextBox
 
-    Friend WithEvents m_dsWinLorneTo As WinLorneTo_DataAccessPkg.DSWinLorneTo
-    Friend WithEvents m_bsLeaseSummary As System.Windows.Forms.BindingSource
-    Friend WithEvents m_bsCompany As System.Windows.Forms.BindingSource
+    ' The fields commented out below are declared in the other WinPumperPal pieces (m_dsWinPumperPal in WinPumperPal.8.vb).
+    'Friend WithEvents m_dsWinLorneTo As WinLorneTo_DataAccessPkg.DSWinLorneTo
+    'Friend WithEvents m_bsLeaseSummary As System.Windows.Forms.BindingSource
+    'Friend WithEvents m_bsCompany As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsContact As System.Windows.Forms.BindingSource
-    Friend WithEvents m_bsEquipmentGasMeter As System.Windows.Forms.BindingSource
+    'Friend WithEvents m_bsEquipmentGasMeter As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsLookup As System.Windows.Forms.BindingSource
-    Friend WithEvents m_bsEquipmentDataCollected As System.Windows.Forms.BindingSource
-    Friend WithEvents m_bsEquipmentOther As System.Windows.Forms.BindingSource
-    Friend WithEvents m_bsEquipmentTank As System.Windows.Forms.BindingSource
-    Friend WithEvents m_bsPumper As System.Windows.Forms.BindingSource
+    'Friend WithEvents m_bsEquipmentDataCollected As System.Windows.Forms.BindingSource
+    'Friend WithEvents m_bsEquipmentOther As System.Windows.Forms.BindingSource
+    'Friend WithEvents m_bsEquipmentTank As System.Windows.Forms.BindingSource
+    'Friend WithEvents m_bsPumper As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsLeaseCentral As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsLeaseStatus As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsTapTypeLookup As System.Windows.Forms.BindingSource
@@ -57,8 +58,8 @@ Partial Class WinLorneTo
     Friend WithEvents m_bsEquipmentGasMeterLookup As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsRunTicketTicketTypeLookup As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsStatusLookup As System.Windows.Forms.BindingSource
-    Friend WithEvents m_bsDailyRunTicket As System.Windows.Forms.BindingSource
-    Friend WithEvents m_bsDailyWaterHauls As System.Windows.Forms.BindingSource
+    'Friend WithEvents m_bsDailyRunTicket As System.Windows.Forms.BindingSource
+    'Friend WithEvents m_bsDailyWaterHauls As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsCylStage1Type As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsCylStage2Type As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsCylStage3Type As System.Windows.Forms.BindingSource
@@ -68,8 +69,8 @@ Partial Class WinLorneTo
     Friend WithEvents m_bsDailyCompressor As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsDailyPlunger As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsDehydrator As System.Windows.Forms.BindingSource
-    Friend WithEvents m_bsDailyWellTest As System.Windows.Forms.BindingSource
-    Friend WithEvents m_bsDailyStatus As System.Windows.Forms.BindingSource
+    'Friend WithEvents m_bsDailyWellTest As System.Windows.Forms.BindingSource
+    'Friend WithEvents m_bsDailyStatus As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsDailyOtherDaily As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsDailyOtherMonthly As System.Windows.Forms.BindingSource
     Friend WithEvents m_bsDailyRunTicketsTankNumberLookup As System.Windows.Forms.BindingSource

@@ -1,9 +1,9 @@
 Imports WinPumperPal
-Imports WinLorneTo_DataAccessPkg
-Imports WinLorneTo_DataAccessPkg.DSWinLorneToTableAdapters
+Imports WinPumperPal_DataAccessPkg
+Imports WinPumperPal_DataAccessPkg.DSWinPumperPalTableAdapters
 
-Namespace Global.WinLorneTo
-Partial Public Class WinLorneTo
+Namespace Global.WinPumperPal
+Partial Public Class WinPumperPal
     Inherits Form
 
     ''' <summary>
@@ -12,12 +12,12 @@ Partial Public Class WinLorneTo
     ''' + 1. Any missing control or list entry throws, and the Catch then reports it and skips every
     ''' tank after that point.
     ''' </summary>
-    Private Sub prvDisplayTanksDataOnDailyTanks(ByVal sPropertyNumber As String, ByVal dtmEquipDate As DateTime, ByVal rowCurrentDailySummary As DSWinLorneTo.DailyRow)
+    Private Sub prvDisplayTanksDataOnDailyTanks(ByVal sPropertyNumber As String, ByVal dtmEquipDate As DateTime, ByVal rowCurrentDailySummary As DSWinPumperPal.DailyRow)
         Try
             Dim alTanks As ArrayList = prvGetTanksByEquipment(sPropertyNumber, dtmEquipDate)
             Dim i As Integer
             Dim sTankNo, sUse As String
-            Dim rowEquipTank As DSWinLorneTo.EquipmentTankRow
+            Dim rowEquipTank As DSWinPumperPal.EquipmentTankRow
             Dim lblTankBbl, lblPurchNo, lblTankInventory, lblTankUse As Label
             Dim gbDailyTank As GroupBox
             Dim txtDailyTankFtTop, txtDailyTankFtBottom, txtDailyTankInchTop, txtDailyTankInchBottom As DevExpress.XtraEditors.TextEdit
@@ -34,7 +34,7 @@ Partial Public Class WinLorneTo
             For i = 0 To iEquipNoTanksMaxLocal
                 ' An entry that isn't an EquipmentTankRow comes back as Nothing, and only its
                 ' group box is hidden.
-                rowEquipTank = TryCast(alTanks(i), DSWinLorneTo.EquipmentTankRow)
+                rowEquipTank = TryCast(alTanks(i), DSWinPumperPal.EquipmentTankRow)
                 If rowEquipTank IsNot Nothing Then
                     Dim txtDailyTankFtTopName As String = String.Format("m_lblDailyTankBbl{0}", i + 1)
 
@@ -128,7 +128,7 @@ Partial Public Class WinLorneTo
         lblTankStock = CType(m_pnlDailyTanks.Controls.Find(lblTankStockName, True)(0), Label)
         lblTankStock.Text = dOilStockTank.ToString("0.0") & " / " & dWaterStockTank.ToString("0.0")
     End Sub
-    Private Sub prvDisplayDailySummaryDataOnDailyTanks(ByVal rowDailySummary As DSWinLorneTo.DailyRow)
+    Private Sub prvDisplayDailySummaryDataOnDailyTanks(ByVal rowDailySummary As DSWinPumperPal.DailyRow)
         ' Only non-null gauges are written. A tank whose gauge is null keeps whatever text its
         ' boxes already hold.
         If Not rowDailySummary.IsTankGauge1Null Then
@@ -192,11 +192,11 @@ Partial Public Class WinLorneTo
     ''' Only tanks listed in EquipmentTank are filled. TankNo values outside 1 to 12 match no case
     ''' and are skipped.
     ''' </summary>
-    Private Sub prvDisplayDailySummaryDataOnDailyTanks2(ByVal rowDailySummary As DSWinLorneTo.DailyRow)
-        Dim dvEquipTanks As New DataView(m_dsWinLorneTo.EquipmentTank)
-        Dim rowEquipTank As DSWinLorneTo.EquipmentTankRow
+    Private Sub prvDisplayDailySummaryDataOnDailyTanks2(ByVal rowDailySummary As DSWinPumperPal.DailyRow)
+        Dim dvEquipTanks As New DataView(m_dsWinPumperPal.EquipmentTank)
+        Dim rowEquipTank As DSWinPumperPal.EquipmentTankRow
         For Each rowView As DataRowView In dvEquipTanks
-            rowEquipTank = CType(rowView.Row, DSWinLorneTo.EquipmentTankRow)
+            rowEquipTank = CType(rowView.Row, DSWinPumperPal.EquipmentTankRow)
             Select Case rowEquipTank.TankNo
                 Case 1
                     prvDisplayDailySummaryTanksFieldsOnDailyTanks(rowDailySummary.TankGauge1, m_txtDailyTankFtTop1, m_txtDailyTankInchTop1, m_txtDailyTankFtBottom1, m_txtDailyTankInchBottom1)
@@ -278,7 +278,7 @@ Partial Public Class WinLorneTo
     ''' </summary>
     Private Sub prvDailyTanksDeselected()
 
-        Dim rowDailySummary As DSWinLorneTo.DailyRow = prvGetCurrentDailySummaryRow()
+        Dim rowDailySummary As DSWinPumperPal.DailyRow = prvGetCurrentDailySummaryRow()
         If rowDailySummary IsNot Nothing Then
             If m_iEquipNoTanks >= 1 Then
                 rowDailySummary.TankGauge1 = CStr(prvSaveDailyTanksOnDailySummaryTanksField(m_txtDailyTankFtTop1, m_txtDailyTankInchTop1, m_txtDailyTankFtBottom1, m_txtDailyTankInchBottom1))
@@ -427,7 +427,7 @@ Partial Public Class WinLorneTo
         Dim dTankHeight As Double = 0.0
         ' Only the first current row with this TankNo is used. If the number is repeated, the
         ' later rows are ignored.
-        Dim dvEquipmentTank As New DataView(m_dsWinLorneTo.EquipmentTank, "TankNo=" & TankNo.ToString, "", DataViewRowState.CurrentRows)
+        Dim dvEquipmentTank As New DataView(m_dsWinPumperPal.EquipmentTank, "TankNo=" & TankNo.ToString, "", DataViewRowState.CurrentRows)
         If dvEquipmentTank.Count > 0 Then
             dTankHeight = Util.MNDbl(dvEquipmentTank(0).Item("Height"))
         Else
@@ -435,11 +435,11 @@ Partial Public Class WinLorneTo
         End If
         Return dTankHeight
     End Function
-    Private Function prvGetTankRow(ByVal TankNo As Integer) As DSWinLorneTo.EquipmentTankRow
+    Private Function prvGetTankRow(ByVal TankNo As Integer) As DSWinPumperPal.EquipmentTankRow
         Dim dTankHeight As Double = 0.0
-        Dim dvEquipmentTank As New DataView(m_dsWinLorneTo.EquipmentTank, "TankNo=" & TankNo.ToString, "", DataViewRowState.CurrentRows)
+        Dim dvEquipmentTank As New DataView(m_dsWinPumperPal.EquipmentTank, "TankNo=" & TankNo.ToString, "", DataViewRowState.CurrentRows)
         If dvEquipmentTank.Count > 0 Then
-            Return CType(dvEquipmentTank(0).Row, DSWinLorneTo.EquipmentTankRow)
+            Return CType(dvEquipmentTank(0).Row, DSWinPumperPal.EquipmentTankRow)
         Else
             Return Nothing
         End If
@@ -453,8 +453,8 @@ Partial Public Class WinLorneTo
         If bDB Then
             Dim DailyWellTestTableAdapter1 As New DailyWellTestTableAdapter
             DailyWellTestTableAdapter1.Connection.ConnectionString = sConnString
-            m_dsWinLorneTo.DailyWellTest.Clear()
-            DailyWellTestTableAdapter1.FillByID(m_dsWinLorneTo.DailyWellTest, sPropertyNumber, dtmDate)
+            m_dsWinPumperPal.DailyWellTest.Clear()
+            DailyWellTestTableAdapter1.FillByID(m_dsWinPumperPal.DailyWellTest, sPropertyNumber, dtmDate)
         End If
         bSuppressDatePrompt = False
         btnAddWelltest.Enabled = True

@@ -1,5 +1,5 @@
 Imports WinPumperPal
-Namespace Global.WinLorneTo
+Namespace Global.WinPumperPal
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class dfrmTankTable
     Inherits System.Windows.Forms.Form
@@ -38,7 +38,7 @@ Partial Class dfrmTankTable
         Me.txtQtr = New System.Windows.Forms.TextBox()
         Me.lblBbl = New System.Windows.Forms.Label()
         Me.grd = New DevExpress.XtraGrid.GridControl()
-        Me.DsLorneTo2 = New WinLorneTo_DataAccessPkg.dsLorneTo2()
+        Me.DsLorneTo2 = New WinPumperPal_DataAccessPkg.dsPumperPal()
         Me.gv = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colFt = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.RepositoryItemTextEdit = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
@@ -217,7 +217,7 @@ Partial Class dfrmTankTable
         '
         'DsLorneTo2
         '
-        Me.DsLorneTo2.DataSetName = "dsLorneTo2"
+        Me.DsLorneTo2.DataSetName = "dsPumperPal"
         Me.DsLorneTo2.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'gv
@@ -417,7 +417,7 @@ Partial Class dfrmTankTable
     Friend WithEvents colQtrIncr As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colBblPerIncr As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents RepositoryItemTextEdit As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
-    Friend WithEvents DsLorneTo2 As WinLorneTo_DataAccessPkg.dsLorneTo2
+    Friend WithEvents DsLorneTo2 As WinPumperPal_DataAccessPkg.dsPumperPal
     Friend WithEvents lblCommonTanks As System.Windows.Forms.Label
     Friend WithEvents cboCommonTanks As DevExpress.XtraEditors.ComboBoxEdit
     Friend WithEvents btnLoadCSV As System.Windows.Forms.Button

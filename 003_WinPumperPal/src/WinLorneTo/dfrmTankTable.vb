@@ -1,7 +1,7 @@
 Imports WinPumperPal
-Imports WinLorneTo.Common
-Imports WinLorneTo_DataAccessPkg.dsLorneTo2
-Namespace Global.WinLorneTo
+Imports WinPumperPal.Util
+Imports WinPumperPal_DataAccessPkg.dsPumperPal
+Namespace Global.WinPumperPal
 Public Class dfrmTankTable
     Private iFtOil, iInOil, iQtrOil As Int32
     Private iFtWtr, iInWtr, iQtrWtr As Int32
@@ -26,21 +26,21 @@ Public Class dfrmTankTable
             ' tank volume.
             Call TankStockFromStrap(sTankStrap, iFtOil, iInOil, iQtrOil, fBblOil, 0, 0, 0, fBblWtr)
             dTankCalcVol = fBblOil
-            WinLorneTo.m_dsWinLorneTo.EquipmentTank(WinLorneTo.m_bsEquipmentTank.Position)("TankStrap") = sTankStrap
-            WinLorneTo.m_dsWinLorneTo.EquipmentTank(WinLorneTo.m_bsEquipmentTank.Position)("CalcVolume") = dTankCalcVol
-            If WinLorneTo.m_dsWinLorneTo.EquipmentTank(WinLorneTo.m_bsEquipmentTank.Position)("Type") = "VERTICAL" Then
-                Dim dTankHeight As Double = WinLorneTo.m_dsWinLorneTo.EquipmentTank(WinLorneTo.m_bsEquipmentTank.Position)("Height")
+            WinPumperPal.m_dsWinPumperPal.EquipmentTank(WinPumperPal.m_bsEquipmentTank.Position)("TankStrap") = sTankStrap
+            WinPumperPal.m_dsWinPumperPal.EquipmentTank(WinPumperPal.m_bsEquipmentTank.Position)("CalcVolume") = dTankCalcVol
+            If WinPumperPal.m_dsWinPumperPal.EquipmentTank(WinPumperPal.m_bsEquipmentTank.Position)("Type") = "VERTICAL" Then
+                Dim dTankHeight As Double = WinPumperPal.m_dsWinPumperPal.EquipmentTank(WinPumperPal.m_bsEquipmentTank.Position)("Height")
                 Dim dBblPerInch As Double
                 If dTankHeight > 0.0 Then
                     ' Height is multiplied by 12, so it is taken in feet. Example: 400 bbl over 20
                     ' ft gives 400/240 ≈ 1.667 bbl per inch. A zero height leaves the stored value
                     ' as it was.
                     dBblPerInch = dTankCalcVol / (dTankHeight * 12.0)
-                    WinLorneTo.m_dsWinLorneTo.EquipmentTank(WinLorneTo.m_bsEquipmentTank.Position)("BblPerInch") = dBblPerInch
+                    WinPumperPal.m_dsWinPumperPal.EquipmentTank(WinPumperPal.m_bsEquipmentTank.Position)("BblPerInch") = dBblPerInch
                 End If
             Else
                 ' Only vertical tanks get a barrels-per-inch figure. All other types store 0.
-                WinLorneTo.m_dsWinLorneTo.EquipmentTank(WinLorneTo.m_bsEquipmentTank.Position)("BblPerInch") = 0
+                WinPumperPal.m_dsWinPumperPal.EquipmentTank(WinPumperPal.m_bsEquipmentTank.Position)("BblPerInch") = 0
             End If
             Me.Dispose()
         Else
@@ -51,9 +51,9 @@ Public Class dfrmTankTable
         ' Suppresses cboCommonTanks_SelectedIndexChanged while the list is rebuilt and its text
         ' set below.
         bLoaded = False
-        Me.Text = "Tank" & WinLorneTo.m_dsWinLorneTo.EquipmentTank(WinLorneTo.m_bsEquipmentTank.Position)("TankNo") & " Table"
-        sTankStrap = MNStr(WinLorneTo.m_dsWinLorneTo.EquipmentTank(WinLorneTo.m_bsEquipmentTank.Position)("TankStrap"))
-        dTankCalcVol = MNDbl(WinLorneTo.m_dsWinLorneTo.EquipmentTank(WinLorneTo.m_bsEquipmentTank.Position)("CalcVolume"))
+        Me.Text = "Tank" & WinPumperPal.m_dsWinPumperPal.EquipmentTank(WinPumperPal.m_bsEquipmentTank.Position)("TankNo") & " Table"
+        sTankStrap = MNStr(WinPumperPal.m_dsWinPumperPal.EquipmentTank(WinPumperPal.m_bsEquipmentTank.Position)("TankStrap"))
+        dTankCalcVol = MNDbl(WinPumperPal.m_dsWinPumperPal.EquipmentTank(WinPumperPal.m_bsEquipmentTank.Position)("CalcVolume"))
         LoadGrid()
         Dim aryFiles = GetFiles(sAppFolder + "Templates\", "Tank-*.csv")
         cboCommonTanks.Properties.Items.Clear()

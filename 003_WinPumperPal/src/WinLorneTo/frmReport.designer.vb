@@ -1,5 +1,5 @@
 Imports WinPumperPal
-Namespace Global.WinLorneTo
+Namespace Global.WinPumperPal
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmReport
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,7 @@
 Imports WinPumperPal
 Imports CrystalDecisions.CrystalReports.Engine
 
-Namespace Global.WinLorneTo
+Namespace Global.WinPumperPal
 Public Class frmReport
     Private _sReportName As String
     Private _sTitle As String
