@@ -190,16 +190,6 @@ Public Class CSVReader : Implements IDisposable
         buildText = New StringBuilder()
     End Sub
 
-    Private Function TrimLast(ByVal sText As String) As String
-        ' Drops the trailing comma. A one-character string becomes empty.
-        If sText.Length > 1 Then
-            Return sText.Substring(0, sText.Length - 1)
-        Else
-            Return ""
-
-        End If
-    End Function
-
 #End Region
 
 #Region " Cleanup "

@@ -176,16 +176,4 @@ Public Class IniFile
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' Returns the text before the first NUL, or the whole string if there is none. For example
-    ''' "ab\0c" gives "ab".
-    ''' </summary>
-    Private Function TrimNull(ByVal strInStr As String) As String
-        If InStr(strInStr, vbNullChar) >= 1 Then
-            Return Left(strInStr, InStr(strInStr, vbNullChar) - 1)
-        Else
-            Return strInStr
-        End If
-    End Function
-
 End Class

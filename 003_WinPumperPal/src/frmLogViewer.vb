@@ -311,9 +311,4 @@ Public Class frmLogViewer
         Me.Close()
     End Sub
 
-    Private Function MyDocumentsPath() As String
-        ' The trailing backslash lets a file name be appended directly.
-        Return System.Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\"
-    End Function
-
 End Class
