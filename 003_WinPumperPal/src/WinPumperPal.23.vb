@@ -121,7 +121,7 @@ Partial Public Class WinPumperPal
             'Display build
             Dim dt As Date
             Dim sVersion As String
-            sVersion = VersionNumber(sAppFolder & "pumperpal.exe", dt)
+            sVersion = VersionNumber(sAppFolder & "WinPumperPal.exe", dt)
             lblVersion.Text = "ver " & sVersion & vbNewLine & dt.ToString("MM/dd/yy")
 
             'Ensure splash form is displayed for 2 seconds

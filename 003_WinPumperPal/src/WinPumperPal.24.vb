@@ -886,7 +886,7 @@ Partial Public Class WinPumperPal
             sNewFileSpec = String.Format("{0}_{1:0000}.sdf", sCompanyName, dfrm.NewPumperNumber)
             ' Quotes are stripped from the name so the quoted ChangeRouteName argument stays one
             ' token. This instance then exits whatever Run returned.
-            bResult = Run(sAppFolder & "pumperpal.exe", "ChangeRouteName=""" & sNewFileSpec.Replace("""", "") & """")
+            bResult = Run(sAppFolder & "WinPumperPal.exe", "ChangeRouteName=""" & sNewFileSpec.Replace("""", "") & """")
             Application.Exit()
         End If
     End Sub
@@ -925,7 +925,7 @@ Partial Public Class WinPumperPal
             ' Double quotes are removed from the name before it is wrapped in quotes, so the
             ' argument stays one token, for example ChangeRouteName="Field_0007.sdf".
             ' Application.Exit runs whatever Run returned.
-            bResult = Run(sAppFolder & "pumperpal.exe", "ChangeRouteName=""" & sNewFileSpec.Replace("""", "") & """")
+            bResult = Run(sAppFolder & "WinPumperPal.exe", "ChangeRouteName=""" & sNewFileSpec.Replace("""", "") & """")
             Application.Exit()
         End If
     End Sub

@@ -143,7 +143,7 @@ Partial Public Class WinPumperPal
 
         ' The testing date is read on startup, so the program is started again and this instance
         ' exits.
-        bResult = Util.Run(sAppFolder & "pumperpal.exe")
+        bResult = Util.Run(sAppFolder & "WinPumperPal.exe")
         Application.Exit()
     End Sub
 

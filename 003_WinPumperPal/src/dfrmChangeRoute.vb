@@ -85,7 +85,7 @@ Public Class dfrmChangeRoute
             ' LastRoute is written before the new process starts, so the setting is already in
             ' place when it runs.
             modMain.UserIni.WriteString("Settings", "LastRoute", sSelect)
-            Util.Run(modMain.sAppFolder & "PumperPal.exe", "ChangeRoute")
+            Util.Run(modMain.sAppFolder & "WinPumperPal.exe", "ChangeRoute")
             Application.Exit()
         End If
 

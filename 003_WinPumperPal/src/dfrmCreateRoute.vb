@@ -94,7 +94,7 @@ Public Class dfrmCreateRoute
         Dim Thingy As SqlCEDatabaseCreator.SqlCEDatabaseCreator
         Dim sSqlScript As String
 
-        sSqlScript = ".\templates\WinPumperPal.sql" ' wouldn't surprise me at all if this changes!
+        sSqlScript = ".\Templates\WinPumperPal.sql" ' wouldn't surprise me at all if this changes!
         sSqlScript = Util.GetFullFileSpec(sSqlScript)
 
         ' If file with same name exists ask if they want to overwrite

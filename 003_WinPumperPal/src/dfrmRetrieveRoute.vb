@@ -77,7 +77,7 @@ Public Class dfrmRetrieveRoute
             Dim d As Date = FTP.FTPRemoteFileDate
             Msg2.InfoMsg("Retrieve Route Successful" & vbCrLf & vbCrLf & "Route was sent on " & d.ToString("MM/dd/yy") & " at " & d.ToString("hh:mm tt"), sApp)
             UserIni.WriteString("Settings", "LastRoute", sLocalFileSpec)
-            Util.Run(sAppFolder & "PumperPal.exe", "RetrieveRouteFileSpec=""" & m_RetrieveRouteName & """ RouteFileSpec=""" & sLocalFileSpec & """")
+            Util.Run(sAppFolder & "WinPumperPal.exe", "RetrieveRouteFileSpec=""" & m_RetrieveRouteName & """ RouteFileSpec=""" & sLocalFileSpec & """")
             Application.Exit()
         End If
 
