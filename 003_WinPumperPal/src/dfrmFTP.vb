@@ -33,7 +33,7 @@ Public Class dfrmFTP
     Private m_FTPRemoteFileDate As Date = Nothing
     Private m_FTPRemoteFilespec As String
     ''' <summary>
-    ''' Used by List and RetrieveLast as the server-side filter for the listing.
+    ''' Used by List and DownloadLast as the server-side filter for the listing.
     ''' </summary>
     Private m_FTPRemoteListPattern As String
     Private m_FTPHostName As String
@@ -75,13 +75,13 @@ Public Class dfrmFTP
     Private Sub dfrmFTP_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Dim xy As Point
         Select Case m_FTPAction
-            Case FTPAction.RetrieveLast
+            Case FTPAction.DownloadLast
                 Panel2.Visible = False
                 xy.X = 104
                 xy.Y = 11
                 Panel1.Location = xy
                 Panel1.Visible = True
-                ' On RetrieveLast and Retrieve with ZipFile set, the downloaded file itself is the
+                ' On DownloadLast and Download with ZipFile set, the downloaded file itself is the
                 ' archive to extract.
                 If DownloadLast() Then
                     If m_ZipFile Then
@@ -96,7 +96,7 @@ Public Class dfrmFTP
                     m_FTPSuccess = False
                 End If
 
-            Case FTPAction.Retrieve
+            Case FTPAction.Download
                 Panel2.Visible = False
                 xy.X = 104
                 xy.Y = 11
@@ -115,7 +115,7 @@ Public Class dfrmFTP
                     m_FTPSuccess = False
                 End If
 
-            Case FTPAction.Transfer
+            Case FTPAction.Upload
                 Panel2.Visible = False
                 xy.X = 104
                 xy.Y = 11
@@ -337,7 +337,7 @@ Public Class dfrmFTP
 
     ''' <summary>
     ''' Requires FTPRemoteFilename (relative to the initial folder) and FTPLocalFilename to be set.
-    ''' Retrieve and btnRetrieve_Click call it; RetrieveLast goes through DownloadLast.
+    ''' The Download action and btnRetrieve_Click call it; the DownloadLast action goes through DownloadLast.
     ''' </summary>
     Private Function Download() As Boolean
         Dim RemoteFileSize As Int64

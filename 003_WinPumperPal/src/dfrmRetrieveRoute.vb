@@ -27,7 +27,7 @@ Public Class dfrmRetrieveRoute
 
     Private Sub btnRetrieveRoute_Click(sender As Object, e As EventArgs) Handles btnRetrieveRoute.Click
 
-        Dim FTP As New WinPumperPal.dfrmFTP
+        Dim FTP As New Global.WinPumperPal.dfrmFTP
 
         Dim RetrieveRouteName1, RetrieveRouteName2 As String, sLocalFileSpec As String
 

@@ -55,9 +55,9 @@ Public Class dfrmZip
     Private Sub dfrmZip_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' Any other m_Action does no work, so Success stays False and the result is No.
         Select Case m_Action
-            Case WinPumperPal.ZipAction.Zip
+            Case Global.WinPumperPal.ZipAction.Zip
                 Zip2()
-            Case WinPumperPal.ZipAction.Unzip
+            Case Global.WinPumperPal.ZipAction.Unzip
                 Unzip2()
         End Select
         If m_Success Then

@@ -655,12 +655,13 @@ Module modMain
             Case Windows.Forms.DialogResult.OK
                 ' Change Route
                 Select Case RouteLoadOption
-                    Case RouteLoadOptions.ChangeRoute
+                    Case RouteLoadOptions.Change
                         ChangeRoute()
-                    Case RouteLoadOptions.RetrieveRoute
+                    Case RouteLoadOptions.Retrieve
                         RetrieveRoute()
-                    ' Skipping the route still counts as success.
-                    Case RouteLoadOptions.SkipRoute
+                    ' Skipping the route still counts as success. Create is done by the main
+                    ' window's Load (prvCreateRoute).
+                    Case RouteLoadOptions.Normal, RouteLoadOptions.Create
                     ' An unrecognised option returns False. A dialog result other than OK or
                     ' Cancel falls through to the default False.
                     Case Else
