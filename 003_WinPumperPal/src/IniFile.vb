@@ -6,19 +6,7 @@ Imports System.Text
 ''' </summary>
 Public Class IniFile
 
-    ' API functions
-    Private Declare Ansi Function GetPrivateProfileString Lib "kernel32.dll" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-    Private Declare Ansi Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
-    Private Declare Ansi Function GetPrivateProfileInt Lib "kernel32.dll" Alias "GetPrivateProfileIntA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal nDefault As Integer, ByVal lpFileName As String) As Integer
-    ''' <summary>
-    ''' Same entry point as WritePrivateProfileStringA, declared with Integer parameters so
-    ''' zeros can be passed as null pointers. Passing null section, key and value makes Windows
-    ''' flush its cached copy of the file to disk.
-    ''' </summary>
-    Private Declare Ansi Function FlushPrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As Integer, ByVal lpKeyName As Integer, ByVal lpString As Integer, ByVal lpFileName As String) As Integer
-    Private Declare Ansi Function GetPrivateProfileSectionNames Lib "kernel32" Alias "GetPrivateProfileSectionNamesA" (ByVal lpszReturnBuffer As Byte(), ByVal nSize As Integer, ByVal lpFileName As String) As Integer
-    Private Declare Ansi Function WritePrivateProfileSection Lib "kernel32.dll" Alias "WritePrivateProfileSectionA" (ByVal lpAppName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
-    Private Declare Ansi Function GetPrivateProfileSection Lib "kernel32" Alias "GetPrivateProfileSectionA" (ByVal lpAppName As String, ByVal lpReturnedString As String, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
+    ' The Windows profile functions (GetPrivateProfileString and its kin) come from the Kernel32 stand-in.
 
     ' class member variables
     Private strFilename As String
@@ -39,7 +27,7 @@ Public Class IniFile
         End Get
     End Property
 
-    Public Function GetString(ByVal Section As String, ByVal Key As String, ByVal [Default] As String) As String
+    Public Function GetString(ByVal Section As String, ByVal Key As String, Optional ByVal [Default] As String = "") As String
         Dim strTemp As String = ""
         Dim Temp As New StringBuilder(256)
         Dim lNum As Integer
@@ -68,11 +56,11 @@ Public Class IniFile
         Return strTemp
     End Function
 
-    Public Function GetInteger(ByVal Section As String, ByVal Key As String, ByVal [Default] As Integer) As Integer
+    Public Function GetInteger(ByVal Section As String, ByVal Key As String, Optional ByVal [Default] As Integer = 0) As Integer
         Return GetPrivateProfileInt(Section, Key, [Default], strFilename)
     End Function
 
-    Public Function GetBoolean(ByVal Section As String, ByVal Key As String, ByVal [Default] As Boolean) As Boolean
+    Public Function GetBoolean(ByVal Section As String, ByVal Key As String, Optional ByVal [Default] As Boolean = False) As Boolean
         ' CInt(True) is -1, so a True default passes -1. Any nonzero stored number reads as
         ' True.
         Return (GetPrivateProfileInt(Section, Key, CInt([Default]), strFilename) <> 0)
