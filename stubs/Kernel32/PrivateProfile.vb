@@ -136,7 +136,10 @@ Public Module PrivateProfile
         Dim iSection As Integer = prvFindSection(lines, lpAppName)
         If iSection >= 0 Then
             For i As Integer = iSection + 1 To prvSectionEnd(lines, iSection) - 1
+                ' A key line comes back as "Key=Value" without the blanks around the two.
                 Dim sLine As String = lines(i).Trim()
+                Dim sKey As String = prvKeyName(sLine)
+                If sKey IsNot Nothing Then sLine = sKey & "=" & sLine.Substring(sLine.IndexOf("="c) + 1).Trim()
                 If sLine.Length > 0 AndAlso Not sLine.StartsWith(";") Then sb.Append(sLine).Append(ChrW(0))
             Next
         End If
