@@ -654,8 +654,26 @@ Partial Public Class WinPumperPal
     m_txtDailyTankFtBottom8.Validating, m_txtDailyTankInchBottom8.Validating, _
     m_txtDailyTankFtTop9.Validating, m_txtDailyTankInchTop9.Validating, _
     m_txtDailyTankFtBottom9.Validating, m_txtDailyTankInchBottom9.Validating, _
+    m_txtDailyTankFtTop1.Validating, m_txtDailyTankInchTop1.Validating, _
+    m_txtDailyTankFtBottom1.Validating, m_txtDailyTankInchBottom1.Validating, _
+    m_txtDailyTankFtTop2.Validating, m_txtDailyTankInchTop2.Validating, _
+    m_txtDailyTankFtBottom2.Validating, m_txtDailyTankInchBottom2.Validating, _
+    m_txtDailyTankFtTop3.Validating, m_txtDailyTankInchTop3.Validating, _
+    m_txtDailyTankFtBottom3.Validating, m_txtDailyTankInchBottom3.Validating, _
+    m_txtDailyTankFtTop4.Validating, m_txtDailyTankInchTop4.Validating, _
+    m_txtDailyTankFtBottom4.Validating, m_txtDailyTankInchBottom4.Validating, _
+    m_txtDailyTankFtTop5.Validating, m_txtDailyTankInchTop5.Validating, _
+    m_txtDailyTankFtBottom5.Validating, m_txtDailyTankInchBottom5.Validating, _
+    m_txtDailyTankFtTop6.Validating, m_txtDailyTankInchTop6.Validating, _
+    m_txtDailyTankFtBottom6.Validating, m_txtDailyTankInchBottom6.Validating, _
+    m_txtDailyTankFtTop7.Validating, m_txtDailyTankInchTop7.Validating, _
+    m_txtDailyTankFtBottom7.Validating, m_txtDailyTankInchBottom7.Validating, _
     m_txtDailyTankFtTop10.Validating, m_txtDailyTankInchTop10.Validating, _
-    m_txtDailyTankFtBottom10.Validating
+    m_txtDailyTankFtBottom10.Validating, m_txtDailyTankInchBottom10.Validating, _
+    m_txtDailyTankFtTop11.Validating, m_txtDailyTankInchTop11.Validating, _
+    m_txtDailyTankFtBottom11.Validating, m_txtDailyTankInchBottom11.Validating, _
+    m_txtDailyTankFtTop12.Validating, m_txtDailyTankInchTop12.Validating, _
+    m_txtDailyTankFtBottom12.Validating, m_txtDailyTankInchBottom12.Validating
         Dim txt As TextEdit = TryCast(sender, TextEdit)
         If Not txt Is Nothing Then
             'txt matches and sender is a textbox - convert

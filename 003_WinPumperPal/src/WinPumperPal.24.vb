@@ -255,7 +255,7 @@ Partial Public Class WinPumperPal
 #End Region
 
 #Region "Daily Status"
-    Private Sub btnAddStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddStatus.Click
         Try
             prvAddDailyStatus()
             ' Required-field highlighting is refreshed for the row just added.
@@ -272,7 +272,7 @@ Partial Public Class WinPumperPal
     ''' Saves the current daily status only after prvValidateDailyStatus passes, then runs the
     ''' shared calculation check.
     ''' </summary>
-    Private Sub btnSaveStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveStatus.Click
         Try
             bResult = prvValidateDailyStatus()
             If bResult = True Then
@@ -296,7 +296,7 @@ Partial Public Class WinPumperPal
     ''' Deletes or discards the current status and refreshes required-field highlighting for
     ''' whatever row is current afterwards.
     ''' </summary>
-    Private Sub btnDeleteStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDeleteStatus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteStatus.Click
         Dim drv As DataRowView
         Dim r As DialogResult
 
@@ -1078,7 +1078,7 @@ Partial Public Class WinPumperPal
 #End Region
 
 #Region "Validation"
-    Private Sub cboWaterHaulTankNumber_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub cboWaterHaulTankNumber_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboWaterHaulTankNumber.Validating
         ' Only the error icon is set. e.Cancel is never set, so focus can leave an empty field and
         ' saving relies on the save validation.
         If String.IsNullOrEmpty(cboWaterHaulTankNumber.Text) Then

@@ -92,7 +92,7 @@ Partial Public Class WinPumperPal
         
     End Sub
     
-    Private Sub cboRunTicketTankNumber_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub cboRunTicketTankNumber_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboRunTicketTankNumber.Validating
         'Problem here is that text is present but value doesn't go into Hp_Tank_Identifier.
         If String.IsNullOrEmpty(cboRunTicketTankNumber.Text) Then
             m_dxErrorProvider.SetError(cboRunTicketTankNumber, "Tank No required")
@@ -131,7 +131,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub m_txtRunTicketOpenGaugeInch_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub m_txtRunTicketOpenGaugeInch_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles m_txtRunTicketOpenGaugeInch.Validating
         Dim sTicketType As String = MNStr(cboTicketType.EditValue)
         Select Case sTicketType
             Case "RT", "CIO"
@@ -315,7 +315,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub cboActualTicketDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub cboActualTicketDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cboActualTicketDate.Validating
         Dim cboEdit As DevExpress.XtraEditors.ComboBoxEdit
         cboEdit = TryCast(sender, DevExpress.XtraEditors.ComboBoxEdit)
         If cboEdit IsNot Nothing Then
@@ -347,7 +347,7 @@ Partial Public Class WinPumperPal
 #Region "Well test"
 
 #Region "Following is for well test calculations"
-    Private Sub btnAddWelltest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddWelltest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddWelltest.Click
         Try
             prvAddDailyWellTest()
             ' The button is disabled only after a successful add. If the add throws, it stays
@@ -359,7 +359,7 @@ Partial Public Class WinPumperPal
 
     End Sub
 
-    Private Sub btnSaveWelltest_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveWelltest_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveWelltest.Click
         Try
             ' Nothing is validated or saved when the current test has no changes.
             If prvCheckForChangesDailyWellTest() Then
@@ -381,7 +381,7 @@ Partial Public Class WinPumperPal
 
     End Sub
 
-    Private Sub btnDeleteWelltest_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnDeleteWelltest_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDeleteWelltest.Click
         Dim view As DataRowView = m_bsDailyWellTest.Current()
         ' A Detached row was never added to the table, so CancelEdit drops it without asking. A
         ' stored row needs a Yes, and the default button is No.
@@ -405,7 +405,7 @@ Partial Public Class WinPumperPal
 
     End Sub
 
-    Private Sub gvWelltest_BeforeLeaveRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowAllowEventArgs)
+    Private Sub gvWelltest_BeforeLeaveRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowAllowEventArgs) Handles gvWelltest.BeforeLeaveRow
         If IsNothing(Me.ActiveControl) Then
         Else
             ' The save prompt appears only when the grid itself has focus. Leaving the row from
@@ -441,7 +441,7 @@ Partial Public Class WinPumperPal
     ''' oil and 150 water. A cut outside 0 to 1 computes nothing and leaves both at 0, and the Bo
     ''' and Bw boxes are not read in that case.
     ''' </summary>
-    Private Sub WelltestLiquidCalc(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub WelltestLiquidCalc(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHours.Leave, txtTotalFluid.Leave, txtOilCut.Leave, txtBo.Leave, txtBw.Leave
         Dim bBo As Boolean, bBw As Boolean, bHours As Boolean, bFluid As Boolean, bOilCut As Boolean
         Dim dBo, dBw, dOilCut, dFluid, dHours As Double
         bHours = IsNumeric(txtHours.EditValue)

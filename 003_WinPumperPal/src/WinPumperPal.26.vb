@@ -39,7 +39,7 @@ Partial Public Class WinPumperPal
 #Region " Welltest "
 
 
-    Private Sub WelltestGasMeterCalc(sender As Object, e As EventArgs)
+    Private Sub WelltestGasMeterCalc(sender As Object, e As EventArgs) Handles txtLP.Leave, txtDiff.Leave, txtCoeff.Leave, txtGasTemp.Leave, cboWelltestMeterType.Leave
         Dim iGasMeterDiff As Double, iGasMeterLP As Double, iGasMeterCoeff As Double, iGasMeterTemp As Double
         Dim bHaveLine As Boolean, bHaveDiff As Boolean
         Dim sGasMeter As String
@@ -105,7 +105,7 @@ Partial Public Class WinPumperPal
     ''' <summary>
     ''' This keeps the label in step with a hand-entered rate. A non-numeric entry clears the label.
     ''' </summary>
-    Private Sub txtMcfd_Leave(sender As Object, e As EventArgs)
+    Private Sub txtMcfd_Leave(sender As Object, e As EventArgs) Handles txtMcfd.Leave
         Dim iMcfd As Double
         If IsNumeric(txtMcfd.EditValue) Then
             iMcfd = Util.MNDbl(txtMcfd.EditValue)
@@ -161,7 +161,7 @@ Partial Public Class WinPumperPal
     ''' Only PR and SI are expected. Clearing the error first means an early Exit Sub leaves only
     ''' the new message.
     ''' </summary>
-    Private Sub cboStatus_Validating(sender As Object, e As CancelEventArgs)
+    Private Sub cboStatus_Validating(sender As Object, e As CancelEventArgs) Handles cboStatus.Validating
         '2 possible values PR and SI
         m_dxErrorProvider.SetError(sender, Nothing)
         Dim udtColor As System.Drawing.Color
@@ -334,7 +334,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub cboProducingMethod__Validating(sender As Object, e As CancelEventArgs)
+    Private Sub cboProducingMethod__Validating(sender As Object, e As CancelEventArgs) Handles cboProducingMethod_.Validating
         prvValidateProducingMethod()
     End Sub
 
@@ -421,7 +421,7 @@ Partial Public Class WinPumperPal
         End If
         m_dxErrorProvider.SetError(sender, Nothing)
     End Sub
-    Private Sub cboReasons1_Validating(sender As Object, e As CancelEventArgs)
+    Private Sub cboReasons1_Validating(sender As Object, e As CancelEventArgs) Handles cboReasons1.Validating
         ' "<None>" is treated the same as an empty selection.
         If Util.IsNothing2(cboReasons1.Text) Or cboReasons1.Text = "<None>" Then
             If Util.cDbl2(m_txtDailyWellheadDownTime.Text) > 0 Then
@@ -561,7 +561,7 @@ Partial Public Class WinPumperPal
         Dim iIndex As Integer
     End Sub
 
-    Private Sub m_cboxWellTest_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub m_cboxWellTest_CheckedChanged(sender As Object, e As EventArgs) Handles m_cboxWellTest.CheckedChanged
         If m_bIsEquipmentMenuActive Then
             ' The required-welltest group follows the checkbox only once the equipment menu is
             ' active.

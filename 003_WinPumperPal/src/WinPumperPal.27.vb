@@ -430,7 +430,7 @@ Partial Public Class WinPumperPal
 
 #Region " Daily Run Ticket "
 
-    Private Sub cboRunTicketTankNumber_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboRunTicketTankNumber_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboRunTicketTankNumber.TextChanged
         Dim sPurchNo As String = ""
         Dim iTankNumber As Integer = cInt2(cboRunTicketTankNumber.Text)
 
@@ -446,7 +446,7 @@ Partial Public Class WinPumperPal
     End Sub
 
 
-    Private Sub FluidLevelCalc(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FluidLevelCalc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtJtFluid.Leave, txtTotalJoints.Leave, txtPumpDepth2.Leave, txtFluidLevel.Leave
         Dim dPumpSub, dPumpDepth As Double
         Dim dFluidLevel As Double = cDbl2(txtFluidLevel.Text)
         Dim dJointsToFluid As Double = cDbl2(txtJtFluid.Text)
@@ -494,7 +494,7 @@ Partial Public Class WinPumperPal
         Call prvCalcPumpEfficiency()
     End Sub
 
-    Private Sub txtOilCut_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtOilCut_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtOilCut.Validating
         Dim dx As DevExpress.XtraEditors.TextEdit = sender
 
         m_dxErrorProvider.SetError(dx, "")
@@ -571,7 +571,7 @@ Partial Public Class WinPumperPal
 
     End Sub
 
-    Private Sub txtBo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtBo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtBo.Validating
         Dim dx As DevExpress.XtraEditors.TextEdit = sender
 
         m_dxErrorProvider.SetError(dx, "")
@@ -594,7 +594,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub txtBw_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtBw_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtBw.Validating
         Dim dx As DevExpress.XtraEditors.TextEdit = sender
 
         m_dxErrorProvider.SetError(dx, "")
@@ -615,7 +615,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub txtMcfd_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtMcfd_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtMcfd.Validating
         Dim dx As DevExpress.XtraEditors.TextEdit = sender
 
         m_dxErrorProvider.SetError(dx, "")
@@ -694,7 +694,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub txtHours_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtHours_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtHours.Validating
         Dim dx As DevExpress.XtraEditors.TextEdit = sender
 
         m_dxErrorProvider.SetError(dx, "")

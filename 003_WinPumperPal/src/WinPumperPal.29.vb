@@ -77,7 +77,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub gvStatus_BeforeLeaveRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowAllowEventArgs)
+    Private Sub gvStatus_BeforeLeaveRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.RowAllowEventArgs) Handles gvStatus.BeforeLeaveRow
 
         ' The prompt only runs while the status grid itself has focus. Row changes made while
         ' another control has focus pass without a prompt.
@@ -128,7 +128,7 @@ Partial Public Class WinPumperPal
         Me.m_dxErrorProvider.SetError(sender, Nothing)
     End Sub
 
-    Private Sub txtStatusChoke_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtStatusChoke_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtStatusChoke.Validating
         'Required Choke, Max 64
         If Not IsNumeric(Me.txtStatusChoke.Text) Then
             Me.m_dxErrorProvider.SetError(sender, "Choke Size is required")
@@ -141,7 +141,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub txtStatusTbgPres_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtStatusTbgPres_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtStatusTbgPres.Validating
         'Require TbgPres >= -30 and <= 20000
         If Not IsNumeric(Me.txtStatusTbgPres.Text) Then
             Me.m_dxErrorProvider.SetError(sender, "Tubing Pressure is required")
@@ -154,7 +154,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub txtStatusCsgPres_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtStatusCsgPres_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtStatusCsgPres.Validating
         'Require CsgPres >= -30 and <= 20000
         If Not IsNumeric(Me.txtStatusCsgPres.Text) Then
             Me.m_dxErrorProvider.SetError(sender, "Casing Pressure is required")
@@ -360,7 +360,7 @@ Partial Public Class WinPumperPal
             Me.m_dxErrorProvider.SetError(Me.cboStatusProdMethod, Nothing)
         End If
     End Sub
-    Private Sub txtStatusSiPres_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtStatusSiPres_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtStatusSiPres.Validating
         ' Downtime of 0 needs SI pressure blank, and downtime of 24 needs it filled. Any value in
         ' between accepts either.
         If Util.cDbl2(Me.txtStatusDownTime.Text) = 0 Then
@@ -378,7 +378,7 @@ Partial Public Class WinPumperPal
         Me.m_dxErrorProvider.SetError(sender, Nothing)
     End Sub
 
-    Private Sub txtStatusSIHours_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub txtStatusSIHours_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtStatusSIHours.Validating
         'If SI Hours is blank when status = SI, do not allow save
         Dim dSIHours As Double
         ' The range is checked first, so an out-of-range value is reported before the blank or
@@ -462,7 +462,7 @@ Partial Public Class WinPumperPal
         End Try
     End Sub
 
-    Private Sub cboActualTicketDate_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboActualTicketDate_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboActualTicketDate.Leave
         Dim drDailyRunTicket As DSWinPumperPal.DailyRunTicketRow
         Dim ex As Exception
         Try

@@ -52,7 +52,7 @@ Partial Public Class WinPumperPal
 
     End Sub
 
-    Private Sub gvStatus_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    Private Sub gvStatus_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles gvStatus.FocusedRowChanged
         Dim dr As DSWinPumperPal.DailyStatusRow
 
         dr = prvGetCurrentDailyStatusRow()
@@ -66,7 +66,7 @@ Partial Public Class WinPumperPal
         prvHighlightRequiredForStatus()
     End Sub
 
-    Private Sub cboStatus_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboStatus_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStatus.SelectedValueChanged
         prvHighlightRequiredForWellhead()
 
     End Sub
@@ -118,12 +118,12 @@ Partial Public Class WinPumperPal
 
     End Sub
 
-    Private Sub cboProducingMethod__EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboProducingMethod__EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboProducingMethod_.EditValueChanged
         prvValidateProducingMethod()
     End Sub
 
 
-    Private Sub cboReasons1_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboReasons1_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboReasons1.EditValueChanged
         Dim Reason1 As String
 
         ' Reason 2 depends on Reason 1 only for downtime type "C". If the current Reason 2 is not
@@ -150,7 +150,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub m_cboxRunTickets_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub m_cboxRunTickets_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_cboxRunTickets.CheckedChanged
         If m_bIsEquipmentMenuActive Then rgMeterType.Visible = m_cboxRunTickets.Checked
     End Sub
 
@@ -220,11 +220,11 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub btnClearCommentsAndReasons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnClearCommentsAndReasons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearCommentsAndReasons.Click
         prvClearCommentsAndReasons()
     End Sub
 
-    Private Sub btnStatusClearCommentsAndReasons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnStatusClearCommentsAndReasons_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStatusClearCommentsAndReasons.Click
         prvClearStatusCommentsAndReasons()
     End Sub
 
@@ -563,7 +563,7 @@ Partial Public Class WinPumperPal
 
     End Sub
 
-    Private Sub btnCompAutofill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCompAutofill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompAutofill.Click
         Dim tableAdapter As New DSWinPumperPalTableAdapters.DailyCompressorTableAdapter
         Dim dt As New DSWinPumperPal.DailyCompressorDataTable
         Dim drNew As DSWinPumperPal.DailyCompressorRow
@@ -587,7 +587,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub cboStatus_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboStatus_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboStatus.Validated
         ' Only the change from SI to PR offers to clear the shut-in comments and reasons.
         If Util.MNStr(cboStatus.OldEditValue) = "SI" And cboStatus.Text = "PR" Then
             prvClearCommentsAndReasons()
@@ -606,7 +606,7 @@ Partial Public Class WinPumperPal
         prvHighlightRequiredForWellhead()
     End Sub
 
-    Private Sub m_txtDailyTankFtTop1_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub m_txtDailyTankFtTop1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_txtDailyTankFtTop1.Leave
         Debug.Print("m_txtDailyTankFtTop1_Leave")
         Debug.Print(ActiveControl.Name)
     End Sub

@@ -220,7 +220,7 @@ Partial Public Class WinPumperPal
     Private Sub OnLookAndFeelStyleChanged(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
-    Private Sub chkNotForAllocation_CheckStateChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub chkNotForAllocation_CheckStateChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkNotForAllocation.CheckStateChanged
         ' Changing the allocation flag can change which welltest fields are required, so the
         ' highlights are refreshed.
         prvHighlightRequiredForWelltest() 'highlight any fields required for welltest
@@ -360,7 +360,7 @@ Partial Public Class WinPumperPal
 
 #End Region
 
-    Private Sub gvWelltest_InitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs)
+    Private Sub gvWelltest_InitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs) Handles gvWelltest.InitNewRow
     End Sub
 
     Private Sub tsTeamViewer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -412,7 +412,7 @@ Exit1:
     ''' floored at 0. For example, 120 - 35 = 85, while 20 - 35 gives 0. It stays empty when there
     ''' is no previous day or the previous LWTR is 0 or less.
     ''' </summary>
-    Private Sub txtLWTR_GotFocus(sender As Object, e As EventArgs)
+    Private Sub txtLWTR_GotFocus(sender As Object, e As EventArgs) Handles txtLWTR.GotFocus
         Dim sWhy As String = ""
         Dim dtmDate As Date
         Dim sPropNo As String
