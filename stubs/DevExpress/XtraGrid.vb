@@ -1031,6 +1031,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private m_SortUpdate As Integer
         Private m_FocusedRowHandle As Integer = DevExpress.XtraGrid.GridControl.InvalidRowHandle
         Private m_SettingValue As Boolean
+        Private m_LayoutPending As Boolean
+        Private m_Relayout As Boolean
         Private m_HookedList As IBindingList
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
@@ -1258,9 +1260,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 dc.Tag = c
                 c.GridViewColumn = dc
                 SetUpGridColumn(c, dc)
-                dgv.Columns.Add(dc)
             Next
-            ApplyColumnLayout()
+            ApplyColumnLayout(True)
         End Sub
 
         Private Sub SetUpGridColumn(ByVal c As GridColumn, ByVal dc As DataGridViewColumn)
@@ -1290,18 +1291,51 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Select
         End Function
 
-        ''' <summary>Shows the visible columns in their order and hides the others.</summary>
-        Private Sub ApplyColumnLayout()
+        ''' <summary>
+        ''' Shows the visible columns in their order and hides the others. Mono's DataGridView does not
+        ''' reorder columns by DisplayIndex, so the columns are put back in the order they are to show in.
+        ''' Once the grid is on screen this waits for the next message, so that a run of changes (a lease
+        ''' load moves many columns) reorders once.
+        ''' </summary>
+        Private Sub ApplyColumnLayout(Optional ByVal immediate As Boolean = False)
+            If Grid Is Nothing OrElse Not m_Built Then Return
+            If immediate OrElse Not GridControl.IsHandleCreated Then
+                DoColumnLayout()
+            ElseIf Not m_LayoutPending Then
+                m_LayoutPending = True
+                GridControl.BeginInvoke(New MethodInvoker(AddressOf DoColumnLayout))
+            End If
+        End Sub
+
+        Private Sub DoColumnLayout()
+            m_LayoutPending = False
             Dim dgv As DataGridView = Grid
             If dgv Is Nothing OrElse Not m_Built Then Return
-            For i As Integer = 0 To m_VisibleColumns.Count - 1
-                Dim dc As DataGridViewColumn = m_VisibleColumns(i).GridViewColumn
-                If dc Is Nothing OrElse dc.DataGridView IsNot dgv Then Continue For
-                dc.Visible = True
-                dc.DisplayIndex = Math.Min(i, dgv.Columns.Count - 1)
+            Dim order As New List(Of DataGridViewColumn)
+            For Each c As GridColumn In m_VisibleColumns
+                If c.GridViewColumn IsNot Nothing Then order.Add(c.GridViewColumn)
             Next
             For Each c As GridColumn In m_Columns
-                If c.GridViewColumn IsNot Nothing AndAlso Not m_VisibleColumns.Contains(c) Then c.GridViewColumn.Visible = False
+                If c.GridViewColumn IsNot Nothing AndAlso Not m_VisibleColumns.Contains(c) Then order.Add(c.GridViewColumn)
+            Next
+            Dim same As Boolean = order.Count = dgv.Columns.Count
+            For i As Integer = 0 To order.Count - 1
+                If Not same Then Exit For
+                same = dgv.Columns(i) Is order(i)
+            Next
+            If Not same Then
+                Dim row As Integer = If(dgv.CurrentCell Is Nothing, -1, dgv.CurrentCell.RowIndex)
+                m_Relayout = True
+                Try
+                    dgv.Columns.Clear()
+                    dgv.Columns.AddRange(order.ToArray())
+                    If row >= 0 Then FocusedRowHandle = row
+                Finally
+                    m_Relayout = False
+                End Try
+            End If
+            For Each dc As DataGridViewColumn In order
+                dc.Visible = m_VisibleColumns.Contains(ColumnOf(dc))
             Next
             GridControl.Footer.Invalidate()
         End Sub
@@ -1525,7 +1559,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim pd As PropertyDescriptor = props.Find(c.FieldName, True)
                 If pd Is Nothing Then Continue For
                 Dim descending As Boolean = c.SortOrder = DevExpress.Data.ColumnSortOrder.Descending
-                parts.Add("[" & pd.Name & "]" & If(descending, " DESC", " ASC"))
+                parts.Add(pd.Name & If(descending, " DESC", " ASC"))
                 If first Is Nothing Then
                     first = pd
                     firstDirection = If(descending, ListSortDirection.Descending, ListSortDirection.Ascending)
@@ -1663,6 +1697,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Friend Sub OnGridCurrentCellChanged()
+            If m_Relayout Then Return
             Dim handle As Integer = FocusedRowHandle
             If handle = m_FocusedRowHandle Then Return
             Dim prev As Integer = m_FocusedRowHandle
@@ -1671,6 +1706,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Friend Sub OnGridRowValidating(ByVal e As DataGridViewCellCancelEventArgs)
+            If m_Relayout Then Return
             Dim args As New RowAllowEventArgs(e.RowIndex, True)
             RaiseEvent BeforeLeaveRow(Me, args)
             If Not args.Allow Then e.Cancel = True

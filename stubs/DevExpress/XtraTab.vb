@@ -87,6 +87,7 @@ Namespace DevExpress.XtraTab
         Implements ISupportInitialize
 
         Private m_CurrentPage As XtraTabPage
+        Private m_PendingDeselected As TabPageEventArgs
         Private ReadOnly m_LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
 
         Public Shadows Event Selecting As TabPageCancelEventHandler
@@ -129,34 +130,42 @@ Namespace DevExpress.XtraTab
             Return xp Is Nothing OrElse xp.PageEnabled
         End Function
 
+        ' The DevExpress order is Deselecting, Selecting, Deselected, Selected, SelectedPageChanged. Mono's
+        ' TabControl raises Deselected from within Deselecting, so Deselected waits until Selecting is done.
         Protected Overrides Sub OnDeselecting(ByVal e As TabControlCancelEventArgs)
-            MyBase.OnDeselecting(e)
-            If e.Cancel Then Return
-            Dim args As New TabPageCancelEventArgs(TryCast(e.TabPage, XtraTabPage), e.TabPageIndex, False)
+            m_PendingDeselected = Nothing
+            Dim args As New TabPageCancelEventArgs(TryCast(e.TabPage, XtraTabPage), e.TabPageIndex, e.Cancel)
             RaiseEvent Deselecting(Me, args)
             e.Cancel = args.Cancel
+            MyBase.OnDeselecting(e)
         End Sub
 
         Protected Overrides Sub OnSelecting(ByVal e As TabControlCancelEventArgs)
-            MyBase.OnSelecting(e)
-            If e.Cancel Then Return
-            If e.TabPage IsNot Nothing AndAlso Not PageEnabledOf(e.TabPage) Then
-                e.Cancel = True
-                Return
+            If e.TabPage IsNot Nothing AndAlso Not PageEnabledOf(e.TabPage) Then e.Cancel = True
+            If Not e.Cancel Then
+                Dim args As New TabPageCancelEventArgs(TryCast(e.TabPage, XtraTabPage), e.TabPageIndex, False)
+                RaiseEvent Selecting(Me, args)
+                e.Cancel = args.Cancel
             End If
-            Dim args As New TabPageCancelEventArgs(TryCast(e.TabPage, XtraTabPage), e.TabPageIndex, False)
-            RaiseEvent Selecting(Me, args)
-            e.Cancel = args.Cancel
+            If e.Cancel Then m_PendingDeselected = Nothing Else RaisePendingDeselected()
+            MyBase.OnSelecting(e)
         End Sub
 
         Protected Overrides Sub OnDeselected(ByVal e As TabControlEventArgs)
             MyBase.OnDeselected(e)
-            RaiseEvent Deselected(Me, New TabPageEventArgs(TryCast(e.TabPage, XtraTabPage), e.TabPageIndex))
+            m_PendingDeselected = New TabPageEventArgs(TryCast(e.TabPage, XtraTabPage), e.TabPageIndex)
         End Sub
 
         Protected Overrides Sub OnSelected(ByVal e As TabControlEventArgs)
             MyBase.OnSelected(e)
+            RaisePendingDeselected()
             RaiseEvent Selected(Me, New TabPageEventArgs(TryCast(e.TabPage, XtraTabPage), e.TabPageIndex))
+        End Sub
+
+        Private Sub RaisePendingDeselected()
+            Dim args As TabPageEventArgs = m_PendingDeselected
+            m_PendingDeselected = Nothing
+            If args IsNot Nothing Then RaiseEvent Deselected(Me, args)
         End Sub
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
@@ -164,6 +173,14 @@ Namespace DevExpress.XtraTab
             Dim prev As XtraTabPage = m_CurrentPage
             m_CurrentPage = SelectedTabPage
             If prev IsNot m_CurrentPage Then RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, m_CurrentPage))
+        End Sub
+
+        ''' <summary>A click on the header of a disabled page does nothing.</summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            For i As Integer = 0 To TabPages.Count - 1
+                If Not PageEnabledOf(TabPages(i)) AndAlso GetTabRect(i).Contains(e.Location) Then Return
+            Next
+            MyBase.OnMouseDown(e)
         End Sub
 
         Private Sub BeginInitCore() Implements ISupportInitialize.BeginInit
