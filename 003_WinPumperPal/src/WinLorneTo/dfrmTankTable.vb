@@ -198,7 +198,7 @@ Public Class dfrmTankTable
         Next
         grd.RefreshDataSource()
     End Sub
-    Public Sub TankStockFromStrap(ByVal sTankStrap As String, _
+    Public Shared Sub TankStockFromStrap(ByVal sTankStrap As String, _
                                   ByVal iFtOil As Int32, ByVal iInOil As Int32, ByVal iQtrOil As Int32, ByRef fBblOil As Single, _
                                   ByVal iFtWtr As Int32, ByVal iInWtr As Int32, ByVal iQtrWtr As Int32, ByRef fBblWtr As Single)
         Dim iTotQtrOil, iTotQtrWtr As Int32
