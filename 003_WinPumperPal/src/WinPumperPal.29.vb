@@ -543,7 +543,7 @@ Partial Public Class WinPumperPal
     End Sub
 
     Private Sub tsChangeRegistration_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tsChangeRegistration.Click
-        Register_Change.ShowDialog()
+        Register_Trial.ShowDialog()
     End Sub
 
 #End Region
