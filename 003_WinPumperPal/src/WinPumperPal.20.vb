@@ -1,6 +1,6 @@
-Imports WinPumperPal.WinPumperPal_DataAccessPkg
-Imports WinPumperPal.WinPumperPal_DataAccessPkg.DSWinPumperPal
-Imports WinPumperPal.WinPumperPal_DataAccessPkg.DSWinPumperPalTableAdapters
+Imports WinPumperPal_DataAccessPkg
+Imports WinPumperPal_DataAccessPkg.DSWinPumperPal
+Imports WinPumperPal_DataAccessPkg.DSWinPumperPalTableAdapters
 
 Imports WinPumperPal.OBJECTS
 Imports System.Data.SqlClient

@@ -27,7 +27,6 @@ Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraEditors.Repository
 Imports System.Data.DataTableExtensions
 Imports System.Data.Common
-Imports Microsoft.SqlServer.Server
 Imports DevExpress.XtraEditors.Popup
 
 

@@ -229,7 +229,7 @@ Partial Public Class WinPumperPal
                     ' Tank gauge columns are shown only for tanks whose type is not <None>.
                     ' Without tank equipment, all twelve are hidden.
                     If CBool(Util.MNBln(dr("EquipDatTanks"))) Then
-                        prvLoadEquipmentTank(dr.PropertyNumber, dr.Date)
+                        prvLoadEquipmentTank(dr.PropertyNumber, dr._Date)
                         ' Capture the index of Comments once, before any gauge column is shown or
                         ' moved.
                         Dim i As Integer = gvDaily.Columns("Comments").VisibleIndex
@@ -459,7 +459,7 @@ Partial Public Class WinPumperPal
 
         ' Equipment bindings and tab flags are refreshed first, so the loader chosen below follows
         ' any tab the equipment change switched to. The return value is not used.
-        prvIsEquipmentChanged(dr.Date)
+        prvIsEquipmentChanged(dr._Date)
 
         prvAutoFillNoData(dr)
 
@@ -674,7 +674,7 @@ Partial Public Class WinPumperPal
             Dim drCompressor As DSWinPumperPal.DailyCompressorRow = m_dsWinPumperPal.DailyCompressor.NewDailyCompressorRow
 
             drCompressor.PropertyNumber = sPropertyNumber
-            drCompressor.Date = dtmDate
+            drCompressor._Date = dtmDate
             m_dsWinPumperPal.DailyCompressor.AddDailyCompressorRow(drCompressor)
             Me.m_bsDailyCompressor.EndEdit()
             da.Update(m_dsWinPumperPal.DailyCompressor)
