@@ -121,7 +121,7 @@ Partial Public Class WinPumperPal
             'Display build
             Dim dt As Date
             Dim sVersion As String
-            sVersion = VersionNumber(sAppFolder & "pumperpal.exe", dt)
+            sVersion = VersionNumber(sAppFolder & "WinPumperPal.exe", dt)
             lblVersion.Text = "ver " & sVersion & vbNewLine & dt.ToString("MM/dd/yy")
 
             'Ensure splash form is displayed for 2 seconds
@@ -177,7 +177,7 @@ Partial Public Class WinPumperPal
         End Try
     End Sub
 
-    Private Sub m_tbMain_Selected(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageEventArgs)
+    Private Sub m_tbMain_Selected(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageEventArgs) Handles m_tbMain.Selected
         Dim nCurRow As Integer
         ' The page indexes 0 to 6 must match the order of the pages in m_tbMain.
         ' m_tbMain_Deselecting uses the same numbering.
@@ -252,7 +252,7 @@ Partial Public Class WinPumperPal
         End Select
     End Sub
 
-    Private Sub m_tbMain_Deselecting(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageCancelEventArgs)
+    Private Sub m_tbMain_Deselecting(ByVal sender As Object, ByVal e As DevExpress.XtraTab.TabPageCancelEventArgs) Handles m_tbMain.Deselecting
         Select Case m_tbMain.SelectedTabPageIndex
             Case 0 'Daily tab
                 'SelectedGridRow set in prvDailyDeselected method
@@ -564,7 +564,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub m_dtpBeginDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub m_dtpBeginDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles m_dtpBeginDate.Validating
         ' A future begin date is reset to dtmNow and focus is held, but the end date sync and
         ' prvBeginDate_ValueChanged still run below.
         If m_dtpBeginDate.Value.Date > Now.Date Then
@@ -583,7 +583,7 @@ Partial Public Class WinPumperPal
         End Try
     End Sub
 
-    Private Sub m_dtpEndDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub m_dtpEndDate_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles m_dtpEndDate.Validating
         ' A future end date stops here, so the begin date and prvEndDate_ValueChanged are left
         ' untouched.
         If m_dtpEndDate.Value.Date > Now.Date Then
@@ -602,7 +602,7 @@ Partial Public Class WinPumperPal
         End If
     End Sub
 
-    Private Sub m_bsDailySummary_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub m_bsDailySummary_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles m_bsDailySummary.CurrentChanged
         Try
             'Do not reload form after this is called
             If Not m_bCreatingDailySummary And Not m_bIsDailyChangingDate And Not m_bIsDailySummarySelected _
@@ -613,14 +613,14 @@ Partial Public Class WinPumperPal
             ErrMsg(ex, sApp)
         End Try
     End Sub
-    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
         Try
             prvBtnNext_Click()
         Catch ex As Exception
             ErrMsg(ex, sApp)
         End Try
     End Sub
-    Private Sub btnPrevious_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnPrevious_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrevious.Click
         Try
             prvBtnPrevious_Click()
 
@@ -654,8 +654,26 @@ Partial Public Class WinPumperPal
     m_txtDailyTankFtBottom8.Validating, m_txtDailyTankInchBottom8.Validating, _
     m_txtDailyTankFtTop9.Validating, m_txtDailyTankInchTop9.Validating, _
     m_txtDailyTankFtBottom9.Validating, m_txtDailyTankInchBottom9.Validating, _
+    m_txtDailyTankFtTop1.Validating, m_txtDailyTankInchTop1.Validating, _
+    m_txtDailyTankFtBottom1.Validating, m_txtDailyTankInchBottom1.Validating, _
+    m_txtDailyTankFtTop2.Validating, m_txtDailyTankInchTop2.Validating, _
+    m_txtDailyTankFtBottom2.Validating, m_txtDailyTankInchBottom2.Validating, _
+    m_txtDailyTankFtTop3.Validating, m_txtDailyTankInchTop3.Validating, _
+    m_txtDailyTankFtBottom3.Validating, m_txtDailyTankInchBottom3.Validating, _
+    m_txtDailyTankFtTop4.Validating, m_txtDailyTankInchTop4.Validating, _
+    m_txtDailyTankFtBottom4.Validating, m_txtDailyTankInchBottom4.Validating, _
+    m_txtDailyTankFtTop5.Validating, m_txtDailyTankInchTop5.Validating, _
+    m_txtDailyTankFtBottom5.Validating, m_txtDailyTankInchBottom5.Validating, _
+    m_txtDailyTankFtTop6.Validating, m_txtDailyTankInchTop6.Validating, _
+    m_txtDailyTankFtBottom6.Validating, m_txtDailyTankInchBottom6.Validating, _
+    m_txtDailyTankFtTop7.Validating, m_txtDailyTankInchTop7.Validating, _
+    m_txtDailyTankFtBottom7.Validating, m_txtDailyTankInchBottom7.Validating, _
     m_txtDailyTankFtTop10.Validating, m_txtDailyTankInchTop10.Validating, _
-    m_txtDailyTankFtBottom10.Validating
+    m_txtDailyTankFtBottom10.Validating, m_txtDailyTankInchBottom10.Validating, _
+    m_txtDailyTankFtTop11.Validating, m_txtDailyTankInchTop11.Validating, _
+    m_txtDailyTankFtBottom11.Validating, m_txtDailyTankInchBottom11.Validating, _
+    m_txtDailyTankFtTop12.Validating, m_txtDailyTankInchTop12.Validating, _
+    m_txtDailyTankFtBottom12.Validating, m_txtDailyTankInchBottom12.Validating
         Dim txt As TextEdit = TryCast(sender, TextEdit)
         If Not txt Is Nothing Then
             'txt matches and sender is a textbox - convert
