@@ -869,7 +869,7 @@ Partial Public Class WinPumperPal
 
         ' The pumper and company rows are reloaded before reading them, so the dialog and the new
         ' file name start from stored values.
-        prvLoadPumper()
+        prvLoadPumper(m_dsWinPumperPal.Pumper)
         drCompany = prvGetCurrentCompanyRow()
         sCompanyName = drCompany.CompanyName
 
@@ -907,7 +907,7 @@ Partial Public Class WinPumperPal
         ' The number is read before the company reload and converted to Integer. A value that
         ' cannot convert throws here, before the dialog opens.
         iPumperNumber = CType(prvGetCurrentPumperNo, Integer)
-        prvLoadCompany()
+        prvLoadCompany(m_dsWinPumperPal.Company)
         drCompany = prvGetCurrentCompanyRow()
 
         dfrm.CurrentCompanyName = drCompany.CompanyName
