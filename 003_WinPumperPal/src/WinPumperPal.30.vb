@@ -242,7 +242,7 @@ Partial Public Class WinPumperPal
         prvHighlightRequiredForStatus()
     End Sub
 
-    Private Sub cboReportBy_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboReportBy_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboReportBy.SelectedIndexChanged
         Try
 
             Dim p As Point
@@ -374,7 +374,7 @@ Partial Public Class WinPumperPal
 
     End Sub
 
-    Private Sub btnSaveGroup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveGroup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveGroup.Click
         Dim i As Integer
         Dim sLeaseVal As String
         Dim sGroupName As String = ""
@@ -420,7 +420,7 @@ Partial Public Class WinPumperPal
     End Sub
 
 
-    Private Sub cboReportByList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboReportByList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboReportByList.SelectedIndexChanged
 
         Dim dr As DataRow
         Dim iIndex As Integer
@@ -502,7 +502,7 @@ Partial Public Class WinPumperPal
 
     End Sub
 
-    Private Sub btnDeleteGroup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDeleteGroup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteGroup.Click
         Dim sSelGroup As String
         Dim s As SqlDBCE
 
@@ -521,7 +521,7 @@ Partial Public Class WinPumperPal
     End Sub
 
 
-    Private Sub chkReportAdvancedLeaseSelection_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkReportAdvancedLeaseSelection_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkReportAdvancedLeaseSelection.CheckedChanged
         ' Toggling the mode always returns report-by to Lease.
         cboReportBy.Text = "Lease"
 
