@@ -44,6 +44,8 @@ Partial Public Class dsPumperPal
         MyBase.Tables.Add(Me.tableLease2)
         Me.tableGaugeSheet = New GaugeSheetDataTable()
         MyBase.Tables.Add(Me.tableGaugeSheet)
+        Me.tableTankTable = New TankTableDataTable()
+        MyBase.Tables.Add(Me.tableTankTable)
         Me.relationrelLease_Daily = New Global.System.Data.DataRelation("relLease_Daily", New Global.System.Data.DataColumn() {Me.tableLease.PropertyNumberColumn}, New Global.System.Data.DataColumn() {Me.tableDaily.PropertyNumberColumn}, false)
         Me.Relations.Add(Me.relationrelLease_Daily)
         Me.relationrelLease_Monthly = New Global.System.Data.DataRelation("relLease_Monthly", New Global.System.Data.DataColumn() {Me.tableLease.PropertyNumberColumn}, New Global.System.Data.DataColumn() {Me.tableMonthly.PropertyNumberColumn}, false)

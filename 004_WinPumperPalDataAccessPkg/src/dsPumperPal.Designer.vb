@@ -147,6 +147,9 @@ Partial Public Class dsPumperPal
             If (Not (ds.Tables("GaugeSheet")) Is Nothing) Then
                 MyBase.Tables.Add(New GaugeSheetDataTable(ds.Tables("GaugeSheet")))
             End If
+            If (Not (ds.Tables("TankTable")) Is Nothing) Then
+                MyBase.Tables.Add(New TankTableDataTable(ds.Tables("TankTable")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -441,6 +444,9 @@ Partial Public Class dsPumperPal
             If (Not (ds.Tables("GaugeSheet")) Is Nothing) Then
                 MyBase.Tables.Add(New GaugeSheetDataTable(ds.Tables("GaugeSheet")))
             End If
+            If (Not (ds.Tables("TankTable")) Is Nothing) Then
+                MyBase.Tables.Add(New TankTableDataTable(ds.Tables("TankTable")))
+            End If
             Me.DataSetName = ds.DataSetName
             Me.Prefix = ds.Prefix
             Me.Namespace = ds.Namespace
@@ -567,6 +573,12 @@ Partial Public Class dsPumperPal
         If (initTable = true) Then
             If (Not (Me.tableGaugeSheet) Is Nothing) Then
                 Me.tableGaugeSheet.InitVars
+            End If
+        End If
+        Me.tableTankTable = CType(MyBase.Tables("TankTable"),TankTableDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTankTable) Is Nothing) Then
+                Me.tableTankTable.InitVars
             End If
         End If
         Me.relationrelLease_Daily = Me.Relations("relLease_Daily")
