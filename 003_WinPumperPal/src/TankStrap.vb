@@ -2,7 +2,7 @@
 ''' Barrels in a strapped tank. The strap is the table dfrmTankTable keeps ("rows|QtrIncr|BblPerIncr|...",
 ''' heights in quarter inches) and its TankStockFromStrap integrates it; gauges come here in inches.
 ''' </summary>
-Module TankStrap
+Public Module TankStrap
 
     ''' <summary>
     ''' The oil and water in the tank from the oil column (top gauge less bottom gauge) and the water

@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 ''' <summary>
 ''' The route database's check at start-up.
 ''' </summary>
-Module modCheckDB
+Public Module modCheckDB
 
     ''' <summary>
     ''' False when the connection string names no file, the file is missing, or it can't be read as

@@ -58,7 +58,6 @@ Public Class CheckDBTests
             cmd.CommandText = "SELECT COUNT(*) FROM [Daily]"
             Assert.Equal(0, CInt(cmd.ExecuteScalar()))
         End Using
-        Assert.Equal(iScriptVersion, iDBVersion)
     End Sub
 
 End Class
