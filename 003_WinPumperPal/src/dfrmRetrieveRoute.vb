@@ -27,7 +27,7 @@ Public Class dfrmRetrieveRoute
 
     Private Sub btnRetrieveRoute_Click(sender As Object, e As EventArgs) Handles btnRetrieveRoute.Click
 
-        Dim FTP As New WinPumperPal.dfrmFTP
+        Dim FTP As New Global.WinPumperPal.dfrmFTP
 
         Dim RetrieveRouteName1, RetrieveRouteName2 As String, sLocalFileSpec As String
 
@@ -77,7 +77,7 @@ Public Class dfrmRetrieveRoute
             Dim d As Date = FTP.FTPRemoteFileDate
             Msg2.InfoMsg("Retrieve Route Successful" & vbCrLf & vbCrLf & "Route was sent on " & d.ToString("MM/dd/yy") & " at " & d.ToString("hh:mm tt"), sApp)
             UserIni.WriteString("Settings", "LastRoute", sLocalFileSpec)
-            Util.Run(sAppFolder & "PumperPal.exe", "RetrieveRouteFileSpec=""" & m_RetrieveRouteName & """ RouteFileSpec=""" & sLocalFileSpec & """")
+            Util.Run(sAppFolder & "WinPumperPal.exe", "RetrieveRouteFileSpec=""" & m_RetrieveRouteName & """ RouteFileSpec=""" & sLocalFileSpec & """")
             Application.Exit()
         End If
 
