@@ -2072,205 +2072,171 @@ Partial Class WinPumperPal
         '
         'm_bsContact
         '
-        Me.m_bsContact.Name = "m_bsContact"
         Me.m_bsContact.DataMember = "Contact"
         Me.m_bsContact.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsLookup
         '
-        Me.m_bsLookup.Name = "m_bsLookup"
         Me.m_bsLookup.DataMember = "Lookup"
         Me.m_bsLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsLeaseCentral
         '
-        Me.m_bsLeaseCentral.Name = "m_bsLeaseCentral"
         Me.m_bsLeaseCentral.DataMember = "Lease2"
         Me.m_bsLeaseCentral.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsLeaseStatus
         '
-        Me.m_bsLeaseStatus.Name = "m_bsLeaseStatus"
         Me.m_bsLeaseStatus.DataMember = "LeaseStatusLookup"
         Me.m_bsLeaseStatus.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsTapTypeLookup
         '
-        Me.m_bsTapTypeLookup.Name = "m_bsTapTypeLookup"
         Me.m_bsTapTypeLookup.DataMember = "TapTypeLookup"
         Me.m_bsTapTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsGasMeterTypeLookup
         '
-        Me.m_bsGasMeterTypeLookup.Name = "m_bsGasMeterTypeLookup"
         Me.m_bsGasMeterTypeLookup.DataMember = "GasMeterTypeLookup"
         Me.m_bsGasMeterTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsLeaseStatusLookup
         '
-        Me.m_bsLeaseStatusLookup.Name = "m_bsLeaseStatusLookup"
         Me.m_bsLeaseStatusLookup.DataMember = "LeaseStatusLookup"
         Me.m_bsLeaseStatusLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsTankTypeLookup
         '
-        Me.m_bsTankTypeLookup.Name = "m_bsTankTypeLookup"
         Me.m_bsTankTypeLookup.DataMember = "TankTypeLookup"
         Me.m_bsTankTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsTankUseLookup
         '
-        Me.m_bsTankUseLookup.Name = "m_bsTankUseLookup"
         Me.m_bsTankUseLookup.DataMember = "TankUseLookup"
         Me.m_bsTankUseLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsCalcMethodLookup
         '
-        Me.m_bsCalcMethodLookup.Name = "m_bsCalcMethodLookup"
         Me.m_bsCalcMethodLookup.DataMember = "CalcMethodLookup"
         Me.m_bsCalcMethodLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentGasMeterLookup
         '
-        Me.m_bsEquipmentGasMeterLookup.Name = "m_bsEquipmentGasMeterLookup"
         Me.m_bsEquipmentGasMeterLookup.DataMember = "EquipmentGasMeterLookup"
         Me.m_bsEquipmentGasMeterLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsRunTicketTicketTypeLookup
         '
-        Me.m_bsRunTicketTicketTypeLookup.Name = "m_bsRunTicketTicketTypeLookup"
         Me.m_bsRunTicketTicketTypeLookup.DataMember = "TicketTypeLookup"
         Me.m_bsRunTicketTicketTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsStatusLookup
         '
-        Me.m_bsStatusLookup.Name = "m_bsStatusLookup"
         Me.m_bsStatusLookup.DataMember = "StatusLookup"
         Me.m_bsStatusLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsCylStage1Type
         '
-        Me.m_bsCylStage1Type.Name = "m_bsCylStage1Type"
         Me.m_bsCylStage1Type.DataMember = "CylinderTypeLookup"
         Me.m_bsCylStage1Type.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsCylStage2Type
         '
-        Me.m_bsCylStage2Type.Name = "m_bsCylStage2Type"
         Me.m_bsCylStage2Type.DataMember = "CylinderTypeLookup"
         Me.m_bsCylStage2Type.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsCylStage3Type
         '
-        Me.m_bsCylStage3Type.Name = "m_bsCylStage3Type"
         Me.m_bsCylStage3Type.DataMember = "CylinderTypeLookup"
         Me.m_bsCylStage3Type.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsWellheadProducingMethod
         '
-        Me.m_bsWellheadProducingMethod.Name = "m_bsWellheadProducingMethod"
         Me.m_bsWellheadProducingMethod.DataMember = "ProducingMethodLookup"
         Me.m_bsWellheadProducingMethod.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsWellheadReason1
         '
-        Me.m_bsWellheadReason1.Name = "m_bsWellheadReason1"
         Me.m_bsWellheadReason1.DataMember = "ReasonLookup"
         Me.m_bsWellheadReason1.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsWellheadReason2
         '
-        Me.m_bsWellheadReason2.Name = "m_bsWellheadReason2"
         Me.m_bsWellheadReason2.DataMember = "ReasonLookup"
         Me.m_bsWellheadReason2.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyCompressor
         '
-        Me.m_bsDailyCompressor.Name = "m_bsDailyCompressor"
         Me.m_bsDailyCompressor.DataMember = "DailyCompressor"
         Me.m_bsDailyCompressor.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyPlunger
         '
-        Me.m_bsDailyPlunger.Name = "m_bsDailyPlunger"
         Me.m_bsDailyPlunger.DataMember = "DailyPlunger"
         Me.m_bsDailyPlunger.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDehydrator
         '
-        Me.m_bsDehydrator.Name = "m_bsDehydrator"
         Me.m_bsDehydrator.DataMember = "DailyDehydrator"
         Me.m_bsDehydrator.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyOtherDaily
         '
-        Me.m_bsDailyOtherDaily.Name = "m_bsDailyOtherDaily"
         Me.m_bsDailyOtherDaily.DataMember = "DailyOtherDaily"
         Me.m_bsDailyOtherDaily.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyOtherMonthly
         '
-        Me.m_bsDailyOtherMonthly.Name = "m_bsDailyOtherMonthly"
         Me.m_bsDailyOtherMonthly.DataMember = "DailyOtherMonthly"
         Me.m_bsDailyOtherMonthly.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyRunTicketsTankNumberLookup
         '
-        Me.m_bsDailyRunTicketsTankNumberLookup.Name = "m_bsDailyRunTicketsTankNumberLookup"
         Me.m_bsDailyRunTicketsTankNumberLookup.DataMember = "TankNumberLookup"
         Me.m_bsDailyRunTicketsTankNumberLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyWaterHaulsTankNumberLookup
         '
-        Me.m_bsDailyWaterHaulsTankNumberLookup.Name = "m_bsDailyWaterHaulsTankNumberLookup"
         Me.m_bsDailyWaterHaulsTankNumberLookup.DataMember = "TankNumberLookup"
         Me.m_bsDailyWaterHaulsTankNumberLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsWaterHaulsTicketTypeLookup
         '
-        Me.m_bsWaterHaulsTicketTypeLookup.Name = "m_bsWaterHaulsTicketTypeLookup"
         Me.m_bsWaterHaulsTicketTypeLookup.DataMember = "WaterTicketTypeLookup"
         Me.m_bsWaterHaulsTicketTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyCompressorMechReason
         '
-        Me.m_bsDailyCompressorMechReason.Name = "m_bsDailyCompressorMechReason"
         Me.m_bsDailyCompressorMechReason.DataMember = "MechReasonLookup"
         Me.m_bsDailyCompressorMechReason.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyPlungerPreviousOneDay
         '
-        Me.m_bsDailyPlungerPreviousOneDay.Name = "m_bsDailyPlungerPreviousOneDay"
         Me.m_bsDailyPlungerPreviousOneDay.DataMember = "DailyPlungerPreviousOneDay"
         Me.m_bsDailyPlungerPreviousOneDay.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyPlungerPreviousTwoDay
         '
-        Me.m_bsDailyPlungerPreviousTwoDay.Name = "m_bsDailyPlungerPreviousTwoDay"
         Me.m_bsDailyPlungerPreviousTwoDay.DataMember = "DailyPlungerPreviousTwoDay"
         Me.m_bsDailyPlungerPreviousTwoDay.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyStatusStatus
         '
-        Me.m_bsDailyStatusStatus.Name = "m_bsDailyStatusStatus"
         Me.m_bsDailyStatusStatus.DataMember = "StatusLookup"
         Me.m_bsDailyStatusStatus.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyStatusProducingMethod
         '
-        Me.m_bsDailyStatusProducingMethod.Name = "m_bsDailyStatusProducingMethod"
         Me.m_bsDailyStatusProducingMethod.DataMember = "ProducingMethodLookup"
         Me.m_bsDailyStatusProducingMethod.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyStatusReason1
         '
-        Me.m_bsDailyStatusReason1.Name = "m_bsDailyStatusReason1"
         Me.m_bsDailyStatusReason1.DataMember = "ReasonLookup"
         Me.m_bsDailyStatusReason1.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyStatusReason2
         '
-        Me.m_bsDailyStatusReason2.Name = "m_bsDailyStatusReason2"
         Me.m_bsDailyStatusReason2.DataMember = "ReasonLookup"
         Me.m_bsDailyStatusReason2.DataSource = Me.m_dsWinPumperPal
         '
@@ -2713,7 +2679,6 @@ Partial Class WinPumperPal
         '
         'm_dxErrorProvider
         '
-        Me.m_dxErrorProvider.Name = "m_dxErrorProvider"
         Me.m_dxErrorProvider.ContainerControl = Me
         '
         'txtOpenReading
@@ -3001,7 +2966,6 @@ Partial Class WinPumperPal
         '
         'm_bsDailyCompressorCondReason
         '
-        Me.m_bsDailyCompressorCondReason.Name = "m_bsDailyCompressorCondReason"
         Me.m_bsDailyCompressorCondReason.DataMember = "CondReasonLookup"
         Me.m_bsDailyCompressorCondReason.DataSource = Me.m_dsWinPumperPal
         '
@@ -3757,7 +3721,6 @@ Partial Class WinPumperPal
         '
         'm_bsDailyRunTicket
         '
-        Me.m_bsDailyRunTicket.Name = "m_bsDailyRunTicket"
         Me.m_bsDailyRunTicket.DataMember = "DailyRunTicket"
         Me.m_bsDailyRunTicket.DataSource = Me.m_dsWinPumperPal
         '
@@ -3793,7 +3756,6 @@ Partial Class WinPumperPal
         '
         'm_bsWellheadPumpingUnitReason
         '
-        Me.m_bsWellheadPumpingUnitReason.Name = "m_bsWellheadPumpingUnitReason"
         Me.m_bsWellheadPumpingUnitReason.DataMember = "PumpingUnitReasonLookup"
         Me.m_bsWellheadPumpingUnitReason.DataSource = Me.m_dsWinPumperPal
         '
@@ -4054,7 +4016,6 @@ Partial Class WinPumperPal
         '
         'DailyTicketBindingSource
         '
-        Me.DailyTicketBindingSource.Name = "DailyTicketBindingSource"
         Me.DailyTicketBindingSource.DataMember = "DailyTicket"
         Me.DailyTicketBindingSource.DataSource = Me.m_dsWinPumperPal
         '
@@ -4100,7 +4061,6 @@ Partial Class WinPumperPal
         '
         'Reason2LookupTableAdapter
         '
-        Me.Reason2LookupTableAdapter.Name = "Reason2LookupTableAdapter"
         Me.Reason2LookupTableAdapter.ClearBeforeFill = True
         '
         'Label56
@@ -4114,7 +4074,6 @@ Partial Class WinPumperPal
         '
         'Reason2LookupTableAdapter1
         '
-        Me.Reason2LookupTableAdapter1.Name = "Reason2LookupTableAdapter1"
         Me.Reason2LookupTableAdapter1.ClearBeforeFill = True
         '
         'rgMeterType
@@ -4129,7 +4088,6 @@ Partial Class WinPumperPal
         '
         'm_bsDailyOilMeter
         '
-        Me.m_bsDailyOilMeter.Name = "m_bsDailyOilMeter"
         Me.m_bsDailyOilMeter.DataMember = "DailyOilMeter"
         Me.m_bsDailyOilMeter.DataSource = Me.m_dsWinPumperPal
         '
@@ -4187,7 +4145,6 @@ Partial Class WinPumperPal
         '
         'm_bsTransporterLookup
         '
-        Me.m_bsTransporterLookup.Name = "m_bsTransporterLookup"
         Me.m_bsTransporterLookup.DataMember = "TransporterLookup"
         Me.m_bsTransporterLookup.DataSource = Me.m_dsWinPumperPal
         '
@@ -4653,25 +4610,21 @@ Partial Class WinPumperPal
         '
         'm_bsEquipmentGasMeter
         '
-        Me.m_bsEquipmentGasMeter.Name = "m_bsEquipmentGasMeter"
         Me.m_bsEquipmentGasMeter.DataMember = "EquipmentGasMeter"
         Me.m_bsEquipmentGasMeter.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentDataCollected
         '
-        Me.m_bsEquipmentDataCollected.Name = "m_bsEquipmentDataCollected"
         Me.m_bsEquipmentDataCollected.DataMember = "EquipmentDataCollected"
         Me.m_bsEquipmentDataCollected.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentOther
         '
-        Me.m_bsEquipmentOther.Name = "m_bsEquipmentOther"
         Me.m_bsEquipmentOther.DataMember = "EquipmentOther"
         Me.m_bsEquipmentOther.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentTank
         '
-        Me.m_bsEquipmentTank.Name = "m_bsEquipmentTank"
         Me.m_bsEquipmentTank.DataMember = "EquipmentTank"
         Me.m_bsEquipmentTank.DataSource = Me.m_dsWinPumperPal
         '
@@ -4967,7 +4920,6 @@ Partial Class WinPumperPal
         '
         'm_bsLeaseSummary
         '
-        Me.m_bsLeaseSummary.Name = "m_bsLeaseSummary"
         Me.m_bsLeaseSummary.DataMember = "Lease"
         Me.m_bsLeaseSummary.DataSource = Me.m_dsWinPumperPal
         Me.m_bsLeaseSummary.Sort = "SortOrder,LeaseName"
@@ -5005,25 +4957,21 @@ Partial Class WinPumperPal
         '
         'm_bsCompany
         '
-        Me.m_bsCompany.Name = "m_bsCompany"
         Me.m_bsCompany.DataMember = "Company"
         Me.m_bsCompany.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsPumper
         '
-        Me.m_bsPumper.Name = "m_bsPumper"
         Me.m_bsPumper.DataMember = "Pumper"
         Me.m_bsPumper.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyWaterHauls
         '
-        Me.m_bsDailyWaterHauls.Name = "m_bsDailyWaterHauls"
         Me.m_bsDailyWaterHauls.DataMember = "DailyWaterHauls"
         Me.m_bsDailyWaterHauls.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyStatus
         '
-        Me.m_bsDailyStatus.Name = "m_bsDailyStatus"
         Me.m_bsDailyStatus.DataMember = "DailyStatus"
         Me.m_bsDailyStatus.DataSource = Me.m_dsWinPumperPal
         Me.m_bsDailyStatus.Sort = "Date DESC"
@@ -5056,7 +5004,6 @@ Partial Class WinPumperPal
         '
         'm_bsDailyWellTest
         '
-        Me.m_bsDailyWellTest.Name = "m_bsDailyWellTest"
         Me.m_bsDailyWellTest.DataMember = "DailyWellTest"
         Me.m_bsDailyWellTest.DataSource = Me.m_dsWinPumperPal
         Me.m_bsDailyWellTest.Sort = "Date DESC"
@@ -7467,7 +7414,6 @@ Partial Class WinPumperPal
         '
         'm_bsDailySummary
         '
-        Me.m_bsDailySummary.Name = "m_bsDailySummary"
         Me.m_bsDailySummary.DataMember = "Daily"
         Me.m_bsDailySummary.DataSource = Me.m_dsWinPumperPal
         Me.m_bsDailySummary.Sort = "Date DESC"
@@ -7482,7 +7428,6 @@ Partial Class WinPumperPal
         '
         'ToolTipController1
         '
-        Me.ToolTipController1.Name = "ToolTipController1"
         '
         'lblOil
         '
@@ -7866,14 +7811,12 @@ Partial Class WinPumperPal
         '
         'm_dsWinPumperPal
         '
-        Me.m_dsWinPumperPal.Name = "m_dsWinPumperPal"
         Me.m_dsWinPumperPal.DataSetName = "DSWinPumperPal"
         Me.m_dsWinPumperPal.EnforceConstraints = False
         Me.m_dsWinPumperPal.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'm_bsDailyLACT
         '
-        Me.m_bsDailyLACT.Name = "m_bsDailyLACT"
         Me.m_bsDailyLACT.DataMember = "DailyLACT"
         Me.m_bsDailyLACT.DataSource = Me.m_dsWinPumperPal
         '
@@ -8104,31 +8047,26 @@ Partial Class WinPumperPal
         '
         'm_bsEquipmentCompressor
         '
-        Me.m_bsEquipmentCompressor.Name = "m_bsEquipmentCompressor"
         Me.m_bsEquipmentCompressor.DataMember = "EquipmentCompressor"
         Me.m_bsEquipmentCompressor.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentPumpingUnit
         '
-        Me.m_bsEquipmentPumpingUnit.Name = "m_bsEquipmentPumpingUnit"
         Me.m_bsEquipmentPumpingUnit.DataMember = "EquipmentPumpingUnit"
         Me.m_bsEquipmentPumpingUnit.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentPlunger
         '
-        Me.m_bsEquipmentPlunger.Name = "m_bsEquipmentPlunger"
         Me.m_bsEquipmentPlunger.DataMember = "EquipmentPlunger"
         Me.m_bsEquipmentPlunger.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentSubPump
         '
-        Me.m_bsEquipmentSubPump.Name = "m_bsEquipmentSubPump"
         Me.m_bsEquipmentSubPump.DataMember = "EquipmentSubPump"
         Me.m_bsEquipmentSubPump.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentWell
         '
-        Me.m_bsEquipmentWell.Name = "m_bsEquipmentWell"
         Me.m_bsEquipmentWell.DataMember = "EquipmentWell"
         Me.m_bsEquipmentWell.DataSource = Me.m_dsWinPumperPal
         '
@@ -9006,7 +8944,6 @@ Partial Class WinPumperPal
         '
         'imlValidation
         '
-        Me.imlValidation.Name = "imlValidation"
         Me.imlValidation.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.imlValidation.ImageSize = New System.Drawing.Size(16, 16)
         Me.imlValidation.TransparentColor = System.Drawing.Color.Transparent
@@ -11360,19 +11297,16 @@ Partial Class WinPumperPal
         '
         'm_bsDailyWaterMeter
         '
-        Me.m_bsDailyWaterMeter.Name = "m_bsDailyWaterMeter"
         Me.m_bsDailyWaterMeter.DataMember = "DailyWaterMeter"
         Me.m_bsDailyWaterMeter.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsTicketTypeLookup
         '
-        Me.m_bsTicketTypeLookup.Name = "m_bsTicketTypeLookup"
         Me.m_bsTicketTypeLookup.DataMember = "TicketTypeLookup"
         Me.m_bsTicketTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDispositionCodeLookup
         '
-        Me.m_bsDispositionCodeLookup.Name = "m_bsDispositionCodeLookup"
         Me.m_bsDispositionCodeLookup.DataMember = "DispositionCodeLookup"
         Me.m_bsDispositionCodeLookup.DataSource = Me.m_dsWinPumperPal
         '
