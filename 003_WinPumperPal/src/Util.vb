@@ -433,7 +433,12 @@ Module Util
 
 #Region " Data "
 
+    ''' <summary>
+    ''' Adds the column unless the table already has it; a table that is not there (Nothing) is left
+    ''' alone, as prvCreateReport adds the Monthly columns for reports that have no Monthly table.
+    ''' </summary>
     Sub DataTableAddColumn(ByVal dt As DataTable, ByVal sColumnName As String, ByVal eDataType As DataType, ByVal bAllowDBNull As Boolean)
+        If dt Is Nothing OrElse dt.Columns.Contains(sColumnName) Then Exit Sub
         Dim t As Type
         Select Case eDataType
             Case DataType.Int32
