@@ -80,7 +80,8 @@ Namespace DevExpress.XtraEditors
 
     ''' <summary>
     ''' A group of option buttons built from Properties.Items. SelectedIndex is the checked item (-1 for none)
-    ''' and EditValue that item's Value; SelectedIndexChanged and EditValueChanged tell of a change.
+    ''' and EditValue that item's Value (at first Nothing, so the first item whose Value is Nothing is
+    ''' checked); SelectedIndexChanged and EditValueChanged tell of a change.
     ''' </summary>
     <DefaultBindingProperty("EditValue"), DefaultEvent("SelectedIndexChanged")>
     Public Class RadioGroup
@@ -148,6 +149,8 @@ Namespace DevExpress.XtraEditors
                 b.Dispose()
             Next
             m_Buttons.Clear()
+            ' With no EditValue given, the item whose Value is Nothing is the one it matches.
+            If m_SelectedIndex = -1 Then m_SelectedIndex = m_Properties.Items.GetItemIndexByValue(Nothing)
             For i As Integer = 0 To m_Properties.Items.Count - 1
                 Dim b As New RadioButton()
                 b.Text = m_Properties.Items(i).Description
