@@ -24,8 +24,9 @@ Public Class frmDataViewer
 
         ' Sending is gated on the well view. Viewing wells in Filter2 sets bWellsViewed and saves
         ' today as WellPreviewDate, so a view within the last 7 days, in this session or an
-        ' earlier one, lets the send through. G reports skip this check.
-        If bWellsViewed = False And m_ReportType <> "G" Then
+        ' earlier one, lets the send through. G reports skip this check, and so do the T and E
+        ' sends, which carry no daily rows (nor the leases' equipment flags).
+        If bWellsViewed = False And m_ReportType <> "G" And m_ds.Tables("Daily") IsNot Nothing Then
             '-- Wells have not been previewed
             Dim dvWell As DataView = New DataView(m_ds.Tables("Lease"), "EquipDatWellTest=1", "LeaseName", DataViewRowState.CurrentRows)
             If dvWell.Count > 0 Then
@@ -52,14 +53,14 @@ Public Class frmDataViewer
 
         ' This uses the same sErrorOrNoData expression as the "only Errors and No Data" filter, so
         ' the rows that block sending are the rows that checkbox shows. G reports check Monthly,
-        ' all others Daily, and only when bRequireValidation is set.
+        ' the others with daily rows Daily, and only when bRequireValidation is set.
         If m_ReportType = "G" Then
             Dim dv2 As New DataView(m_ds.Tables("Monthly"), sErrorOrNoData, "", DataViewRowState.CurrentRows)
             If dv2.Count > 0 And bRequireValidation Then
                 ErrMsg("Data can not be sent until errors and missing data have been corrected", sApp)
                 Exit Sub
             End If
-        Else
+        ElseIf m_ds.Tables("Daily") IsNot Nothing Then
             Dim dv2 As New DataView(m_ds.Tables("Daily"), sErrorOrNoData, "", DataViewRowState.CurrentRows)
             If dv2.Count > 0 And bRequireValidation Then
                 ErrMsg("Data can not be sent until errors and missing data have been corrected", sApp)
@@ -356,6 +357,8 @@ Public Class frmDataViewer
 
     Sub LoadReport()
         Try
+            ' The T and E sends carry no daily rows to list or show.
+            If m_ds.Tables("Daily") Is Nothing Then Me.Text = m_Title : Exit Sub
             ' The two "ALL" rows are pseudo-leases added to the Lease table. Their two leading
             ' spaces sort them ahead of real names in LeaseName order. Refresh supplies a new
             ' dataset, so they are added once per dataset.
