@@ -1,0 +1,258 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DevExpress.XtraEditors
+
+' The Reports tab's jobs through the main window's own code, on a copy of the demo route
+' (Templates\DEMO_0001.sdf: leases with daily gauges 8/1-8/5/2009), with the window shown as the
+' start leaves it and the Reports tab selected.
+<Collection("Main window")>
+Public Class ReportsTests
+    Implements IDisposable
+
+    Private ReadOnly m_dtmDay As Date = #8/5/2009#
+    Private ReadOnly m_sFolder As String = Path.Combine(Path.GetTempPath(), "reports-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly m_sRoute As String = Path.Combine(m_sFolder, "DEMO_0001.sdf")
+    Private ReadOnly m_frm As Global.WinPumperPal.WinPumperPal
+    Private m_frmShown As Form
+
+    Public Sub New()
+        Dim sApp As String = AppDomain.CurrentDomain.BaseDirectory
+        Directory.CreateDirectory(Path.Combine(m_sFolder, "FTP"))
+        File.Copy(Path.Combine(sApp, "Templates", "DEMO_0001.sdf"), m_sRoute)
+
+        prvSetGlobal("sAppFolder", sApp.TrimEnd("/"c) & "/")
+        prvSetGlobal("sReportFolder", Path.Combine(sApp, "Reports") & "/")
+        prvSetGlobal("sFTPFolder", Path.Combine(m_sFolder, "FTP") & "/")
+        prvSetGlobal("sLastRoute", m_sRoute)
+        prvSetGlobal("sConnString", "Data Source=" & m_sRoute)
+        prvSetGlobal("sIniSection", "DEMO")
+        prvSetGlobal("UserIni", New IniFile(Path.Combine(m_sFolder, "PumperPalUser.ini")))
+        prvSetGlobal("AppIni", New IniFile(Path.Combine(m_sFolder, "PumperPal.ini")))
+        prvSetGlobal("bDB", True)
+        prvSetGlobal("dtmNow", m_dtmDay)
+        prvSetGlobal("iGaugeSheetStartDay", 1)
+        prvSetGlobal("dtmLastCalcTime", Date.MinValue)
+
+        m_frm = New Global.WinPumperPal.WinPumperPal
+        m_frm.Show()
+        CType(prvMember("m_tbMain"), DevExpress.XtraTab.XtraTabControl).SelectedTabPageIndex = 3
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' Disposed, not closed: closing the main window ends the application's message loops.
+        m_frm.Dispose()
+        Try
+            Directory.Delete(m_sFolder, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SingleDay_TwoLeases_HoldsTheirDaysRows()
+        prvReportType(Constants.SINGLE_DAY_REPORT_LEASE)
+        CType(prvMember("dtpReportBeginDate"), DateTimePicker).Value = m_dtmDay
+        Dim aLeases() As String = prvCheckTwoLeases()
+
+        Dim frm As Global.WinPumperPal.frmReport = CType(prvRunReport(), Global.WinPumperPal.frmReport)
+
+        Dim dtDaily As DataTable = frm.ReportData.Tables("Daily")
+        Assert.Equal(2, dtDaily.Rows.Count)
+        For Each dr As DataRow In dtDaily.Rows
+            Assert.Contains(CStr(dr("PropertyNumber")), aLeases)
+            Assert.Equal(m_dtmDay, CDate(dr("Date")))
+        Next
+        Assert.NotEqual(dtDaily.Rows(0)("PropertyNumber"), dtDaily.Rows(1)("PropertyNumber"))
+    End Sub
+
+    <Fact>
+    Public Sub MonthlyGaugeSheet_HoldsOneRowPerDayOfTheMonth()
+        prvReportType(Constants.MONTHLY_GAUGE_SHEET)
+        CType(prvMember("dtpReportMonth"), DateTimePicker).Value = #7/15/2009#
+        Dim aLeases() As String = prvCheckTwoLeases()
+
+        Dim frm As Global.WinPumperPal.frmReport = CType(prvRunReport(), Global.WinPumperPal.frmReport)
+
+        For Each sLease As String In aLeases
+            Dim aDays() As DataRow = frm.ReportData.Tables("Daily").Select("PropertyNumber='" & sLease & "'", "Date")
+            Assert.Equal(31, aDays.Length)
+            For i As Integer = 0 To 30
+                Assert.Equal(#7/1/2009#.AddDays(i), CDate(aDays(i)("Date")))
+            Next
+            Assert.Single(frm.ReportData.Tables("Monthly").Select("PropertyNumber='" & sLease & "'"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DailySend_WritesItsXmlWithTheCheckedLeasesRows()
+        prvReportType(Constants.DATA_VIEWER_DAILY)
+        CType(prvMember("dtpReportBeginDate"), DateTimePicker).Value = m_dtmDay
+        Dim aLeases() As String = prvCheckTwoLeases()
+
+        Assert.IsType(Of Global.WinPumperPal.frmDataViewer)(prvRunReport())
+
+        ' Written as COMPANY_NNNN_yyyy-MM-dd_S_HHmmss.xml, beside the _Temp.xml it is made from.
+        Dim sXml As String = Assert.Single(Directory.GetFiles(Path.Combine(m_sFolder, "FTP"), "DEMO_0001_*_S_*.xml").Where(Function(s) Not s.EndsWith("_Temp.xml")))
+        Dim ds As New DataSet
+        ds.ReadXml(sXml)
+        Dim dtDaily As DataTable = ds.Tables("Daily")
+        Assert.Equal(2, dtDaily.Rows.Count)
+        For Each dr As DataRow In dtDaily.Rows
+            Assert.Contains(CStr(dr("PropertyNumber")), aLeases)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub GaugeSheet_RunsFromTheStartDayOfTheIni()
+        prvSetGlobal("iGaugeSheetStartDay", 2)
+        prvReportType(Constants.MONTHLY_GAUGE_SHEET)
+        CType(prvMember("dtpReportMonth"), DateTimePicker).Value = #7/15/2009#
+        Dim aLeases() As String = prvCheckTwoLeases()
+
+        Dim frm As Global.WinPumperPal.frmReport = CType(prvRunReport(), Global.WinPumperPal.frmReport)
+
+        Dim aDays() As DataRow = frm.ReportData.Tables("Daily").Select("PropertyNumber='" & aLeases(0) & "'", "Date")
+        Assert.Equal(#7/2/2009#, CDate(aDays(0)("Date")))
+        Assert.Equal(#8/1/2009#, CDate(aDays(aDays.Length - 1)("Date")))
+    End Sub
+
+    <Fact>
+    Public Sub ReportType_ShowsTheDatesItReads()
+        prvReportType(Constants.SINGLE_DAY_REPORT_WELLS)
+        Assert.Equal("Date :", CType(prvMember("m_lblReportBeginDate"), Label).Text)
+        Assert.Equal({True, False, False}, prvDatesShown())
+        prvReportType(Constants.RUN_TICKET_REPORT)
+        Assert.Equal({True, True, False}, prvDatesShown())
+        prvReportType(Constants.MONTHLY_ONE_LINE_SUMMARY_REPORT)
+        Assert.Equal({False, False, True}, prvDatesShown())
+        prvReportType(Constants.SEND_EQUIPMENT)
+        Assert.False(CType(prvMember("GroupBox45"), GroupBox).Visible)
+    End Sub
+
+    <Fact>
+    Public Sub LeaseList_AllChecksEveryLease_NoneClearsThem()
+        Dim lst As CheckedListBoxControl = CType(prvMember("m_lstReportLeases"), CheckedListBoxControl)
+        prvCheckTwoLeases()
+        lst.SelectedIndex = 0
+        lst.SetItemChecked(0, True)
+        Assert.Equal(lst.ItemCount - 1, lst.CheckedItems.Count)
+        Assert.False(lst.GetItemChecked(1))
+        lst.SelectedIndex = 1
+        lst.SetItemChecked(1, True)
+        Assert.Equal(New Object() {"0"}, lst.CheckedItems.Cast(Of Object)().ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub SavedGroup_SavedInTheGroupTable_ChecksItsLeases_Deleted()
+        CType(prvMember("chkReportAdvancedLeaseSelection"), CheckBox).Checked = True
+        CType(prvMember("cboReportBy"), ComboBox).Text = "Saved Group"
+        Dim aLeases() As String = prvCheckTwoLeases().OrderBy(Function(x) x).ToArray()
+
+        prvAnswerInput("North")
+        CType(prvMember("btnSaveGroup"), Button).PerformClick()
+        Assert.Equal(aLeases.Select(Function(x) "North|" & x), prvGroupRows())
+
+        ' Choosing the group again checks its leases and no others.
+        Dim lst As CheckedListBoxControl = CType(prvMember("m_lstReportLeases"), CheckedListBoxControl)
+        lst.SelectedIndex = 1
+        lst.SetItemChecked(1, True)
+        Dim cboList As ComboBox = CType(prvMember("cboReportByList"), ComboBox)
+        cboList.SelectedIndex = -1
+        cboList.SelectedIndex = cboList.FindStringExact("North")
+        Assert.Equal(aLeases, lst.CheckedItems.Cast(Of Object)().Select(Function(x) CStr(x)).OrderBy(Function(x) x))
+
+        CType(prvMember("btnDeleteGroup"), Button).PerformClick()
+        Assert.Empty(prvGroupRows())
+    End Sub
+
+    ' The report list as the user picks from it.
+    Private Sub prvReportType(ByVal sReportName As String)
+        Dim cbo As ComboBox = CType(prvMember("cboReportType"), ComboBox)
+        cbo.SelectedIndex = cbo.Items.IndexOf(sReportName)
+    End Sub
+
+    ' Clicks "(None)", then the first two leases of the list, as a user does; returns their numbers.
+    Private Function prvCheckTwoLeases() As String()
+        Dim lst As CheckedListBoxControl = CType(prvMember("m_lstReportLeases"), CheckedListBoxControl)
+        For Each i As Integer In New Integer() {1, 2, 3}
+            lst.SelectedIndex = i
+            lst.SetItemChecked(i, True)
+        Next
+        Assert.Equal(2, lst.CheckedItems.Count)
+        Return New String() {CStr(lst.GetItemValue(2)), CStr(lst.GetItemValue(3))}
+    End Function
+
+    ' Runs the report; the viewer it opens is taken and closed once it shows on top (again at each
+    ' tick, as a close while it still loads does not end it). A message box
+    ' on the way is noted and closed, so the test fails on it rather than waiting.
+    Private Function prvRunReport() As Form
+        m_frmShown = Nothing
+        Dim sMessages As String = ""
+        Dim tmr As New Timer
+        tmr.Interval = 50
+        AddHandler tmr.Tick, Sub()
+                                 Dim f As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                                 If f Is m_frm OrElse Not f.Visible Then Exit Sub
+                                 If TypeOf f Is Global.WinPumperPal.frmReport OrElse TypeOf f Is Global.WinPumperPal.frmDataViewer Then
+                                     m_frmShown = f
+                                 Else
+                                     sMessages &= f.Text & ": " & prvMessageText(f) & vbCrLf
+                                 End If
+                                 f.Close()
+                             End Sub
+        tmr.Start()
+        m_frm.RunReport_Click()
+        tmr.Dispose()
+        Assert.Equal("", sMessages)
+        Assert.NotNull(m_frmShown)
+        Return m_frmShown
+    End Function
+
+    Private Shared Function prvMessageText(ByVal f As Form) As String
+        Dim fi As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+        If fi Is Nothing Then Return f.Text
+        Return CStr(fi.GetValue(f))
+    End Function
+
+    Private Function prvDatesShown() As Boolean()
+        Return New Boolean() {CType(prvMember("dtpReportBeginDate"), Control).Visible, CType(prvMember("dtpReportEndDate"), Control).Visible, _
+                              CType(prvMember("dtpReportMonth"), Control).Visible}
+    End Function
+
+    ' The saved group's name, typed into the prompt the save opens.
+    Private Sub prvAnswerInput(ByVal sValue As String)
+        Dim tmr As New Timer
+        tmr.Interval = 50
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms
+                                     If TypeOf f Is InputDialog AndAlso f.Visible Then
+                                         tmr.Dispose()
+                                         f.Controls.Find("txtValue", True)(0).Text = sValue
+                                         CType(f.Controls.Find("btnOK", True)(0), Button).PerformClick()
+                                         Exit For
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
+    End Sub
+
+    Private Function prvGroupRows() As String()
+        Dim ta As New WinPumperPal_DataAccessPkg.DSWinPumperPalTableAdapters.GroupTableAdapter
+        ta.Connection.ConnectionString = "Data Source=" & m_sRoute
+        Dim dt As DataTable = New WinPumperPal_DataAccessPkg.DSWinPumperPal.GroupDataTable
+        ta.Fill(dt)
+        Return dt.Select("", "PropertyNumber").Select(Function(dr) CStr(dr("GroupName")) & "|" & CStr(dr("PropertyNumber"))).ToArray()
+    End Function
+
+    Private Function prvMember(ByVal sName As String) As Object
+        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim p As PropertyInfo = m_frm.GetType().GetProperty(sName, flags)
+        If p IsNot Nothing Then Return p.GetValue(m_frm, Nothing)
+        Return m_frm.GetType().GetField(sName, flags).GetValue(m_frm)
+    End Function
+
+    Private Shared Sub prvSetGlobal(ByVal sName As String, ByVal oValue As Object)
+        GetType(Global.WinPumperPal.WinPumperPal).Assembly.GetType("WinPumperPal.modMain") _
+            .GetField(sName, BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).SetValue(Nothing, oValue)
+    End Sub
+
+End Class
