@@ -3405,7 +3405,7 @@ Partial Class WinPumperPal
         Me.Label93.Size = New System.Drawing.Size(95, 17)
         Me.Label93.Name = "Label93"
         Me.Label93.TabIndex = 7
-        Me.Label93.Text = ""
+        Me.Label93.Text = "Temperature :"
         '
         'lblInH2O
         '
@@ -3421,7 +3421,7 @@ Partial Class WinPumperPal
         Me.Label277.Size = New System.Drawing.Size(95, 17)
         Me.Label277.Name = "Label277"
         Me.Label277.TabIndex = 8
-        Me.Label277.Text = ""
+        Me.Label277.Text = "Chart Type :"
         '
         'lblDegF
         '
@@ -4922,7 +4922,6 @@ Partial Class WinPumperPal
         '
         Me.m_bsLeaseSummary.DataMember = "Lease"
         Me.m_bsLeaseSummary.DataSource = Me.m_dsWinPumperPal
-        Me.m_bsLeaseSummary.Sort = "SortOrder,LeaseName"
         '
         'cboLeaseSummary
         '
@@ -4974,7 +4973,6 @@ Partial Class WinPumperPal
         '
         Me.m_bsDailyStatus.DataMember = "DailyStatus"
         Me.m_bsDailyStatus.DataSource = Me.m_dsWinPumperPal
-        Me.m_bsDailyStatus.Sort = "Date DESC"
         '
         'btnOptions
         '
@@ -5006,7 +5004,6 @@ Partial Class WinPumperPal
         '
         Me.m_bsDailyWellTest.DataMember = "DailyWellTest"
         Me.m_bsDailyWellTest.DataSource = Me.m_dsWinPumperPal
-        Me.m_bsDailyWellTest.Sort = "Date DESC"
         '
         'grdWelltest
         '
@@ -7416,7 +7413,6 @@ Partial Class WinPumperPal
         '
         Me.m_bsDailySummary.DataMember = "Daily"
         Me.m_bsDailySummary.DataSource = Me.m_dsWinPumperPal
-        Me.m_bsDailySummary.Sort = "Date DESC"
         '
         'lblWater
         '

@@ -7,12 +7,23 @@ Partial Public Class WinPumperPal
 
     ''' <summary>
     ''' Sets up what the designer can not: the date range ends on the working day (dtmNow, which
-    ''' follows TestDate and EndDateOffset) and starts 6 days earlier, and the validation icons
-    ''' that lblValidation shows by key are drawn.
+    ''' follows TestDate and EndDateOffset) and starts 6 days earlier; the leases list in their
+    ''' sort order and the days newest first (Next moves to the previous position); and the
+    ''' validation icons that lblValidation shows by key are drawn.
     ''' </summary>
     Private Sub prvInitializedControls()
         m_dtpEndDate.Value = dtmNow
         m_dtpBeginDate.Value = DateAdd(DateInterval.Day, -6, dtmNow)
+        ' The report dates start where their own checks accept them: no later than the working
+        ' day, and a month that is complete.
+        dtpReportEndDate.Value = dtmNow
+        dtpReportBeginDate.Value = dtmNow
+        dtpReportMonth.Value = GetPrevMonth(dtmNow)
+
+        m_bsLeaseSummary.Sort = "SortOrder,LeaseName"
+        m_bsDailySummary.Sort = "Date DESC"
+        m_bsDailyWellTest.Sort = "Date DESC"
+        m_bsDailyStatus.Sort = "Date DESC"
 
         If Not imlValidation.Images.ContainsKey("check2.ico") Then
             imlValidation.Images.Add("check2.ico", prvValidationImage(True))
