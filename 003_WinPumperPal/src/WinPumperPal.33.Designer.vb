@@ -3448,7 +3448,7 @@ Partial Class WinPumperPal
         Me.grpDailyPumpingUnitDriver.Controls.Add(Me.btnPumpingUnitDriverEngineOilChange)
         Me.grpDailyPumpingUnitDriver.Controls.Add(Me.Label94)
         Me.grpDailyPumpingUnitDriver.Controls.Add(Me.TextEdit1)
-        Me.grpDailyPumpingUnitDriver.Location = New System.Drawing.Point(6, 268)
+        Me.grpDailyPumpingUnitDriver.Location = New System.Drawing.Point(6, 261)
         Me.grpDailyPumpingUnitDriver.Size = New System.Drawing.Size(238, 221)
         Me.grpDailyPumpingUnitDriver.Name = "grpDailyPumpingUnitDriver"
         Me.grpDailyPumpingUnitDriver.TabIndex = 0
@@ -3635,7 +3635,7 @@ Partial Class WinPumperPal
         Me.grpDailyPumpingUnit.Controls.Add(Me.cboDailyPumpingUnitReason)
         Me.grpDailyPumpingUnit.Controls.Add(Me.Label280)
         Me.grpDailyPumpingUnit.Controls.Add(Me.txtDailyPumpingUnitDowntime)
-        Me.grpDailyPumpingUnit.Location = New System.Drawing.Point(684, 6)
+        Me.grpDailyPumpingUnit.Location = New System.Drawing.Point(668, 6)
         Me.grpDailyPumpingUnit.Size = New System.Drawing.Size(298, 214)
         Me.grpDailyPumpingUnit.Name = "grpDailyPumpingUnit"
         Me.grpDailyPumpingUnit.TabIndex = 1
@@ -4045,7 +4045,7 @@ Partial Class WinPumperPal
         '
         'txtBHP
         '
-        Me.txtBHP.Location = New System.Drawing.Point(406, 150)
+        Me.txtBHP.Location = New System.Drawing.Point(120, 173)
         Me.txtBHP.Size = New System.Drawing.Size(100, 20)
         Me.txtBHP.Name = "txtBHP"
         Me.txtBHP.TabIndex = 0
@@ -4053,7 +4053,7 @@ Partial Class WinPumperPal
         '
         'lblBHP
         '
-        Me.lblBHP.Location = New System.Drawing.Point(294, 153)
+        Me.lblBHP.Location = New System.Drawing.Point(8, 176)
         Me.lblBHP.Size = New System.Drawing.Size(108, 17)
         Me.lblBHP.Name = "lblBHP"
         Me.lblBHP.TabIndex = 1
@@ -4645,7 +4645,7 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankFtBottom10
         '
-        Me.m_txtDailyTankFtBottom10.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom10.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom10.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom10.Name = "m_txtDailyTankFtBottom10"
         Me.m_txtDailyTankFtBottom10.TabIndex = 0
@@ -4661,7 +4661,7 @@ Partial Class WinPumperPal
         '
         'Panel8
         '
-        Me.Panel8.Location = New System.Drawing.Point(954, 194)
+        Me.Panel8.Location = New System.Drawing.Point(1014, 194)
         Me.Panel8.Size = New System.Drawing.Size(200, 100)
         Me.Panel8.Name = "Panel8"
         Me.Panel8.TabIndex = 1
@@ -4669,14 +4669,14 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankInchTop10
         '
-        Me.m_txtDailyTankInchTop10.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop10.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop10.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop10.Name = "m_txtDailyTankInchTop10"
         Me.m_txtDailyTankInchTop10.TabIndex = 1
         '
         'm_txtDailyTankFtTop10
         '
-        Me.m_txtDailyTankFtTop10.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop10.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop10.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop10.Name = "m_txtDailyTankFtTop10"
         Me.m_txtDailyTankFtTop10.TabIndex = 2
@@ -4711,8 +4711,8 @@ Partial Class WinPumperPal
         Me.m_gbTank9.Controls.Add(Me.m_txtDailyTankFtBottom9)
         Me.m_gbTank9.Controls.Add(Me.m_txtDailyTankInchBottom9)
         Me.m_gbTank9.Controls.Add(Me.lblTankStock9)
-        Me.m_gbTank9.Location = New System.Drawing.Point(480, 20)
-        Me.m_gbTank9.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank9.Location = New System.Drawing.Point(520, 20)
+        Me.m_gbTank9.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank9.Name = "m_gbTank9"
         Me.m_gbTank9.TabIndex = 0
         Me.m_gbTank9.Text = "Tank 9"
@@ -4727,15 +4727,15 @@ Partial Class WinPumperPal
         '
         'm_lblDailyTankBbl9
         '
-        Me.m_lblDailyTankBbl9.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl9.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl9.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl9.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl9.Name = "m_lblDailyTankBbl9"
         Me.m_lblDailyTankBbl9.TabIndex = 1
         Me.m_lblDailyTankBbl9.Text = ""
         '
         'Panel6
         '
-        Me.Panel6.Location = New System.Drawing.Point(740, 194)
+        Me.Panel6.Location = New System.Drawing.Point(800, 194)
         Me.Panel6.Size = New System.Drawing.Size(200, 100)
         Me.Panel6.Name = "Panel6"
         Me.Panel6.TabIndex = 4
@@ -4743,14 +4743,14 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankInchBottom9
         '
-        Me.m_txtDailyTankInchBottom9.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom9.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom9.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom9.Name = "m_txtDailyTankInchBottom9"
         Me.m_txtDailyTankInchBottom9.TabIndex = 2
         '
         'm_txtDailyTankFtBottom9
         '
-        Me.m_txtDailyTankFtBottom9.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom9.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom9.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom9.Name = "m_txtDailyTankFtBottom9"
         Me.m_txtDailyTankFtBottom9.TabIndex = 3
@@ -4774,14 +4774,14 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankInchTop9
         '
-        Me.m_txtDailyTankInchTop9.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop9.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop9.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop9.Name = "m_txtDailyTankInchTop9"
         Me.m_txtDailyTankInchTop9.TabIndex = 4
         '
         'm_txtDailyTankFtTop9
         '
-        Me.m_txtDailyTankFtTop9.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop9.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop9.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop9.Name = "m_txtDailyTankFtTop9"
         Me.m_txtDailyTankFtTop9.TabIndex = 5
@@ -4816,8 +4816,8 @@ Partial Class WinPumperPal
         Me.m_gbTank8.Controls.Add(Me.m_txtDailyTankFtBottom8)
         Me.m_gbTank8.Controls.Add(Me.m_txtDailyTankInchBottom8)
         Me.m_gbTank8.Controls.Add(Me.lblTankStock8)
-        Me.m_gbTank8.Location = New System.Drawing.Point(244, 20)
-        Me.m_gbTank8.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank8.Location = New System.Drawing.Point(264, 20)
+        Me.m_gbTank8.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank8.Name = "m_gbTank8"
         Me.m_gbTank8.TabIndex = 1
         Me.m_gbTank8.Text = "Tank 8"
@@ -4832,8 +4832,8 @@ Partial Class WinPumperPal
         '
         'm_lblDailyTankBbl8
         '
-        Me.m_lblDailyTankBbl8.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl8.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl8.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl8.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl8.Name = "m_lblDailyTankBbl8"
         Me.m_lblDailyTankBbl8.TabIndex = 1
         Me.m_lblDailyTankBbl8.Text = ""
@@ -4848,14 +4848,14 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankInchBottom8
         '
-        Me.m_txtDailyTankInchBottom8.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom8.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom8.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom8.Name = "m_txtDailyTankInchBottom8"
         Me.m_txtDailyTankInchBottom8.TabIndex = 2
         '
         'm_txtDailyTankFtBottom8
         '
-        Me.m_txtDailyTankFtBottom8.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom8.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom8.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom8.Name = "m_txtDailyTankFtBottom8"
         Me.m_txtDailyTankFtBottom8.TabIndex = 3
@@ -4879,14 +4879,14 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankInchTop8
         '
-        Me.m_txtDailyTankInchTop8.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop8.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop8.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop8.Name = "m_txtDailyTankInchTop8"
         Me.m_txtDailyTankInchTop8.TabIndex = 4
         '
         'm_txtDailyTankFtTop8
         '
-        Me.m_txtDailyTankFtTop8.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop8.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop8.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop8.Name = "m_txtDailyTankFtTop8"
         Me.m_txtDailyTankFtTop8.TabIndex = 5
@@ -5425,7 +5425,7 @@ Partial Class WinPumperPal
         Me.m_pnlWellhead.Controls.Add(Me.grpDailyPumpingUnitDriver)
         Me.m_pnlWellhead.AutoScroll = True
         Me.m_pnlWellhead.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.m_pnlWellhead.Size = New System.Drawing.Size(1000, 499)
+        Me.m_pnlWellhead.Size = New System.Drawing.Size(984, 492)
         Me.m_pnlWellhead.Name = "m_pnlWellhead"
         Me.m_pnlWellhead.TabIndex = 0
         '
@@ -5460,14 +5460,14 @@ Partial Class WinPumperPal
         Me.grpWellhead.Controls.Add(Me.txtComment)
         Me.grpWellhead.Controls.Add(Me.btnClearCommentsAndReasons)
         Me.grpWellhead.Location = New System.Drawing.Point(6, 6)
-        Me.grpWellhead.Size = New System.Drawing.Size(664, 256)
+        Me.grpWellhead.Size = New System.Drawing.Size(648, 249)
         Me.grpWellhead.Name = "grpWellhead"
         Me.grpWellhead.TabIndex = 2
         Me.grpWellhead.Text = "Wellhead"
         '
         'txtComment
         '
-        Me.txtComment.Location = New System.Drawing.Point(346, 176)
+        Me.txtComment.Location = New System.Drawing.Point(120, 199)
         Me.txtComment.Size = New System.Drawing.Size(300, 40)
         Me.txtComment.Name = "txtComment"
         Me.txtComment.TabIndex = 2
@@ -5546,7 +5546,7 @@ Partial Class WinPumperPal
         '
         'lblDowntimeReason2
         '
-        Me.lblDowntimeReason2.Location = New System.Drawing.Point(8, 153)
+        Me.lblDowntimeReason2.Location = New System.Drawing.Point(294, 150)
         Me.lblDowntimeReason2.Size = New System.Drawing.Size(108, 17)
         Me.lblDowntimeReason2.Name = "lblDowntimeReason2"
         Me.lblDowntimeReason2.TabIndex = 12
@@ -5570,7 +5570,7 @@ Partial Class WinPumperPal
         '
         'lblDowntimeReason1
         '
-        Me.lblDowntimeReason1.Location = New System.Drawing.Point(122, 127)
+        Me.lblDowntimeReason1.Location = New System.Drawing.Point(8, 150)
         Me.lblDowntimeReason1.Size = New System.Drawing.Size(108, 17)
         Me.lblDowntimeReason1.Name = "lblDowntimeReason1"
         Me.lblDowntimeReason1.TabIndex = 15
@@ -5618,7 +5618,7 @@ Partial Class WinPumperPal
         '
         'Label116
         '
-        Me.Label116.Location = New System.Drawing.Point(234, 179)
+        Me.Label116.Location = New System.Drawing.Point(8, 202)
         Me.Label116.Size = New System.Drawing.Size(108, 17)
         Me.Label116.Name = "Label116"
         Me.Label116.TabIndex = 20
@@ -6492,259 +6492,259 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankFtTop1
         '
-        Me.m_txtDailyTankFtTop1.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop1.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop1.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop1.Name = "m_txtDailyTankFtTop1"
         Me.m_txtDailyTankFtTop1.TabIndex = 0
         '
         'm_txtDailyTankInchTop1
         '
-        Me.m_txtDailyTankInchTop1.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop1.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop1.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop1.Name = "m_txtDailyTankInchTop1"
         Me.m_txtDailyTankInchTop1.TabIndex = 1
         '
         'm_txtDailyTankFtBottom1
         '
-        Me.m_txtDailyTankFtBottom1.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom1.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom1.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom1.Name = "m_txtDailyTankFtBottom1"
         Me.m_txtDailyTankFtBottom1.TabIndex = 2
         '
         'm_txtDailyTankInchBottom1
         '
-        Me.m_txtDailyTankInchBottom1.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom1.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom1.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom1.Name = "m_txtDailyTankInchBottom1"
         Me.m_txtDailyTankInchBottom1.TabIndex = 3
         '
         'm_txtDailyTankFtTop2
         '
-        Me.m_txtDailyTankFtTop2.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop2.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop2.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop2.Name = "m_txtDailyTankFtTop2"
         Me.m_txtDailyTankFtTop2.TabIndex = 0
         '
         'm_txtDailyTankInchTop2
         '
-        Me.m_txtDailyTankInchTop2.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop2.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop2.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop2.Name = "m_txtDailyTankInchTop2"
         Me.m_txtDailyTankInchTop2.TabIndex = 1
         '
         'm_txtDailyTankFtBottom2
         '
-        Me.m_txtDailyTankFtBottom2.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom2.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom2.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom2.Name = "m_txtDailyTankFtBottom2"
         Me.m_txtDailyTankFtBottom2.TabIndex = 2
         '
         'm_txtDailyTankInchBottom2
         '
-        Me.m_txtDailyTankInchBottom2.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom2.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom2.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom2.Name = "m_txtDailyTankInchBottom2"
         Me.m_txtDailyTankInchBottom2.TabIndex = 3
         '
         'm_txtDailyTankInchTop3
         '
-        Me.m_txtDailyTankInchTop3.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop3.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop3.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop3.Name = "m_txtDailyTankInchTop3"
         Me.m_txtDailyTankInchTop3.TabIndex = 0
         '
         'm_txtDailyTankFtTop3
         '
-        Me.m_txtDailyTankFtTop3.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop3.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop3.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop3.Name = "m_txtDailyTankFtTop3"
         Me.m_txtDailyTankFtTop3.TabIndex = 1
         '
         'm_txtDailyTankInchBottom3
         '
-        Me.m_txtDailyTankInchBottom3.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom3.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom3.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom3.Name = "m_txtDailyTankInchBottom3"
         Me.m_txtDailyTankInchBottom3.TabIndex = 2
         '
         'm_txtDailyTankFtBottom3
         '
-        Me.m_txtDailyTankFtBottom3.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom3.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom3.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom3.Name = "m_txtDailyTankFtBottom3"
         Me.m_txtDailyTankFtBottom3.TabIndex = 3
         '
         'm_txtDailyTankInchTop4
         '
-        Me.m_txtDailyTankInchTop4.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop4.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop4.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop4.Name = "m_txtDailyTankInchTop4"
         Me.m_txtDailyTankInchTop4.TabIndex = 0
         '
         'm_txtDailyTankFtTop4
         '
-        Me.m_txtDailyTankFtTop4.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop4.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop4.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop4.Name = "m_txtDailyTankFtTop4"
         Me.m_txtDailyTankFtTop4.TabIndex = 1
         '
         'm_txtDailyTankInchBottom4
         '
-        Me.m_txtDailyTankInchBottom4.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom4.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom4.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom4.Name = "m_txtDailyTankInchBottom4"
         Me.m_txtDailyTankInchBottom4.TabIndex = 2
         '
         'm_txtDailyTankFtBottom4
         '
-        Me.m_txtDailyTankFtBottom4.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom4.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom4.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom4.Name = "m_txtDailyTankFtBottom4"
         Me.m_txtDailyTankFtBottom4.TabIndex = 3
         '
         'm_txtDailyTankInchTop5
         '
-        Me.m_txtDailyTankInchTop5.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop5.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop5.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop5.Name = "m_txtDailyTankInchTop5"
         Me.m_txtDailyTankInchTop5.TabIndex = 0
         '
         'm_txtDailyTankFtTop5
         '
-        Me.m_txtDailyTankFtTop5.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop5.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop5.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop5.Name = "m_txtDailyTankFtTop5"
         Me.m_txtDailyTankFtTop5.TabIndex = 1
         '
         'm_txtDailyTankInchBottom5
         '
-        Me.m_txtDailyTankInchBottom5.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom5.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom5.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom5.Name = "m_txtDailyTankInchBottom5"
         Me.m_txtDailyTankInchBottom5.TabIndex = 2
         '
         'm_txtDailyTankFtBottom5
         '
-        Me.m_txtDailyTankFtBottom5.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom5.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom5.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom5.Name = "m_txtDailyTankFtBottom5"
         Me.m_txtDailyTankFtBottom5.TabIndex = 3
         '
         'm_txtDailyTankInchTop6
         '
-        Me.m_txtDailyTankInchTop6.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop6.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop6.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop6.Name = "m_txtDailyTankInchTop6"
         Me.m_txtDailyTankInchTop6.TabIndex = 0
         '
         'm_txtDailyTankFtTop6
         '
-        Me.m_txtDailyTankFtTop6.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop6.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop6.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop6.Name = "m_txtDailyTankFtTop6"
         Me.m_txtDailyTankFtTop6.TabIndex = 1
         '
         'm_txtDailyTankInchBottom6
         '
-        Me.m_txtDailyTankInchBottom6.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom6.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom6.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom6.Name = "m_txtDailyTankInchBottom6"
         Me.m_txtDailyTankInchBottom6.TabIndex = 2
         '
         'm_txtDailyTankFtBottom6
         '
-        Me.m_txtDailyTankFtBottom6.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom6.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom6.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom6.Name = "m_txtDailyTankFtBottom6"
         Me.m_txtDailyTankFtBottom6.TabIndex = 3
         '
         'm_txtDailyTankInchTop7
         '
-        Me.m_txtDailyTankInchTop7.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop7.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop7.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop7.Name = "m_txtDailyTankInchTop7"
         Me.m_txtDailyTankInchTop7.TabIndex = 0
         '
         'm_txtDailyTankFtTop7
         '
-        Me.m_txtDailyTankFtTop7.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop7.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop7.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop7.Name = "m_txtDailyTankFtTop7"
         Me.m_txtDailyTankFtTop7.TabIndex = 1
         '
         'm_txtDailyTankInchBottom7
         '
-        Me.m_txtDailyTankInchBottom7.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom7.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom7.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom7.Name = "m_txtDailyTankInchBottom7"
         Me.m_txtDailyTankInchBottom7.TabIndex = 2
         '
         'm_txtDailyTankFtBottom7
         '
-        Me.m_txtDailyTankFtBottom7.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom7.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom7.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom7.Name = "m_txtDailyTankFtBottom7"
         Me.m_txtDailyTankFtBottom7.TabIndex = 3
         '
         'm_txtDailyTankInchBottom10
         '
-        Me.m_txtDailyTankInchBottom10.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom10.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom10.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom10.Name = "m_txtDailyTankInchBottom10"
         Me.m_txtDailyTankInchBottom10.TabIndex = 3
         '
         'm_txtDailyTankInchTop11
         '
-        Me.m_txtDailyTankInchTop11.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop11.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop11.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop11.Name = "m_txtDailyTankInchTop11"
         Me.m_txtDailyTankInchTop11.TabIndex = 0
         '
         'm_txtDailyTankFtTop11
         '
-        Me.m_txtDailyTankFtTop11.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop11.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop11.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop11.Name = "m_txtDailyTankFtTop11"
         Me.m_txtDailyTankFtTop11.TabIndex = 1
         '
         'm_txtDailyTankInchBottom11
         '
-        Me.m_txtDailyTankInchBottom11.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom11.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom11.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom11.Name = "m_txtDailyTankInchBottom11"
         Me.m_txtDailyTankInchBottom11.TabIndex = 2
         '
         'm_txtDailyTankFtBottom11
         '
-        Me.m_txtDailyTankFtBottom11.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom11.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom11.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom11.Name = "m_txtDailyTankFtBottom11"
         Me.m_txtDailyTankFtBottom11.TabIndex = 3
         '
         'm_txtDailyTankInchTop12
         '
-        Me.m_txtDailyTankInchTop12.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop12.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop12.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop12.Name = "m_txtDailyTankInchTop12"
         Me.m_txtDailyTankInchTop12.TabIndex = 0
         '
         'm_txtDailyTankFtTop12
         '
-        Me.m_txtDailyTankFtTop12.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop12.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop12.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop12.Name = "m_txtDailyTankFtTop12"
         Me.m_txtDailyTankFtTop12.TabIndex = 1
         '
         'm_txtDailyTankInchBottom12
         '
-        Me.m_txtDailyTankInchBottom12.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom12.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom12.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom12.Name = "m_txtDailyTankInchBottom12"
         Me.m_txtDailyTankInchBottom12.TabIndex = 2
         '
         'm_txtDailyTankFtBottom12
         '
-        Me.m_txtDailyTankFtBottom12.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom12.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom12.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom12.Name = "m_txtDailyTankFtBottom12"
         Me.m_txtDailyTankFtBottom12.TabIndex = 3
@@ -7859,7 +7859,7 @@ Partial Class WinPumperPal
         Me.grpTanks7Thru12.Controls.Add(Me.m_gbTank11)
         Me.grpTanks7Thru12.Controls.Add(Me.m_gbTank12)
         Me.grpTanks7Thru12.Location = New System.Drawing.Point(6, 194)
-        Me.grpTanks7Thru12.Size = New System.Drawing.Size(720, 212)
+        Me.grpTanks7Thru12.Size = New System.Drawing.Size(780, 212)
         Me.grpTanks7Thru12.Name = "grpTanks7Thru12"
         Me.grpTanks7Thru12.TabIndex = 15
         Me.grpTanks7Thru12.Text = "Tanks 7 - 12"
@@ -9334,7 +9334,7 @@ Partial Class WinPumperPal
         Me.m_pnlDailyTanks.Controls.Add(Me.Label294)
         Me.m_pnlDailyTanks.AutoScroll = True
         Me.m_pnlDailyTanks.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.m_pnlDailyTanks.Size = New System.Drawing.Size(1172, 614)
+        Me.m_pnlDailyTanks.Size = New System.Drawing.Size(1232, 614)
         Me.m_pnlDailyTanks.Name = "m_pnlDailyTanks"
         Me.m_pnlDailyTanks.TabIndex = 0
         '
@@ -9351,7 +9351,7 @@ Partial Class WinPumperPal
         Me.m_gbTank1.Controls.Add(Me.m_txtDailyTankInchBottom1)
         Me.m_gbTank1.Controls.Add(Me.lblTankStock1)
         Me.m_gbTank1.Location = New System.Drawing.Point(6, 6)
-        Me.m_gbTank1.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank1.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank1.Name = "m_gbTank1"
         Me.m_gbTank1.TabIndex = 16
         Me.m_gbTank1.Text = "Tank 1"
@@ -9368,8 +9368,8 @@ Partial Class WinPumperPal
         Me.m_gbTank2.Controls.Add(Me.m_txtDailyTankFtBottom2)
         Me.m_gbTank2.Controls.Add(Me.m_txtDailyTankInchBottom2)
         Me.m_gbTank2.Controls.Add(Me.lblTankStock2)
-        Me.m_gbTank2.Location = New System.Drawing.Point(242, 6)
-        Me.m_gbTank2.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank2.Location = New System.Drawing.Point(262, 6)
+        Me.m_gbTank2.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank2.Name = "m_gbTank2"
         Me.m_gbTank2.TabIndex = 17
         Me.m_gbTank2.Text = "Tank 2"
@@ -9386,8 +9386,8 @@ Partial Class WinPumperPal
         Me.m_gbTank3.Controls.Add(Me.m_txtDailyTankFtBottom3)
         Me.m_gbTank3.Controls.Add(Me.m_txtDailyTankInchBottom3)
         Me.m_gbTank3.Controls.Add(Me.lblTankStock3)
-        Me.m_gbTank3.Location = New System.Drawing.Point(478, 6)
-        Me.m_gbTank3.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank3.Location = New System.Drawing.Point(518, 6)
+        Me.m_gbTank3.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank3.Name = "m_gbTank3"
         Me.m_gbTank3.TabIndex = 18
         Me.m_gbTank3.Text = "Tank 3"
@@ -9405,7 +9405,7 @@ Partial Class WinPumperPal
         Me.m_gbTank4.Controls.Add(Me.m_txtDailyTankInchBottom4)
         Me.m_gbTank4.Controls.Add(Me.lblTankStock4)
         Me.m_gbTank4.Location = New System.Drawing.Point(6, 100)
-        Me.m_gbTank4.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank4.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank4.Name = "m_gbTank4"
         Me.m_gbTank4.TabIndex = 19
         Me.m_gbTank4.Text = "Tank 4"
@@ -9422,8 +9422,8 @@ Partial Class WinPumperPal
         Me.m_gbTank5.Controls.Add(Me.m_txtDailyTankFtBottom5)
         Me.m_gbTank5.Controls.Add(Me.m_txtDailyTankInchBottom5)
         Me.m_gbTank5.Controls.Add(Me.lblTankStock5)
-        Me.m_gbTank5.Location = New System.Drawing.Point(242, 100)
-        Me.m_gbTank5.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank5.Location = New System.Drawing.Point(262, 100)
+        Me.m_gbTank5.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank5.Name = "m_gbTank5"
         Me.m_gbTank5.TabIndex = 20
         Me.m_gbTank5.Text = "Tank 5"
@@ -9440,8 +9440,8 @@ Partial Class WinPumperPal
         Me.m_gbTank6.Controls.Add(Me.m_txtDailyTankFtBottom6)
         Me.m_gbTank6.Controls.Add(Me.m_txtDailyTankInchBottom6)
         Me.m_gbTank6.Controls.Add(Me.lblTankStock6)
-        Me.m_gbTank6.Location = New System.Drawing.Point(478, 100)
-        Me.m_gbTank6.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank6.Location = New System.Drawing.Point(518, 100)
+        Me.m_gbTank6.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank6.Name = "m_gbTank6"
         Me.m_gbTank6.TabIndex = 21
         Me.m_gbTank6.Text = "Tank 6"
@@ -9459,7 +9459,7 @@ Partial Class WinPumperPal
         Me.m_gbTank7.Controls.Add(Me.m_txtDailyTankInchBottom7)
         Me.m_gbTank7.Controls.Add(Me.lblTankStock7)
         Me.m_gbTank7.Location = New System.Drawing.Point(8, 20)
-        Me.m_gbTank7.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank7.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank7.Name = "m_gbTank7"
         Me.m_gbTank7.TabIndex = 2
         Me.m_gbTank7.Text = "Tank 7"
@@ -9477,7 +9477,7 @@ Partial Class WinPumperPal
         Me.m_gbTank10.Controls.Add(Me.m_txtDailyTankInchBottom10)
         Me.m_gbTank10.Controls.Add(Me.lblTankStock10)
         Me.m_gbTank10.Location = New System.Drawing.Point(8, 114)
-        Me.m_gbTank10.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank10.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank10.Name = "m_gbTank10"
         Me.m_gbTank10.TabIndex = 3
         Me.m_gbTank10.Text = "Tank 10"
@@ -9494,8 +9494,8 @@ Partial Class WinPumperPal
         Me.m_gbTank11.Controls.Add(Me.m_txtDailyTankFtBottom11)
         Me.m_gbTank11.Controls.Add(Me.m_txtDailyTankInchBottom11)
         Me.m_gbTank11.Controls.Add(Me.lblTankStock11)
-        Me.m_gbTank11.Location = New System.Drawing.Point(244, 114)
-        Me.m_gbTank11.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank11.Location = New System.Drawing.Point(264, 114)
+        Me.m_gbTank11.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank11.Name = "m_gbTank11"
         Me.m_gbTank11.TabIndex = 4
         Me.m_gbTank11.Text = "Tank 11"
@@ -9512,8 +9512,8 @@ Partial Class WinPumperPal
         Me.m_gbTank12.Controls.Add(Me.m_txtDailyTankFtBottom12)
         Me.m_gbTank12.Controls.Add(Me.m_txtDailyTankInchBottom12)
         Me.m_gbTank12.Controls.Add(Me.lblTankStock12)
-        Me.m_gbTank12.Location = New System.Drawing.Point(480, 114)
-        Me.m_gbTank12.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank12.Location = New System.Drawing.Point(520, 114)
+        Me.m_gbTank12.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank12.Name = "m_gbTank12"
         Me.m_gbTank12.TabIndex = 5
         Me.m_gbTank12.Text = "Tank 12"
@@ -9600,80 +9600,80 @@ Partial Class WinPumperPal
         '
         'm_lblDailyTankBbl1
         '
-        Me.m_lblDailyTankBbl1.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl1.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl1.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl1.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl1.Name = "m_lblDailyTankBbl1"
         Me.m_lblDailyTankBbl1.TabIndex = 5
         Me.m_lblDailyTankBbl1.Text = ""
         '
         'm_lblDailyTankBbl2
         '
-        Me.m_lblDailyTankBbl2.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl2.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl2.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl2.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl2.Name = "m_lblDailyTankBbl2"
         Me.m_lblDailyTankBbl2.TabIndex = 5
         Me.m_lblDailyTankBbl2.Text = ""
         '
         'm_lblDailyTankBbl3
         '
-        Me.m_lblDailyTankBbl3.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl3.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl3.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl3.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl3.Name = "m_lblDailyTankBbl3"
         Me.m_lblDailyTankBbl3.TabIndex = 5
         Me.m_lblDailyTankBbl3.Text = ""
         '
         'm_lblDailyTankBbl4
         '
-        Me.m_lblDailyTankBbl4.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl4.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl4.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl4.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl4.Name = "m_lblDailyTankBbl4"
         Me.m_lblDailyTankBbl4.TabIndex = 5
         Me.m_lblDailyTankBbl4.Text = ""
         '
         'm_lblDailyTankBbl5
         '
-        Me.m_lblDailyTankBbl5.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl5.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl5.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl5.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl5.Name = "m_lblDailyTankBbl5"
         Me.m_lblDailyTankBbl5.TabIndex = 5
         Me.m_lblDailyTankBbl5.Text = ""
         '
         'm_lblDailyTankBbl6
         '
-        Me.m_lblDailyTankBbl6.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl6.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl6.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl6.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl6.Name = "m_lblDailyTankBbl6"
         Me.m_lblDailyTankBbl6.TabIndex = 5
         Me.m_lblDailyTankBbl6.Text = ""
         '
         'm_lblDailyTankBbl7
         '
-        Me.m_lblDailyTankBbl7.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl7.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl7.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl7.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl7.Name = "m_lblDailyTankBbl7"
         Me.m_lblDailyTankBbl7.TabIndex = 6
         Me.m_lblDailyTankBbl7.Text = ""
         '
         'm_lblDailyTankBbl10
         '
-        Me.m_lblDailyTankBbl10.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl10.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl10.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl10.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl10.Name = "m_lblDailyTankBbl10"
         Me.m_lblDailyTankBbl10.TabIndex = 5
         Me.m_lblDailyTankBbl10.Text = ""
         '
         'm_lblDailyTankBbl11
         '
-        Me.m_lblDailyTankBbl11.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl11.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl11.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl11.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl11.Name = "m_lblDailyTankBbl11"
         Me.m_lblDailyTankBbl11.TabIndex = 5
         Me.m_lblDailyTankBbl11.Text = ""
         '
         'm_lblDailyTankBbl12
         '
-        Me.m_lblDailyTankBbl12.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl12.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl12.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl12.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl12.Name = "m_lblDailyTankBbl12"
         Me.m_lblDailyTankBbl12.TabIndex = 5
         Me.m_lblDailyTankBbl12.Text = ""
@@ -9768,96 +9768,96 @@ Partial Class WinPumperPal
         '
         'lblTankStock1
         '
-        Me.lblTankStock1.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock1.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock1.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock1.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock1.Name = "lblTankStock1"
         Me.lblTankStock1.TabIndex = 7
         Me.lblTankStock1.Text = ""
         '
         'lblTankStock2
         '
-        Me.lblTankStock2.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock2.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock2.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock2.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock2.Name = "lblTankStock2"
         Me.lblTankStock2.TabIndex = 7
         Me.lblTankStock2.Text = ""
         '
         'lblTankStock3
         '
-        Me.lblTankStock3.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock3.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock3.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock3.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock3.Name = "lblTankStock3"
         Me.lblTankStock3.TabIndex = 7
         Me.lblTankStock3.Text = ""
         '
         'lblTankStock4
         '
-        Me.lblTankStock4.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock4.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock4.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock4.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock4.Name = "lblTankStock4"
         Me.lblTankStock4.TabIndex = 7
         Me.lblTankStock4.Text = ""
         '
         'lblTankStock5
         '
-        Me.lblTankStock5.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock5.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock5.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock5.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock5.Name = "lblTankStock5"
         Me.lblTankStock5.TabIndex = 7
         Me.lblTankStock5.Text = ""
         '
         'lblTankStock6
         '
-        Me.lblTankStock6.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock6.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock6.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock6.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock6.Name = "lblTankStock6"
         Me.lblTankStock6.TabIndex = 7
         Me.lblTankStock6.Text = ""
         '
         'lblTankStock7
         '
-        Me.lblTankStock7.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock7.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock7.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock7.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock7.Name = "lblTankStock7"
         Me.lblTankStock7.TabIndex = 7
         Me.lblTankStock7.Text = ""
         '
         'lblTankStock8
         '
-        Me.lblTankStock8.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock8.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock8.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock8.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock8.Name = "lblTankStock8"
         Me.lblTankStock8.TabIndex = 7
         Me.lblTankStock8.Text = ""
         '
         'lblTankStock9
         '
-        Me.lblTankStock9.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock9.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock9.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock9.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock9.Name = "lblTankStock9"
         Me.lblTankStock9.TabIndex = 7
         Me.lblTankStock9.Text = ""
         '
         'lblTankStock10
         '
-        Me.lblTankStock10.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock10.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock10.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock10.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock10.Name = "lblTankStock10"
         Me.lblTankStock10.TabIndex = 7
         Me.lblTankStock10.Text = ""
         '
         'lblTankStock11
         '
-        Me.lblTankStock11.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock11.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock11.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock11.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock11.Name = "lblTankStock11"
         Me.lblTankStock11.TabIndex = 7
         Me.lblTankStock11.Text = ""
         '
         'lblTankStock12
         '
-        Me.lblTankStock12.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock12.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock12.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock12.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock12.Name = "lblTankStock12"
         Me.lblTankStock12.TabIndex = 7
         Me.lblTankStock12.Text = ""
@@ -9963,7 +9963,7 @@ Partial Class WinPumperPal
         '
         'cboReasons1
         '
-        Me.cboReasons1.Location = New System.Drawing.Point(234, 124)
+        Me.cboReasons1.Location = New System.Drawing.Point(120, 147)
         Me.cboReasons1.Size = New System.Drawing.Size(160, 20)
         Me.cboReasons1.Name = "cboReasons1"
         Me.cboReasons1.TabIndex = 23
@@ -9977,7 +9977,7 @@ Partial Class WinPumperPal
         '
         'cboReasons2
         '
-        Me.cboReasons2.Location = New System.Drawing.Point(120, 150)
+        Me.cboReasons2.Location = New System.Drawing.Point(406, 147)
         Me.cboReasons2.Size = New System.Drawing.Size(160, 20)
         Me.cboReasons2.Name = "cboReasons2"
         Me.cboReasons2.TabIndex = 24
@@ -9991,7 +9991,7 @@ Partial Class WinPumperPal
         '
         'txtFreq
         '
-        Me.txtFreq.Location = New System.Drawing.Point(120, 176)
+        Me.txtFreq.Location = New System.Drawing.Point(346, 173)
         Me.txtFreq.Size = New System.Drawing.Size(100, 20)
         Me.txtFreq.Name = "txtFreq"
         Me.txtFreq.TabIndex = 25
@@ -9999,7 +9999,7 @@ Partial Class WinPumperPal
         '
         'lblFreq
         '
-        Me.lblFreq.Location = New System.Drawing.Point(8, 179)
+        Me.lblFreq.Location = New System.Drawing.Point(234, 176)
         Me.lblFreq.Size = New System.Drawing.Size(108, 17)
         Me.lblFreq.Name = "lblFreq"
         Me.lblFreq.TabIndex = 26
@@ -10007,7 +10007,7 @@ Partial Class WinPumperPal
         '
         'btnClearCommentsAndReasons
         '
-        Me.btnClearCommentsAndReasons.Location = New System.Drawing.Point(8, 222)
+        Me.btnClearCommentsAndReasons.Location = New System.Drawing.Point(434, 199)
         Me.btnClearCommentsAndReasons.Size = New System.Drawing.Size(196, 24)
         Me.btnClearCommentsAndReasons.Name = "btnClearCommentsAndReasons"
         Me.btnClearCommentsAndReasons.TabIndex = 27
@@ -11369,7 +11369,7 @@ Partial Class WinPumperPal
         'Label314
         '
         Me.Label314.Location = New System.Drawing.Point(6, 40)
-        Me.Label314.Size = New System.Drawing.Size(70, 17)
+        Me.Label314.Size = New System.Drawing.Size(86, 17)
         Me.Label314.Name = "Label314"
         Me.Label314.TabIndex = 8
         Me.Label314.Text = "Top (ft / in) :"
@@ -11377,7 +11377,7 @@ Partial Class WinPumperPal
         'Label315
         '
         Me.Label315.Location = New System.Drawing.Point(6, 63)
-        Me.Label315.Size = New System.Drawing.Size(70, 17)
+        Me.Label315.Size = New System.Drawing.Size(86, 17)
         Me.Label315.Name = "Label315"
         Me.Label315.TabIndex = 9
         Me.Label315.Text = "Bottom (ft / in) :"
@@ -11385,7 +11385,7 @@ Partial Class WinPumperPal
         'Label316
         '
         Me.Label316.Location = New System.Drawing.Point(6, 40)
-        Me.Label316.Size = New System.Drawing.Size(70, 17)
+        Me.Label316.Size = New System.Drawing.Size(86, 17)
         Me.Label316.Name = "Label316"
         Me.Label316.TabIndex = 8
         Me.Label316.Text = "Top (ft / in) :"
@@ -11393,7 +11393,7 @@ Partial Class WinPumperPal
         'Label317
         '
         Me.Label317.Location = New System.Drawing.Point(6, 63)
-        Me.Label317.Size = New System.Drawing.Size(70, 17)
+        Me.Label317.Size = New System.Drawing.Size(86, 17)
         Me.Label317.Name = "Label317"
         Me.Label317.TabIndex = 9
         Me.Label317.Text = "Bottom (ft / in) :"
@@ -11401,7 +11401,7 @@ Partial Class WinPumperPal
         'Label318
         '
         Me.Label318.Location = New System.Drawing.Point(6, 40)
-        Me.Label318.Size = New System.Drawing.Size(70, 17)
+        Me.Label318.Size = New System.Drawing.Size(86, 17)
         Me.Label318.Name = "Label318"
         Me.Label318.TabIndex = 8
         Me.Label318.Text = "Top (ft / in) :"
@@ -11409,7 +11409,7 @@ Partial Class WinPumperPal
         'Label319
         '
         Me.Label319.Location = New System.Drawing.Point(6, 63)
-        Me.Label319.Size = New System.Drawing.Size(70, 17)
+        Me.Label319.Size = New System.Drawing.Size(86, 17)
         Me.Label319.Name = "Label319"
         Me.Label319.TabIndex = 9
         Me.Label319.Text = "Bottom (ft / in) :"
@@ -11417,7 +11417,7 @@ Partial Class WinPumperPal
         'Label320
         '
         Me.Label320.Location = New System.Drawing.Point(6, 40)
-        Me.Label320.Size = New System.Drawing.Size(70, 17)
+        Me.Label320.Size = New System.Drawing.Size(86, 17)
         Me.Label320.Name = "Label320"
         Me.Label320.TabIndex = 8
         Me.Label320.Text = "Top (ft / in) :"
@@ -11425,7 +11425,7 @@ Partial Class WinPumperPal
         'Label321
         '
         Me.Label321.Location = New System.Drawing.Point(6, 63)
-        Me.Label321.Size = New System.Drawing.Size(70, 17)
+        Me.Label321.Size = New System.Drawing.Size(86, 17)
         Me.Label321.Name = "Label321"
         Me.Label321.TabIndex = 9
         Me.Label321.Text = "Bottom (ft / in) :"
@@ -11433,7 +11433,7 @@ Partial Class WinPumperPal
         'Label322
         '
         Me.Label322.Location = New System.Drawing.Point(6, 40)
-        Me.Label322.Size = New System.Drawing.Size(70, 17)
+        Me.Label322.Size = New System.Drawing.Size(86, 17)
         Me.Label322.Name = "Label322"
         Me.Label322.TabIndex = 8
         Me.Label322.Text = "Top (ft / in) :"
@@ -11441,7 +11441,7 @@ Partial Class WinPumperPal
         'Label323
         '
         Me.Label323.Location = New System.Drawing.Point(6, 63)
-        Me.Label323.Size = New System.Drawing.Size(70, 17)
+        Me.Label323.Size = New System.Drawing.Size(86, 17)
         Me.Label323.Name = "Label323"
         Me.Label323.TabIndex = 9
         Me.Label323.Text = "Bottom (ft / in) :"
@@ -11449,7 +11449,7 @@ Partial Class WinPumperPal
         'Label324
         '
         Me.Label324.Location = New System.Drawing.Point(6, 40)
-        Me.Label324.Size = New System.Drawing.Size(70, 17)
+        Me.Label324.Size = New System.Drawing.Size(86, 17)
         Me.Label324.Name = "Label324"
         Me.Label324.TabIndex = 8
         Me.Label324.Text = "Top (ft / in) :"
@@ -11457,7 +11457,7 @@ Partial Class WinPumperPal
         'Label325
         '
         Me.Label325.Location = New System.Drawing.Point(6, 63)
-        Me.Label325.Size = New System.Drawing.Size(70, 17)
+        Me.Label325.Size = New System.Drawing.Size(86, 17)
         Me.Label325.Name = "Label325"
         Me.Label325.TabIndex = 9
         Me.Label325.Text = "Bottom (ft / in) :"
@@ -11465,7 +11465,7 @@ Partial Class WinPumperPal
         'Label326
         '
         Me.Label326.Location = New System.Drawing.Point(6, 40)
-        Me.Label326.Size = New System.Drawing.Size(70, 17)
+        Me.Label326.Size = New System.Drawing.Size(86, 17)
         Me.Label326.Name = "Label326"
         Me.Label326.TabIndex = 8
         Me.Label326.Text = "Top (ft / in) :"
@@ -11473,7 +11473,7 @@ Partial Class WinPumperPal
         'Label327
         '
         Me.Label327.Location = New System.Drawing.Point(6, 63)
-        Me.Label327.Size = New System.Drawing.Size(70, 17)
+        Me.Label327.Size = New System.Drawing.Size(86, 17)
         Me.Label327.Name = "Label327"
         Me.Label327.TabIndex = 9
         Me.Label327.Text = "Bottom (ft / in) :"
@@ -11481,7 +11481,7 @@ Partial Class WinPumperPal
         'Label328
         '
         Me.Label328.Location = New System.Drawing.Point(6, 40)
-        Me.Label328.Size = New System.Drawing.Size(70, 17)
+        Me.Label328.Size = New System.Drawing.Size(86, 17)
         Me.Label328.Name = "Label328"
         Me.Label328.TabIndex = 8
         Me.Label328.Text = "Top (ft / in) :"
@@ -11489,7 +11489,7 @@ Partial Class WinPumperPal
         'Label329
         '
         Me.Label329.Location = New System.Drawing.Point(6, 63)
-        Me.Label329.Size = New System.Drawing.Size(70, 17)
+        Me.Label329.Size = New System.Drawing.Size(86, 17)
         Me.Label329.Name = "Label329"
         Me.Label329.TabIndex = 9
         Me.Label329.Text = "Bottom (ft / in) :"
@@ -11497,7 +11497,7 @@ Partial Class WinPumperPal
         'Label330
         '
         Me.Label330.Location = New System.Drawing.Point(6, 40)
-        Me.Label330.Size = New System.Drawing.Size(70, 17)
+        Me.Label330.Size = New System.Drawing.Size(86, 17)
         Me.Label330.Name = "Label330"
         Me.Label330.TabIndex = 8
         Me.Label330.Text = "Top (ft / in) :"
@@ -11505,7 +11505,7 @@ Partial Class WinPumperPal
         'Label331
         '
         Me.Label331.Location = New System.Drawing.Point(6, 63)
-        Me.Label331.Size = New System.Drawing.Size(70, 17)
+        Me.Label331.Size = New System.Drawing.Size(86, 17)
         Me.Label331.Name = "Label331"
         Me.Label331.TabIndex = 9
         Me.Label331.Text = "Bottom (ft / in) :"
@@ -11513,7 +11513,7 @@ Partial Class WinPumperPal
         'Label332
         '
         Me.Label332.Location = New System.Drawing.Point(6, 40)
-        Me.Label332.Size = New System.Drawing.Size(70, 17)
+        Me.Label332.Size = New System.Drawing.Size(86, 17)
         Me.Label332.Name = "Label332"
         Me.Label332.TabIndex = 8
         Me.Label332.Text = "Top (ft / in) :"
@@ -11521,7 +11521,7 @@ Partial Class WinPumperPal
         'Label333
         '
         Me.Label333.Location = New System.Drawing.Point(6, 63)
-        Me.Label333.Size = New System.Drawing.Size(70, 17)
+        Me.Label333.Size = New System.Drawing.Size(86, 17)
         Me.Label333.Name = "Label333"
         Me.Label333.TabIndex = 9
         Me.Label333.Text = "Bottom (ft / in) :"
@@ -11529,7 +11529,7 @@ Partial Class WinPumperPal
         'Label334
         '
         Me.Label334.Location = New System.Drawing.Point(6, 40)
-        Me.Label334.Size = New System.Drawing.Size(70, 17)
+        Me.Label334.Size = New System.Drawing.Size(86, 17)
         Me.Label334.Name = "Label334"
         Me.Label334.TabIndex = 8
         Me.Label334.Text = "Top (ft / in) :"
@@ -11537,7 +11537,7 @@ Partial Class WinPumperPal
         'Label335
         '
         Me.Label335.Location = New System.Drawing.Point(6, 63)
-        Me.Label335.Size = New System.Drawing.Size(70, 17)
+        Me.Label335.Size = New System.Drawing.Size(86, 17)
         Me.Label335.Name = "Label335"
         Me.Label335.TabIndex = 9
         Me.Label335.Text = "Bottom (ft / in) :"
@@ -11545,7 +11545,7 @@ Partial Class WinPumperPal
         'Label336
         '
         Me.Label336.Location = New System.Drawing.Point(6, 40)
-        Me.Label336.Size = New System.Drawing.Size(70, 17)
+        Me.Label336.Size = New System.Drawing.Size(86, 17)
         Me.Label336.Name = "Label336"
         Me.Label336.TabIndex = 8
         Me.Label336.Text = "Top (ft / in) :"
@@ -11553,7 +11553,7 @@ Partial Class WinPumperPal
         'Label337
         '
         Me.Label337.Location = New System.Drawing.Point(6, 63)
-        Me.Label337.Size = New System.Drawing.Size(70, 17)
+        Me.Label337.Size = New System.Drawing.Size(86, 17)
         Me.Label337.Name = "Label337"
         Me.Label337.TabIndex = 9
         Me.Label337.Text = "Bottom (ft / in) :"
