@@ -2242,7 +2242,7 @@ Partial Class WinPumperPal
         '
         'PumpingUnitNotesMemoEdit
         '
-        Me.PumpingUnitNotesMemoEdit.Location = New System.Drawing.Point(1094, 36)
+        Me.PumpingUnitNotesMemoEdit.Location = New System.Drawing.Point(118, 166)
         Me.PumpingUnitNotesMemoEdit.Size = New System.Drawing.Size(300, 60)
         Me.PumpingUnitNotesMemoEdit.Name = "PumpingUnitNotesMemoEdit"
         Me.PumpingUnitNotesMemoEdit.TabIndex = 0
@@ -2320,7 +2320,7 @@ Partial Class WinPumperPal
         Me.grpPumpingUnitPumpingSpecifications.Controls.Add(Me.PumpingUnitPumpDepthTextEdit)
         Me.grpPumpingUnitPumpingSpecifications.Controls.Add(Me.Label442)
         Me.grpPumpingUnitPumpingSpecifications.Controls.Add(Me.txtPumpingUnitTubingSize)
-        Me.grpPumpingUnitPumpingSpecifications.Location = New System.Drawing.Point(6, 36)
+        Me.grpPumpingUnitPumpingSpecifications.Location = New System.Drawing.Point(559, 6)
         Me.grpPumpingUnitPumpingSpecifications.Size = New System.Drawing.Size(464, 128)
         Me.grpPumpingUnitPumpingSpecifications.Name = "grpPumpingUnitPumpingSpecifications"
         Me.grpPumpingUnitPumpingSpecifications.TabIndex = 5
@@ -2387,7 +2387,7 @@ Partial Class WinPumperPal
         Me.grpEquipCompressorDriver.Controls.Add(Me.dtpEquipCompressorDriverLastOilChange)
         Me.grpEquipCompressorDriver.Controls.Add(Me.Label473)
         Me.grpEquipCompressorDriver.Controls.Add(Me.dtpEquipCompressorDriverLastOverhaul)
-        Me.grpEquipCompressorDriver.Location = New System.Drawing.Point(6, 62)
+        Me.grpEquipCompressorDriver.Location = New System.Drawing.Point(458, 36)
         Me.grpEquipCompressorDriver.Size = New System.Drawing.Size(484, 154)
         Me.grpEquipCompressorDriver.Name = "grpEquipCompressorDriver"
         Me.grpEquipCompressorDriver.TabIndex = 4
@@ -2468,13 +2468,13 @@ Partial Class WinPumperPal
         Me.pnlEquipSubPump.Controls.Add(Me.grpEquipSubPump)
         Me.pnlEquipSubPump.AutoScroll = True
         Me.pnlEquipSubPump.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlEquipSubPump.Size = New System.Drawing.Size(888, 254)
+        Me.pnlEquipSubPump.Size = New System.Drawing.Size(1441, 224)
         Me.pnlEquipSubPump.Name = "pnlEquipSubPump"
         Me.pnlEquipSubPump.TabIndex = 0
         '
         'dtpEquipCompressorLastOverhaul
         '
-        Me.dtpEquipCompressorLastOverhaul.Location = New System.Drawing.Point(816, 36)
+        Me.dtpEquipCompressorLastOverhaul.Location = New System.Drawing.Point(344, 36)
         Me.dtpEquipCompressorLastOverhaul.Size = New System.Drawing.Size(100, 20)
         Me.dtpEquipCompressorLastOverhaul.Name = "dtpEquipCompressorLastOverhaul"
         Me.dtpEquipCompressorLastOverhaul.TabIndex = 5
@@ -2482,7 +2482,7 @@ Partial Class WinPumperPal
         '
         'dtpEquipCompressorLastOilChange
         '
-        Me.dtpEquipCompressorLastOilChange.Location = New System.Drawing.Point(590, 36)
+        Me.dtpEquipCompressorLastOilChange.Location = New System.Drawing.Point(118, 36)
         Me.dtpEquipCompressorLastOilChange.Size = New System.Drawing.Size(100, 20)
         Me.dtpEquipCompressorLastOilChange.Name = "dtpEquipCompressorLastOilChange"
         Me.dtpEquipCompressorLastOilChange.TabIndex = 6
@@ -2562,7 +2562,7 @@ Partial Class WinPumperPal
         Me.grpEquipSubPump.Controls.Add(Me.txtSubPumpSurfaceEquipment)
         Me.grpEquipSubPump.Controls.Add(Me.Label495)
         Me.grpEquipSubPump.Controls.Add(Me.txtSubPumpNotes)
-        Me.grpEquipSubPump.Location = New System.Drawing.Point(6, 36)
+        Me.grpEquipSubPump.Location = New System.Drawing.Point(559, 6)
         Me.grpEquipSubPump.Size = New System.Drawing.Size(864, 208)
         Me.grpEquipSubPump.Name = "grpEquipSubPump"
         Me.grpEquipSubPump.TabIndex = 4
@@ -2662,8 +2662,8 @@ Partial Class WinPumperPal
         Me.grpDailyCompressorDriverInfo.Controls.Add(Me.lblDailyCompressorLastCompOilChange)
         Me.grpDailyCompressorDriverInfo.Controls.Add(Me.btnCompOilChange)
         Me.grpDailyCompressorDriverInfo.Controls.Add(Me.btnCompEngineOilChange)
-        Me.grpDailyCompressorDriverInfo.Location = New System.Drawing.Point(6, 260)
-        Me.grpDailyCompressorDriverInfo.Size = New System.Drawing.Size(464, 130)
+        Me.grpDailyCompressorDriverInfo.Location = New System.Drawing.Point(530, 214)
+        Me.grpDailyCompressorDriverInfo.Size = New System.Drawing.Size(562, 100)
         Me.grpDailyCompressorDriverInfo.Name = "grpDailyCompressorDriverInfo"
         Me.grpDailyCompressorDriverInfo.TabIndex = 1
         Me.grpDailyCompressorDriverInfo.Text = "Compressor Driver"
@@ -2958,7 +2958,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterBTUFactor
         '
-        Me.txtEquipGasMeterBTUFactor.Location = New System.Drawing.Point(118, 141)
+        Me.txtEquipGasMeterBTUFactor.Location = New System.Drawing.Point(344, 114)
         Me.txtEquipGasMeterBTUFactor.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterBTUFactor.Name = "txtEquipGasMeterBTUFactor"
         Me.txtEquipGasMeterBTUFactor.TabIndex = 0
@@ -2971,7 +2971,7 @@ Partial Class WinPumperPal
         '
         'cboEquipGasMeterCalcType
         '
-        Me.cboEquipGasMeterCalcType.Location = New System.Drawing.Point(344, 141)
+        Me.cboEquipGasMeterCalcType.Location = New System.Drawing.Point(570, 114)
         Me.cboEquipGasMeterCalcType.Size = New System.Drawing.Size(150, 21)
         Me.cboEquipGasMeterCalcType.Name = "cboEquipGasMeterCalcType"
         Me.cboEquipGasMeterCalcType.TabIndex = 1
@@ -2980,7 +2980,7 @@ Partial Class WinPumperPal
         '
         'lblEquipGasMeterCalcType
         '
-        Me.lblEquipGasMeterCalcType.Location = New System.Drawing.Point(232, 144)
+        Me.lblEquipGasMeterCalcType.Location = New System.Drawing.Point(458, 117)
         Me.lblEquipGasMeterCalcType.Size = New System.Drawing.Size(108, 17)
         Me.lblEquipGasMeterCalcType.Name = "lblEquipGasMeterCalcType"
         Me.lblEquipGasMeterCalcType.TabIndex = 2
@@ -2988,7 +2988,7 @@ Partial Class WinPumperPal
         '
         'lblBetaRatio2
         '
-        Me.lblBetaRatio2.Location = New System.Drawing.Point(8, 79)
+        Me.lblBetaRatio2.Location = New System.Drawing.Point(340, 49)
         Me.lblBetaRatio2.Size = New System.Drawing.Size(108, 17)
         Me.lblBetaRatio2.Name = "lblBetaRatio2"
         Me.lblBetaRatio2.TabIndex = 0
@@ -3059,7 +3059,7 @@ Partial Class WinPumperPal
         '
         'btnCompEngineOilChange
         '
-        Me.btnCompEngineOilChange.Location = New System.Drawing.Point(8, 96)
+        Me.btnCompEngineOilChange.Location = New System.Drawing.Point(388, 66)
         Me.btnCompEngineOilChange.Size = New System.Drawing.Size(156, 24)
         Me.btnCompEngineOilChange.Name = "btnCompEngineOilChange"
         Me.btnCompEngineOilChange.TabIndex = 7
@@ -3068,7 +3068,7 @@ Partial Class WinPumperPal
         '
         'txtCompressorType
         '
-        Me.txtCompressorType.Location = New System.Drawing.Point(118, 36)
+        Me.txtCompressorType.Location = New System.Drawing.Point(671, 6)
         Me.txtCompressorType.Size = New System.Drawing.Size(120, 20)
         Me.txtCompressorType.Name = "txtCompressorType"
         Me.txtCompressorType.TabIndex = 7
@@ -3077,7 +3077,7 @@ Partial Class WinPumperPal
         '
         'txtCompressorUnitNo
         '
-        Me.txtCompressorUnitNo.Location = New System.Drawing.Point(364, 36)
+        Me.txtCompressorUnitNo.Location = New System.Drawing.Point(917, 6)
         Me.txtCompressorUnitNo.Size = New System.Drawing.Size(100, 20)
         Me.txtCompressorUnitNo.Name = "txtCompressorUnitNo"
         Me.txtCompressorUnitNo.TabIndex = 8
@@ -3112,7 +3112,7 @@ Partial Class WinPumperPal
         Me.pnlEquipCompressorRecipInfo.Controls.Add(Me.Label486)
         Me.pnlEquipCompressorRecipInfo.Controls.Add(Me.CompressorCylStage3NumberTextEdit)
         Me.pnlEquipCompressorRecipInfo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pnlEquipCompressorRecipInfo.Location = New System.Drawing.Point(504, 62)
+        Me.pnlEquipCompressorRecipInfo.Location = New System.Drawing.Point(956, 36)
         Me.pnlEquipCompressorRecipInfo.Size = New System.Drawing.Size(748, 140)
         Me.pnlEquipCompressorRecipInfo.Name = "pnlEquipCompressorRecipInfo"
         Me.pnlEquipCompressorRecipInfo.TabIndex = 9
@@ -3281,21 +3281,21 @@ Partial Class WinPumperPal
         '
         'txtBetaRatio
         '
-        Me.txtBetaRatio.Location = New System.Drawing.Point(120, 76)
+        Me.txtBetaRatio.Location = New System.Drawing.Point(452, 46)
         Me.txtBetaRatio.Size = New System.Drawing.Size(100, 20)
         Me.txtBetaRatio.Name = "txtBetaRatio"
         Me.txtBetaRatio.TabIndex = 1
         '
         'txtEquipGasMeterCalcRateMcfd
         '
-        Me.txtEquipGasMeterCalcRateMcfd.Location = New System.Drawing.Point(346, 76)
+        Me.txtEquipGasMeterCalcRateMcfd.Location = New System.Drawing.Point(120, 76)
         Me.txtEquipGasMeterCalcRateMcfd.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterCalcRateMcfd.Name = "txtEquipGasMeterCalcRateMcfd"
         Me.txtEquipGasMeterCalcRateMcfd.TabIndex = 2
         '
         'rtfEquipGasMeterHelp
         '
-        Me.rtfEquipGasMeterHelp.Location = New System.Drawing.Point(118, 362)
+        Me.rtfEquipGasMeterHelp.Location = New System.Drawing.Point(636, 278)
         Me.rtfEquipGasMeterHelp.Size = New System.Drawing.Size(400, 110)
         Me.rtfEquipGasMeterHelp.Name = "rtfEquipGasMeterHelp"
         Me.rtfEquipGasMeterHelp.TabIndex = 3
@@ -3449,7 +3449,7 @@ Partial Class WinPumperPal
         Me.grpDailyPumpingUnitDriver.Controls.Add(Me.Label94)
         Me.grpDailyPumpingUnitDriver.Controls.Add(Me.TextEdit1)
         Me.grpDailyPumpingUnitDriver.Location = New System.Drawing.Point(6, 261)
-        Me.grpDailyPumpingUnitDriver.Size = New System.Drawing.Size(238, 221)
+        Me.grpDailyPumpingUnitDriver.Size = New System.Drawing.Size(408, 195)
         Me.grpDailyPumpingUnitDriver.Name = "grpDailyPumpingUnitDriver"
         Me.grpDailyPumpingUnitDriver.TabIndex = 0
         Me.grpDailyPumpingUnitDriver.Text = "Pumping Unit Driver"
@@ -3563,7 +3563,7 @@ Partial Class WinPumperPal
         '
         'Label94
         '
-        Me.Label94.Location = New System.Drawing.Point(8, 194)
+        Me.Label94.Location = New System.Drawing.Point(178, 164)
         Me.Label94.Size = New System.Drawing.Size(108, 17)
         Me.Label94.Name = "Label94"
         Me.Label94.TabIndex = 12
@@ -3761,7 +3761,7 @@ Partial Class WinPumperPal
         '
         'TextEdit1
         '
-        Me.TextEdit1.Location = New System.Drawing.Point(120, 191)
+        Me.TextEdit1.Location = New System.Drawing.Point(290, 161)
         Me.TextEdit1.Size = New System.Drawing.Size(100, 20)
         Me.TextEdit1.Name = "TextEdit1"
         Me.TextEdit1.TabIndex = 13
@@ -3777,7 +3777,7 @@ Partial Class WinPumperPal
         '
         'cboStatusStatus
         '
-        Me.cboStatusStatus.Location = New System.Drawing.Point(118, 232)
+        Me.cboStatusStatus.Location = New System.Drawing.Point(118, 202)
         Me.cboStatusStatus.Size = New System.Drawing.Size(120, 20)
         Me.cboStatusStatus.Name = "cboStatusStatus"
         Me.cboStatusStatus.TabIndex = 0
@@ -3786,7 +3786,7 @@ Partial Class WinPumperPal
         '
         'cboStatusProdMethod
         '
-        Me.cboStatusProdMethod.Location = New System.Drawing.Point(364, 232)
+        Me.cboStatusProdMethod.Location = New System.Drawing.Point(364, 202)
         Me.cboStatusProdMethod.Size = New System.Drawing.Size(160, 20)
         Me.cboStatusProdMethod.Name = "cboStatusProdMethod"
         Me.cboStatusProdMethod.TabIndex = 1
@@ -3800,7 +3800,7 @@ Partial Class WinPumperPal
         '
         'cboStatusReason2
         '
-        Me.cboStatusReason2.Location = New System.Drawing.Point(404, 336)
+        Me.cboStatusReason2.Location = New System.Drawing.Point(404, 306)
         Me.cboStatusReason2.Size = New System.Drawing.Size(160, 20)
         Me.cboStatusReason2.Name = "cboStatusReason2"
         Me.cboStatusReason2.TabIndex = 2
@@ -3814,7 +3814,7 @@ Partial Class WinPumperPal
         '
         'cboStatusReason1
         '
-        Me.cboStatusReason1.Location = New System.Drawing.Point(118, 336)
+        Me.cboStatusReason1.Location = New System.Drawing.Point(118, 306)
         Me.cboStatusReason1.Size = New System.Drawing.Size(160, 20)
         Me.cboStatusReason1.Name = "cboStatusReason1"
         Me.cboStatusReason1.TabIndex = 3
@@ -3881,7 +3881,7 @@ Partial Class WinPumperPal
         '
         'grdRunTickets
         '
-        Me.grdRunTickets.Location = New System.Drawing.Point(8, 50)
+        Me.grdRunTickets.Location = New System.Drawing.Point(275, 20)
         Me.grdRunTickets.Size = New System.Drawing.Size(560, 160)
         Me.grdRunTickets.Name = "grdRunTickets"
         Me.grdRunTickets.TabIndex = 0
@@ -4029,7 +4029,7 @@ Partial Class WinPumperPal
         '
         'lblEquipGasMeterNote
         '
-        Me.lblEquipGasMeterNote.Location = New System.Drawing.Point(190, 168)
+        Me.lblEquipGasMeterNote.Location = New System.Drawing.Point(374, 141)
         Me.lblEquipGasMeterNote.Size = New System.Drawing.Size(100, 17)
         Me.lblEquipGasMeterNote.Name = "lblEquipGasMeterNote"
         Me.lblEquipGasMeterNote.TabIndex = 4
@@ -4037,7 +4037,7 @@ Partial Class WinPumperPal
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(6, 144)
+        Me.Label1.Location = New System.Drawing.Point(232, 117)
         Me.Label1.Size = New System.Drawing.Size(108, 17)
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 5
@@ -4102,7 +4102,7 @@ Partial Class WinPumperPal
         '
         'txtStatusBHP
         '
-        Me.txtStatusBHP.Location = New System.Drawing.Point(118, 362)
+        Me.txtStatusBHP.Location = New System.Drawing.Point(118, 332)
         Me.txtStatusBHP.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusBHP.Name = "txtStatusBHP"
         Me.txtStatusBHP.TabIndex = 4
@@ -4110,7 +4110,7 @@ Partial Class WinPumperPal
         '
         'lblStatusBHP
         '
-        Me.lblStatusBHP.Location = New System.Drawing.Point(6, 365)
+        Me.lblStatusBHP.Location = New System.Drawing.Point(6, 335)
         Me.lblStatusBHP.Size = New System.Drawing.Size(108, 17)
         Me.lblStatusBHP.Name = "lblStatusBHP"
         Me.lblStatusBHP.TabIndex = 5
@@ -4166,7 +4166,7 @@ Partial Class WinPumperPal
         Me.grpEquipGasMeter2.Controls.Add(Me.cboEquipGasMeter2Calc)
         Me.grpEquipGasMeter2.Controls.Add(Me.Label430)
         Me.grpEquipGasMeter2.Controls.Add(Me.txtEquipGasMeter2Coefficient)
-        Me.grpEquipGasMeter2.Location = New System.Drawing.Point(484, 250)
+        Me.grpEquipGasMeter2.Location = New System.Drawing.Point(1068, 166)
         Me.grpEquipGasMeter2.Size = New System.Drawing.Size(504, 76)
         Me.grpEquipGasMeter2.Name = "grpEquipGasMeter2"
         Me.grpEquipGasMeter2.TabIndex = 6
@@ -4183,7 +4183,7 @@ Partial Class WinPumperPal
         '
         'Label103
         '
-        Me.Label103.Location = New System.Drawing.Point(6, 365)
+        Me.Label103.Location = New System.Drawing.Point(524, 281)
         Me.Label103.Size = New System.Drawing.Size(108, 17)
         Me.Label103.Name = "Label103"
         Me.Label103.TabIndex = 7
@@ -4200,7 +4200,7 @@ Partial Class WinPumperPal
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(6, 478)
+        Me.Label23.Location = New System.Drawing.Point(6, 394)
         Me.Label23.Size = New System.Drawing.Size(10, 17)
         Me.Label23.Name = "Label23"
         Me.Label23.TabIndex = 8
@@ -4226,7 +4226,7 @@ Partial Class WinPumperPal
         '
         'Label108
         '
-        Me.Label108.Location = New System.Drawing.Point(6, 478)
+        Me.Label108.Location = New System.Drawing.Point(6, 394)
         Me.Label108.Size = New System.Drawing.Size(10, 17)
         Me.Label108.Name = "Label108"
         Me.Label108.TabIndex = 9
@@ -4235,7 +4235,7 @@ Partial Class WinPumperPal
         '
         'Label111
         '
-        Me.Label111.Location = New System.Drawing.Point(6, 478)
+        Me.Label111.Location = New System.Drawing.Point(6, 394)
         Me.Label111.Size = New System.Drawing.Size(10, 17)
         Me.Label111.Name = "Label111"
         Me.Label111.TabIndex = 10
@@ -4340,7 +4340,7 @@ Partial Class WinPumperPal
         Me.grpEquipGasMeter3.Controls.Add(Me.cboEquipGasMeter3Calc)
         Me.grpEquipGasMeter3.Controls.Add(Me.Label434)
         Me.grpEquipGasMeter3.Controls.Add(Me.txtEquipGasMeter3Coefficient)
-        Me.grpEquipGasMeter3.Location = New System.Drawing.Point(1002, 250)
+        Me.grpEquipGasMeter3.Location = New System.Drawing.Point(6, 278)
         Me.grpEquipGasMeter3.Size = New System.Drawing.Size(504, 76)
         Me.grpEquipGasMeter3.Name = "grpEquipGasMeter3"
         Me.grpEquipGasMeter3.TabIndex = 11
@@ -4357,7 +4357,7 @@ Partial Class WinPumperPal
         '
         'Label106
         '
-        Me.Label106.Location = New System.Drawing.Point(6, 478)
+        Me.Label106.Location = New System.Drawing.Point(6, 394)
         Me.Label106.Size = New System.Drawing.Size(10, 17)
         Me.Label106.Name = "Label106"
         Me.Label106.TabIndex = 12
@@ -4375,7 +4375,7 @@ Partial Class WinPumperPal
         '
         'Label204
         '
-        Me.Label204.Location = New System.Drawing.Point(6, 478)
+        Me.Label204.Location = New System.Drawing.Point(6, 394)
         Me.Label204.Size = New System.Drawing.Size(10, 17)
         Me.Label204.Name = "Label204"
         Me.Label204.TabIndex = 13
@@ -4401,7 +4401,7 @@ Partial Class WinPumperPal
         '
         'Label205
         '
-        Me.Label205.Location = New System.Drawing.Point(6, 478)
+        Me.Label205.Location = New System.Drawing.Point(6, 394)
         Me.Label205.Size = New System.Drawing.Size(10, 17)
         Me.Label205.Name = "Label205"
         Me.Label205.TabIndex = 14
@@ -4410,7 +4410,7 @@ Partial Class WinPumperPal
         '
         'Label211
         '
-        Me.Label211.Location = New System.Drawing.Point(6, 478)
+        Me.Label211.Location = New System.Drawing.Point(6, 394)
         Me.Label211.Size = New System.Drawing.Size(10, 17)
         Me.Label211.Name = "Label211"
         Me.Label211.TabIndex = 15
@@ -5425,7 +5425,7 @@ Partial Class WinPumperPal
         Me.m_pnlWellhead.Controls.Add(Me.grpDailyPumpingUnitDriver)
         Me.m_pnlWellhead.AutoScroll = True
         Me.m_pnlWellhead.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.m_pnlWellhead.Size = New System.Drawing.Size(984, 492)
+        Me.m_pnlWellhead.Size = New System.Drawing.Size(984, 466)
         Me.m_pnlWellhead.Name = "m_pnlWellhead"
         Me.m_pnlWellhead.TabIndex = 0
         '
@@ -5632,7 +5632,7 @@ Partial Class WinPumperPal
         Me.m_pnlRunTickets.Controls.Add(Me.grpOilMeter)
         Me.m_pnlRunTickets.AutoScroll = True
         Me.m_pnlRunTickets.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.m_pnlRunTickets.Size = New System.Drawing.Size(1026, 422)
+        Me.m_pnlRunTickets.Size = New System.Drawing.Size(1196, 398)
         Me.m_pnlRunTickets.Name = "m_pnlRunTickets"
         Me.m_pnlRunTickets.TabIndex = 0
         '
@@ -5643,7 +5643,7 @@ Partial Class WinPumperPal
         Me.grpRunTickets.Controls.Add(Me.btnDeleteRunTicket)
         Me.grpRunTickets.Controls.Add(Me.grdRunTickets)
         Me.grpRunTickets.Location = New System.Drawing.Point(6, 6)
-        Me.grpRunTickets.Size = New System.Drawing.Size(586, 220)
+        Me.grpRunTickets.Size = New System.Drawing.Size(853, 190)
         Me.grpRunTickets.Name = "grpRunTickets"
         Me.grpRunTickets.TabIndex = 0
         Me.grpRunTickets.Text = "Run Tickets"
@@ -5686,7 +5686,7 @@ Partial Class WinPumperPal
         Me.grpOilMeter.Controls.Add(Me.Label354)
         Me.grpOilMeter.Controls.Add(Me.txtMeterBbls)
         Me.grpOilMeter.Controls.Add(Me.chkDailyOilMeterUseOdometer)
-        Me.grpOilMeter.Location = New System.Drawing.Point(544, 232)
+        Me.grpOilMeter.Location = New System.Drawing.Point(544, 208)
         Me.grpOilMeter.Size = New System.Drawing.Size(464, 101)
         Me.grpOilMeter.Name = "grpOilMeter"
         Me.grpOilMeter.TabIndex = 1
@@ -5778,7 +5778,7 @@ Partial Class WinPumperPal
         Me.grpTicketDetails.Controls.Add(Me.cboTransporter)
         Me.grpTicketDetails.Controls.Add(Me.Label350)
         Me.grpTicketDetails.Controls.Add(Me.txtTicketComments)
-        Me.grpTicketDetails.Location = New System.Drawing.Point(6, 232)
+        Me.grpTicketDetails.Location = New System.Drawing.Point(6, 208)
         Me.grpTicketDetails.Size = New System.Drawing.Size(524, 180)
         Me.grpTicketDetails.Name = "grpTicketDetails"
         Me.grpTicketDetails.TabIndex = 2
@@ -5857,7 +5857,7 @@ Partial Class WinPumperPal
         Me.grpTicket.Controls.Add(Me.lblPurchNo2)
         Me.grpTicket.Controls.Add(Me.lblPurchNo)
         Me.grpTicket.Controls.Add(Me.txtTicketDate)
-        Me.grpTicket.Location = New System.Drawing.Point(606, 6)
+        Me.grpTicket.Location = New System.Drawing.Point(873, 6)
         Me.grpTicket.Size = New System.Drawing.Size(305, 196)
         Me.grpTicket.Name = "grpTicket"
         Me.grpTicket.TabIndex = 3
@@ -5952,7 +5952,7 @@ Partial Class WinPumperPal
         Me.grpWaterHauls.Controls.Add(Me.btnDeleteWaterHaul)
         Me.grpWaterHauls.Controls.Add(Me.grdWaterHauls)
         Me.grpWaterHauls.Location = New System.Drawing.Point(6, 6)
-        Me.grpWaterHauls.Size = New System.Drawing.Size(586, 220)
+        Me.grpWaterHauls.Size = New System.Drawing.Size(853, 190)
         Me.grpWaterHauls.Name = "grpWaterHauls"
         Me.grpWaterHauls.TabIndex = 0
         Me.grpWaterHauls.Text = "Water Hauls"
@@ -6002,7 +6002,7 @@ Partial Class WinPumperPal
         Me.grpWaterHaulsTicket.Controls.Add(Me.m_txtWaterHaulsCloseGaugeInch)
         Me.grpWaterHaulsTicket.Controls.Add(Me.Label360)
         Me.grpWaterHaulsTicket.Controls.Add(Me.txtBblsWater)
-        Me.grpWaterHaulsTicket.Location = New System.Drawing.Point(606, 6)
+        Me.grpWaterHaulsTicket.Location = New System.Drawing.Point(873, 6)
         Me.grpWaterHaulsTicket.Size = New System.Drawing.Size(288, 233)
         Me.grpWaterHaulsTicket.Name = "grpWaterHaulsTicket"
         Me.grpWaterHaulsTicket.TabIndex = 1
@@ -6082,7 +6082,7 @@ Partial Class WinPumperPal
         '
         'grdWaterHauls
         '
-        Me.grdWaterHauls.Location = New System.Drawing.Point(8, 50)
+        Me.grdWaterHauls.Location = New System.Drawing.Point(275, 20)
         Me.grdWaterHauls.Size = New System.Drawing.Size(560, 160)
         Me.grdWaterHauls.Name = "grdWaterHauls"
         Me.grdWaterHauls.TabIndex = 3
@@ -6164,7 +6164,7 @@ Partial Class WinPumperPal
         '
         'cboEquipGasMeterType
         '
-        Me.cboEquipGasMeterType.Location = New System.Drawing.Point(118, 36)
+        Me.cboEquipGasMeterType.Location = New System.Drawing.Point(572, 6)
         Me.cboEquipGasMeterType.Size = New System.Drawing.Size(150, 21)
         Me.cboEquipGasMeterType.Name = "cboEquipGasMeterType"
         Me.cboEquipGasMeterType.TabIndex = 16
@@ -6176,7 +6176,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterDiffRange
         '
-        Me.txtEquipGasMeterDiffRange.Location = New System.Drawing.Point(570, 115)
+        Me.txtEquipGasMeterDiffRange.Location = New System.Drawing.Point(118, 114)
         Me.txtEquipGasMeterDiffRange.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterDiffRange.Name = "txtEquipGasMeterDiffRange"
         Me.txtEquipGasMeterDiffRange.TabIndex = 17
@@ -6184,7 +6184,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterLPRange
         '
-        Me.txtEquipGasMeterLPRange.Location = New System.Drawing.Point(344, 115)
+        Me.txtEquipGasMeterLPRange.Location = New System.Drawing.Point(570, 88)
         Me.txtEquipGasMeterLPRange.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterLPRange.Name = "txtEquipGasMeterLPRange"
         Me.txtEquipGasMeterLPRange.TabIndex = 18
@@ -6192,7 +6192,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterPatmAdd
         '
-        Me.txtEquipGasMeterPatmAdd.Location = New System.Drawing.Point(118, 115)
+        Me.txtEquipGasMeterPatmAdd.Location = New System.Drawing.Point(344, 88)
         Me.txtEquipGasMeterPatmAdd.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterPatmAdd.Name = "txtEquipGasMeterPatmAdd"
         Me.txtEquipGasMeterPatmAdd.TabIndex = 19
@@ -6200,7 +6200,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterTempBase
         '
-        Me.txtEquipGasMeterTempBase.Location = New System.Drawing.Point(570, 89)
+        Me.txtEquipGasMeterTempBase.Location = New System.Drawing.Point(118, 88)
         Me.txtEquipGasMeterTempBase.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterTempBase.Name = "txtEquipGasMeterTempBase"
         Me.txtEquipGasMeterTempBase.TabIndex = 20
@@ -6208,7 +6208,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterPresBase
         '
-        Me.txtEquipGasMeterPresBase.Location = New System.Drawing.Point(344, 89)
+        Me.txtEquipGasMeterPresBase.Location = New System.Drawing.Point(570, 62)
         Me.txtEquipGasMeterPresBase.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterPresBase.Name = "txtEquipGasMeterPresBase"
         Me.txtEquipGasMeterPresBase.TabIndex = 21
@@ -6216,7 +6216,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterPlateSize
         '
-        Me.txtEquipGasMeterPlateSize.Location = New System.Drawing.Point(528, 63)
+        Me.txtEquipGasMeterPlateSize.Location = New System.Drawing.Point(118, 62)
         Me.txtEquipGasMeterPlateSize.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterPlateSize.Name = "txtEquipGasMeterPlateSize"
         Me.txtEquipGasMeterPlateSize.TabIndex = 22
@@ -6224,7 +6224,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterTubeDia
         '
-        Me.txtEquipGasMeterTubeDia.Location = New System.Drawing.Point(118, 89)
+        Me.txtEquipGasMeterTubeDia.Location = New System.Drawing.Point(344, 62)
         Me.txtEquipGasMeterTubeDia.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterTubeDia.Name = "txtEquipGasMeterTubeDia"
         Me.txtEquipGasMeterTubeDia.TabIndex = 23
@@ -6232,7 +6232,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterMeterNo
         '
-        Me.txtEquipGasMeterMeterNo.Location = New System.Drawing.Point(670, 36)
+        Me.txtEquipGasMeterMeterNo.Location = New System.Drawing.Point(118, 36)
         Me.txtEquipGasMeterMeterNo.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterMeterNo.Name = "txtEquipGasMeterMeterNo"
         Me.txtEquipGasMeterMeterNo.TabIndex = 24
@@ -6240,7 +6240,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterCoefficient
         '
-        Me.txtEquipGasMeterCoefficient.Location = New System.Drawing.Point(118, 63)
+        Me.txtEquipGasMeterCoefficient.Location = New System.Drawing.Point(344, 36)
         Me.txtEquipGasMeterCoefficient.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterCoefficient.Name = "txtEquipGasMeterCoefficient"
         Me.txtEquipGasMeterCoefficient.TabIndex = 25
@@ -6248,7 +6248,7 @@ Partial Class WinPumperPal
         '
         'LabelControl8
         '
-        Me.LabelControl8.Location = New System.Drawing.Point(6, 118)
+        Me.LabelControl8.Location = New System.Drawing.Point(232, 91)
         Me.LabelControl8.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl8.Name = "LabelControl8"
         Me.LabelControl8.TabIndex = 26
@@ -6256,7 +6256,7 @@ Partial Class WinPumperPal
         '
         'LabelControl9
         '
-        Me.LabelControl9.Location = New System.Drawing.Point(232, 118)
+        Me.LabelControl9.Location = New System.Drawing.Point(458, 91)
         Me.LabelControl9.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl9.Name = "LabelControl9"
         Me.LabelControl9.TabIndex = 27
@@ -6264,7 +6264,7 @@ Partial Class WinPumperPal
         '
         'LabelControl10
         '
-        Me.LabelControl10.Location = New System.Drawing.Point(458, 118)
+        Me.LabelControl10.Location = New System.Drawing.Point(6, 117)
         Me.LabelControl10.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl10.Name = "LabelControl10"
         Me.LabelControl10.TabIndex = 28
@@ -6272,7 +6272,7 @@ Partial Class WinPumperPal
         '
         'lblEquipGasMeterTempBase
         '
-        Me.lblEquipGasMeterTempBase.Location = New System.Drawing.Point(458, 92)
+        Me.lblEquipGasMeterTempBase.Location = New System.Drawing.Point(6, 91)
         Me.lblEquipGasMeterTempBase.Size = New System.Drawing.Size(108, 17)
         Me.lblEquipGasMeterTempBase.Name = "lblEquipGasMeterTempBase"
         Me.lblEquipGasMeterTempBase.TabIndex = 29
@@ -6280,7 +6280,7 @@ Partial Class WinPumperPal
         '
         'lblEquipGasMeterPresBase
         '
-        Me.lblEquipGasMeterPresBase.Location = New System.Drawing.Point(232, 92)
+        Me.lblEquipGasMeterPresBase.Location = New System.Drawing.Point(458, 65)
         Me.lblEquipGasMeterPresBase.Size = New System.Drawing.Size(108, 17)
         Me.lblEquipGasMeterPresBase.Name = "lblEquipGasMeterPresBase"
         Me.lblEquipGasMeterPresBase.TabIndex = 30
@@ -6288,7 +6288,7 @@ Partial Class WinPumperPal
         '
         'LabelControl7
         '
-        Me.LabelControl7.Location = New System.Drawing.Point(6, 92)
+        Me.LabelControl7.Location = New System.Drawing.Point(232, 65)
         Me.LabelControl7.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl7.Name = "LabelControl7"
         Me.LabelControl7.TabIndex = 31
@@ -6296,7 +6296,7 @@ Partial Class WinPumperPal
         '
         'LabelControl6
         '
-        Me.LabelControl6.Location = New System.Drawing.Point(416, 66)
+        Me.LabelControl6.Location = New System.Drawing.Point(6, 65)
         Me.LabelControl6.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl6.Name = "LabelControl6"
         Me.LabelControl6.TabIndex = 32
@@ -6304,7 +6304,7 @@ Partial Class WinPumperPal
         '
         'LabelControl5
         '
-        Me.LabelControl5.Location = New System.Drawing.Point(6, 66)
+        Me.LabelControl5.Location = New System.Drawing.Point(232, 39)
         Me.LabelControl5.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl5.Name = "LabelControl5"
         Me.LabelControl5.TabIndex = 33
@@ -6312,7 +6312,7 @@ Partial Class WinPumperPal
         '
         'LabelControl4
         '
-        Me.LabelControl4.Location = New System.Drawing.Point(558, 39)
+        Me.LabelControl4.Location = New System.Drawing.Point(6, 39)
         Me.LabelControl4.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl4.Name = "LabelControl4"
         Me.LabelControl4.TabIndex = 34
@@ -6320,7 +6320,7 @@ Partial Class WinPumperPal
         '
         'LabelControl3
         '
-        Me.LabelControl3.Location = New System.Drawing.Point(282, 39)
+        Me.LabelControl3.Location = New System.Drawing.Point(736, 9)
         Me.LabelControl3.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl3.Name = "LabelControl3"
         Me.LabelControl3.TabIndex = 35
@@ -6328,7 +6328,7 @@ Partial Class WinPumperPal
         '
         'LabelControl2
         '
-        Me.LabelControl2.Location = New System.Drawing.Point(6, 39)
+        Me.LabelControl2.Location = New System.Drawing.Point(460, 9)
         Me.LabelControl2.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl2.Name = "LabelControl2"
         Me.LabelControl2.TabIndex = 36
@@ -6339,13 +6339,13 @@ Partial Class WinPumperPal
         Me.pnlEquipTanks.Controls.Add(Me.grpEquipTanks)
         Me.pnlEquipTanks.AutoScroll = True
         Me.pnlEquipTanks.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlEquipTanks.Size = New System.Drawing.Size(750, 236)
+        Me.pnlEquipTanks.Size = New System.Drawing.Size(1204, 206)
         Me.pnlEquipTanks.Name = "pnlEquipTanks"
         Me.pnlEquipTanks.TabIndex = 0
         '
         'grdEquipTanks
         '
-        Me.grdEquipTanks.Location = New System.Drawing.Point(8, 50)
+        Me.grdEquipTanks.Location = New System.Drawing.Point(462, 20)
         Me.grdEquipTanks.Size = New System.Drawing.Size(700, 160)
         Me.grdEquipTanks.Name = "grdEquipTanks"
         Me.grdEquipTanks.TabIndex = 0
@@ -6366,7 +6366,7 @@ Partial Class WinPumperPal
         Me.pnlEquipOther.Controls.Add(Me.grpEquipOther)
         Me.pnlEquipOther.AutoScroll = True
         Me.pnlEquipOther.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlEquipOther.Size = New System.Drawing.Size(563, 228)
+        Me.pnlEquipOther.Size = New System.Drawing.Size(1015, 198)
         Me.pnlEquipOther.Name = "pnlEquipOther"
         Me.pnlEquipOther.TabIndex = 0
         '
@@ -7038,7 +7038,7 @@ Partial Class WinPumperPal
         Me.m_pnlCompany.Controls.Add(Me.GroupBox4)
         Me.m_pnlCompany.AutoScroll = True
         Me.m_pnlCompany.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.m_pnlCompany.Size = New System.Drawing.Size(537, 325)
+        Me.m_pnlCompany.Size = New System.Drawing.Size(1013, 294)
         Me.m_pnlCompany.Name = "m_pnlCompany"
         Me.m_pnlCompany.TabIndex = 0
         '
@@ -7158,7 +7158,7 @@ Partial Class WinPumperPal
         Me.GroupBox4.Controls.Add(Me.Button20)
         Me.GroupBox4.Controls.Add(Me.Panel32)
         Me.GroupBox4.Location = New System.Drawing.Point(6, 114)
-        Me.GroupBox4.Size = New System.Drawing.Size(513, 201)
+        Me.GroupBox4.Size = New System.Drawing.Size(989, 170)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.TabIndex = 1
         Me.GroupBox4.Text = "Contacts"
@@ -7183,7 +7183,7 @@ Partial Class WinPumperPal
         Me.Panel32.Controls.Add(Me.txtFaxNumber)
         Me.Panel32.Controls.Add(Me.Label37)
         Me.Panel32.Controls.Add(Me.txtContactMobileNumber)
-        Me.Panel32.Location = New System.Drawing.Point(8, 51)
+        Me.Panel32.Location = New System.Drawing.Point(509, 20)
         Me.Panel32.Size = New System.Drawing.Size(462, 140)
         Me.Panel32.Name = "Panel32"
         Me.Panel32.TabIndex = 0
@@ -7660,7 +7660,7 @@ Partial Class WinPumperPal
         Me.grpGasProp.Controls.Add(Me.txtEquipGasMeterMolePercentN2)
         Me.grpGasProp.Controls.Add(Me.Label42)
         Me.grpGasProp.Controls.Add(Me.txtEquipGasMeterSpecificGravity)
-        Me.grpGasProp.Location = New System.Drawing.Point(304, 168)
+        Me.grpGasProp.Location = New System.Drawing.Point(6, 166)
         Me.grpGasProp.Size = New System.Drawing.Size(464, 76)
         Me.grpGasProp.Name = "grpGasProp"
         Me.grpGasProp.TabIndex = 37
@@ -7743,8 +7743,8 @@ Partial Class WinPumperPal
         Me.grpGasMeterFlowCond.Controls.Add(Me.txtBetaRatio)
         Me.grpGasMeterFlowCond.Controls.Add(Me.lblEquipGasMeterCalcRateMcfd2)
         Me.grpGasMeterFlowCond.Controls.Add(Me.txtEquipGasMeterCalcRateMcfd)
-        Me.grpGasMeterFlowCond.Location = New System.Drawing.Point(6, 250)
-        Me.grpGasMeterFlowCond.Size = New System.Drawing.Size(464, 106)
+        Me.grpGasMeterFlowCond.Location = New System.Drawing.Point(484, 166)
+        Me.grpGasMeterFlowCond.Size = New System.Drawing.Size(570, 106)
         Me.grpGasMeterFlowCond.Name = "grpGasMeterFlowCond"
         Me.grpGasMeterFlowCond.TabIndex = 38
         Me.grpGasMeterFlowCond.Text = "Flow Conditions"
@@ -7799,7 +7799,7 @@ Partial Class WinPumperPal
         '
         'lblEquipGasMeterCalcRateMcfd2
         '
-        Me.lblEquipGasMeterCalcRateMcfd2.Location = New System.Drawing.Point(234, 79)
+        Me.lblEquipGasMeterCalcRateMcfd2.Location = New System.Drawing.Point(8, 79)
         Me.lblEquipGasMeterCalcRateMcfd2.Size = New System.Drawing.Size(108, 17)
         Me.lblEquipGasMeterCalcRateMcfd2.Name = "lblEquipGasMeterCalcRateMcfd2"
         Me.lblEquipGasMeterCalcRateMcfd2.TabIndex = 10
@@ -7892,7 +7892,7 @@ Partial Class WinPumperPal
         Me.grpEquipWell.Controls.Add(Me.WellCasingHeadMemoEdit)
         Me.grpEquipWell.Controls.Add(Me.Label497)
         Me.grpEquipWell.Controls.Add(Me.WellNotesMemoEdit)
-        Me.grpEquipWell.Location = New System.Drawing.Point(6, 36)
+        Me.grpEquipWell.Location = New System.Drawing.Point(559, 6)
         Me.grpEquipWell.Size = New System.Drawing.Size(864, 248)
         Me.grpEquipWell.Name = "grpEquipWell"
         Me.grpEquipWell.TabIndex = 4
@@ -7964,7 +7964,7 @@ Partial Class WinPumperPal
         Me.pnlEquipNotes.Controls.Add(Me.grpEquipNotes)
         Me.pnlEquipNotes.AutoScroll = True
         Me.pnlEquipNotes.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlEquipNotes.Size = New System.Drawing.Size(563, 136)
+        Me.pnlEquipNotes.Size = New System.Drawing.Size(1015, 106)
         Me.pnlEquipNotes.Name = "pnlEquipNotes"
         Me.pnlEquipNotes.TabIndex = 0
         '
@@ -7972,7 +7972,7 @@ Partial Class WinPumperPal
         '
         Me.grpEquipNotes.Controls.Add(Me.Label499)
         Me.grpEquipNotes.Controls.Add(Me.MemoEdit1)
-        Me.grpEquipNotes.Location = New System.Drawing.Point(6, 36)
+        Me.grpEquipNotes.Location = New System.Drawing.Point(559, 6)
         Me.grpEquipNotes.Size = New System.Drawing.Size(438, 90)
         Me.grpEquipNotes.Name = "grpEquipNotes"
         Me.grpEquipNotes.TabIndex = 4
@@ -7994,7 +7994,7 @@ Partial Class WinPumperPal
         Me.grpEquipOther.Controls.Add(Me.OtherTreatersMemoEdit)
         Me.grpEquipOther.Controls.Add(Me.Label89)
         Me.grpEquipOther.Controls.Add(Me.OtherTransPumpsMemoEdit)
-        Me.grpEquipOther.Location = New System.Drawing.Point(6, 36)
+        Me.grpEquipOther.Location = New System.Drawing.Point(559, 6)
         Me.grpEquipOther.Size = New System.Drawing.Size(438, 182)
         Me.grpEquipOther.Name = "grpEquipOther"
         Me.grpEquipOther.TabIndex = 4
@@ -8034,7 +8034,7 @@ Partial Class WinPumperPal
         '
         'chkEquipGasMeterCalcCoef
         '
-        Me.chkEquipGasMeterCalcCoef.Location = New System.Drawing.Point(232, 63)
+        Me.chkEquipGasMeterCalcCoef.Location = New System.Drawing.Point(458, 36)
         Me.chkEquipGasMeterCalcCoef.Size = New System.Drawing.Size(170, 19)
         Me.chkEquipGasMeterCalcCoef.Name = "chkEquipGasMeterCalcCoef"
         Me.chkEquipGasMeterCalcCoef.TabIndex = 39
@@ -8076,7 +8076,7 @@ Partial Class WinPumperPal
         Me.pnlEquipmentPlunger.Controls.Add(Me.grpEquipPlunger)
         Me.pnlEquipmentPlunger.AutoScroll = True
         Me.pnlEquipmentPlunger.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlEquipmentPlunger.Size = New System.Drawing.Size(888, 268)
+        Me.pnlEquipmentPlunger.Size = New System.Drawing.Size(1441, 238)
         Me.pnlEquipmentPlunger.Name = "pnlEquipmentPlunger"
         Me.pnlEquipmentPlunger.TabIndex = 0
         '
@@ -8155,7 +8155,7 @@ Partial Class WinPumperPal
         Me.grpEquipTanks.Controls.Add(Me.btnSaveTanks)
         Me.grpEquipTanks.Controls.Add(Me.grdEquipTanks)
         Me.grpEquipTanks.Location = New System.Drawing.Point(6, 6)
-        Me.grpEquipTanks.Size = New System.Drawing.Size(726, 220)
+        Me.grpEquipTanks.Size = New System.Drawing.Size(1180, 190)
         Me.grpEquipTanks.Name = "grpEquipTanks"
         Me.grpEquipTanks.TabIndex = 0
         Me.grpEquipTanks.Text = "Tanks"
@@ -8210,7 +8210,7 @@ Partial Class WinPumperPal
         Me.grpEquipPlunger.Controls.Add(Me.PlungerMaintenanceMemoEdit)
         Me.grpEquipPlunger.Controls.Add(Me.Label459)
         Me.grpEquipPlunger.Controls.Add(Me.PlungerNotesMemoEdit)
-        Me.grpEquipPlunger.Location = New System.Drawing.Point(6, 36)
+        Me.grpEquipPlunger.Location = New System.Drawing.Point(559, 6)
         Me.grpEquipPlunger.Size = New System.Drawing.Size(864, 222)
         Me.grpEquipPlunger.Name = "grpEquipPlunger"
         Me.grpEquipPlunger.TabIndex = 2
@@ -8302,7 +8302,7 @@ Partial Class WinPumperPal
         Me.grpEquipPumpingUnitDriver.Controls.Add(Me.dtpPumpingUnitDriverLastOilChange)
         Me.grpEquipPumpingUnitDriver.Controls.Add(Me.Label451)
         Me.grpEquipPumpingUnitDriver.Controls.Add(Me.dtpPumpingUnitDriverLastOverhaul)
-        Me.grpEquipPumpingUnitDriver.Location = New System.Drawing.Point(484, 36)
+        Me.grpEquipPumpingUnitDriver.Location = New System.Drawing.Point(1037, 6)
         Me.grpEquipPumpingUnitDriver.Size = New System.Drawing.Size(484, 154)
         Me.grpEquipPumpingUnitDriver.Name = "grpEquipPumpingUnitDriver"
         Me.grpEquipPumpingUnitDriver.TabIndex = 6
@@ -10282,6 +10282,7 @@ Partial Class WinPumperPal
         '
         Me.gvWelltest.Name = "gvWelltest"
         Me.gvWelltest.GridControl = Me.grdWelltest
+        Me.gvWelltest.OptionsView.ColumnAutoWidth = False
         Me.gvWelltest.OptionsView.ShowGroupPanel = False
         Me.gvWelltest.OptionsBehavior.Editable = False
         '
@@ -10422,7 +10423,7 @@ Partial Class WinPumperPal
         '
         'grdStatus
         '
-        Me.grdStatus.Location = New System.Drawing.Point(6, 66)
+        Me.grdStatus.Location = New System.Drawing.Point(6, 36)
         Me.grdStatus.Size = New System.Drawing.Size(700, 160)
         Me.grdStatus.Name = "grdStatus"
         Me.grdStatus.TabIndex = 7
@@ -10434,6 +10435,7 @@ Partial Class WinPumperPal
         '
         Me.gvStatus.Name = "gvStatus"
         Me.gvStatus.GridControl = Me.grdStatus
+        Me.gvStatus.OptionsView.ColumnAutoWidth = False
         Me.gvStatus.OptionsView.ShowGroupPanel = False
         Me.gvStatus.OptionsBehavior.Editable = False
         '
@@ -10448,7 +10450,7 @@ Partial Class WinPumperPal
         '
         'btnDeleteStatus
         '
-        Me.btnDeleteStatus.Location = New System.Drawing.Point(6, 36)
+        Me.btnDeleteStatus.Location = New System.Drawing.Point(184, 6)
         Me.btnDeleteStatus.Size = New System.Drawing.Size(75, 24)
         Me.btnDeleteStatus.Name = "btnDeleteStatus"
         Me.btnDeleteStatus.TabIndex = 9
@@ -10457,7 +10459,7 @@ Partial Class WinPumperPal
         '
         'btnStatusClearCommentsAndReasons
         '
-        Me.btnStatusClearCommentsAndReasons.Location = New System.Drawing.Point(6, 408)
+        Me.btnStatusClearCommentsAndReasons.Location = New System.Drawing.Point(6, 378)
         Me.btnStatusClearCommentsAndReasons.Size = New System.Drawing.Size(196, 24)
         Me.btnStatusClearCommentsAndReasons.Name = "btnStatusClearCommentsAndReasons"
         Me.btnStatusClearCommentsAndReasons.TabIndex = 10
@@ -10466,7 +10468,7 @@ Partial Class WinPumperPal
         '
         'txtStatusTbgPres
         '
-        Me.txtStatusTbgPres.Location = New System.Drawing.Point(118, 258)
+        Me.txtStatusTbgPres.Location = New System.Drawing.Point(118, 228)
         Me.txtStatusTbgPres.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusTbgPres.Name = "txtStatusTbgPres"
         Me.txtStatusTbgPres.TabIndex = 11
@@ -10474,7 +10476,7 @@ Partial Class WinPumperPal
         '
         'txtStatusCsgPres
         '
-        Me.txtStatusCsgPres.Location = New System.Drawing.Point(344, 258)
+        Me.txtStatusCsgPres.Location = New System.Drawing.Point(344, 228)
         Me.txtStatusCsgPres.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusCsgPres.Name = "txtStatusCsgPres"
         Me.txtStatusCsgPres.TabIndex = 12
@@ -10482,7 +10484,7 @@ Partial Class WinPumperPal
         '
         'txtStatusChoke
         '
-        Me.txtStatusChoke.Location = New System.Drawing.Point(118, 284)
+        Me.txtStatusChoke.Location = New System.Drawing.Point(118, 254)
         Me.txtStatusChoke.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusChoke.Name = "txtStatusChoke"
         Me.txtStatusChoke.TabIndex = 13
@@ -10490,7 +10492,7 @@ Partial Class WinPumperPal
         '
         'txtStatusSiPres
         '
-        Me.txtStatusSiPres.Location = New System.Drawing.Point(344, 284)
+        Me.txtStatusSiPres.Location = New System.Drawing.Point(344, 254)
         Me.txtStatusSiPres.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusSiPres.Name = "txtStatusSiPres"
         Me.txtStatusSiPres.TabIndex = 14
@@ -10498,7 +10500,7 @@ Partial Class WinPumperPal
         '
         'txtStatusSIHours
         '
-        Me.txtStatusSIHours.Location = New System.Drawing.Point(118, 310)
+        Me.txtStatusSIHours.Location = New System.Drawing.Point(118, 280)
         Me.txtStatusSIHours.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusSIHours.Name = "txtStatusSIHours"
         Me.txtStatusSIHours.TabIndex = 15
@@ -10506,7 +10508,7 @@ Partial Class WinPumperPal
         '
         'txtStatusDownTime
         '
-        Me.txtStatusDownTime.Location = New System.Drawing.Point(344, 310)
+        Me.txtStatusDownTime.Location = New System.Drawing.Point(344, 280)
         Me.txtStatusDownTime.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusDownTime.Name = "txtStatusDownTime"
         Me.txtStatusDownTime.TabIndex = 16
@@ -10514,7 +10516,7 @@ Partial Class WinPumperPal
         '
         'txtStatusComment
         '
-        Me.txtStatusComment.Location = New System.Drawing.Point(344, 362)
+        Me.txtStatusComment.Location = New System.Drawing.Point(344, 332)
         Me.txtStatusComment.Size = New System.Drawing.Size(300, 40)
         Me.txtStatusComment.Name = "txtStatusComment"
         Me.txtStatusComment.TabIndex = 17
@@ -10522,7 +10524,7 @@ Partial Class WinPumperPal
         '
         'lblStatusDowntimeReason1
         '
-        Me.lblStatusDowntimeReason1.Location = New System.Drawing.Point(6, 339)
+        Me.lblStatusDowntimeReason1.Location = New System.Drawing.Point(6, 309)
         Me.lblStatusDowntimeReason1.Size = New System.Drawing.Size(108, 17)
         Me.lblStatusDowntimeReason1.Name = "lblStatusDowntimeReason1"
         Me.lblStatusDowntimeReason1.TabIndex = 18
@@ -10530,7 +10532,7 @@ Partial Class WinPumperPal
         '
         'lblStatusDowntimeReason2
         '
-        Me.lblStatusDowntimeReason2.Location = New System.Drawing.Point(292, 339)
+        Me.lblStatusDowntimeReason2.Location = New System.Drawing.Point(292, 309)
         Me.lblStatusDowntimeReason2.Size = New System.Drawing.Size(108, 17)
         Me.lblStatusDowntimeReason2.Name = "lblStatusDowntimeReason2"
         Me.lblStatusDowntimeReason2.TabIndex = 19
@@ -10707,6 +10709,7 @@ Partial Class WinPumperPal
         '
         Me.gvLeaseSummary.Name = "gvLeaseSummary"
         Me.gvLeaseSummary.GridControl = Me.grdLease
+        Me.gvLeaseSummary.OptionsView.ColumnAutoWidth = False
         Me.gvLeaseSummary.OptionsView.ShowGroupPanel = False
         '
         'txtLeaseNotes
@@ -10973,7 +10976,7 @@ Partial Class WinPumperPal
         '
         'cboEquipGasMeterTapType
         '
-        Me.cboEquipGasMeterTapType.Location = New System.Drawing.Point(394, 36)
+        Me.cboEquipGasMeterTapType.Location = New System.Drawing.Point(848, 6)
         Me.cboEquipGasMeterTapType.Size = New System.Drawing.Size(150, 21)
         Me.cboEquipGasMeterTapType.Name = "cboEquipGasMeterTapType"
         Me.cboEquipGasMeterTapType.TabIndex = 44
@@ -10985,7 +10988,7 @@ Partial Class WinPumperPal
         '
         'chkEquipGasMeterShowSpot
         '
-        Me.chkEquipGasMeterShowSpot.Location = New System.Drawing.Point(508, 141)
+        Me.chkEquipGasMeterShowSpot.Location = New System.Drawing.Point(6, 141)
         Me.chkEquipGasMeterShowSpot.Size = New System.Drawing.Size(170, 19)
         Me.chkEquipGasMeterShowSpot.Name = "chkEquipGasMeterShowSpot"
         Me.chkEquipGasMeterShowSpot.TabIndex = 45
@@ -10994,7 +10997,7 @@ Partial Class WinPumperPal
         '
         'chkEquipGasMeterShowScada
         '
-        Me.chkEquipGasMeterShowScada.Location = New System.Drawing.Point(6, 168)
+        Me.chkEquipGasMeterShowScada.Location = New System.Drawing.Point(190, 141)
         Me.chkEquipGasMeterShowScada.Size = New System.Drawing.Size(170, 19)
         Me.chkEquipGasMeterShowScada.Name = "chkEquipGasMeterShowScada"
         Me.chkEquipGasMeterShowScada.TabIndex = 46
@@ -11201,7 +11204,7 @@ Partial Class WinPumperPal
         '
         'CompressorNotesMemoEdit
         '
-        Me.CompressorNotesMemoEdit.Location = New System.Drawing.Point(1378, 62)
+        Me.CompressorNotesMemoEdit.Location = New System.Drawing.Point(118, 196)
         Me.CompressorNotesMemoEdit.Size = New System.Drawing.Size(300, 60)
         Me.CompressorNotesMemoEdit.Name = "CompressorNotesMemoEdit"
         Me.CompressorNotesMemoEdit.TabIndex = 10
@@ -12152,7 +12155,7 @@ Partial Class WinPumperPal
         '
         'Label412
         '
-        Me.Label412.Location = New System.Drawing.Point(6, 235)
+        Me.Label412.Location = New System.Drawing.Point(6, 205)
         Me.Label412.Size = New System.Drawing.Size(108, 17)
         Me.Label412.Name = "Label412"
         Me.Label412.TabIndex = 20
@@ -12160,7 +12163,7 @@ Partial Class WinPumperPal
         '
         'Label413
         '
-        Me.Label413.Location = New System.Drawing.Point(252, 235)
+        Me.Label413.Location = New System.Drawing.Point(252, 205)
         Me.Label413.Size = New System.Drawing.Size(108, 17)
         Me.Label413.Name = "Label413"
         Me.Label413.TabIndex = 21
@@ -12168,7 +12171,7 @@ Partial Class WinPumperPal
         '
         'Label414
         '
-        Me.Label414.Location = New System.Drawing.Point(6, 261)
+        Me.Label414.Location = New System.Drawing.Point(6, 231)
         Me.Label414.Size = New System.Drawing.Size(108, 17)
         Me.Label414.Name = "Label414"
         Me.Label414.TabIndex = 22
@@ -12176,7 +12179,7 @@ Partial Class WinPumperPal
         '
         'Label415
         '
-        Me.Label415.Location = New System.Drawing.Point(232, 261)
+        Me.Label415.Location = New System.Drawing.Point(232, 231)
         Me.Label415.Size = New System.Drawing.Size(108, 17)
         Me.Label415.Name = "Label415"
         Me.Label415.TabIndex = 23
@@ -12184,7 +12187,7 @@ Partial Class WinPumperPal
         '
         'Label416
         '
-        Me.Label416.Location = New System.Drawing.Point(6, 287)
+        Me.Label416.Location = New System.Drawing.Point(6, 257)
         Me.Label416.Size = New System.Drawing.Size(108, 17)
         Me.Label416.Name = "Label416"
         Me.Label416.TabIndex = 24
@@ -12192,7 +12195,7 @@ Partial Class WinPumperPal
         '
         'Label417
         '
-        Me.Label417.Location = New System.Drawing.Point(232, 287)
+        Me.Label417.Location = New System.Drawing.Point(232, 257)
         Me.Label417.Size = New System.Drawing.Size(108, 17)
         Me.Label417.Name = "Label417"
         Me.Label417.TabIndex = 25
@@ -12200,7 +12203,7 @@ Partial Class WinPumperPal
         '
         'Label418
         '
-        Me.Label418.Location = New System.Drawing.Point(6, 313)
+        Me.Label418.Location = New System.Drawing.Point(6, 283)
         Me.Label418.Size = New System.Drawing.Size(108, 17)
         Me.Label418.Name = "Label418"
         Me.Label418.TabIndex = 26
@@ -12208,7 +12211,7 @@ Partial Class WinPumperPal
         '
         'Label419
         '
-        Me.Label419.Location = New System.Drawing.Point(232, 313)
+        Me.Label419.Location = New System.Drawing.Point(232, 283)
         Me.Label419.Size = New System.Drawing.Size(108, 17)
         Me.Label419.Name = "Label419"
         Me.Label419.TabIndex = 27
@@ -12216,7 +12219,7 @@ Partial Class WinPumperPal
         '
         'Label420
         '
-        Me.Label420.Location = New System.Drawing.Point(232, 365)
+        Me.Label420.Location = New System.Drawing.Point(232, 335)
         Me.Label420.Size = New System.Drawing.Size(108, 17)
         Me.Label420.Name = "Label420"
         Me.Label420.TabIndex = 28
@@ -12472,7 +12475,7 @@ Partial Class WinPumperPal
         '
         'Label452
         '
-        Me.Label452.Location = New System.Drawing.Point(982, 39)
+        Me.Label452.Location = New System.Drawing.Point(6, 169)
         Me.Label452.Size = New System.Drawing.Size(108, 17)
         Me.Label452.Name = "Label452"
         Me.Label452.TabIndex = 8
@@ -12544,7 +12547,7 @@ Partial Class WinPumperPal
         '
         'Label461
         '
-        Me.Label461.Location = New System.Drawing.Point(6, 39)
+        Me.Label461.Location = New System.Drawing.Point(559, 9)
         Me.Label461.Size = New System.Drawing.Size(108, 17)
         Me.Label461.Name = "Label461"
         Me.Label461.TabIndex = 12
@@ -12552,7 +12555,7 @@ Partial Class WinPumperPal
         '
         'Label462
         '
-        Me.Label462.Location = New System.Drawing.Point(252, 39)
+        Me.Label462.Location = New System.Drawing.Point(805, 9)
         Me.Label462.Size = New System.Drawing.Size(108, 17)
         Me.Label462.Name = "Label462"
         Me.Label462.TabIndex = 13
@@ -12560,7 +12563,7 @@ Partial Class WinPumperPal
         '
         'Label463
         '
-        Me.Label463.Location = New System.Drawing.Point(478, 39)
+        Me.Label463.Location = New System.Drawing.Point(6, 39)
         Me.Label463.Size = New System.Drawing.Size(108, 17)
         Me.Label463.Name = "Label463"
         Me.Label463.TabIndex = 14
@@ -12568,7 +12571,7 @@ Partial Class WinPumperPal
         '
         'Label464
         '
-        Me.Label464.Location = New System.Drawing.Point(704, 39)
+        Me.Label464.Location = New System.Drawing.Point(232, 39)
         Me.Label464.Size = New System.Drawing.Size(108, 17)
         Me.Label464.Name = "Label464"
         Me.Label464.TabIndex = 15
@@ -12752,7 +12755,7 @@ Partial Class WinPumperPal
         '
         'Label487
         '
-        Me.Label487.Location = New System.Drawing.Point(1266, 65)
+        Me.Label487.Location = New System.Drawing.Point(6, 199)
         Me.Label487.Size = New System.Drawing.Size(108, 17)
         Me.Label487.Name = "Label487"
         Me.Label487.TabIndex = 16
