@@ -454,7 +454,9 @@ Partial Public Class WinPumperPal
         txtEquipGasMeterPresBase.Enabled = bCalcCoef
         txtEquipGasMeterTempBase.Enabled = bCalcCoef
         grpGasProp.Enabled = bCalcCoef
-        grpGasMeterFlowCond.Enabled = bAdvanced
+        txtEquipGasMeterLinePres.Enabled = bAdvanced
+        txtEquipGasMeterDiff.Enabled = bAdvanced
+        txtEquipGasMeterTempAvg.Enabled = bAdvanced
 
         ' A calculated coefficient is not typed in.
         txtEquipGasMeterCoefficient.Properties.ReadOnly = bCalcCoef
