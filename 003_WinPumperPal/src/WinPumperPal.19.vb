@@ -614,6 +614,8 @@ Partial Public Class WinPumperPal
 
         '--- insert a record ---
         m_bsEquipmentTank.AddNew()
+        ' Mono's BindingSource leaves Current where it was; the new row is the list's last one.
+        m_bsEquipmentTank.Position = m_bsEquipmentTank.Count - 1
 
         '--- get the current row ---
         drNew = prvGetCurrentEquipmentTankRow()
