@@ -6225,7 +6225,7 @@ Partial Class WinPumperPal
         Me.cboEquipGasMeterType.Name = "cboEquipGasMeterType"
         Me.cboEquipGasMeterType.TabIndex = 16
         Me.cboEquipGasMeterType.DataSource = Me.m_bsGasMeterTypeLookup
-        Me.cboEquipGasMeterType.DisplayMember = "DisplayMember"
+        Me.cboEquipGasMeterType.DisplayMember = "LookupCode"
         Me.cboEquipGasMeterType.ValueMember = "LookupCode"
         Me.cboEquipGasMeterType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboEquipGasMeterType.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.m_bsEquipmentGasMeter, "GasMeterType", True))
@@ -11045,7 +11045,7 @@ Partial Class WinPumperPal
         Me.cboEquipGasMeterTapType.Name = "cboEquipGasMeterTapType"
         Me.cboEquipGasMeterTapType.TabIndex = 44
         Me.cboEquipGasMeterTapType.DataSource = Me.m_bsTapTypeLookup
-        Me.cboEquipGasMeterTapType.DisplayMember = "DisplayMember"
+        Me.cboEquipGasMeterTapType.DisplayMember = "LookupCode"
         Me.cboEquipGasMeterTapType.ValueMember = "LookupCode"
         Me.cboEquipGasMeterTapType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboEquipGasMeterTapType.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.m_bsEquipmentGasMeter, "TapType", True))
