@@ -271,6 +271,19 @@ Partial Public Class WinPumperPal
         m_dsWinPumperPal.EquipmentDataCollected.RejectChanges()
         m_dsWinPumperPal.EquipmentGasMeter.RejectChanges()
         m_dsWinPumperPal.EquipmentTank.RejectChanges()
+
+        ' The new date is chosen in the date list, so its set is shown when it has been saved.
+        m_bIsEquipmentDateLoading = True
+        Try
+            If m_bsEquipmentGasMeterLookup.Find("Date", dtmEquipDate) < 0 Then
+                Dim drLookup As DataRow = m_dsWinPumperPal.EquipmentGasMeterLookup.NewRow()
+                drLookup("Date") = dtmEquipDate
+                m_dsWinPumperPal.EquipmentGasMeterLookup.Rows.Add(drLookup)
+            End If
+            m_bsEquipmentGasMeterLookup.Position = m_bsEquipmentGasMeterLookup.Find("Date", dtmEquipDate)
+        Finally
+            m_bIsEquipmentDateLoading = False
+        End Try
     End Sub
 
     ''' <summary>

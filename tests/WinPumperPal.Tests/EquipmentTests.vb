@@ -109,6 +109,28 @@ Public Class EquipmentTests
         Assert.Empty(m_lstQuestions)
     End Sub
 
+    ' A tank given a type and the WIDTH method in the grid is opened for its sizes, and its volume
+    ' follows them: 12 ft wide is 12^2 / 85.7 = 1.680 bbl per inch, 20 ft high 240 in, 403.3 bbl.
+    <Fact>
+    Public Sub TankGrid_TypeMethodAndSizes_GiveTheVolume()
+        prvControl(Of TabControl)("m_tbEquipment").SelectedIndex = 2
+        Dim grd As DataGridView = prvControl(Of DataGridView)("grdEquipTanks")
+        prvAdd("btnAddTanks", #8/2/2009#)
+        Assert.True(grd.Rows(2).Cells("Width2").ReadOnly)   ' tank 3 has no type yet
+
+        prvEditCell(grd, 2, "Type", "VERTICAL")
+        prvEditCell(grd, 2, "CalcMethod", "WIDTH")
+        Assert.False(grd.Rows(2).Cells("Width2").ReadOnly)
+        Assert.True(grd.Rows(2).Cells("BarrelsPerInch").ReadOnly)
+        prvEditCell(grd, 2, "Width2", "12")
+        prvEditCell(grd, 2, "Height2", "20")
+        grd.CurrentCell = grd.Rows(3).Cells("Height2")
+
+        Assert.Equal(1.68, CDbl(grd.Rows(2).Cells("BarrelsPerInch").Value), 2)
+        Assert.Equal(403.3, CDbl(grd.Rows(2).Cells("CalcVolume").Value), 1)
+        Assert.Empty(m_lstQuestions)
+    End Sub
+
     ' The coefficient of a linear chart's orifice meter (flange taps, 1.000 in plate in a 2.067 in
     ' tube, 0.7 gravity, 14.65 psia and 60 F base): C' = 338.17 d^2 Cd / Sqrt(1 - Beta^4) Fpb Fg
     ' with Cd about 0.605 at Beta 0.484, times 0.024 for Mcfd, is 6.06.
@@ -176,6 +198,19 @@ Public Class EquipmentTests
     Private Sub prvClick(ByVal sButton As String)
         prvControl(Of Button)(sButton).PerformClick()
         Application.DoEvents()
+    End Sub
+
+    ' Edits a grid cell as a user does: a combo cell's value is picked in its drop-down list, a
+    ' text cell's typed.
+    Private Shared Sub prvEditCell(ByVal grd As DataGridView, ByVal nRow As Integer, ByVal sColumn As String, ByVal sValue As String)
+        grd.CurrentCell = grd.Rows(nRow).Cells(sColumn)
+        grd.BeginEdit(True)
+        If TypeOf grd.EditingControl Is ComboBox Then
+            CType(grd.EditingControl, ComboBox).SelectedValue = sValue
+            grd.EndEdit()
+        Else
+            grd.EditingControl.Text = sValue
+        End If
     End Sub
 
     ' Clicks an Add button; the date it asks for is dtmDate.
