@@ -54,6 +54,7 @@ Namespace DevExpress.XtraGrid
         Private m_MainView As BaseView
         Private m_InitCount As Integer
         Private m_UseEmbeddedNavigator As Boolean
+        Private m_BindingContext As BindingContext
 
         Public Sub New()
             m_Grid.Dock = DockStyle.Fill
@@ -77,13 +78,30 @@ Namespace DevExpress.XtraGrid
             AddHandler m_Grid.ColumnDisplayIndexChanged, AddressOf OnGridLayoutChanged
             AddHandler m_Grid.DataBindingComplete, AddressOf OnGridLayoutChanged
             AddHandler m_Grid.CellFormatting, AddressOf OnCellFormatting
-            AddHandler m_Grid.CellParsing, AddressOf OnCellParsing
             AddHandler m_Grid.CellValueChanged, AddressOf OnCellValueChanged
             AddHandler m_Grid.CurrentCellChanged, AddressOf OnCurrentCellChanged
-            AddHandler m_Grid.RowValidating, AddressOf OnRowValidating
+            AddHandler m_Grid.RowLeave, AddressOf OnRowLeave
             AddHandler m_Grid.UserAddedRow, AddressOf OnUserAddedRow
             AddHandler m_Grid.DataError, AddressOf OnDataError
         End Sub
+
+        ''' <summary>
+        ''' The grid binds through its form's BindingContext (a UserControl would make its own), so that the
+        ''' grid's current row is the one the form's other bound controls show.
+        ''' </summary>
+        <Browsable(False)>
+        Public Overrides Property BindingContext() As BindingContext
+            Get
+                If m_BindingContext IsNot Nothing Then Return m_BindingContext
+                If Parent Is Nothing Then Return Nothing
+                Return Parent.BindingContext
+            End Get
+            Set(ByVal value As BindingContext)
+                If m_BindingContext Is value Then Return
+                m_BindingContext = value
+                OnBindingContextChanged(EventArgs.Empty)
+            End Set
+        End Property
 
         ''' <summary>The DataGridView that shows the rows.</summary>
         Friend ReadOnly Property InnerGrid() As DataGridView
@@ -272,10 +290,6 @@ Namespace DevExpress.XtraGrid
             If View IsNot Nothing Then View.FormatCell(e)
         End Sub
 
-        Private Sub OnCellParsing(ByVal sender As Object, ByVal e As DataGridViewCellParsingEventArgs)
-            If View IsNot Nothing Then View.ParseCell(e)
-        End Sub
-
         Private Sub OnCellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
             If View IsNot Nothing Then View.OnGridCellValueChanged(e)
             If m_Footer.Visible Then m_Footer.Invalidate()
@@ -285,8 +299,8 @@ Namespace DevExpress.XtraGrid
             If View IsNot Nothing Then View.OnGridCurrentCellChanged()
         End Sub
 
-        Private Sub OnRowValidating(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
-            If View IsNot Nothing Then View.OnGridRowValidating(e)
+        Private Sub OnRowLeave(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+            If View IsNot Nothing Then View.OnGridRowLeave(e)
         End Sub
 
         Private Sub OnUserAddedRow(ByVal sender As Object, ByVal e As DataGridViewRowEventArgs)
@@ -1033,6 +1047,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private m_SettingValue As Boolean
         Private m_LayoutPending As Boolean
         Private m_Relayout As Boolean
+        Private m_RevertRow As Integer = -1
         Private m_HookedList As IBindingList
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
@@ -1253,6 +1268,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     dc = New DataGridViewCheckBoxColumn()
                 Else
                     dc = New DataGridViewTextBoxColumn()
+                    dc.CellTemplate = New GridTextCell()
                 End If
                 dc.Name = If(c.Name.Length > 0, c.Name, c.FieldName)
                 ' A column with no field of that name in the data is unbound: CustomUnboundColumnData fills it.
@@ -1675,18 +1691,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If ap.Font IsNot Nothing Then e.CellStyle.Font = ap.Font
         End Sub
 
-        ''' <summary>Typed cell text goes through the column editor's ParseEditValue.</summary>
-        Friend Sub ParseCell(ByVal e As DataGridViewCellParsingEventArgs)
-            Dim dgv As DataGridView = Grid
-            If dgv Is Nothing OrElse e.ColumnIndex < 0 Then Return
-            Dim c As GridColumn = ColumnOf(dgv.Columns(e.ColumnIndex))
-            If c Is Nothing OrElse c.ColumnEdit Is Nothing Then Return
-            Dim result As Object = Nothing
-            If c.ColumnEdit.ParseValue(Me, If(e.Value, ""), result) AndAlso Not TypeOf result Is String Then
-                e.Value = If(result, DBNull.Value)
-                e.ParsingApplied = True
-            End If
-        End Sub
+        ''' <summary>
+        ''' Typed cell text goes through the column editor's ParseEditValue; False leaves the text to the
+        ''' grid's own conversion.
+        ''' </summary>
+        Friend Function ParseCellValue(ByVal column As GridColumn, ByVal text As Object, ByRef result As Object) As Boolean
+            If column Is Nothing OrElse column.ColumnEdit Is Nothing Then Return False
+            If Not column.ColumnEdit.ParseValue(Me, If(text, ""), result) OrElse TypeOf result Is String Then Return False
+            If result Is Nothing Then result = DBNull.Value
+            Return True
+        End Function
 
         Friend Sub OnGridCellValueChanged(ByVal e As DataGridViewCellEventArgs)
             Dim dgv As DataGridView = Grid
@@ -1698,6 +1712,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Friend Sub OnGridCurrentCellChanged()
             If m_Relayout Then Return
+            If m_RevertRow >= 0 Then
+                If FocusedRowHandle = m_RevertRow Then
+                    m_RevertRow = -1
+                Else
+                    GridControl.BeginInvoke(New MethodInvoker(AddressOf RevertRow))
+                End If
+                Return
+            End If
             Dim handle As Integer = FocusedRowHandle
             If handle = m_FocusedRowHandle Then Return
             Dim prev As Integer = m_FocusedRowHandle
@@ -1705,11 +1727,26 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, handle))
         End Sub
 
-        Friend Sub OnGridRowValidating(ByVal e As DataGridViewCellCancelEventArgs)
-            If m_Relayout Then Return
+        ''' <summary>
+        ''' Leaving a row asks BeforeLeaveRow first. Mono's DataGridView cannot refuse a row change, so a
+        ''' refused one is undone as soon as it is done, and FocusedRowChanged is not raised for it.
+        ''' </summary>
+        Friend Sub OnGridRowLeave(ByVal e As DataGridViewCellEventArgs)
+            If m_Relayout OrElse m_RevertRow >= 0 OrElse e.RowIndex < 0 Then Return
             Dim args As New RowAllowEventArgs(e.RowIndex, True)
             RaiseEvent BeforeLeaveRow(Me, args)
-            If Not args.Allow Then e.Cancel = True
+            If Not args.Allow Then m_RevertRow = e.RowIndex
+        End Sub
+
+        Private Sub RevertRow()
+            Dim row As Integer = m_RevertRow
+            m_Relayout = True
+            Try
+                FocusedRowHandle = row
+            Finally
+                m_Relayout = False
+                m_RevertRow = -1
+            End Try
         End Sub
 
         Friend Sub OnGridUserAddedRow(ByVal e As DataGridViewRowEventArgs)
@@ -1774,6 +1811,24 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 EndSort()
             End Try
         End Sub
+    End Class
+
+    ''' <summary>
+    ''' A text cell whose typed text goes through its column's ColumnEdit (ParseEditValue) before the
+    ''' grid's own conversion; blank text is a null value (Mono's grid raises no CellParsing).
+    ''' </summary>
+    Public Class GridTextCell
+        Inherits DataGridViewTextBoxCell
+
+        Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle, ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
+            Dim column As GridColumn = If(OwningColumn Is Nothing, Nothing, TryCast(OwningColumn.Tag, GridColumn))
+            Dim result As Object = Nothing
+            If column IsNot Nothing AndAlso column.View IsNot Nothing AndAlso column.View.ParseCellValue(column, formattedValue, result) Then Return result
+            If TypeOf formattedValue Is String AndAlso DirectCast(formattedValue, String).Trim().Length = 0 AndAlso ValueType IsNot GetType(String) Then
+                Return If(cellStyle Is Nothing, DBNull.Value, cellStyle.DataSourceNullValue)
+            End If
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
     End Class
 
 End Namespace
