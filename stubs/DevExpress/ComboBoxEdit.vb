@@ -8,7 +8,7 @@ Namespace DevExpress.XtraEditors
 
     ''' <summary>
     ''' A combo box whose value is EditValue: the picked item of Properties.Items, or the typed text (which
-    ''' goes through ParseEditValue). With TextEditStyle HideTextEditor the text cannot be typed.
+    ''' goes through Properties.ParseEditValue). With TextEditStyle HideTextEditor the text cannot be typed.
     ''' </summary>
     <DefaultBindingProperty("EditValue"), DefaultEvent("EditValueChanged"), DefaultProperty("EditValue")>
     Public Class ComboBoxEdit
@@ -16,23 +16,11 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly m_Properties As RepositoryItemComboBox
         Private m_EditValue As Object
-        Private m_OldEditValue As Object
         Private m_Showing As Boolean
         Private m_IsModified As Boolean
         Private m_EnterMoveNextControl As Boolean
 
         Public Event EditValueChanged As EventHandler
-
-        Public Custom Event ParseEditValue As ConvertEditValueEventHandler
-            AddHandler(ByVal value As ConvertEditValueEventHandler)
-                AddHandler m_Properties.ParseEditValue, value
-            End AddHandler
-            RemoveHandler(ByVal value As ConvertEditValueEventHandler)
-                RemoveHandler m_Properties.ParseEditValue, value
-            End RemoveHandler
-            RaiseEvent(ByVal sender As Object, ByVal e As ConvertEditValueEventArgs)
-            End RaiseEvent
-        End Event
 
         Public Sub New()
             m_Properties = New RepositoryItemComboBox()
@@ -60,13 +48,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         <Browsable(False)>
-        Public ReadOnly Property OldEditValue() As Object
-            Get
-                Return m_OldEditValue
-            End Get
-        End Property
-
-        <Browsable(False)>
         Public Property IsModified() As Boolean
             Get
                 Return m_IsModified
@@ -85,11 +66,7 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Sub ShowPopup()
-            DroppedDown = True
-        End Sub
-
-        Public Sub ClosePopup()
+        Private Sub ClosePopup()
             DroppedDown = False
         End Sub
 
@@ -99,10 +76,7 @@ Namespace DevExpress.XtraEditors
 
         Private Sub SetValue(ByVal value As Object, ByVal show As Boolean)
             Dim changed As Boolean = Not SameValue(value, m_EditValue)
-            If changed Then
-                m_OldEditValue = m_EditValue
-                m_EditValue = value
-            End If
+            If changed Then m_EditValue = value
             If show Then ShowValue()
             If changed Then OnEditValueChanged(EventArgs.Empty)
         End Sub
@@ -205,9 +179,12 @@ Namespace DevExpress.XtraEditors
             ShowValue()
         End Sub
 
+        Protected Overrides Sub OnValidated(ByVal e As EventArgs)
+            MyBase.OnValidated(e)
+            m_IsModified = False
+        End Sub
+
         Private Sub OnPropertiesChanged(ByVal sender As Object, ByVal e As EventArgs)
-            MaxDropDownItems = Math.Max(1, Math.Min(100, m_Properties.DropDownRows))
-            Sorted = m_Properties.Sorted
             m_Properties.Appearance.ApplyTo(Me)
         End Sub
     End Class
@@ -228,7 +205,6 @@ Namespace DevExpress.XtraEditors
         Private m_EditValue As Object
         Private m_OldEditValue As Object
         Private m_Showing As Boolean
-        Private m_IsModified As Boolean
         Private m_EnterMoveNextControl As Boolean
         Private m_ToolTip As String = ""
         Private m_ToolTipIconType As ToolTipIconType = ToolTipIconType.None
@@ -255,7 +231,6 @@ Namespace DevExpress.XtraEditors
                 Return m_EditValue
             End Get
             Set(ByVal value As Object)
-                m_IsModified = False
                 Dim changed As Boolean = Not SameValue(value, m_EditValue)
                 If changed Then
                     m_OldEditValue = m_EditValue
@@ -271,16 +246,6 @@ Namespace DevExpress.XtraEditors
             Get
                 Return m_OldEditValue
             End Get
-        End Property
-
-        <Browsable(False)>
-        Public Property IsModified() As Boolean
-            Get
-                Return m_IsModified
-            End Get
-            Set(ByVal value As Boolean)
-                m_IsModified = value
-            End Set
         End Property
 
         ''' <summary>The index of the picked row in the list, -1 when none.</summary>
@@ -331,16 +296,6 @@ Namespace DevExpress.XtraEditors
             DroppedDown = True
         End Sub
 
-        Public Sub ClosePopup()
-            DroppedDown = False
-        End Sub
-
-        ''' <summary>A field of the picked row; Nothing when no row is picked.</summary>
-        Public Function GetColumnValue(ByVal fieldName As String) As Object
-            If m_List Is Nothing OrElse SelectedIndex < 0 OrElse SelectedIndex >= m_List.Count Then Return Nothing
-            Return RepositoryItemLookUpEdit.GetFieldValue(m_List, m_List(SelectedIndex), fieldName)
-        End Function
-
         Protected Overridable Sub OnEditValueChanged(ByVal e As EventArgs)
             RaiseEvent EditValueChanged(Me, e)
         End Sub
@@ -364,7 +319,6 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             If Not m_Showing AndAlso SelectedIndex >= 0 AndAlso SelectedIndex < m_Values.Count Then
-                If Focused OrElse DroppedDown Then m_IsModified = True
                 Dim value As Object = m_Values(SelectedIndex)
                 If Not SameValue(value, m_EditValue) Then
                     m_OldEditValue = m_EditValue
@@ -407,7 +361,7 @@ Namespace DevExpress.XtraEditors
                 If m_List IsNot Nothing Then
                     Dim shown As String = m_Properties.ShownMember
                     Dim valueField As String = m_Properties.ValueField
-                    Dim column As LookUpColumnInfo = m_Properties.Columns(shown)
+                    Dim column As LookUpColumnInfo = m_Properties.Columns.Find(shown)
                     For Each row As Object In m_List
                         Dim text As Object = RepositoryItemLookUpEdit.GetFieldValue(m_List, row, shown)
                         If column IsNot Nothing AndAlso column.FormatType <> FormatType.None AndAlso TypeOf text Is IFormattable AndAlso column.FormatString.Length > 0 Then

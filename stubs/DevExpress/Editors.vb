@@ -10,8 +10,6 @@ Namespace DevExpress.XtraEditors
     Public Enum LabelAutoSizeMode
         [Default]
         None
-        Horizontal
-        Vertical
     End Enum
 
     ''' <summary>
@@ -197,7 +195,7 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>A label whose Appearance sets its colours, font and alignment.</summary>
+    ''' <summary>A label whose Appearance sets its colours and alignment.</summary>
     Public Class LabelControl
         Inherits Label
 
@@ -229,32 +227,20 @@ Namespace DevExpress.XtraEditors
 
         Private Sub OnAppearanceChanged(ByVal sender As Object, ByVal e As EventArgs)
             m_Appearance.ApplyTo(Me)
-            Dim row As Integer
-            Select Case m_Appearance.TextOptions.VAlignment
-                Case VertAlignment.Top
-                    row = 0
-                Case VertAlignment.Bottom
-                    row = 2
-                Case Else
-                    row = 1
-            End Select
-            Dim col As Integer
             Select Case m_Appearance.TextOptions.HAlignment
                 Case HorzAlignment.Center
-                    col = 1
+                    TextAlign = ContentAlignment.MiddleCenter
                 Case HorzAlignment.Far
-                    col = 2
-                Case Else
-                    col = 0
+                    TextAlign = ContentAlignment.MiddleRight
+                Case HorzAlignment.Near
+                    TextAlign = ContentAlignment.MiddleLeft
             End Select
-            ' ContentAlignment: one bit per cell, rows of four bits (Top, Middle, Bottom).
-            TextAlign = CType(1 << (col + 4 * row), ContentAlignment)
         End Sub
     End Class
 
     ''' <summary>
     ''' A checked list bound through DataSource, DisplayMember and ValueMember. CheckedItems gives the
-    ''' ValueMember values of the checked items; ItemCheck tells of a check change (State is the new state).
+    ''' ValueMember values of the checked items; ItemCheck tells of a check change as it happens.
     ''' </summary>
     Public Class BaseCheckedListBoxControl
         Inherits CheckedListBox
@@ -282,7 +268,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         ''' <summary>The ValueMember value of an item (the item itself when ValueMember is not set).</summary>
-        Public Function GetItemValue(ByVal index As Integer) As Object
+        Friend Function GetItemValue(ByVal index As Integer) As Object
             Dim item As Object = Items(index)
             If String.IsNullOrEmpty(ValueMember) Then Return item
             Return FilterItemOnProperty(item, ValueMember)
@@ -297,13 +283,11 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnItemCheck(ByVal ice As System.Windows.Forms.ItemCheckEventArgs)
             MyBase.OnItemCheck(ice)
-            RaiseEvent ItemCheck(Me, New DevExpress.XtraEditors.Controls.ItemCheckEventArgs(ice.Index, ice.NewValue))
+            RaiseEvent ItemCheck(Me, New DevExpress.XtraEditors.Controls.ItemCheckEventArgs(ice.Index))
         End Sub
 
         ''' <summary>The values (ValueMember) of the checked items, in list order.</summary>
         Public Shadows Class CheckedItemCollection
-            Implements IEnumerable
-
             Private ReadOnly m_Values As New List(Of Object)
 
             Friend Sub New(ByVal owner As BaseCheckedListBoxControl)
@@ -323,10 +307,6 @@ Namespace DevExpress.XtraEditors
                     Return m_Values(index)
                 End Get
             End Property
-
-            Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-                Return m_Values.GetEnumerator()
-            End Function
         End Class
     End Class
 

@@ -7,75 +7,31 @@ Namespace DevExpress.XtraGrid
 
     Public Enum ColumnSortMode
         [Default]
-        Value
         DisplayText
-        Custom
     End Enum
 
-    ''' <summary>A summary of the rows of a grid (sum, count, ...) shown with DisplayFormat.</summary>
+    ''' <summary>A summary of the rows of a grid (a sum) shown with a .NET format ({0} is the value).</summary>
     Public Class GridSummaryItem
-        Private m_SummaryType As DevExpress.Data.SummaryItemType = DevExpress.Data.SummaryItemType.None
-        Private m_FieldName As String = ""
-        Private m_DisplayFormat As String = ""
-        Private m_Tag As Object
+        Private ReadOnly m_FieldName As String
+        Private ReadOnly m_DisplayFormat As String
         Friend Column As DevExpress.XtraGrid.Columns.GridColumn
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal summaryType As DevExpress.Data.SummaryItemType, ByVal fieldName As String, ByVal displayFormat As String)
-            m_SummaryType = summaryType
             m_FieldName = If(fieldName, "")
             m_DisplayFormat = If(displayFormat, "")
         End Sub
 
-        Public Property SummaryType() As DevExpress.Data.SummaryItemType
-            Get
-                Return m_SummaryType
-            End Get
-            Set(ByVal value As DevExpress.Data.SummaryItemType)
-                m_SummaryType = value
-            End Set
-        End Property
-
-        Public Property FieldName() As String
-            Get
-                Return m_FieldName
-            End Get
-            Set(ByVal value As String)
-                m_FieldName = If(value, "")
-            End Set
-        End Property
-
-        Public Property DisplayFormat() As String
-            Get
-                Return m_DisplayFormat
-            End Get
-            Set(ByVal value As String)
-                m_DisplayFormat = If(value, "")
-            End Set
-        End Property
-
-        Public Property Tag() As Object
-            Get
-                Return m_Tag
-            End Get
-            Set(ByVal value As Object)
-                m_Tag = value
-            End Set
-        End Property
-
         ''' <summary>The summary over the rows the grid shows now (Nothing when it is not in a bound grid).</summary>
-        Public ReadOnly Property SummaryValue() As Object
+        Friend ReadOnly Property SummaryValue() As Object
             Get
                 If Column Is Nothing OrElse Column.View Is Nothing Then Return Nothing
                 Dim field As String = If(m_FieldName.Length > 0, m_FieldName, Column.FieldName)
-                Return Column.View.ComputeSummary(m_SummaryType, field)
+                Return Column.View.ComputeSum(field)
             End Get
         End Property
 
-        ''' <summary>The summary as the footer shows it: DisplayFormat with the value as {0}.</summary>
-        Public Function GetDisplayText() As String
+        ''' <summary>The summary as the footer shows it.</summary>
+        Friend Function GetDisplayText() As String
             Dim value As Object = SummaryValue
             If m_DisplayFormat.Length = 0 Then Return If(value Is Nothing, "", value.ToString())
             Try
@@ -88,9 +44,6 @@ Namespace DevExpress.XtraGrid
 
     Public Class GridColumnSummaryItem
         Inherits GridSummaryItem
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal summaryType As DevExpress.Data.SummaryItemType, ByVal fieldName As String, ByVal displayFormat As String)
             MyBase.New(summaryType, fieldName, displayFormat)
@@ -132,17 +85,6 @@ Namespace DevExpress.XtraGrid.Columns
     Public Enum FixedStyle
         None
         Left
-        Right
-    End Enum
-
-    Public Enum UnboundColumnType
-        Bound
-        [Integer]
-        [Decimal]
-        DateTime
-        [String]
-        [Boolean]
-        [Object]
     End Enum
 
     ''' <summary>What the user may do with a column.</summary>
@@ -153,8 +95,6 @@ Namespace DevExpress.XtraGrid.Columns
         Private m_AllowFocus As Boolean = True
         Private m_AllowGroup As DefaultBoolean = DefaultBoolean.Default
         Private m_AllowSort As DefaultBoolean = DefaultBoolean.Default
-        Private m_AllowMove As Boolean = True
-        Private m_AllowSize As Boolean = True
         Private m_FixedWidth As Boolean
         Private m_ReadOnly As Boolean
 
@@ -201,25 +141,6 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
-        Public Property AllowMove() As Boolean
-            Get
-                Return m_AllowMove
-            End Get
-            Set(ByVal value As Boolean)
-                m_AllowMove = value
-            End Set
-        End Property
-
-        Public Property AllowSize() As Boolean
-            Get
-                Return m_AllowSize
-            End Get
-            Set(ByVal value As Boolean)
-                m_AllowSize = value
-                m_Owner.OnChanged()
-            End Set
-        End Property
-
         Public Property FixedWidth() As Boolean
             Get
                 Return m_FixedWidth
@@ -257,11 +178,9 @@ Namespace DevExpress.XtraGrid.Columns
         Private m_SortOrder As DevExpress.Data.ColumnSortOrder = DevExpress.Data.ColumnSortOrder.None
         Private m_GroupIndex As Integer = -1
         Private m_ColumnEdit As DevExpress.XtraEditors.Repository.RepositoryItem
-        Private m_UnboundType As UnboundColumnType = UnboundColumnType.Bound
         Private ReadOnly m_DisplayFormat As New FormatInfo()
         Private ReadOnly m_GroupFormat As New FormatInfo()
         Private ReadOnly m_AppearanceCell As New AppearanceObject()
-        Private ReadOnly m_AppearanceHeader As New AppearanceObject()
         Private ReadOnly m_OptionsColumn As OptionsColumn
         Private ReadOnly m_Summary As GridColumnSummaryItemCollection
 
@@ -431,16 +350,6 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
-        Public Property UnboundType() As UnboundColumnType
-            Get
-                Return m_UnboundType
-            End Get
-            Set(ByVal value As UnboundColumnType)
-                m_UnboundType = value
-                If View IsNot Nothing Then View.OnColumnBindingChanged()
-            End Set
-        End Property
-
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property DisplayFormat() As FormatInfo
             Get
@@ -459,13 +368,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property AppearanceCell() As AppearanceObject
             Get
                 Return m_AppearanceCell
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property AppearanceHeader() As AppearanceObject
-            Get
-                Return m_AppearanceHeader
             End Get
         End Property
 
@@ -490,11 +392,6 @@ Namespace DevExpress.XtraGrid.Columns
         Private Sub OnPartChanged(ByVal sender As Object, ByVal e As EventArgs)
             OnChanged()
         End Sub
-
-        Public Overrides Function ToString() As String
-            If m_Caption.Length > 0 Then Return m_Caption
-            Return m_FieldName
-        End Function
     End Class
 
     ''' <summary>The columns of a view; a text index finds a column by its FieldName.</summary>
@@ -513,14 +410,14 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
-        Public Function ColumnByFieldName(ByVal fieldName As String) As GridColumn
+        Friend Function ColumnByFieldName(ByVal fieldName As String) As GridColumn
             For Each c As GridColumn In Me
                 If String.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase) Then Return c
             Next
             Return Nothing
         End Function
 
-        Public Function ColumnByName(ByVal name As String) As GridColumn
+        Friend Function ColumnByName(ByVal name As String) As GridColumn
             For Each c As GridColumn In Me
                 If String.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase) Then Return c
             Next
@@ -534,7 +431,7 @@ Namespace DevExpress.XtraGrid.Columns
         End Sub
 
         ''' <summary>Adds a visible column for a field.</summary>
-        Public Function AddField(ByVal fieldName As String) As GridColumn
+        Friend Function AddField(ByVal fieldName As String) As GridColumn
             Dim c As New GridColumn()
             c.FieldName = fieldName
             c.Caption = fieldName

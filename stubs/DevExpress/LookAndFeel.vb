@@ -5,18 +5,15 @@ Namespace DevExpress.LookAndFeel
 
     Public Enum LookAndFeelStyle
         Flat
-        UltraFlat
         Style3D
         Office2003
-        Skin
     End Enum
 
     ''' <summary>The look-and-feel settings of one control (recorded, not painted).</summary>
     <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class UserLookAndFeel
-        Private m_Style As LookAndFeelStyle = LookAndFeelStyle.Skin
+        Private m_Style As LookAndFeelStyle = LookAndFeelStyle.Flat
         Private m_UseDefaultLookAndFeel As Boolean = True
-        Private m_UseWindowsXPTheme As Boolean
         Private m_SkinName As String = ""
 
         Public Property Style() As LookAndFeelStyle
@@ -34,15 +31,6 @@ Namespace DevExpress.LookAndFeel
             End Get
             Set(ByVal value As Boolean)
                 m_UseDefaultLookAndFeel = value
-            End Set
-        End Property
-
-        Public Property UseWindowsXPTheme() As Boolean
-            Get
-                Return m_UseWindowsXPTheme
-            End Get
-            Set(ByVal value As Boolean)
-                m_UseWindowsXPTheme = value
             End Set
         End Property
 
@@ -83,12 +71,6 @@ Namespace DevExpress.Data
 
     Public Enum SummaryItemType
         Sum
-        Min
-        Max
-        Count
-        Average
-        Custom
-        None
     End Enum
 
     Public Enum ColumnSortOrder

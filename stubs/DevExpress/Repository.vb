@@ -147,8 +147,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private m_AllowNullInput As DefaultBoolean = DefaultBoolean.Default
         Private m_ValidateOnEnterKey As Boolean
         Private m_NullText As String = ""
-        Private m_MaxLength As Integer
-        Private m_CharacterCasing As CharacterCasing = CharacterCasing.Normal
 
         Public Sub New()
             AddHandler m_Mask.Changed, AddressOf OnSettingChanged
@@ -215,26 +213,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
-        Public Property MaxLength() As Integer
-            Get
-                Return m_MaxLength
-            End Get
-            Set(ByVal value As Integer)
-                m_MaxLength = value
-                OnPropertiesChanged()
-            End Set
-        End Property
-
-        Public Property CharacterCasing() As CharacterCasing
-            Get
-                Return m_CharacterCasing
-            End Get
-            Set(ByVal value As CharacterCasing)
-                m_CharacterCasing = value
-                OnPropertiesChanged()
-            End Set
-        End Property
-
         ''' <summary>
         ''' A Numeric mask turns text into a Decimal (blank text into Nothing), a DateTime mask into a Date;
         ''' text that is no number or date is refused. Without a mask the text is the value.
@@ -243,7 +221,7 @@ Namespace DevExpress.XtraEditors.Repository
             Select Case m_Mask.MaskType
                 Case MaskType.Numeric
                     Return ConvertNumber(value, result)
-                Case MaskType.DateTime, MaskType.DateTimeAdvancingCaret
+                Case MaskType.DateTime
                     Return ConvertDate(value, result)
                 Case Else
                     Return MyBase.ConvertValue(value, result)
@@ -316,29 +294,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     Public Class RepositoryItemMemoEdit
         Inherits RepositoryItemTextEdit
-
-        Private m_ScrollBars As ScrollBars = ScrollBars.Vertical
-        Private m_WordWrap As Boolean = True
-
-        Public Property ScrollBars() As ScrollBars
-            Get
-                Return m_ScrollBars
-            End Get
-            Set(ByVal value As ScrollBars)
-                m_ScrollBars = value
-                OnPropertiesChanged()
-            End Set
-        End Property
-
-        Public Property WordWrap() As Boolean
-            Get
-                Return m_WordWrap
-            End Get
-            Set(ByVal value As Boolean)
-                m_WordWrap = value
-                OnPropertiesChanged()
-            End Set
-        End Property
     End Class
 
     ''' <summary>Settings of an editor with buttons (the drop-down editors).</summary>
@@ -372,9 +327,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Private ReadOnly m_Items As New ComboBoxItemCollection()
         Private m_HotTrackItems As Boolean = True
-        Private m_DropDownRows As Integer = 7
-        Private m_ImmediatePopup As Boolean
-        Private m_Sorted As Boolean
 
         Friend Event ItemsChanged As EventHandler
 
@@ -395,35 +347,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
             Set(ByVal value As Boolean)
                 m_HotTrackItems = value
-            End Set
-        End Property
-
-        Public Property DropDownRows() As Integer
-            Get
-                Return m_DropDownRows
-            End Get
-            Set(ByVal value As Integer)
-                m_DropDownRows = value
-                OnPropertiesChanged()
-            End Set
-        End Property
-
-        Public Property ImmediatePopup() As Boolean
-            Get
-                Return m_ImmediatePopup
-            End Get
-            Set(ByVal value As Boolean)
-                m_ImmediatePopup = value
-            End Set
-        End Property
-
-        Public Property Sorted() As Boolean
-            Get
-                Return m_Sorted
-            End Get
-            Set(ByVal value As Boolean)
-                m_Sorted = value
-                OnPropertiesChanged()
             End Set
         End Property
 
@@ -449,9 +372,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private m_PopupWidth As Integer
         Private m_SearchMode As SearchMode = SearchMode.AutoComplete
         Private m_ShowHeader As Boolean = True
-        Private m_ShowFooter As Boolean = True
-        Private m_ShowLines As Boolean = True
-        Private m_AutoSearchColumnIndex As Integer
 
         Friend Event DataChanged As EventHandler
 
@@ -549,33 +469,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
-        Public Property ShowFooter() As Boolean
-            Get
-                Return m_ShowFooter
-            End Get
-            Set(ByVal value As Boolean)
-                m_ShowFooter = value
-            End Set
-        End Property
-
-        Public Property ShowLines() As Boolean
-            Get
-                Return m_ShowLines
-            End Get
-            Set(ByVal value As Boolean)
-                m_ShowLines = value
-            End Set
-        End Property
-
-        Public Property AutoSearchColumnIndex() As Integer
-            Get
-                Return m_AutoSearchColumnIndex
-            End Get
-            Set(ByVal value As Integer)
-                m_AutoSearchColumnIndex = value
-            End Set
-        End Property
-
         Private Sub OnDataChanged()
             If Not IsLoading Then RaiseEvent DataChanged(Me, EventArgs.Empty)
         End Sub
@@ -647,8 +540,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Private m_MinValue As Decimal
         Private m_MaxValue As Decimal
-        Private m_Increment As Decimal = 1D
-        Private m_IsFloatValue As Boolean = True
 
         Public Property MinValue() As Decimal
             Get
@@ -668,24 +559,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
-        Public Property Increment() As Decimal
-            Get
-                Return m_Increment
-            End Get
-            Set(ByVal value As Decimal)
-                m_Increment = value
-            End Set
-        End Property
-
-        Public Property IsFloatValue() As Boolean
-            Get
-                Return m_IsFloatValue
-            End Get
-            Set(ByVal value As Boolean)
-                m_IsFloatValue = value
-            End Set
-        End Property
-
         Protected Friend Overrides Function ConvertValue(ByVal value As Object, ByRef result As Object) As Boolean
             If Not ConvertNumber(value, result) Then Return False
             If result Is Nothing OrElse TypeOf result Is DBNull Then Return True
@@ -693,9 +566,8 @@ Namespace DevExpress.XtraEditors.Repository
             Return True
         End Function
 
-        ''' <summary>The value limited to MinValue..MaxValue (no limit when both are 0), whole unless IsFloatValue.</summary>
+        ''' <summary>The value limited to MinValue..MaxValue (no limit when both are 0).</summary>
         Friend Function CheckRange(ByVal value As Decimal) As Decimal
-            If Not m_IsFloatValue Then value = Math.Round(value)
             If m_MinValue <> 0D OrElse m_MaxValue <> 0D Then
                 If value < m_MinValue Then value = m_MinValue
                 If value > m_MaxValue Then value = m_MaxValue

@@ -4,7 +4,6 @@
 Namespace DevExpress.XtraRichEdit
 
     Public Enum DocumentFormat
-        Undefined
         PlainText
         Rtf
     End Enum
@@ -16,11 +15,6 @@ Namespace DevExpress.XtraRichEdit
         ''' <summary>Loads a document file; an RTF file keeps its formatting.</summary>
         Public Sub LoadDocument(ByVal fileName As String, ByVal format As DocumentFormat)
             LoadFile(fileName, If(format = DocumentFormat.PlainText, RichTextBoxStreamType.PlainText, RichTextBoxStreamType.RichText))
-        End Sub
-
-        ''' <summary>Loads a document file, as RTF when its name ends in .rtf and as plain text otherwise.</summary>
-        Public Sub LoadDocument(ByVal fileName As String)
-            LoadDocument(fileName, If(fileName.EndsWith(".rtf", StringComparison.OrdinalIgnoreCase), DocumentFormat.Rtf, DocumentFormat.PlainText))
         End Sub
     End Class
 

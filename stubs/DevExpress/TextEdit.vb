@@ -57,7 +57,6 @@ Namespace DevExpress.XtraEditors
 
         Private ReadOnly m_Properties As RepositoryItemTextEdit
         Private m_EditValue As Object
-        Private m_OldEditValue As Object
         Private m_ShowingValue As Boolean
         Private m_IsModified As Boolean
         Private m_EnterMoveNextControl As Boolean
@@ -105,25 +104,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        ''' <summary>The value before the last change of EditValue.</summary>
-        <Browsable(False)>
-        Public ReadOnly Property OldEditValue() As Object
-            Get
-                Return m_OldEditValue
-            End Get
-        End Property
-
-        ''' <summary>True once the user has changed the text since EditValue was last set.</summary>
-        <Browsable(False)>
-        Public Property IsModified() As Boolean
-            Get
-                Return m_IsModified
-            End Get
-            Set(ByVal value As Boolean)
-                m_IsModified = value
-            End Set
-        End Property
-
         ''' <summary>When True, Enter moves the focus to the next control.</summary>
         Public Property EnterMoveNextControl() As Boolean
             Get
@@ -154,7 +134,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         ''' <summary>Validates the editor as leaving it would: Validating, then Validated when not cancelled.</summary>
-        Public Function DoValidate() As Boolean
+        Private Function DoValidate() As Boolean
             Dim ce As New CancelEventArgs()
             OnValidating(ce)
             If ce.Cancel Then Return False
@@ -169,10 +149,7 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Stores a new value (raising EditValueChanged when it differs) and, if asked, shows it.</summary>
         Private Sub SetValue(ByVal value As Object, ByVal show As Boolean)
             Dim changed As Boolean = Not SameValue(value, m_EditValue)
-            If changed Then
-                m_OldEditValue = m_EditValue
-                m_EditValue = value
-            End If
+            If changed Then m_EditValue = value
             If show Then ShowValue(Focused)
             If changed Then OnEditValueChanged(EventArgs.Empty)
         End Sub
@@ -205,6 +182,11 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnEnter(ByVal e As EventArgs)
             If Not m_IsModified Then ShowValue(True)
             MyBase.OnEnter(e)
+        End Sub
+
+        Protected Overrides Sub OnValidated(ByVal e As EventArgs)
+            MyBase.OnValidated(e)
+            m_IsModified = False
         End Sub
 
         Protected Overrides Sub OnLostFocus(ByVal e As EventArgs)
@@ -240,8 +222,6 @@ Namespace DevExpress.XtraEditors
         Protected Overridable Sub ApplyProperties()
             [ReadOnly] = m_Properties.ReadOnly
             PasswordChar = m_Properties.PasswordChar
-            MaxLength = If(m_Properties.MaxLength > 0, m_Properties.MaxLength, 32767)
-            CharacterCasing = m_Properties.CharacterCasing
             m_Properties.Appearance.ApplyTo(Me)
             TextAlign = ToTextAlign(m_Properties.Appearance, TextAlign)
             If Not Focused Then ShowValue(False)
@@ -269,11 +249,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Protected Overrides Sub ApplyProperties()
-            MyBase.ApplyProperties()
-            ScrollBars = Properties.ScrollBars
-            WordWrap = Properties.WordWrap
-        End Sub
     End Class
 
     ''' <summary>A date editor: EditValue is a Date (Nothing when empty), typed as text in the short date pattern.</summary>
@@ -291,16 +266,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        <Browsable(False)>
-        Public Property DateTime() As Date
-            Get
-                If TypeOf EditValue Is Date Then Return CDate(EditValue)
-                Return Date.MinValue
-            End Get
-            Set(ByVal value As Date)
-                EditValue = value
-            End Set
-        End Property
     End Class
 
     ''' <summary>
@@ -320,17 +285,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        <Browsable(False)>
-        Public Property Time() As Date
-            Get
-                If TypeOf EditValue Is Date Then Return CDate(EditValue)
-                Return Date.MinValue
-            End Get
-            Set(ByVal value As Date)
-                EditValue = value
-            End Set
-        End Property
-
         Protected Overrides Function AdjustParsedValue(ByVal value As Object) As Object
             If TypeOf value Is Date AndAlso TypeOf EditValue Is Date Then
                 Return CDate(EditValue).Date.Add(CDate(value).TimeOfDay)
@@ -339,7 +293,7 @@ Namespace DevExpress.XtraEditors
         End Function
     End Class
 
-    ''' <summary>A number editor: EditValue is a Decimal; the Up and Down keys add or take Increment.</summary>
+    ''' <summary>A number editor: EditValue is a Decimal; the Up and Down keys add or take 1.</summary>
     Public Class SpinEdit
         Inherits TextEdit
 
@@ -359,8 +313,7 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        <Browsable(False)>
-        Public Property Value() As Decimal
+        Private Property Value() As Decimal
             Get
                 If EditValue Is Nothing OrElse TypeOf EditValue Is DBNull Then Return 0D
                 Try
@@ -376,8 +329,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
             If Not [ReadOnly] AndAlso (e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Down) Then
-                Value = Value + If(e.KeyCode = Keys.Up, Properties.Increment, -Properties.Increment)
-                IsModified = True
+                Value = Value + If(e.KeyCode = Keys.Up, 1D, -1D)
                 e.Handled = True
                 Return
             End If

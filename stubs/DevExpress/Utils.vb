@@ -18,19 +18,6 @@ Namespace DevExpress.Utils
         Far
     End Enum
 
-    Public Enum VertAlignment
-        [Default]
-        Top
-        Center
-        Bottom
-    End Enum
-
-    Public Enum WordWrap
-        [Default]
-        Wrap
-        NoWrap
-    End Enum
-
     Public Enum DefaultBoolean
         [True]
         [False]
@@ -39,19 +26,14 @@ Namespace DevExpress.Utils
 
     Public Enum ToolTipIconType
         None
-        Application
         Asterisk
         [Error]
-        Exclamation
         Hand
         Information
-        Question
-        Warning
         WindLogo
     End Enum
 
     Public Enum ToolTipIconSize
-        Large
         Small
     End Enum
 
@@ -61,7 +43,7 @@ Namespace DevExpress.Utils
         Private m_FormatType As FormatType = FormatType.None
         Private m_FormatString As String = ""
 
-        Public Event Changed As EventHandler
+        Friend Event Changed As EventHandler
 
         Public Property FormatType() As FormatType
             Get
@@ -84,7 +66,7 @@ Namespace DevExpress.Utils
         End Property
 
         ''' <summary>The value as text; Nothing and DBNull give an empty string.</summary>
-        Public Function GetDisplayText(ByVal value As Object) As String
+        Friend Function GetDisplayText(ByVal value As Object) As String
             If value Is Nothing OrElse TypeOf value Is DBNull Then Return ""
             If m_FormatType = FormatType.None OrElse m_FormatString.Length = 0 Then Return value.ToString()
             Try
@@ -99,7 +81,7 @@ Namespace DevExpress.Utils
     <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class AppearanceOptions
         Private ReadOnly m_Owner As AppearanceObject
-        Private m_UseBackColor, m_UseForeColor, m_UseFont, m_UseTextOptions, m_UseBorderColor As Boolean
+        Private m_UseBackColor, m_UseForeColor, m_UseTextOptions As Boolean
 
         Friend Sub New(ByVal owner As AppearanceObject)
             m_Owner = owner
@@ -125,16 +107,6 @@ Namespace DevExpress.Utils
             End Set
         End Property
 
-        Public Property UseFont() As Boolean
-            Get
-                Return m_UseFont
-            End Get
-            Set(ByVal value As Boolean)
-                m_UseFont = value
-                m_Owner.OnChanged()
-            End Set
-        End Property
-
         Public Property UseTextOptions() As Boolean
             Get
                 Return m_UseTextOptions
@@ -145,22 +117,10 @@ Namespace DevExpress.Utils
             End Set
         End Property
 
-        Public Property UseBorderColor() As Boolean
-            Get
-                Return m_UseBorderColor
-            End Get
-            Set(ByVal value As Boolean)
-                m_UseBorderColor = value
-                m_Owner.OnChanged()
-            End Set
-        End Property
-
         Friend Sub Assign(ByVal source As AppearanceOptions)
             m_UseBackColor = source.m_UseBackColor
             m_UseForeColor = source.m_UseForeColor
-            m_UseFont = source.m_UseFont
             m_UseTextOptions = source.m_UseTextOptions
-            m_UseBorderColor = source.m_UseBorderColor
         End Sub
     End Class
 
@@ -168,8 +128,6 @@ Namespace DevExpress.Utils
     Public Class TextOptions
         Private ReadOnly m_Owner As AppearanceObject
         Private m_HAlignment As HorzAlignment = HorzAlignment.Default
-        Private m_VAlignment As VertAlignment = VertAlignment.Default
-        Private m_WordWrap As WordWrap = WordWrap.Default
 
         Friend Sub New(ByVal owner As AppearanceObject)
             m_Owner = owner
@@ -185,45 +143,20 @@ Namespace DevExpress.Utils
             End Set
         End Property
 
-        Public Property VAlignment() As VertAlignment
-            Get
-                Return m_VAlignment
-            End Get
-            Set(ByVal value As VertAlignment)
-                m_VAlignment = value
-                m_Owner.OnChanged()
-            End Set
-        End Property
-
-        Public Property WordWrap() As WordWrap
-            Get
-                Return m_WordWrap
-            End Get
-            Set(ByVal value As WordWrap)
-                m_WordWrap = value
-                m_Owner.OnChanged()
-            End Set
-        End Property
-
         Friend Sub Assign(ByVal source As TextOptions)
             m_HAlignment = source.m_HAlignment
-            m_VAlignment = source.m_VAlignment
-            m_WordWrap = source.m_WordWrap
         End Sub
     End Class
 
-    ''' <summary>Colours, font and text alignment of one element; Changed tells the owner to apply them.</summary>
+    ''' <summary>Colours and text alignment of one element; Changed tells the owner to apply them.</summary>
     <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class AppearanceObject
         Private m_BackColor As Color = Color.Empty
-        Private m_BackColor2 As Color = Color.Empty
         Private m_ForeColor As Color = Color.Empty
-        Private m_BorderColor As Color = Color.Empty
-        Private m_Font As Font
         Private ReadOnly m_Options As AppearanceOptions
         Private ReadOnly m_TextOptions As TextOptions
 
-        Public Event Changed As EventHandler
+        Friend Event Changed As EventHandler
 
         Public Sub New()
             m_Options = New AppearanceOptions(Me)
@@ -240,42 +173,12 @@ Namespace DevExpress.Utils
             End Set
         End Property
 
-        Public Property BackColor2() As Color
-            Get
-                Return m_BackColor2
-            End Get
-            Set(ByVal value As Color)
-                m_BackColor2 = value
-                OnChanged()
-            End Set
-        End Property
-
         Public Property ForeColor() As Color
             Get
                 Return m_ForeColor
             End Get
             Set(ByVal value As Color)
                 m_ForeColor = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property BorderColor() As Color
-            Get
-                Return m_BorderColor
-            End Get
-            Set(ByVal value As Color)
-                m_BorderColor = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property Font() As Font
-            Get
-                Return m_Font
-            End Get
-            Set(ByVal value As Font)
-                m_Font = value
                 OnChanged()
             End Set
         End Property
@@ -298,10 +201,7 @@ Namespace DevExpress.Utils
         Public Sub Assign(ByVal source As AppearanceObject)
             If source Is Nothing Then Return
             m_BackColor = source.m_BackColor
-            m_BackColor2 = source.m_BackColor2
             m_ForeColor = source.m_ForeColor
-            m_BorderColor = source.m_BorderColor
-            m_Font = source.m_Font
             m_Options.Assign(source.m_Options)
             m_TextOptions.Assign(source.m_TextOptions)
             OnChanged()
@@ -310,12 +210,6 @@ Namespace DevExpress.Utils
         Friend Sub OnChanged()
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
-
-        ''' <summary>The back colour to paint, or Color.Empty when this appearance sets none.</summary>
-        Friend Function EffectiveBackColor() As Color
-            If m_BackColor.IsEmpty Then Return Color.Empty
-            Return m_BackColor
-        End Function
 
         ''' <summary>The WinForms alignment matching TextOptions.HAlignment, Left when it is Default.</summary>
         Friend Function HorizontalAlignment() As System.Windows.Forms.HorizontalAlignment
@@ -329,11 +223,10 @@ Namespace DevExpress.Utils
             End Select
         End Function
 
-        ''' <summary>Copies the colours and font that this appearance sets onto a control.</summary>
+        ''' <summary>Copies the colours that this appearance sets onto a control.</summary>
         Friend Sub ApplyTo(ByVal control As Control)
             If Not m_BackColor.IsEmpty Then control.BackColor = m_BackColor
             If Not m_ForeColor.IsEmpty Then control.ForeColor = m_ForeColor
-            If m_Font IsNot Nothing Then control.Font = m_Font
         End Sub
     End Class
 
@@ -367,24 +260,6 @@ Namespace DevExpress.Utils
             Set(ByVal value As Integer)
                 ' The WinForms tool tip keeps at most 32767 ms.
                 m_ToolTip.AutoPopDelay = Math.Min(value, Short.MaxValue)
-            End Set
-        End Property
-
-        Public Property InitialDelay() As Integer
-            Get
-                Return m_ToolTip.InitialDelay
-            End Get
-            Set(ByVal value As Integer)
-                m_ToolTip.InitialDelay = value
-            End Set
-        End Property
-
-        Public Property ReshowDelay() As Integer
-            Get
-                Return m_ToolTip.ReshowDelay
-            End Get
-            Set(ByVal value As Integer)
-                m_ToolTip.ReshowDelay = value
             End Set
         End Property
 
@@ -429,16 +304,12 @@ Namespace DevExpress.Utils
             m_ToolTip.SetToolTip(control, value)
         End Sub
 
-        Public Function GetToolTip(ByVal control As Control) As String
-            Return m_ToolTip.GetToolTip(control)
-        End Function
-
         Public Sub SetToolTipIconType(ByVal control As Control, ByVal value As ToolTipIconType)
             If control Is Nothing Then Return
             m_IconTypes(control) = value
         End Sub
 
-        Public Function GetToolTipIconType(ByVal control As Control) As ToolTipIconType
+        Private Function GetToolTipIconType(ByVal control As Control) As ToolTipIconType
             Dim value As ToolTipIconType = ToolTipIconType.None
             If control IsNot Nothing Then m_IconTypes.TryGetValue(control, value)
             Return value
@@ -448,8 +319,6 @@ Namespace DevExpress.Utils
             Select Case GetToolTipIconType(e.AssociatedControl)
                 Case ToolTipIconType.Error, ToolTipIconType.Hand
                     m_ToolTip.ToolTipIcon = ToolTipIcon.Error
-                Case ToolTipIconType.Warning, ToolTipIconType.Exclamation
-                    m_ToolTip.ToolTipIcon = ToolTipIcon.Warning
                 Case ToolTipIconType.None
                     m_ToolTip.ToolTipIcon = ToolTipIcon.None
                 Case Else

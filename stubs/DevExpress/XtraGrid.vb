@@ -39,9 +39,7 @@ Namespace DevExpress.XtraGrid
         Implements ISupportInitialize
 
         ''' <summary>The handle of no row.</summary>
-        Public Const InvalidRowHandle As Integer = -2147483648
-        ''' <summary>The handle of the row being added.</summary>
-        Public Const NewItemRowHandle As Integer = -2147483647
+        Friend Const InvalidRowHandle As Integer = -2147483648
 
         Private ReadOnly m_Grid As New DataGridView()
         Private ReadOnly m_Footer As New Panel()
@@ -53,7 +51,6 @@ Namespace DevExpress.XtraGrid
         Private m_DataMember As String = ""
         Private m_MainView As BaseView
         Private m_InitCount As Integer
-        Private m_UseEmbeddedNavigator As Boolean
         Private m_BindingContext As BindingContext
 
         Public Sub New()
@@ -187,15 +184,6 @@ Namespace DevExpress.XtraGrid
             Get
                 Return m_Navigator
             End Get
-        End Property
-
-        Public Property UseEmbeddedNavigator() As Boolean
-            Get
-                Return m_UseEmbeddedNavigator
-            End Get
-            Set(ByVal value As Boolean)
-                m_UseEmbeddedNavigator = value
-            End Set
         End Property
 
         Public Shadows Property TabStop() As Boolean
@@ -414,15 +402,13 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private ReadOnly m_Column As GridColumn
         Private ReadOnly m_ListSourceRowIndex As Integer
         Private ReadOnly m_IsGetData As Boolean
-        Private ReadOnly m_Row As Object
         Private m_Value As Object
 
-        Public Sub New(ByVal column As GridColumn, ByVal listSourceRowIndex As Integer, ByVal value As Object, ByVal isGetData As Boolean, ByVal row As Object)
+        Public Sub New(ByVal column As GridColumn, ByVal listSourceRowIndex As Integer, ByVal value As Object, ByVal isGetData As Boolean)
             m_Column = column
             m_ListSourceRowIndex = listSourceRowIndex
             m_Value = value
             m_IsGetData = isGetData
-            m_Row = row
         End Sub
 
         Public ReadOnly Property Column() As GridColumn
@@ -443,17 +429,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
-        Public ReadOnly Property IsSetData() As Boolean
-            Get
-                Return Not m_IsGetData
-            End Get
-        End Property
-
-        Public ReadOnly Property Row() As Object
-            Get
-                Return m_Row
-            End Get
-        End Property
 
         Public Property Value() As Object
             Get
@@ -518,10 +493,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ''' <summary>Applies a layout saved to an XML file (columns: caption, width, place, sorting).</summary>
         Public MustOverride Sub RestoreLayoutFromXml(ByVal xmlFile As String, ByVal options As OptionsLayoutBase)
-
-        Public Sub RestoreLayoutFromXml(ByVal xmlFile As String)
-            RestoreLayoutFromXml(xmlFile, OptionsLayoutBase.FullLayout)
-        End Sub
     End Class
 
 End Namespace
@@ -529,16 +500,8 @@ End Namespace
 Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Enum DrawFocusRectStyle
-        None
         CellFocus
-        RowFocus
         RowFullFocus
-    End Enum
-
-    Public Enum NewItemRowPosition
-        None
-        Top
-        Bottom
     End Enum
 
     ''' <summary>Arguments of RowStyle: the handler sets Appearance to colour the row.</summary>
@@ -590,25 +553,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
     <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class GridViewAppearances
         Private ReadOnly m_Empty As New AppearanceObject()
-        Private ReadOnly m_Row As New AppearanceObject()
         Private ReadOnly m_EvenRow As New AppearanceObject()
-        Private ReadOnly m_OddRow As New AppearanceObject()
-        Private ReadOnly m_FocusedRow As New AppearanceObject()
-        Private ReadOnly m_FocusedCell As New AppearanceObject()
-        Private ReadOnly m_SelectedRow As New AppearanceObject()
-        Private ReadOnly m_HideSelectionRow As New AppearanceObject()
         Private ReadOnly m_HeaderPanel As New AppearanceObject()
-        Private ReadOnly m_FooterPanel As New AppearanceObject()
-        Private ReadOnly m_GroupPanel As New AppearanceObject()
-        Private ReadOnly m_GroupRow As New AppearanceObject()
         Private ReadOnly m_HorzLine As New AppearanceObject()
-        Private ReadOnly m_VertLine As New AppearanceObject()
         Private ReadOnly m_RowSeparator As New AppearanceObject()
 
         Friend Event Changed As EventHandler
 
         Public Sub New()
-            For Each a As AppearanceObject In New AppearanceObject() {m_Empty, m_Row, m_EvenRow, m_OddRow, m_FocusedRow, m_FocusedCell, m_SelectedRow, m_HideSelectionRow, m_HeaderPanel, m_FooterPanel, m_GroupPanel, m_GroupRow, m_HorzLine, m_VertLine, m_RowSeparator}
+            For Each a As AppearanceObject In New AppearanceObject() {m_Empty, m_EvenRow, m_HeaderPanel, m_HorzLine, m_RowSeparator}
                 AddHandler a.Changed, AddressOf OnPartChanged
             Next
         End Sub
@@ -625,51 +578,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Property
 
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property Row() As AppearanceObject
-            Get
-                Return m_Row
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property EvenRow() As AppearanceObject
             Get
                 Return m_EvenRow
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property OddRow() As AppearanceObject
-            Get
-                Return m_OddRow
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property FocusedRow() As AppearanceObject
-            Get
-                Return m_FocusedRow
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property FocusedCell() As AppearanceObject
-            Get
-                Return m_FocusedCell
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property SelectedRow() As AppearanceObject
-            Get
-                Return m_SelectedRow
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property HideSelectionRow() As AppearanceObject
-            Get
-                Return m_HideSelectionRow
             End Get
         End Property
 
@@ -681,37 +592,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Property
 
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property FooterPanel() As AppearanceObject
-            Get
-                Return m_FooterPanel
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property GroupPanel() As AppearanceObject
-            Get
-                Return m_GroupPanel
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property GroupRow() As AppearanceObject
-            Get
-                Return m_GroupRow
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
         Public ReadOnly Property HorzLine() As AppearanceObject
             Get
                 Return m_HorzLine
-            End Get
-        End Property
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property VertLine() As AppearanceObject
-            Get
-                Return m_VertLine
             End Get
         End Property
 
@@ -744,13 +627,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private m_ShowGroupPanel As Boolean = True
         Private m_ColumnAutoWidth As Boolean = True
         Private m_EnableAppearanceEvenRow As Boolean
-        Private m_EnableAppearanceOddRow As Boolean
-        Private m_ShowIndicator As Boolean = True
-        Private m_ShowColumnHeaders As Boolean = True
-        Private m_ShowHorzLines As Boolean = True
-        Private m_ShowVertLines As Boolean = True
-        Private m_RowAutoHeight As Boolean
-        Private m_NewItemRowPosition As NewItemRowPosition = NewItemRowPosition.None
 
         Friend Sub New(ByVal view As GridView)
             MyBase.New(view)
@@ -794,77 +670,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 OnChanged()
             End Set
         End Property
-
-        Public Property EnableAppearanceOddRow() As Boolean
-            Get
-                Return m_EnableAppearanceOddRow
-            End Get
-            Set(ByVal value As Boolean)
-                m_EnableAppearanceOddRow = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property ShowIndicator() As Boolean
-            Get
-                Return m_ShowIndicator
-            End Get
-            Set(ByVal value As Boolean)
-                m_ShowIndicator = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property ShowColumnHeaders() As Boolean
-            Get
-                Return m_ShowColumnHeaders
-            End Get
-            Set(ByVal value As Boolean)
-                m_ShowColumnHeaders = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property ShowHorzLines() As Boolean
-            Get
-                Return m_ShowHorzLines
-            End Get
-            Set(ByVal value As Boolean)
-                m_ShowHorzLines = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property ShowVertLines() As Boolean
-            Get
-                Return m_ShowVertLines
-            End Get
-            Set(ByVal value As Boolean)
-                m_ShowVertLines = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property RowAutoHeight() As Boolean
-            Get
-                Return m_RowAutoHeight
-            End Get
-            Set(ByVal value As Boolean)
-                m_RowAutoHeight = value
-                OnChanged()
-            End Set
-        End Property
-
-        ''' <summary>Where the row for adding rows is shown; None has no such row.</summary>
-        Public Property NewItemRowPosition() As NewItemRowPosition
-            Get
-                Return m_NewItemRowPosition
-            End Get
-            Set(ByVal value As NewItemRowPosition)
-                m_NewItemRowPosition = value
-                OnChanged()
-            End Set
-        End Property
     End Class
 
     <TypeConverter(GetType(ExpandableObjectConverter))>
@@ -872,9 +677,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits ViewOptions
 
         Private m_Editable As Boolean = True
-        Private m_ReadOnly As Boolean
         Private m_AllowIncrementalSearch As Boolean
-        Private m_AllowDeleteRows As DefaultBoolean = DefaultBoolean.Default
 
         Friend Sub New(ByVal view As GridView)
             MyBase.New(view)
@@ -890,32 +693,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Set
         End Property
 
-        Public Property [ReadOnly]() As Boolean
-            Get
-                Return m_ReadOnly
-            End Get
-            Set(ByVal value As Boolean)
-                m_ReadOnly = value
-                OnChanged()
-            End Set
-        End Property
-
         Public Property AllowIncrementalSearch() As Boolean
             Get
                 Return m_AllowIncrementalSearch
             End Get
             Set(ByVal value As Boolean)
                 m_AllowIncrementalSearch = value
-            End Set
-        End Property
-
-        Public Property AllowDeleteRows() As DefaultBoolean
-            Get
-                Return m_AllowDeleteRows
-            End Get
-            Set(ByVal value As DefaultBoolean)
-                m_AllowDeleteRows = value
-                OnChanged()
             End Set
         End Property
     End Class
@@ -926,9 +709,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private m_AllowFilter As Boolean = True
         Private m_AllowSort As Boolean = True
-        Private m_AllowGroup As Boolean = True
-        Private m_AllowColumnMoving As Boolean = True
-        Private m_AllowColumnResizing As Boolean = True
 
         Friend Sub New(ByVal view As GridView)
             MyBase.New(view)
@@ -952,76 +732,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 OnChanged()
             End Set
         End Property
-
-        Public Property AllowGroup() As Boolean
-            Get
-                Return m_AllowGroup
-            End Get
-            Set(ByVal value As Boolean)
-                m_AllowGroup = value
-            End Set
-        End Property
-
-        Public Property AllowColumnMoving() As Boolean
-            Get
-                Return m_AllowColumnMoving
-            End Get
-            Set(ByVal value As Boolean)
-                m_AllowColumnMoving = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property AllowColumnResizing() As Boolean
-            Get
-                Return m_AllowColumnResizing
-            End Get
-            Set(ByVal value As Boolean)
-                m_AllowColumnResizing = value
-                OnChanged()
-            End Set
-        End Property
-    End Class
-
-    <TypeConverter(GetType(ExpandableObjectConverter))>
-    Public Class GridOptionsSelection
-        Inherits ViewOptions
-
-        Private m_MultiSelect As Boolean
-        Private m_EnableAppearanceFocusedCell As Boolean = True
-        Private m_EnableAppearanceFocusedRow As Boolean = True
-
-        Friend Sub New(ByVal view As GridView)
-            MyBase.New(view)
-        End Sub
-
-        Public Property MultiSelect() As Boolean
-            Get
-                Return m_MultiSelect
-            End Get
-            Set(ByVal value As Boolean)
-                m_MultiSelect = value
-                OnChanged()
-            End Set
-        End Property
-
-        Public Property EnableAppearanceFocusedCell() As Boolean
-            Get
-                Return m_EnableAppearanceFocusedCell
-            End Get
-            Set(ByVal value As Boolean)
-                m_EnableAppearanceFocusedCell = value
-            End Set
-        End Property
-
-        Public Property EnableAppearanceFocusedRow() As Boolean
-            Get
-                Return m_EnableAppearanceFocusedRow
-            End Get
-            Set(ByVal value As Boolean)
-                m_EnableAppearanceFocusedRow = value
-            End Set
-        End Property
     End Class
 
     ''' <summary>
@@ -1038,7 +748,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private ReadOnly m_OptionsView As GridOptionsView
         Private ReadOnly m_OptionsBehavior As GridOptionsBehavior
         Private ReadOnly m_OptionsCustomization As GridOptionsCustomization
-        Private ReadOnly m_OptionsSelection As GridOptionsSelection
         Private m_FocusRectStyle As DrawFocusRectStyle = DrawFocusRectStyle.CellFocus
         Private m_ColumnsLoaded As Boolean
         Private m_Built As Boolean
@@ -1062,7 +771,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             m_OptionsView = New GridOptionsView(Me)
             m_OptionsBehavior = New GridOptionsBehavior(Me)
             m_OptionsCustomization = New GridOptionsCustomization(Me)
-            m_OptionsSelection = New GridOptionsSelection(Me)
             AddHandler m_Appearance.Changed, AddressOf OnAppearanceChanged
         End Sub
 
@@ -1109,13 +817,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property OptionsSelection() As GridOptionsSelection
-            Get
-                Return m_OptionsSelection
-            End Get
-        End Property
-
         Public Property FocusRectStyle() As DrawFocusRectStyle
             Get
                 Return m_FocusRectStyle
@@ -1132,23 +833,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Get
                 If Not m_Built OrElse GridControl Is Nothing Then Return Nothing
                 Return GridControl.DataSource
-            End Get
-        End Property
-
-        <Browsable(False)>
-        Public ReadOnly Property RowCount() As Integer
-            Get
-                Dim list As IList = GetList()
-                If list Is Nothing Then Return 0
-                Return list.Count
-            End Get
-        End Property
-
-        ''' <summary>The visible columns in their order.</summary>
-        <Browsable(False)>
-        Public ReadOnly Property VisibleColumns() As IList(Of GridColumn)
-            Get
-                Return m_VisibleColumns.AsReadOnly()
             End Get
         End Property
 
@@ -1236,7 +920,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>Creates a visible column for each field of the data (a view with no columns shows all fields).</summary>
-        Public Sub PopulateColumns()
+        Private Sub PopulateColumns()
             Dim list As IList = GetList()
             If list Is Nothing Then Return
             For Each pd As PropertyDescriptor In ListBindingHelper.GetListItemProperties(list)
@@ -1272,7 +956,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 End If
                 dc.Name = If(c.Name.Length > 0, c.Name, c.FieldName)
                 ' A column with no field of that name in the data is unbound: CustomUnboundColumnData fills it.
-                dc.DataPropertyName = If(c.UnboundType = UnboundColumnType.Bound AndAlso (pd IsNot Nothing OrElse props Is Nothing), c.FieldName, "")
+                dc.DataPropertyName = If(pd IsNot Nothing OrElse props Is Nothing, c.FieldName, "")
                 dc.Tag = c
                 c.GridViewColumn = dc
                 SetUpGridColumn(c, dc)
@@ -1284,7 +968,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             dc.HeaderText = If(c.Caption.Length > 0, c.Caption, c.FieldName)
             If c.DesignWidth > 0 AndAlso dc.Width <> c.DesignWidth Then dc.Width = c.DesignWidth
             dc.ReadOnly = Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse dc.DataPropertyName.Length = 0
-            dc.Resizable = If(c.OptionsColumn.FixedWidth OrElse Not c.OptionsColumn.AllowSize, DataGridViewTriState.False, DataGridViewTriState.NotSet)
+            dc.Resizable = If(c.OptionsColumn.FixedWidth, DataGridViewTriState.False, DataGridViewTriState.NotSet)
             Dim sortable As Boolean = m_OptionsCustomization.AllowSort AndAlso c.OptionsColumn.AllowSort <> DefaultBoolean.False AndAlso dc.DataPropertyName.Length > 0
             dc.SortMode = If(sortable, DataGridViewColumnSortMode.Automatic, DataGridViewColumnSortMode.NotSortable)
             If Not c.AppearanceCell.BackColor.IsEmpty Then dc.DefaultCellStyle.BackColor = c.AppearanceCell.BackColor
@@ -1360,32 +1044,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Sub ApplyOptions()
             Dim dgv As DataGridView = Grid
             If dgv Is Nothing OrElse IsInitializing Then Return
-            dgv.ReadOnly = Not m_OptionsBehavior.Editable OrElse m_OptionsBehavior.ReadOnly
-            dgv.AllowUserToAddRows = m_OptionsView.NewItemRowPosition <> NewItemRowPosition.None AndAlso Not dgv.ReadOnly
-            dgv.AllowUserToDeleteRows = m_OptionsBehavior.AllowDeleteRows = DefaultBoolean.True
-            dgv.AllowUserToOrderColumns = m_OptionsCustomization.AllowColumnMoving
-            dgv.AllowUserToResizeColumns = m_OptionsCustomization.AllowColumnResizing
-            dgv.MultiSelect = m_OptionsSelection.MultiSelect
-            dgv.SelectionMode = If(m_FocusRectStyle = DrawFocusRectStyle.RowFullFocus OrElse m_FocusRectStyle = DrawFocusRectStyle.RowFocus OrElse Not m_OptionsBehavior.Editable, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.CellSelect)
-            dgv.RowHeadersVisible = m_OptionsView.ShowIndicator
-            dgv.ColumnHeadersVisible = m_OptionsView.ShowColumnHeaders
+            dgv.ReadOnly = Not m_OptionsBehavior.Editable
+            dgv.SelectionMode = If(m_FocusRectStyle = DrawFocusRectStyle.RowFullFocus OrElse Not m_OptionsBehavior.Editable, DataGridViewSelectionMode.FullRowSelect, DataGridViewSelectionMode.CellSelect)
             dgv.AutoSizeColumnsMode = If(m_OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
-            dgv.AutoSizeRowsMode = If(m_OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
-            If m_OptionsView.ShowHorzLines AndAlso m_OptionsView.ShowVertLines Then
-                dgv.CellBorderStyle = DataGridViewCellBorderStyle.Single
-            ElseIf m_OptionsView.ShowHorzLines Then
-                dgv.CellBorderStyle = DataGridViewCellBorderStyle.SingleHorizontal
-            ElseIf m_OptionsView.ShowVertLines Then
-                dgv.CellBorderStyle = DataGridViewCellBorderStyle.SingleVertical
-            Else
-                dgv.CellBorderStyle = DataGridViewCellBorderStyle.None
-            End If
+            ' Transparent row lines are no lines.
+            Dim noLines As Boolean = m_Appearance.HorzLine.ForeColor = Color.Transparent OrElse m_Appearance.RowSeparator.ForeColor = Color.Transparent
+            dgv.CellBorderStyle = If(noLines, DataGridViewCellBorderStyle.SingleVertical, DataGridViewCellBorderStyle.Single)
             GridControl.Footer.Visible = m_OptionsView.ShowFooter
             If Not m_Appearance.Empty.BackColor.IsEmpty Then dgv.BackgroundColor = m_Appearance.Empty.BackColor
-            If Not m_Appearance.Row.BackColor.IsEmpty Then dgv.DefaultCellStyle.BackColor = m_Appearance.Row.BackColor
-            If Not m_Appearance.Row.ForeColor.IsEmpty Then dgv.DefaultCellStyle.ForeColor = m_Appearance.Row.ForeColor
-            If Not m_Appearance.FocusedRow.BackColor.IsEmpty Then dgv.DefaultCellStyle.SelectionBackColor = m_Appearance.FocusedRow.BackColor
-            If Not m_Appearance.FocusedRow.ForeColor.IsEmpty Then dgv.DefaultCellStyle.SelectionForeColor = m_Appearance.FocusedRow.ForeColor
             If m_Appearance.HeaderPanel.TextOptions.HAlignment <> HorzAlignment.Default Then
                 dgv.ColumnHeadersDefaultCellStyle.Alignment = ToCellAlignment(m_Appearance.HeaderPanel.TextOptions.HAlignment)
             End If
@@ -1435,11 +1101,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return pd.GetValue(row)
         End Function
 
-        Public Function GetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn) As Object
-            If column Is Nothing Then Return Nothing
-            Return GetRowCellValue(rowHandle, column.FieldName)
-        End Function
-
         ''' <summary>Writes a field of a row into the data source and raises CellValueChanged.</summary>
         Public Sub SetRowCellValue(ByVal rowHandle As Integer, ByVal fieldName As String, ByVal value As Object)
             Dim row As Object = GetRowObject(rowHandle)
@@ -1456,23 +1117,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, m_Columns.ColumnByFieldName(fieldName), value))
         End Sub
 
-        Public Sub SetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal value As Object)
-            If column IsNot Nothing Then SetRowCellValue(rowHandle, column.FieldName, value)
-        End Sub
-
         ''' <summary>The DataRow shown in a row, when the data source is a table.</summary>
         Public Function GetDataRow(ByVal rowHandle As Integer) As DataRow
             Dim drv As DataRowView = TryCast(GetRowObject(rowHandle), DataRowView)
             If drv Is Nothing Then Return Nothing
             Return drv.Row
-        End Function
-
-        Public Function GetFocusedDataRow() As DataRow
-            Return GetDataRow(FocusedRowHandle)
-        End Function
-
-        Public Function GetFocusedRowCellValue(ByVal fieldName As String) As Object
-            Return GetRowCellValue(FocusedRowHandle, fieldName)
         End Function
 
         <Browsable(False)>
@@ -1509,10 +1158,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If dgv IsNot Nothing Then dgv.EndEdit()
             Dim cm As CurrencyManager = If(GridControl Is Nothing, Nothing, GridControl.GetCurrencyManager())
             If cm IsNot Nothing Then cm.EndCurrentEdit()
-        End Sub
-
-        Public Sub RefreshData()
-            If GridControl IsNot Nothing Then GridControl.RefreshDataSource()
         End Sub
 
         ''' <summary>Sets the mouse pointer of the grid back to the default.</summary>
@@ -1594,49 +1239,27 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ' ---------------------------------------------------------------- summaries
 
-        ''' <summary>A summary of one field over the rows the grid shows (DBNull and non-numbers are skipped).</summary>
-        Friend Function ComputeSummary(ByVal summaryType As DevExpress.Data.SummaryItemType, ByVal fieldName As String) As Object
+        ''' <summary>The sum of one field over the rows the grid shows (DBNull and non-numbers are skipped).</summary>
+        Friend Function ComputeSum(ByVal fieldName As String) As Object
             Dim list As IList = GetList()
             If list Is Nothing Then Return Nothing
             Dim pd As PropertyDescriptor = FindProperty(fieldName)
-            If summaryType = DevExpress.Data.SummaryItemType.Count Then Return list.Count
             Dim total As Decimal = 0D
-            Dim count As Integer = 0
-            Dim min As Decimal = Decimal.MaxValue
-            Dim max As Decimal = Decimal.MinValue
             If pd IsNot Nothing Then
                 For Each row As Object In list
                     Dim v As Object = pd.GetValue(row)
                     If v Is Nothing OrElse TypeOf v Is DBNull OrElse TypeOf v Is String OrElse TypeOf v Is Date OrElse TypeOf v Is Boolean OrElse Not TypeOf v Is IConvertible Then Continue For
-                    Dim d As Decimal = Convert.ToDecimal(v, CultureInfo.InvariantCulture)
-                    total += d
-                    count += 1
-                    If d < min Then min = d
-                    If d > max Then max = d
+                    total += Convert.ToDecimal(v, CultureInfo.InvariantCulture)
                 Next
             End If
-            Select Case summaryType
-                Case DevExpress.Data.SummaryItemType.Sum
-                    Return total
-                Case DevExpress.Data.SummaryItemType.Average
-                    If count = 0 Then Return Nothing
-                    Return total / count
-                Case DevExpress.Data.SummaryItemType.Min
-                    If count = 0 Then Return Nothing
-                    Return min
-                Case DevExpress.Data.SummaryItemType.Max
-                    If count = 0 Then Return Nothing
-                    Return max
-                Case Else
-                    Return Nothing
-            End Select
+            Return total
         End Function
 
         Friend Sub PaintFooter(ByVal g As Graphics, ByVal bounds As Rectangle)
             Dim dgv As DataGridView = Grid
             If dgv Is Nothing Then Return
-            Dim font As Font = If(m_Appearance.FooterPanel.Font, dgv.Font)
-            Dim fore As Color = If(m_Appearance.FooterPanel.ForeColor.IsEmpty, dgv.ForeColor, m_Appearance.FooterPanel.ForeColor)
+            Dim font As Font = dgv.Font
+            Dim fore As Color = dgv.ForeColor
             For Each c As GridColumn In m_VisibleColumns
                 If c.Summary.Count = 0 OrElse c.GridViewColumn Is Nothing OrElse c.GridViewColumn.DataGridView IsNot dgv Then Continue For
                 Dim cell As Rectangle = dgv.GetColumnDisplayRectangle(c.GridViewColumn.Index, False)
@@ -1667,7 +1290,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If dgv.Columns(e.ColumnIndex).DataPropertyName.Length = 0 Then
                 Dim row As Object = GetRowObject(e.RowIndex)
                 If row IsNot Nothing Then
-                    Dim args As New CustomColumnDataEventArgs(c, e.RowIndex, Nothing, True, row)
+                    Dim args As New CustomColumnDataEventArgs(c, e.RowIndex, Nothing, True)
                     RaiseEvent CustomUnboundColumnData(Me, args)
                     e.Value = args.Value
                 End If
@@ -1684,11 +1307,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             ' Row colours: the even-row appearance, then whatever the RowStyle handlers set.
             Dim ap As New AppearanceObject()
             If e.RowIndex Mod 2 = 1 AndAlso m_OptionsView.EnableAppearanceEvenRow Then ap.Assign(m_Appearance.EvenRow)
-            If e.RowIndex Mod 2 = 0 AndAlso m_OptionsView.EnableAppearanceOddRow Then ap.Assign(m_Appearance.OddRow)
             RaiseEvent RowStyle(Me, New RowStyleEventArgs(e.RowIndex, ap))
             If Not ap.BackColor.IsEmpty Then e.CellStyle.BackColor = ap.BackColor
             If Not ap.ForeColor.IsEmpty Then e.CellStyle.ForeColor = ap.ForeColor
-            If ap.Font IsNot Nothing Then e.CellStyle.Font = ap.Font
         End Sub
 
         ''' <summary>

@@ -28,7 +28,7 @@ Namespace DevExpress.XtraTab
         End Property
     End Class
 
-    ''' <summary>Arguments of Selecting and Deselecting; Cancel keeps the current page.</summary>
+    ''' <summary>Arguments of Deselecting; Cancel keeps the current page.</summary>
     Public Class TabPageCancelEventArgs
         Inherits TabPageEventArgs
 
@@ -80,7 +80,7 @@ Namespace DevExpress.XtraTab
 
     ''' <summary>
     ''' A tab control of XtraTabPages. A page with PageEnabled False cannot be selected, by the user or by
-    ''' code. Changing pages raises Deselecting, Selecting, Deselected, Selected and SelectedPageChanged.
+    ''' code. Changing pages raises Deselecting, Deselected, Selected and SelectedPageChanged.
     ''' </summary>
     Public Class XtraTabControl
         Inherits TabControl
@@ -88,20 +88,11 @@ Namespace DevExpress.XtraTab
 
         Private m_CurrentPage As XtraTabPage
         Private m_PendingDeselected As TabPageEventArgs
-        Private ReadOnly m_LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
 
-        Public Shadows Event Selecting As TabPageCancelEventHandler
         Public Shadows Event Deselecting As TabPageCancelEventHandler
         Public Shadows Event Selected As TabPageEventHandler
         Public Shadows Event Deselected As TabPageEventHandler
         Public Event SelectedPageChanged As TabPageChangedEventHandler
-
-        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)>
-        Public ReadOnly Property LookAndFeel() As DevExpress.LookAndFeel.UserLookAndFeel
-            Get
-                Return m_LookAndFeel
-            End Get
-        End Property
 
         <DefaultValue(CType(Nothing, Object))>
         Public Property SelectedTabPage() As XtraTabPage
@@ -130,8 +121,9 @@ Namespace DevExpress.XtraTab
             Return xp Is Nothing OrElse xp.PageEnabled
         End Function
 
-        ' The DevExpress order is Deselecting, Selecting, Deselected, Selected, SelectedPageChanged. Mono's
-        ' TabControl raises Deselected from within Deselecting, so Deselected waits until Selecting is done.
+        ' The DevExpress order is Deselecting, (selecting,) Deselected, Selected, SelectedPageChanged. Mono's
+        ' TabControl raises Deselected from within Deselecting, so Deselected waits until the new page is
+        ' accepted (not disabled).
         Protected Overrides Sub OnDeselecting(ByVal e As TabControlCancelEventArgs)
             m_PendingDeselected = Nothing
             Dim args As New TabPageCancelEventArgs(TryCast(e.TabPage, XtraTabPage), e.TabPageIndex, e.Cancel)
@@ -142,11 +134,6 @@ Namespace DevExpress.XtraTab
 
         Protected Overrides Sub OnSelecting(ByVal e As TabControlCancelEventArgs)
             If e.TabPage IsNot Nothing AndAlso Not PageEnabledOf(e.TabPage) Then e.Cancel = True
-            If Not e.Cancel Then
-                Dim args As New TabPageCancelEventArgs(TryCast(e.TabPage, XtraTabPage), e.TabPageIndex, False)
-                RaiseEvent Selecting(Me, args)
-                e.Cancel = args.Cancel
-            End If
             If e.Cancel Then m_PendingDeselected = Nothing Else RaisePendingDeselected()
             MyBase.OnSelecting(e)
         End Sub
@@ -198,11 +185,6 @@ Namespace DevExpress.XtraTab
         Private m_PageEnabled As Boolean = True
 
         Public Sub New()
-            UseVisualStyleBackColor = True
-        End Sub
-
-        Public Sub New(ByVal text As String)
-            MyBase.New(text)
             UseVisualStyleBackColor = True
         End Sub
 
