@@ -116,7 +116,7 @@ Public Class DailyTests
         Dim dt As DSWinPumperPal.DailyRunTicketDataTable = m_frm.prvGetDailyRunTicketByLease(LEASE, m_dtmDay)
         Assert.Equal(1, dt.Count)
         Assert.Equal("T100", dt(0).TicketNumber)
-        Assert.Equal("3-0", dt(0).OpenGauge)
+        Assert.Equal("3-0.0", dt(0).OpenGauge)
         ' The drawoff counts in the day's figures.
         m_frm.prvCalcAndValidate("", True, LEASE, m_dtmDay)
         Assert.Equal(24.0, prvDaily().WaterDrawoff, 3)
