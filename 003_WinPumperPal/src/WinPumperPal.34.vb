@@ -1,4 +1,3 @@
-Imports WinPumperPal_DataAccessPkg
 Imports WinPumperPal.Calculation
 
 Partial Public Class WinPumperPal
