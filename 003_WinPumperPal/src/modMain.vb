@@ -457,7 +457,7 @@ Module modMain
 
                     ' backup database prior to roll off
                     Dim sdbFile As String = ""
-                    Dim aParts() As String = sConnString.Split(":"c)
+                    Dim aParts() As String = sConnString.Split("="c)
                     sdbFile = aParts(1).Trim
                     bResult = WinPumperPal.prvBackup(sdbFile, sBackupFolder, True, sBackupFileSpec, iBackupsToRetain)
                     If bResult Then
@@ -525,7 +525,7 @@ Module modMain
         sBackupFileSpec = ""
         Try
             Dim bDBExists As Boolean
-            Dim aParts() As String = sConnString.Split(":"c)
+            Dim aParts() As String = sConnString.Split("="c)
             sSqlDB = ""
             If aParts.Length > 1 Then
                 sSqlDB = aParts(1).Trim
