@@ -281,8 +281,21 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        Private m_bApplying As Boolean
+
+        ''' <summary>
+        ''' DevExpress raises ItemCheck once the item's state has changed (WinForms raises its own
+        ''' before), so a handler that sets other items sees the new state: it is applied first.
+        ''' </summary>
         Protected Overrides Sub OnItemCheck(ByVal ice As System.Windows.Forms.ItemCheckEventArgs)
             MyBase.OnItemCheck(ice)
+            If m_bApplying Then Return
+            m_bApplying = True
+            Try
+                SetItemCheckState(ice.Index, ice.NewValue)
+            Finally
+                m_bApplying = False
+            End Try
             RaiseEvent ItemCheck(Me, New DevExpress.XtraEditors.Controls.ItemCheckEventArgs(ice.Index))
         End Sub
 
