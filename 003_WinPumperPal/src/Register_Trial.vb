@@ -20,6 +20,9 @@ Public Class Register_Trial
     Dim currentAppStatus As OneWayX.TxAppStatus
     Dim iAppDaysLeft As Integer
     Dim sTrialAppID As String
+    ' Set where an exit is chosen: Application.Exit ends no message loop before Main starts one,
+    ' so Main reads this after CheckRegistration and ends the start.
+    Public bExit As Boolean
 
 #End Region
 
@@ -81,8 +84,8 @@ Public Class Register_Trial
 
                 Case OneWayX.TxAppStatus.txTrial
                     ' Under a per-name ID, a trial status is not treated as a trial. The saved key
-                    ' is applied again without showing the dialog, and Register reports any
-                    ' failure itself.
+                    ' is applied again without showing the dialog; when Register refuses it, the
+                    ' dialog is shown without Try.
                     If sAppID = sTrialAppID Then
                         iAppDaysLeft = ow.AppDaysLeft
                         sLicenseStatus = "Trial - " & Trim(iAppDaysLeft.ToString) & " days remaining"
@@ -100,6 +103,9 @@ Public Class Register_Trial
 
                         If bSuccess Then
                             Me.Close()
+                        Else
+                            btnTry.Enabled = False
+                            Me.ShowDialog()
                         End If
 
                     End If
@@ -124,6 +130,9 @@ Public Class Register_Trial
 
                         If bSuccess Then
                             Me.Close()
+                        Else
+                            btnTry.Enabled = False
+                            Me.ShowDialog()
                         End If
 
                     End If
@@ -131,6 +140,7 @@ Public Class Register_Trial
             End Select
         Else
             MessageBox.Show("An Error occurred checking registration", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            bExit = True
             Application.Exit()
         End If
 
@@ -139,6 +149,7 @@ Public Class Register_Trial
                               ByVal e As System.EventArgs) _
                   Handles btnExit.Click
 
+        bExit = True
         Application.Exit()
 
     End Sub
