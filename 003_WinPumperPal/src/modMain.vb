@@ -246,6 +246,15 @@ Module modMain
             End
         End If
 
+        ' The licence is checked on every start, restarts with arguments too, before any setting
+        ' is read or window shown: the name and key that Register saved are checked again, and an
+        ' exit chosen in the check ends the start here.
+        sLicenseName = UserIni.GetString("Settings", "LicenseName")
+        sLicenseKey = UserIni.GetString("Settings", "LicenseKey")
+        Dim dfrmRegister As New Register_Trial
+        dfrmRegister.CheckRegistration()
+        If dfrmRegister.bExit Then Exit Sub
+
         sAutoUpdateURL = AppIni.GetString("Settings", "AutoUpdateURL")
 
         ' iRows is reused here to hold the auto update interval in days, default 7.
@@ -325,6 +334,19 @@ Module modMain
             sTestDate = "8/5/09"
         End If
 
+        ' TestDate overrides today's date for all date logic. The Demo database forces it to
+        ' 8/5/09, above, whatever the ini holds.
+        If IsDate(sTestDate) Then
+            dtmNow = CDate(sTestDate)
+        Else
+            dtmNow = Now.Date
+        End If
+
+        ' A negative offset is treated as its absolute value. With an offset of 2 or -2 and a
+        ' current day of 6/15, the working date becomes 6/13.
+        If iEndDateOffset < 0 Then iEndDateOffset = -iEndDateOffset
+        If iEndDateOffset > 0 Then dtmNow = DateAdd(DateInterval.Day, -iEndDateOffset, dtmNow)
+
         bIDE = IsIDE()
         If Not bSkipSplash Then
             If bAutoUpdate Then
@@ -356,19 +378,6 @@ Module modMain
             bDB = True
         End If
         
-        ' TestDate overrides today's date for all date logic. The Demo database forces it to
-        ' 8/5/09, above, whatever the ini holds.
-        If IsDate(sTestDate) Then
-            dtmNow = CDate(sTestDate)
-        Else
-            dtmNow = Now.Date
-        End If
-
-        ' A negative offset is treated as its absolute value. With an offset of 2 or -2 and a
-        ' current day of 6/15, the working date becomes 6/13.
-        If iEndDateOffset < 0 Then iEndDateOffset = -iEndDateOffset
-        If iEndDateOffset > 0 Then dtmNow = DateAdd(DateInterval.Day, -iEndDateOffset, dtmNow)
-
         ' Validation is waived only when a valid date is set and the working date is earlier than
         ' it. An empty or unparsable value always requires validation.
         If sRequireValidationDate = "" Then
