@@ -1,6 +1,6 @@
 Imports System.text
 Imports System.IO
-Class FileLogger
+Public Class FileLogger
     Private FileWriter As FileStream
     Private strLogFilePath As String
 

@@ -8,7 +8,7 @@ Imports WinPumperPal_DataAccessPkg
 ''' PumperPalUser.ini (per user and per company section). These are read once in Main and used
 ''' throughout the app.
 ''' </summary>
-Module modMain
+Public Module modMain
     Public sAppFolder, sAppFileSpec, sAppUpdateFolder As String
     Public AppIni As IniFile
     Public sUserFolder As String
