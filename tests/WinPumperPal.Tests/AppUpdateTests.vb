@@ -1,0 +1,70 @@
+Imports System.Windows.Forms
+
+' Check for Updates (modMain.prvCheckForUpdates, AppUpdate, part 002's component and the update
+' stand-in) and the start's own check (PumperPal.ini AutoUpdate) against a manifest on this machine.
+Public Class AppUpdateTests
+    Implements IDisposable
+
+    Private ReadOnly m_sFolder As String = Path.Combine(Path.GetTempPath(), "upd-" & Guid.NewGuid().ToString("N"))
+    ' The updated file lives under the program's folder, as the manifest's names do.
+    Private ReadOnly m_sName As String = "upd-" & Guid.NewGuid().ToString("N")
+
+    Public Sub New()
+        Directory.CreateDirectory(m_sFolder)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(m_sFolder, True)
+        If Directory.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, m_sName)) Then Directory.Delete(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, m_sName), True)
+    End Sub
+
+    <Fact>
+    Public Sub NewerFileInTheManifest_IsReported_Downloaded_AndPutInPlace()
+        Dim sTarget As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, m_sName, "Probe.txt")
+        Directory.CreateDirectory(Path.GetDirectoryName(sTarget))
+        File.WriteAllText(sTarget, "old")
+        File.SetLastWriteTime(sTarget, New Date(2020, 1, 1))
+        File.WriteAllText(Path.Combine(m_sFolder, "Probe.txt"), "new")
+        Dim sManifest As String = Path.Combine(m_sFolder, "manifest.txt")
+        File.WriteAllText(sManifest, m_sName & "\Probe.txt||" & Today.ToString("yyyy-MM-dd") & "|Probe.txt" & vbLf)
+
+        sUserFolder = m_sFolder & Path.DirectorySeparatorChar
+        UserIni = New IniFile(Path.Combine(m_sFolder, "PumperPalUser.ini"))
+        sAutoUpdateURL = sManifest
+        Dim iAsked As Integer
+        Using New DialogDriver(Sub(f)
+                                   If Not TypeOf f Is AppUpdate Then
+                                       iAsked += 1
+                                       f.DialogResult = DialogResult.Yes
+                                   End If
+                               End Sub)
+            prvCheckForUpdates()
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do While UserIni.GetString("Settings", "AutoUpdateLastCheck") = "" AndAlso sw.Elapsed.TotalSeconds < 60
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+        End Using
+
+        Assert.Equal(1, iAsked)
+        Assert.Equal("new", File.ReadAllText(sTarget))
+        Assert.Equal(Now.ToString("MM/dd/yyyy"), UserIni.GetString("Settings", "AutoUpdateLastCheck"))
+    End Sub
+
+    <Fact>
+    Public Sub StartUpCheck_RunsWhenTheLastCheckIsOlderThanTheInterval()
+        ' The program itself, with a trial under way and a route named; the update log lists the
+        ' manifest's files once the check has run.
+        Dim sUser As String = Path.Combine(m_sFolder, "home", "PumperPal")
+        Directory.CreateDirectory(sUser)
+        WriteTrial(Path.Combine(m_sFolder, "config"), Today)
+        File.WriteAllText(Path.Combine(m_sFolder, "Probe.txt"), "new")
+        Dim sManifest As String = Path.Combine(m_sFolder, "manifest.txt")
+        File.WriteAllText(sManifest, m_sName & "\Probe.txt||" & Today.ToString("yyyy-MM-dd") & "|Probe.txt" & vbLf)
+        File.WriteAllText(Path.Combine(sUser, "PumperPal.ini"), "[Settings]" & vbLf & "Debug=1" & vbLf & "AutoUpdate=1" & vbLf & "AutoUpdateURL=" & sManifest & vbLf & "AutoUpdateEveryNoDays=7" & vbLf)
+        File.WriteAllText(Path.Combine(sUser, "PumperPalUser.ini"), "[Settings]" & vbLf & "AutoUpdateLastCheck=" & Today.AddDays(-10).ToString("MM/dd/yyyy") & vbLf & "LastRoute=" & Path.Combine(sUser, "ACME_0001.sdf") & vbLf)
+
+        Assert.True(RunUntil(Path.Combine(m_sFolder, "home"), Path.Combine(m_sFolder, "config"), "", Path.Combine(sUser, "UpdateDebug.log"), m_sName & "\Probe.txt|"))
+    End Sub
+
+End Class
