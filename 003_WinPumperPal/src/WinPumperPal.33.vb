@@ -81,20 +81,23 @@ Partial Public Class WinPumperPal
     End Sub
 
     ''' <summary>
-    ''' Writes every pending change of the route: the daily tables, the leases, the equipment, the
-    ''' pumper (with the route notes), the company and its contacts.
+    ''' Writes every pending change of the route: the daily tables and the equipment (they hold the
+    ''' current lease's rows, so only when there is a lease), the leases, the pumper (with the route
+    ''' notes), the company and its contacts.
     ''' </summary>
     Private Sub prvSaveAll()
         If bDB Then
-            prvSaveDailyTables()
+            If m_sPropertyNumber IsNot Nothing Then
+                prvSaveDailyTables()
+                prvSaveEquipmentTables(False)
+                prvSaveEquipmentPumpingUnit(False)
+                prvSaveEquipmentPlunger(False)
+                prvSaveEquipmentCompressor(False)
+                prvSaveEquipmentSubPump(False)
+                prvSaveEquipmentWell(False)
+                prvSaveEquipmentOther(False)
+            End If
             prvSaveLease()
-            prvSaveEquipmentTables(False)
-            prvSaveEquipmentPumpingUnit(False)
-            prvSaveEquipmentPlunger(False)
-            prvSaveEquipmentCompressor(False)
-            prvSaveEquipmentSubPump(False)
-            prvSaveEquipmentWell(False)
-            prvSaveEquipmentOther(False)
             prvSavePumper()
             prvSaveCompany()
             prvSaveContact()

@@ -422,7 +422,13 @@ Public Module modMain
             s1.Close()
             ShowRouteOptions()
             WinPumperPal.Show()
-            Application.Exit()
+            ' A route that Create Route made in the window's Load is worked in at once; any
+            ' other choice ends this start.
+            If RouteLoadOption = RouteLoadOptions.Create AndAlso FileExists(sLastRoute) Then
+                Application.Run()
+            Else
+                Application.Exit()
+            End If
         End If
     End Sub
 
