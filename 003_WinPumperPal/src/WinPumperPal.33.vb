@@ -1,5 +1,3 @@
-Imports WinPumperPal_DataAccessPkg
-
 Partial Public Class WinPumperPal
     Inherits System.Windows.Forms.Form
 
