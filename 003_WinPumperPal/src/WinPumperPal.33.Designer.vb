@@ -2072,211 +2072,177 @@ Partial Class WinPumperPal
         '
         'm_bsContact
         '
-        Me.m_bsContact.Name = "m_bsContact"
         Me.m_bsContact.DataMember = "Contact"
         Me.m_bsContact.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsLookup
         '
-        Me.m_bsLookup.Name = "m_bsLookup"
         Me.m_bsLookup.DataMember = "Lookup"
         Me.m_bsLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsLeaseCentral
         '
-        Me.m_bsLeaseCentral.Name = "m_bsLeaseCentral"
         Me.m_bsLeaseCentral.DataMember = "Lease2"
         Me.m_bsLeaseCentral.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsLeaseStatus
         '
-        Me.m_bsLeaseStatus.Name = "m_bsLeaseStatus"
         Me.m_bsLeaseStatus.DataMember = "LeaseStatusLookup"
         Me.m_bsLeaseStatus.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsTapTypeLookup
         '
-        Me.m_bsTapTypeLookup.Name = "m_bsTapTypeLookup"
         Me.m_bsTapTypeLookup.DataMember = "TapTypeLookup"
         Me.m_bsTapTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsGasMeterTypeLookup
         '
-        Me.m_bsGasMeterTypeLookup.Name = "m_bsGasMeterTypeLookup"
         Me.m_bsGasMeterTypeLookup.DataMember = "GasMeterTypeLookup"
         Me.m_bsGasMeterTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsLeaseStatusLookup
         '
-        Me.m_bsLeaseStatusLookup.Name = "m_bsLeaseStatusLookup"
         Me.m_bsLeaseStatusLookup.DataMember = "LeaseStatusLookup"
         Me.m_bsLeaseStatusLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsTankTypeLookup
         '
-        Me.m_bsTankTypeLookup.Name = "m_bsTankTypeLookup"
         Me.m_bsTankTypeLookup.DataMember = "TankTypeLookup"
         Me.m_bsTankTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsTankUseLookup
         '
-        Me.m_bsTankUseLookup.Name = "m_bsTankUseLookup"
         Me.m_bsTankUseLookup.DataMember = "TankUseLookup"
         Me.m_bsTankUseLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsCalcMethodLookup
         '
-        Me.m_bsCalcMethodLookup.Name = "m_bsCalcMethodLookup"
         Me.m_bsCalcMethodLookup.DataMember = "CalcMethodLookup"
         Me.m_bsCalcMethodLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentGasMeterLookup
         '
-        Me.m_bsEquipmentGasMeterLookup.Name = "m_bsEquipmentGasMeterLookup"
         Me.m_bsEquipmentGasMeterLookup.DataMember = "EquipmentGasMeterLookup"
         Me.m_bsEquipmentGasMeterLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsRunTicketTicketTypeLookup
         '
-        Me.m_bsRunTicketTicketTypeLookup.Name = "m_bsRunTicketTicketTypeLookup"
         Me.m_bsRunTicketTicketTypeLookup.DataMember = "TicketTypeLookup"
         Me.m_bsRunTicketTicketTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsStatusLookup
         '
-        Me.m_bsStatusLookup.Name = "m_bsStatusLookup"
         Me.m_bsStatusLookup.DataMember = "StatusLookup"
         Me.m_bsStatusLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsCylStage1Type
         '
-        Me.m_bsCylStage1Type.Name = "m_bsCylStage1Type"
         Me.m_bsCylStage1Type.DataMember = "CylinderTypeLookup"
         Me.m_bsCylStage1Type.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsCylStage2Type
         '
-        Me.m_bsCylStage2Type.Name = "m_bsCylStage2Type"
         Me.m_bsCylStage2Type.DataMember = "CylinderTypeLookup"
         Me.m_bsCylStage2Type.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsCylStage3Type
         '
-        Me.m_bsCylStage3Type.Name = "m_bsCylStage3Type"
         Me.m_bsCylStage3Type.DataMember = "CylinderTypeLookup"
         Me.m_bsCylStage3Type.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsWellheadProducingMethod
         '
-        Me.m_bsWellheadProducingMethod.Name = "m_bsWellheadProducingMethod"
         Me.m_bsWellheadProducingMethod.DataMember = "ProducingMethodLookup"
         Me.m_bsWellheadProducingMethod.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsWellheadReason1
         '
-        Me.m_bsWellheadReason1.Name = "m_bsWellheadReason1"
         Me.m_bsWellheadReason1.DataMember = "ReasonLookup"
         Me.m_bsWellheadReason1.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsWellheadReason2
         '
-        Me.m_bsWellheadReason2.Name = "m_bsWellheadReason2"
         Me.m_bsWellheadReason2.DataMember = "ReasonLookup"
         Me.m_bsWellheadReason2.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyCompressor
         '
-        Me.m_bsDailyCompressor.Name = "m_bsDailyCompressor"
         Me.m_bsDailyCompressor.DataMember = "DailyCompressor"
         Me.m_bsDailyCompressor.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyPlunger
         '
-        Me.m_bsDailyPlunger.Name = "m_bsDailyPlunger"
         Me.m_bsDailyPlunger.DataMember = "DailyPlunger"
         Me.m_bsDailyPlunger.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDehydrator
         '
-        Me.m_bsDehydrator.Name = "m_bsDehydrator"
         Me.m_bsDehydrator.DataMember = "DailyDehydrator"
         Me.m_bsDehydrator.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyOtherDaily
         '
-        Me.m_bsDailyOtherDaily.Name = "m_bsDailyOtherDaily"
         Me.m_bsDailyOtherDaily.DataMember = "DailyOtherDaily"
         Me.m_bsDailyOtherDaily.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyOtherMonthly
         '
-        Me.m_bsDailyOtherMonthly.Name = "m_bsDailyOtherMonthly"
         Me.m_bsDailyOtherMonthly.DataMember = "DailyOtherMonthly"
         Me.m_bsDailyOtherMonthly.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyRunTicketsTankNumberLookup
         '
-        Me.m_bsDailyRunTicketsTankNumberLookup.Name = "m_bsDailyRunTicketsTankNumberLookup"
         Me.m_bsDailyRunTicketsTankNumberLookup.DataMember = "TankNumberLookup"
         Me.m_bsDailyRunTicketsTankNumberLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyWaterHaulsTankNumberLookup
         '
-        Me.m_bsDailyWaterHaulsTankNumberLookup.Name = "m_bsDailyWaterHaulsTankNumberLookup"
         Me.m_bsDailyWaterHaulsTankNumberLookup.DataMember = "TankNumberLookup"
         Me.m_bsDailyWaterHaulsTankNumberLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsWaterHaulsTicketTypeLookup
         '
-        Me.m_bsWaterHaulsTicketTypeLookup.Name = "m_bsWaterHaulsTicketTypeLookup"
         Me.m_bsWaterHaulsTicketTypeLookup.DataMember = "WaterTicketTypeLookup"
         Me.m_bsWaterHaulsTicketTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyCompressorMechReason
         '
-        Me.m_bsDailyCompressorMechReason.Name = "m_bsDailyCompressorMechReason"
         Me.m_bsDailyCompressorMechReason.DataMember = "MechReasonLookup"
         Me.m_bsDailyCompressorMechReason.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyPlungerPreviousOneDay
         '
-        Me.m_bsDailyPlungerPreviousOneDay.Name = "m_bsDailyPlungerPreviousOneDay"
         Me.m_bsDailyPlungerPreviousOneDay.DataMember = "DailyPlungerPreviousOneDay"
         Me.m_bsDailyPlungerPreviousOneDay.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyPlungerPreviousTwoDay
         '
-        Me.m_bsDailyPlungerPreviousTwoDay.Name = "m_bsDailyPlungerPreviousTwoDay"
         Me.m_bsDailyPlungerPreviousTwoDay.DataMember = "DailyPlungerPreviousTwoDay"
         Me.m_bsDailyPlungerPreviousTwoDay.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyStatusStatus
         '
-        Me.m_bsDailyStatusStatus.Name = "m_bsDailyStatusStatus"
         Me.m_bsDailyStatusStatus.DataMember = "StatusLookup"
         Me.m_bsDailyStatusStatus.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyStatusProducingMethod
         '
-        Me.m_bsDailyStatusProducingMethod.Name = "m_bsDailyStatusProducingMethod"
         Me.m_bsDailyStatusProducingMethod.DataMember = "ProducingMethodLookup"
         Me.m_bsDailyStatusProducingMethod.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyStatusReason1
         '
-        Me.m_bsDailyStatusReason1.Name = "m_bsDailyStatusReason1"
         Me.m_bsDailyStatusReason1.DataMember = "ReasonLookup"
         Me.m_bsDailyStatusReason1.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyStatusReason2
         '
-        Me.m_bsDailyStatusReason2.Name = "m_bsDailyStatusReason2"
         Me.m_bsDailyStatusReason2.DataMember = "ReasonLookup"
         Me.m_bsDailyStatusReason2.DataSource = Me.m_dsWinPumperPal
         '
         'PumpingUnitNotesMemoEdit
         '
-        Me.PumpingUnitNotesMemoEdit.Location = New System.Drawing.Point(1094, 36)
+        Me.PumpingUnitNotesMemoEdit.Location = New System.Drawing.Point(118, 166)
         Me.PumpingUnitNotesMemoEdit.Size = New System.Drawing.Size(300, 60)
         Me.PumpingUnitNotesMemoEdit.Name = "PumpingUnitNotesMemoEdit"
         Me.PumpingUnitNotesMemoEdit.TabIndex = 0
@@ -2354,7 +2320,7 @@ Partial Class WinPumperPal
         Me.grpPumpingUnitPumpingSpecifications.Controls.Add(Me.PumpingUnitPumpDepthTextEdit)
         Me.grpPumpingUnitPumpingSpecifications.Controls.Add(Me.Label442)
         Me.grpPumpingUnitPumpingSpecifications.Controls.Add(Me.txtPumpingUnitTubingSize)
-        Me.grpPumpingUnitPumpingSpecifications.Location = New System.Drawing.Point(6, 36)
+        Me.grpPumpingUnitPumpingSpecifications.Location = New System.Drawing.Point(559, 6)
         Me.grpPumpingUnitPumpingSpecifications.Size = New System.Drawing.Size(464, 128)
         Me.grpPumpingUnitPumpingSpecifications.Name = "grpPumpingUnitPumpingSpecifications"
         Me.grpPumpingUnitPumpingSpecifications.TabIndex = 5
@@ -2421,7 +2387,7 @@ Partial Class WinPumperPal
         Me.grpEquipCompressorDriver.Controls.Add(Me.dtpEquipCompressorDriverLastOilChange)
         Me.grpEquipCompressorDriver.Controls.Add(Me.Label473)
         Me.grpEquipCompressorDriver.Controls.Add(Me.dtpEquipCompressorDriverLastOverhaul)
-        Me.grpEquipCompressorDriver.Location = New System.Drawing.Point(6, 62)
+        Me.grpEquipCompressorDriver.Location = New System.Drawing.Point(458, 36)
         Me.grpEquipCompressorDriver.Size = New System.Drawing.Size(484, 154)
         Me.grpEquipCompressorDriver.Name = "grpEquipCompressorDriver"
         Me.grpEquipCompressorDriver.TabIndex = 4
@@ -2502,13 +2468,13 @@ Partial Class WinPumperPal
         Me.pnlEquipSubPump.Controls.Add(Me.grpEquipSubPump)
         Me.pnlEquipSubPump.AutoScroll = True
         Me.pnlEquipSubPump.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlEquipSubPump.Size = New System.Drawing.Size(888, 254)
+        Me.pnlEquipSubPump.Size = New System.Drawing.Size(1441, 224)
         Me.pnlEquipSubPump.Name = "pnlEquipSubPump"
         Me.pnlEquipSubPump.TabIndex = 0
         '
         'dtpEquipCompressorLastOverhaul
         '
-        Me.dtpEquipCompressorLastOverhaul.Location = New System.Drawing.Point(816, 36)
+        Me.dtpEquipCompressorLastOverhaul.Location = New System.Drawing.Point(344, 36)
         Me.dtpEquipCompressorLastOverhaul.Size = New System.Drawing.Size(100, 20)
         Me.dtpEquipCompressorLastOverhaul.Name = "dtpEquipCompressorLastOverhaul"
         Me.dtpEquipCompressorLastOverhaul.TabIndex = 5
@@ -2516,7 +2482,7 @@ Partial Class WinPumperPal
         '
         'dtpEquipCompressorLastOilChange
         '
-        Me.dtpEquipCompressorLastOilChange.Location = New System.Drawing.Point(590, 36)
+        Me.dtpEquipCompressorLastOilChange.Location = New System.Drawing.Point(118, 36)
         Me.dtpEquipCompressorLastOilChange.Size = New System.Drawing.Size(100, 20)
         Me.dtpEquipCompressorLastOilChange.Name = "dtpEquipCompressorLastOilChange"
         Me.dtpEquipCompressorLastOilChange.TabIndex = 6
@@ -2596,7 +2562,7 @@ Partial Class WinPumperPal
         Me.grpEquipSubPump.Controls.Add(Me.txtSubPumpSurfaceEquipment)
         Me.grpEquipSubPump.Controls.Add(Me.Label495)
         Me.grpEquipSubPump.Controls.Add(Me.txtSubPumpNotes)
-        Me.grpEquipSubPump.Location = New System.Drawing.Point(6, 36)
+        Me.grpEquipSubPump.Location = New System.Drawing.Point(559, 6)
         Me.grpEquipSubPump.Size = New System.Drawing.Size(864, 208)
         Me.grpEquipSubPump.Name = "grpEquipSubPump"
         Me.grpEquipSubPump.TabIndex = 4
@@ -2696,8 +2662,8 @@ Partial Class WinPumperPal
         Me.grpDailyCompressorDriverInfo.Controls.Add(Me.lblDailyCompressorLastCompOilChange)
         Me.grpDailyCompressorDriverInfo.Controls.Add(Me.btnCompOilChange)
         Me.grpDailyCompressorDriverInfo.Controls.Add(Me.btnCompEngineOilChange)
-        Me.grpDailyCompressorDriverInfo.Location = New System.Drawing.Point(6, 260)
-        Me.grpDailyCompressorDriverInfo.Size = New System.Drawing.Size(464, 130)
+        Me.grpDailyCompressorDriverInfo.Location = New System.Drawing.Point(530, 214)
+        Me.grpDailyCompressorDriverInfo.Size = New System.Drawing.Size(562, 100)
         Me.grpDailyCompressorDriverInfo.Name = "grpDailyCompressorDriverInfo"
         Me.grpDailyCompressorDriverInfo.TabIndex = 1
         Me.grpDailyCompressorDriverInfo.Text = "Compressor Driver"
@@ -2713,7 +2679,6 @@ Partial Class WinPumperPal
         '
         'm_dxErrorProvider
         '
-        Me.m_dxErrorProvider.Name = "m_dxErrorProvider"
         Me.m_dxErrorProvider.ContainerControl = Me
         '
         'txtOpenReading
@@ -2993,7 +2958,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterBTUFactor
         '
-        Me.txtEquipGasMeterBTUFactor.Location = New System.Drawing.Point(118, 141)
+        Me.txtEquipGasMeterBTUFactor.Location = New System.Drawing.Point(344, 114)
         Me.txtEquipGasMeterBTUFactor.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterBTUFactor.Name = "txtEquipGasMeterBTUFactor"
         Me.txtEquipGasMeterBTUFactor.TabIndex = 0
@@ -3001,13 +2966,12 @@ Partial Class WinPumperPal
         '
         'm_bsDailyCompressorCondReason
         '
-        Me.m_bsDailyCompressorCondReason.Name = "m_bsDailyCompressorCondReason"
         Me.m_bsDailyCompressorCondReason.DataMember = "CondReasonLookup"
         Me.m_bsDailyCompressorCondReason.DataSource = Me.m_dsWinPumperPal
         '
         'cboEquipGasMeterCalcType
         '
-        Me.cboEquipGasMeterCalcType.Location = New System.Drawing.Point(344, 141)
+        Me.cboEquipGasMeterCalcType.Location = New System.Drawing.Point(570, 114)
         Me.cboEquipGasMeterCalcType.Size = New System.Drawing.Size(150, 21)
         Me.cboEquipGasMeterCalcType.Name = "cboEquipGasMeterCalcType"
         Me.cboEquipGasMeterCalcType.TabIndex = 1
@@ -3016,7 +2980,7 @@ Partial Class WinPumperPal
         '
         'lblEquipGasMeterCalcType
         '
-        Me.lblEquipGasMeterCalcType.Location = New System.Drawing.Point(232, 144)
+        Me.lblEquipGasMeterCalcType.Location = New System.Drawing.Point(458, 117)
         Me.lblEquipGasMeterCalcType.Size = New System.Drawing.Size(108, 17)
         Me.lblEquipGasMeterCalcType.Name = "lblEquipGasMeterCalcType"
         Me.lblEquipGasMeterCalcType.TabIndex = 2
@@ -3024,7 +2988,7 @@ Partial Class WinPumperPal
         '
         'lblBetaRatio2
         '
-        Me.lblBetaRatio2.Location = New System.Drawing.Point(8, 79)
+        Me.lblBetaRatio2.Location = New System.Drawing.Point(340, 49)
         Me.lblBetaRatio2.Size = New System.Drawing.Size(108, 17)
         Me.lblBetaRatio2.Name = "lblBetaRatio2"
         Me.lblBetaRatio2.TabIndex = 0
@@ -3095,7 +3059,7 @@ Partial Class WinPumperPal
         '
         'btnCompEngineOilChange
         '
-        Me.btnCompEngineOilChange.Location = New System.Drawing.Point(8, 96)
+        Me.btnCompEngineOilChange.Location = New System.Drawing.Point(388, 66)
         Me.btnCompEngineOilChange.Size = New System.Drawing.Size(156, 24)
         Me.btnCompEngineOilChange.Name = "btnCompEngineOilChange"
         Me.btnCompEngineOilChange.TabIndex = 7
@@ -3104,7 +3068,7 @@ Partial Class WinPumperPal
         '
         'txtCompressorType
         '
-        Me.txtCompressorType.Location = New System.Drawing.Point(118, 36)
+        Me.txtCompressorType.Location = New System.Drawing.Point(671, 6)
         Me.txtCompressorType.Size = New System.Drawing.Size(120, 20)
         Me.txtCompressorType.Name = "txtCompressorType"
         Me.txtCompressorType.TabIndex = 7
@@ -3113,7 +3077,7 @@ Partial Class WinPumperPal
         '
         'txtCompressorUnitNo
         '
-        Me.txtCompressorUnitNo.Location = New System.Drawing.Point(364, 36)
+        Me.txtCompressorUnitNo.Location = New System.Drawing.Point(917, 6)
         Me.txtCompressorUnitNo.Size = New System.Drawing.Size(100, 20)
         Me.txtCompressorUnitNo.Name = "txtCompressorUnitNo"
         Me.txtCompressorUnitNo.TabIndex = 8
@@ -3148,7 +3112,7 @@ Partial Class WinPumperPal
         Me.pnlEquipCompressorRecipInfo.Controls.Add(Me.Label486)
         Me.pnlEquipCompressorRecipInfo.Controls.Add(Me.CompressorCylStage3NumberTextEdit)
         Me.pnlEquipCompressorRecipInfo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pnlEquipCompressorRecipInfo.Location = New System.Drawing.Point(504, 62)
+        Me.pnlEquipCompressorRecipInfo.Location = New System.Drawing.Point(956, 36)
         Me.pnlEquipCompressorRecipInfo.Size = New System.Drawing.Size(748, 140)
         Me.pnlEquipCompressorRecipInfo.Name = "pnlEquipCompressorRecipInfo"
         Me.pnlEquipCompressorRecipInfo.TabIndex = 9
@@ -3317,21 +3281,21 @@ Partial Class WinPumperPal
         '
         'txtBetaRatio
         '
-        Me.txtBetaRatio.Location = New System.Drawing.Point(120, 76)
+        Me.txtBetaRatio.Location = New System.Drawing.Point(452, 46)
         Me.txtBetaRatio.Size = New System.Drawing.Size(100, 20)
         Me.txtBetaRatio.Name = "txtBetaRatio"
         Me.txtBetaRatio.TabIndex = 1
         '
         'txtEquipGasMeterCalcRateMcfd
         '
-        Me.txtEquipGasMeterCalcRateMcfd.Location = New System.Drawing.Point(346, 76)
+        Me.txtEquipGasMeterCalcRateMcfd.Location = New System.Drawing.Point(120, 76)
         Me.txtEquipGasMeterCalcRateMcfd.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterCalcRateMcfd.Name = "txtEquipGasMeterCalcRateMcfd"
         Me.txtEquipGasMeterCalcRateMcfd.TabIndex = 2
         '
         'rtfEquipGasMeterHelp
         '
-        Me.rtfEquipGasMeterHelp.Location = New System.Drawing.Point(118, 362)
+        Me.rtfEquipGasMeterHelp.Location = New System.Drawing.Point(636, 278)
         Me.rtfEquipGasMeterHelp.Size = New System.Drawing.Size(400, 110)
         Me.rtfEquipGasMeterHelp.Name = "rtfEquipGasMeterHelp"
         Me.rtfEquipGasMeterHelp.TabIndex = 3
@@ -3441,7 +3405,7 @@ Partial Class WinPumperPal
         Me.Label93.Size = New System.Drawing.Size(95, 17)
         Me.Label93.Name = "Label93"
         Me.Label93.TabIndex = 7
-        Me.Label93.Text = ""
+        Me.Label93.Text = "Temperature :"
         '
         'lblInH2O
         '
@@ -3457,7 +3421,7 @@ Partial Class WinPumperPal
         Me.Label277.Size = New System.Drawing.Size(95, 17)
         Me.Label277.Name = "Label277"
         Me.Label277.TabIndex = 8
-        Me.Label277.Text = ""
+        Me.Label277.Text = "Chart Type :"
         '
         'lblDegF
         '
@@ -3484,8 +3448,8 @@ Partial Class WinPumperPal
         Me.grpDailyPumpingUnitDriver.Controls.Add(Me.btnPumpingUnitDriverEngineOilChange)
         Me.grpDailyPumpingUnitDriver.Controls.Add(Me.Label94)
         Me.grpDailyPumpingUnitDriver.Controls.Add(Me.TextEdit1)
-        Me.grpDailyPumpingUnitDriver.Location = New System.Drawing.Point(6, 268)
-        Me.grpDailyPumpingUnitDriver.Size = New System.Drawing.Size(238, 221)
+        Me.grpDailyPumpingUnitDriver.Location = New System.Drawing.Point(6, 261)
+        Me.grpDailyPumpingUnitDriver.Size = New System.Drawing.Size(408, 195)
         Me.grpDailyPumpingUnitDriver.Name = "grpDailyPumpingUnitDriver"
         Me.grpDailyPumpingUnitDriver.TabIndex = 0
         Me.grpDailyPumpingUnitDriver.Text = "Pumping Unit Driver"
@@ -3599,7 +3563,7 @@ Partial Class WinPumperPal
         '
         'Label94
         '
-        Me.Label94.Location = New System.Drawing.Point(8, 194)
+        Me.Label94.Location = New System.Drawing.Point(178, 164)
         Me.Label94.Size = New System.Drawing.Size(108, 17)
         Me.Label94.Name = "Label94"
         Me.Label94.TabIndex = 12
@@ -3671,7 +3635,7 @@ Partial Class WinPumperPal
         Me.grpDailyPumpingUnit.Controls.Add(Me.cboDailyPumpingUnitReason)
         Me.grpDailyPumpingUnit.Controls.Add(Me.Label280)
         Me.grpDailyPumpingUnit.Controls.Add(Me.txtDailyPumpingUnitDowntime)
-        Me.grpDailyPumpingUnit.Location = New System.Drawing.Point(684, 6)
+        Me.grpDailyPumpingUnit.Location = New System.Drawing.Point(668, 6)
         Me.grpDailyPumpingUnit.Size = New System.Drawing.Size(298, 214)
         Me.grpDailyPumpingUnit.Name = "grpDailyPumpingUnit"
         Me.grpDailyPumpingUnit.TabIndex = 1
@@ -3757,7 +3721,6 @@ Partial Class WinPumperPal
         '
         'm_bsDailyRunTicket
         '
-        Me.m_bsDailyRunTicket.Name = "m_bsDailyRunTicket"
         Me.m_bsDailyRunTicket.DataMember = "DailyRunTicket"
         Me.m_bsDailyRunTicket.DataSource = Me.m_dsWinPumperPal
         '
@@ -3793,13 +3756,12 @@ Partial Class WinPumperPal
         '
         'm_bsWellheadPumpingUnitReason
         '
-        Me.m_bsWellheadPumpingUnitReason.Name = "m_bsWellheadPumpingUnitReason"
         Me.m_bsWellheadPumpingUnitReason.DataMember = "PumpingUnitReasonLookup"
         Me.m_bsWellheadPumpingUnitReason.DataSource = Me.m_dsWinPumperPal
         '
         'TextEdit1
         '
-        Me.TextEdit1.Location = New System.Drawing.Point(120, 191)
+        Me.TextEdit1.Location = New System.Drawing.Point(290, 161)
         Me.TextEdit1.Size = New System.Drawing.Size(100, 20)
         Me.TextEdit1.Name = "TextEdit1"
         Me.TextEdit1.TabIndex = 13
@@ -3815,7 +3777,7 @@ Partial Class WinPumperPal
         '
         'cboStatusStatus
         '
-        Me.cboStatusStatus.Location = New System.Drawing.Point(118, 232)
+        Me.cboStatusStatus.Location = New System.Drawing.Point(118, 202)
         Me.cboStatusStatus.Size = New System.Drawing.Size(120, 20)
         Me.cboStatusStatus.Name = "cboStatusStatus"
         Me.cboStatusStatus.TabIndex = 0
@@ -3824,7 +3786,7 @@ Partial Class WinPumperPal
         '
         'cboStatusProdMethod
         '
-        Me.cboStatusProdMethod.Location = New System.Drawing.Point(364, 232)
+        Me.cboStatusProdMethod.Location = New System.Drawing.Point(364, 202)
         Me.cboStatusProdMethod.Size = New System.Drawing.Size(160, 20)
         Me.cboStatusProdMethod.Name = "cboStatusProdMethod"
         Me.cboStatusProdMethod.TabIndex = 1
@@ -3838,7 +3800,7 @@ Partial Class WinPumperPal
         '
         'cboStatusReason2
         '
-        Me.cboStatusReason2.Location = New System.Drawing.Point(404, 336)
+        Me.cboStatusReason2.Location = New System.Drawing.Point(404, 306)
         Me.cboStatusReason2.Size = New System.Drawing.Size(160, 20)
         Me.cboStatusReason2.Name = "cboStatusReason2"
         Me.cboStatusReason2.TabIndex = 2
@@ -3852,7 +3814,7 @@ Partial Class WinPumperPal
         '
         'cboStatusReason1
         '
-        Me.cboStatusReason1.Location = New System.Drawing.Point(118, 336)
+        Me.cboStatusReason1.Location = New System.Drawing.Point(118, 306)
         Me.cboStatusReason1.Size = New System.Drawing.Size(160, 20)
         Me.cboStatusReason1.Name = "cboStatusReason1"
         Me.cboStatusReason1.TabIndex = 3
@@ -3919,7 +3881,7 @@ Partial Class WinPumperPal
         '
         'grdRunTickets
         '
-        Me.grdRunTickets.Location = New System.Drawing.Point(8, 50)
+        Me.grdRunTickets.Location = New System.Drawing.Point(275, 20)
         Me.grdRunTickets.Size = New System.Drawing.Size(560, 160)
         Me.grdRunTickets.Name = "grdRunTickets"
         Me.grdRunTickets.TabIndex = 0
@@ -4054,7 +4016,6 @@ Partial Class WinPumperPal
         '
         'DailyTicketBindingSource
         '
-        Me.DailyTicketBindingSource.Name = "DailyTicketBindingSource"
         Me.DailyTicketBindingSource.DataMember = "DailyTicket"
         Me.DailyTicketBindingSource.DataSource = Me.m_dsWinPumperPal
         '
@@ -4068,7 +4029,7 @@ Partial Class WinPumperPal
         '
         'lblEquipGasMeterNote
         '
-        Me.lblEquipGasMeterNote.Location = New System.Drawing.Point(190, 168)
+        Me.lblEquipGasMeterNote.Location = New System.Drawing.Point(374, 141)
         Me.lblEquipGasMeterNote.Size = New System.Drawing.Size(100, 17)
         Me.lblEquipGasMeterNote.Name = "lblEquipGasMeterNote"
         Me.lblEquipGasMeterNote.TabIndex = 4
@@ -4076,7 +4037,7 @@ Partial Class WinPumperPal
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(6, 144)
+        Me.Label1.Location = New System.Drawing.Point(232, 117)
         Me.Label1.Size = New System.Drawing.Size(108, 17)
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 5
@@ -4084,7 +4045,7 @@ Partial Class WinPumperPal
         '
         'txtBHP
         '
-        Me.txtBHP.Location = New System.Drawing.Point(406, 150)
+        Me.txtBHP.Location = New System.Drawing.Point(120, 173)
         Me.txtBHP.Size = New System.Drawing.Size(100, 20)
         Me.txtBHP.Name = "txtBHP"
         Me.txtBHP.TabIndex = 0
@@ -4092,7 +4053,7 @@ Partial Class WinPumperPal
         '
         'lblBHP
         '
-        Me.lblBHP.Location = New System.Drawing.Point(294, 153)
+        Me.lblBHP.Location = New System.Drawing.Point(8, 176)
         Me.lblBHP.Size = New System.Drawing.Size(108, 17)
         Me.lblBHP.Name = "lblBHP"
         Me.lblBHP.TabIndex = 1
@@ -4100,7 +4061,6 @@ Partial Class WinPumperPal
         '
         'Reason2LookupTableAdapter
         '
-        Me.Reason2LookupTableAdapter.Name = "Reason2LookupTableAdapter"
         Me.Reason2LookupTableAdapter.ClearBeforeFill = True
         '
         'Label56
@@ -4114,7 +4074,6 @@ Partial Class WinPumperPal
         '
         'Reason2LookupTableAdapter1
         '
-        Me.Reason2LookupTableAdapter1.Name = "Reason2LookupTableAdapter1"
         Me.Reason2LookupTableAdapter1.ClearBeforeFill = True
         '
         'rgMeterType
@@ -4129,7 +4088,6 @@ Partial Class WinPumperPal
         '
         'm_bsDailyOilMeter
         '
-        Me.m_bsDailyOilMeter.Name = "m_bsDailyOilMeter"
         Me.m_bsDailyOilMeter.DataMember = "DailyOilMeter"
         Me.m_bsDailyOilMeter.DataSource = Me.m_dsWinPumperPal
         '
@@ -4144,7 +4102,7 @@ Partial Class WinPumperPal
         '
         'txtStatusBHP
         '
-        Me.txtStatusBHP.Location = New System.Drawing.Point(118, 362)
+        Me.txtStatusBHP.Location = New System.Drawing.Point(118, 332)
         Me.txtStatusBHP.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusBHP.Name = "txtStatusBHP"
         Me.txtStatusBHP.TabIndex = 4
@@ -4152,7 +4110,7 @@ Partial Class WinPumperPal
         '
         'lblStatusBHP
         '
-        Me.lblStatusBHP.Location = New System.Drawing.Point(6, 365)
+        Me.lblStatusBHP.Location = New System.Drawing.Point(6, 335)
         Me.lblStatusBHP.Size = New System.Drawing.Size(108, 17)
         Me.lblStatusBHP.Name = "lblStatusBHP"
         Me.lblStatusBHP.TabIndex = 5
@@ -4187,7 +4145,6 @@ Partial Class WinPumperPal
         '
         'm_bsTransporterLookup
         '
-        Me.m_bsTransporterLookup.Name = "m_bsTransporterLookup"
         Me.m_bsTransporterLookup.DataMember = "TransporterLookup"
         Me.m_bsTransporterLookup.DataSource = Me.m_dsWinPumperPal
         '
@@ -4209,7 +4166,7 @@ Partial Class WinPumperPal
         Me.grpEquipGasMeter2.Controls.Add(Me.cboEquipGasMeter2Calc)
         Me.grpEquipGasMeter2.Controls.Add(Me.Label430)
         Me.grpEquipGasMeter2.Controls.Add(Me.txtEquipGasMeter2Coefficient)
-        Me.grpEquipGasMeter2.Location = New System.Drawing.Point(484, 250)
+        Me.grpEquipGasMeter2.Location = New System.Drawing.Point(1068, 166)
         Me.grpEquipGasMeter2.Size = New System.Drawing.Size(504, 76)
         Me.grpEquipGasMeter2.Name = "grpEquipGasMeter2"
         Me.grpEquipGasMeter2.TabIndex = 6
@@ -4226,7 +4183,7 @@ Partial Class WinPumperPal
         '
         'Label103
         '
-        Me.Label103.Location = New System.Drawing.Point(6, 365)
+        Me.Label103.Location = New System.Drawing.Point(524, 281)
         Me.Label103.Size = New System.Drawing.Size(108, 17)
         Me.Label103.Name = "Label103"
         Me.Label103.TabIndex = 7
@@ -4243,7 +4200,7 @@ Partial Class WinPumperPal
         '
         'Label23
         '
-        Me.Label23.Location = New System.Drawing.Point(6, 478)
+        Me.Label23.Location = New System.Drawing.Point(6, 394)
         Me.Label23.Size = New System.Drawing.Size(10, 17)
         Me.Label23.Name = "Label23"
         Me.Label23.TabIndex = 8
@@ -4269,7 +4226,7 @@ Partial Class WinPumperPal
         '
         'Label108
         '
-        Me.Label108.Location = New System.Drawing.Point(6, 478)
+        Me.Label108.Location = New System.Drawing.Point(6, 394)
         Me.Label108.Size = New System.Drawing.Size(10, 17)
         Me.Label108.Name = "Label108"
         Me.Label108.TabIndex = 9
@@ -4278,7 +4235,7 @@ Partial Class WinPumperPal
         '
         'Label111
         '
-        Me.Label111.Location = New System.Drawing.Point(6, 478)
+        Me.Label111.Location = New System.Drawing.Point(6, 394)
         Me.Label111.Size = New System.Drawing.Size(10, 17)
         Me.Label111.Name = "Label111"
         Me.Label111.TabIndex = 10
@@ -4383,7 +4340,7 @@ Partial Class WinPumperPal
         Me.grpEquipGasMeter3.Controls.Add(Me.cboEquipGasMeter3Calc)
         Me.grpEquipGasMeter3.Controls.Add(Me.Label434)
         Me.grpEquipGasMeter3.Controls.Add(Me.txtEquipGasMeter3Coefficient)
-        Me.grpEquipGasMeter3.Location = New System.Drawing.Point(1002, 250)
+        Me.grpEquipGasMeter3.Location = New System.Drawing.Point(6, 278)
         Me.grpEquipGasMeter3.Size = New System.Drawing.Size(504, 76)
         Me.grpEquipGasMeter3.Name = "grpEquipGasMeter3"
         Me.grpEquipGasMeter3.TabIndex = 11
@@ -4400,7 +4357,7 @@ Partial Class WinPumperPal
         '
         'Label106
         '
-        Me.Label106.Location = New System.Drawing.Point(6, 478)
+        Me.Label106.Location = New System.Drawing.Point(6, 394)
         Me.Label106.Size = New System.Drawing.Size(10, 17)
         Me.Label106.Name = "Label106"
         Me.Label106.TabIndex = 12
@@ -4418,7 +4375,7 @@ Partial Class WinPumperPal
         '
         'Label204
         '
-        Me.Label204.Location = New System.Drawing.Point(6, 478)
+        Me.Label204.Location = New System.Drawing.Point(6, 394)
         Me.Label204.Size = New System.Drawing.Size(10, 17)
         Me.Label204.Name = "Label204"
         Me.Label204.TabIndex = 13
@@ -4444,7 +4401,7 @@ Partial Class WinPumperPal
         '
         'Label205
         '
-        Me.Label205.Location = New System.Drawing.Point(6, 478)
+        Me.Label205.Location = New System.Drawing.Point(6, 394)
         Me.Label205.Size = New System.Drawing.Size(10, 17)
         Me.Label205.Name = "Label205"
         Me.Label205.TabIndex = 14
@@ -4453,7 +4410,7 @@ Partial Class WinPumperPal
         '
         'Label211
         '
-        Me.Label211.Location = New System.Drawing.Point(6, 478)
+        Me.Label211.Location = New System.Drawing.Point(6, 394)
         Me.Label211.Size = New System.Drawing.Size(10, 17)
         Me.Label211.Name = "Label211"
         Me.Label211.TabIndex = 15
@@ -4653,25 +4610,21 @@ Partial Class WinPumperPal
         '
         'm_bsEquipmentGasMeter
         '
-        Me.m_bsEquipmentGasMeter.Name = "m_bsEquipmentGasMeter"
         Me.m_bsEquipmentGasMeter.DataMember = "EquipmentGasMeter"
         Me.m_bsEquipmentGasMeter.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentDataCollected
         '
-        Me.m_bsEquipmentDataCollected.Name = "m_bsEquipmentDataCollected"
         Me.m_bsEquipmentDataCollected.DataMember = "EquipmentDataCollected"
         Me.m_bsEquipmentDataCollected.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentOther
         '
-        Me.m_bsEquipmentOther.Name = "m_bsEquipmentOther"
         Me.m_bsEquipmentOther.DataMember = "EquipmentOther"
         Me.m_bsEquipmentOther.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentTank
         '
-        Me.m_bsEquipmentTank.Name = "m_bsEquipmentTank"
         Me.m_bsEquipmentTank.DataMember = "EquipmentTank"
         Me.m_bsEquipmentTank.DataSource = Me.m_dsWinPumperPal
         '
@@ -4692,7 +4645,7 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankFtBottom10
         '
-        Me.m_txtDailyTankFtBottom10.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom10.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom10.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom10.Name = "m_txtDailyTankFtBottom10"
         Me.m_txtDailyTankFtBottom10.TabIndex = 0
@@ -4708,7 +4661,7 @@ Partial Class WinPumperPal
         '
         'Panel8
         '
-        Me.Panel8.Location = New System.Drawing.Point(954, 194)
+        Me.Panel8.Location = New System.Drawing.Point(1014, 194)
         Me.Panel8.Size = New System.Drawing.Size(200, 100)
         Me.Panel8.Name = "Panel8"
         Me.Panel8.TabIndex = 1
@@ -4716,14 +4669,14 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankInchTop10
         '
-        Me.m_txtDailyTankInchTop10.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop10.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop10.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop10.Name = "m_txtDailyTankInchTop10"
         Me.m_txtDailyTankInchTop10.TabIndex = 1
         '
         'm_txtDailyTankFtTop10
         '
-        Me.m_txtDailyTankFtTop10.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop10.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop10.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop10.Name = "m_txtDailyTankFtTop10"
         Me.m_txtDailyTankFtTop10.TabIndex = 2
@@ -4758,8 +4711,8 @@ Partial Class WinPumperPal
         Me.m_gbTank9.Controls.Add(Me.m_txtDailyTankFtBottom9)
         Me.m_gbTank9.Controls.Add(Me.m_txtDailyTankInchBottom9)
         Me.m_gbTank9.Controls.Add(Me.lblTankStock9)
-        Me.m_gbTank9.Location = New System.Drawing.Point(480, 20)
-        Me.m_gbTank9.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank9.Location = New System.Drawing.Point(520, 20)
+        Me.m_gbTank9.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank9.Name = "m_gbTank9"
         Me.m_gbTank9.TabIndex = 0
         Me.m_gbTank9.Text = "Tank 9"
@@ -4774,15 +4727,15 @@ Partial Class WinPumperPal
         '
         'm_lblDailyTankBbl9
         '
-        Me.m_lblDailyTankBbl9.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl9.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl9.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl9.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl9.Name = "m_lblDailyTankBbl9"
         Me.m_lblDailyTankBbl9.TabIndex = 1
         Me.m_lblDailyTankBbl9.Text = ""
         '
         'Panel6
         '
-        Me.Panel6.Location = New System.Drawing.Point(740, 194)
+        Me.Panel6.Location = New System.Drawing.Point(800, 194)
         Me.Panel6.Size = New System.Drawing.Size(200, 100)
         Me.Panel6.Name = "Panel6"
         Me.Panel6.TabIndex = 4
@@ -4790,14 +4743,14 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankInchBottom9
         '
-        Me.m_txtDailyTankInchBottom9.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom9.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom9.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom9.Name = "m_txtDailyTankInchBottom9"
         Me.m_txtDailyTankInchBottom9.TabIndex = 2
         '
         'm_txtDailyTankFtBottom9
         '
-        Me.m_txtDailyTankFtBottom9.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom9.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom9.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom9.Name = "m_txtDailyTankFtBottom9"
         Me.m_txtDailyTankFtBottom9.TabIndex = 3
@@ -4821,14 +4774,14 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankInchTop9
         '
-        Me.m_txtDailyTankInchTop9.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop9.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop9.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop9.Name = "m_txtDailyTankInchTop9"
         Me.m_txtDailyTankInchTop9.TabIndex = 4
         '
         'm_txtDailyTankFtTop9
         '
-        Me.m_txtDailyTankFtTop9.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop9.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop9.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop9.Name = "m_txtDailyTankFtTop9"
         Me.m_txtDailyTankFtTop9.TabIndex = 5
@@ -4863,8 +4816,8 @@ Partial Class WinPumperPal
         Me.m_gbTank8.Controls.Add(Me.m_txtDailyTankFtBottom8)
         Me.m_gbTank8.Controls.Add(Me.m_txtDailyTankInchBottom8)
         Me.m_gbTank8.Controls.Add(Me.lblTankStock8)
-        Me.m_gbTank8.Location = New System.Drawing.Point(244, 20)
-        Me.m_gbTank8.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank8.Location = New System.Drawing.Point(264, 20)
+        Me.m_gbTank8.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank8.Name = "m_gbTank8"
         Me.m_gbTank8.TabIndex = 1
         Me.m_gbTank8.Text = "Tank 8"
@@ -4879,8 +4832,8 @@ Partial Class WinPumperPal
         '
         'm_lblDailyTankBbl8
         '
-        Me.m_lblDailyTankBbl8.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl8.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl8.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl8.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl8.Name = "m_lblDailyTankBbl8"
         Me.m_lblDailyTankBbl8.TabIndex = 1
         Me.m_lblDailyTankBbl8.Text = ""
@@ -4895,14 +4848,14 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankInchBottom8
         '
-        Me.m_txtDailyTankInchBottom8.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom8.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom8.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom8.Name = "m_txtDailyTankInchBottom8"
         Me.m_txtDailyTankInchBottom8.TabIndex = 2
         '
         'm_txtDailyTankFtBottom8
         '
-        Me.m_txtDailyTankFtBottom8.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom8.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom8.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom8.Name = "m_txtDailyTankFtBottom8"
         Me.m_txtDailyTankFtBottom8.TabIndex = 3
@@ -4926,14 +4879,14 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankInchTop8
         '
-        Me.m_txtDailyTankInchTop8.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop8.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop8.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop8.Name = "m_txtDailyTankInchTop8"
         Me.m_txtDailyTankInchTop8.TabIndex = 4
         '
         'm_txtDailyTankFtTop8
         '
-        Me.m_txtDailyTankFtTop8.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop8.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop8.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop8.Name = "m_txtDailyTankFtTop8"
         Me.m_txtDailyTankFtTop8.TabIndex = 5
@@ -4967,10 +4920,8 @@ Partial Class WinPumperPal
         '
         'm_bsLeaseSummary
         '
-        Me.m_bsLeaseSummary.Name = "m_bsLeaseSummary"
         Me.m_bsLeaseSummary.DataMember = "Lease"
         Me.m_bsLeaseSummary.DataSource = Me.m_dsWinPumperPal
-        Me.m_bsLeaseSummary.Sort = "SortOrder,LeaseName"
         '
         'cboLeaseSummary
         '
@@ -5005,28 +4956,23 @@ Partial Class WinPumperPal
         '
         'm_bsCompany
         '
-        Me.m_bsCompany.Name = "m_bsCompany"
         Me.m_bsCompany.DataMember = "Company"
         Me.m_bsCompany.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsPumper
         '
-        Me.m_bsPumper.Name = "m_bsPumper"
         Me.m_bsPumper.DataMember = "Pumper"
         Me.m_bsPumper.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyWaterHauls
         '
-        Me.m_bsDailyWaterHauls.Name = "m_bsDailyWaterHauls"
         Me.m_bsDailyWaterHauls.DataMember = "DailyWaterHauls"
         Me.m_bsDailyWaterHauls.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDailyStatus
         '
-        Me.m_bsDailyStatus.Name = "m_bsDailyStatus"
         Me.m_bsDailyStatus.DataMember = "DailyStatus"
         Me.m_bsDailyStatus.DataSource = Me.m_dsWinPumperPal
-        Me.m_bsDailyStatus.Sort = "Date DESC"
         '
         'btnOptions
         '
@@ -5056,10 +5002,8 @@ Partial Class WinPumperPal
         '
         'm_bsDailyWellTest
         '
-        Me.m_bsDailyWellTest.Name = "m_bsDailyWellTest"
         Me.m_bsDailyWellTest.DataMember = "DailyWellTest"
         Me.m_bsDailyWellTest.DataSource = Me.m_dsWinPumperPal
-        Me.m_bsDailyWellTest.Sort = "Date DESC"
         '
         'grdWelltest
         '
@@ -5481,7 +5425,7 @@ Partial Class WinPumperPal
         Me.m_pnlWellhead.Controls.Add(Me.grpDailyPumpingUnitDriver)
         Me.m_pnlWellhead.AutoScroll = True
         Me.m_pnlWellhead.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.m_pnlWellhead.Size = New System.Drawing.Size(1000, 499)
+        Me.m_pnlWellhead.Size = New System.Drawing.Size(984, 466)
         Me.m_pnlWellhead.Name = "m_pnlWellhead"
         Me.m_pnlWellhead.TabIndex = 0
         '
@@ -5516,14 +5460,14 @@ Partial Class WinPumperPal
         Me.grpWellhead.Controls.Add(Me.txtComment)
         Me.grpWellhead.Controls.Add(Me.btnClearCommentsAndReasons)
         Me.grpWellhead.Location = New System.Drawing.Point(6, 6)
-        Me.grpWellhead.Size = New System.Drawing.Size(664, 256)
+        Me.grpWellhead.Size = New System.Drawing.Size(648, 249)
         Me.grpWellhead.Name = "grpWellhead"
         Me.grpWellhead.TabIndex = 2
         Me.grpWellhead.Text = "Wellhead"
         '
         'txtComment
         '
-        Me.txtComment.Location = New System.Drawing.Point(346, 176)
+        Me.txtComment.Location = New System.Drawing.Point(120, 199)
         Me.txtComment.Size = New System.Drawing.Size(300, 40)
         Me.txtComment.Name = "txtComment"
         Me.txtComment.TabIndex = 2
@@ -5602,7 +5546,7 @@ Partial Class WinPumperPal
         '
         'lblDowntimeReason2
         '
-        Me.lblDowntimeReason2.Location = New System.Drawing.Point(8, 153)
+        Me.lblDowntimeReason2.Location = New System.Drawing.Point(294, 150)
         Me.lblDowntimeReason2.Size = New System.Drawing.Size(108, 17)
         Me.lblDowntimeReason2.Name = "lblDowntimeReason2"
         Me.lblDowntimeReason2.TabIndex = 12
@@ -5626,7 +5570,7 @@ Partial Class WinPumperPal
         '
         'lblDowntimeReason1
         '
-        Me.lblDowntimeReason1.Location = New System.Drawing.Point(122, 127)
+        Me.lblDowntimeReason1.Location = New System.Drawing.Point(8, 150)
         Me.lblDowntimeReason1.Size = New System.Drawing.Size(108, 17)
         Me.lblDowntimeReason1.Name = "lblDowntimeReason1"
         Me.lblDowntimeReason1.TabIndex = 15
@@ -5674,7 +5618,7 @@ Partial Class WinPumperPal
         '
         'Label116
         '
-        Me.Label116.Location = New System.Drawing.Point(234, 179)
+        Me.Label116.Location = New System.Drawing.Point(8, 202)
         Me.Label116.Size = New System.Drawing.Size(108, 17)
         Me.Label116.Name = "Label116"
         Me.Label116.TabIndex = 20
@@ -5688,7 +5632,7 @@ Partial Class WinPumperPal
         Me.m_pnlRunTickets.Controls.Add(Me.grpOilMeter)
         Me.m_pnlRunTickets.AutoScroll = True
         Me.m_pnlRunTickets.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.m_pnlRunTickets.Size = New System.Drawing.Size(1026, 422)
+        Me.m_pnlRunTickets.Size = New System.Drawing.Size(1196, 398)
         Me.m_pnlRunTickets.Name = "m_pnlRunTickets"
         Me.m_pnlRunTickets.TabIndex = 0
         '
@@ -5699,7 +5643,7 @@ Partial Class WinPumperPal
         Me.grpRunTickets.Controls.Add(Me.btnDeleteRunTicket)
         Me.grpRunTickets.Controls.Add(Me.grdRunTickets)
         Me.grpRunTickets.Location = New System.Drawing.Point(6, 6)
-        Me.grpRunTickets.Size = New System.Drawing.Size(586, 220)
+        Me.grpRunTickets.Size = New System.Drawing.Size(853, 190)
         Me.grpRunTickets.Name = "grpRunTickets"
         Me.grpRunTickets.TabIndex = 0
         Me.grpRunTickets.Text = "Run Tickets"
@@ -5742,7 +5686,7 @@ Partial Class WinPumperPal
         Me.grpOilMeter.Controls.Add(Me.Label354)
         Me.grpOilMeter.Controls.Add(Me.txtMeterBbls)
         Me.grpOilMeter.Controls.Add(Me.chkDailyOilMeterUseOdometer)
-        Me.grpOilMeter.Location = New System.Drawing.Point(544, 232)
+        Me.grpOilMeter.Location = New System.Drawing.Point(544, 208)
         Me.grpOilMeter.Size = New System.Drawing.Size(464, 101)
         Me.grpOilMeter.Name = "grpOilMeter"
         Me.grpOilMeter.TabIndex = 1
@@ -5834,7 +5778,7 @@ Partial Class WinPumperPal
         Me.grpTicketDetails.Controls.Add(Me.cboTransporter)
         Me.grpTicketDetails.Controls.Add(Me.Label350)
         Me.grpTicketDetails.Controls.Add(Me.txtTicketComments)
-        Me.grpTicketDetails.Location = New System.Drawing.Point(6, 232)
+        Me.grpTicketDetails.Location = New System.Drawing.Point(6, 208)
         Me.grpTicketDetails.Size = New System.Drawing.Size(524, 180)
         Me.grpTicketDetails.Name = "grpTicketDetails"
         Me.grpTicketDetails.TabIndex = 2
@@ -5913,7 +5857,7 @@ Partial Class WinPumperPal
         Me.grpTicket.Controls.Add(Me.lblPurchNo2)
         Me.grpTicket.Controls.Add(Me.lblPurchNo)
         Me.grpTicket.Controls.Add(Me.txtTicketDate)
-        Me.grpTicket.Location = New System.Drawing.Point(606, 6)
+        Me.grpTicket.Location = New System.Drawing.Point(873, 6)
         Me.grpTicket.Size = New System.Drawing.Size(305, 196)
         Me.grpTicket.Name = "grpTicket"
         Me.grpTicket.TabIndex = 3
@@ -6008,7 +5952,7 @@ Partial Class WinPumperPal
         Me.grpWaterHauls.Controls.Add(Me.btnDeleteWaterHaul)
         Me.grpWaterHauls.Controls.Add(Me.grdWaterHauls)
         Me.grpWaterHauls.Location = New System.Drawing.Point(6, 6)
-        Me.grpWaterHauls.Size = New System.Drawing.Size(586, 220)
+        Me.grpWaterHauls.Size = New System.Drawing.Size(853, 190)
         Me.grpWaterHauls.Name = "grpWaterHauls"
         Me.grpWaterHauls.TabIndex = 0
         Me.grpWaterHauls.Text = "Water Hauls"
@@ -6058,7 +6002,7 @@ Partial Class WinPumperPal
         Me.grpWaterHaulsTicket.Controls.Add(Me.m_txtWaterHaulsCloseGaugeInch)
         Me.grpWaterHaulsTicket.Controls.Add(Me.Label360)
         Me.grpWaterHaulsTicket.Controls.Add(Me.txtBblsWater)
-        Me.grpWaterHaulsTicket.Location = New System.Drawing.Point(606, 6)
+        Me.grpWaterHaulsTicket.Location = New System.Drawing.Point(873, 6)
         Me.grpWaterHaulsTicket.Size = New System.Drawing.Size(288, 233)
         Me.grpWaterHaulsTicket.Name = "grpWaterHaulsTicket"
         Me.grpWaterHaulsTicket.TabIndex = 1
@@ -6138,7 +6082,7 @@ Partial Class WinPumperPal
         '
         'grdWaterHauls
         '
-        Me.grdWaterHauls.Location = New System.Drawing.Point(8, 50)
+        Me.grdWaterHauls.Location = New System.Drawing.Point(275, 20)
         Me.grdWaterHauls.Size = New System.Drawing.Size(560, 160)
         Me.grdWaterHauls.Name = "grdWaterHauls"
         Me.grdWaterHauls.TabIndex = 3
@@ -6220,7 +6164,7 @@ Partial Class WinPumperPal
         '
         'cboEquipGasMeterType
         '
-        Me.cboEquipGasMeterType.Location = New System.Drawing.Point(118, 36)
+        Me.cboEquipGasMeterType.Location = New System.Drawing.Point(572, 6)
         Me.cboEquipGasMeterType.Size = New System.Drawing.Size(150, 21)
         Me.cboEquipGasMeterType.Name = "cboEquipGasMeterType"
         Me.cboEquipGasMeterType.TabIndex = 16
@@ -6232,7 +6176,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterDiffRange
         '
-        Me.txtEquipGasMeterDiffRange.Location = New System.Drawing.Point(570, 115)
+        Me.txtEquipGasMeterDiffRange.Location = New System.Drawing.Point(118, 114)
         Me.txtEquipGasMeterDiffRange.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterDiffRange.Name = "txtEquipGasMeterDiffRange"
         Me.txtEquipGasMeterDiffRange.TabIndex = 17
@@ -6240,7 +6184,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterLPRange
         '
-        Me.txtEquipGasMeterLPRange.Location = New System.Drawing.Point(344, 115)
+        Me.txtEquipGasMeterLPRange.Location = New System.Drawing.Point(570, 88)
         Me.txtEquipGasMeterLPRange.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterLPRange.Name = "txtEquipGasMeterLPRange"
         Me.txtEquipGasMeterLPRange.TabIndex = 18
@@ -6248,7 +6192,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterPatmAdd
         '
-        Me.txtEquipGasMeterPatmAdd.Location = New System.Drawing.Point(118, 115)
+        Me.txtEquipGasMeterPatmAdd.Location = New System.Drawing.Point(344, 88)
         Me.txtEquipGasMeterPatmAdd.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterPatmAdd.Name = "txtEquipGasMeterPatmAdd"
         Me.txtEquipGasMeterPatmAdd.TabIndex = 19
@@ -6256,7 +6200,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterTempBase
         '
-        Me.txtEquipGasMeterTempBase.Location = New System.Drawing.Point(570, 89)
+        Me.txtEquipGasMeterTempBase.Location = New System.Drawing.Point(118, 88)
         Me.txtEquipGasMeterTempBase.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterTempBase.Name = "txtEquipGasMeterTempBase"
         Me.txtEquipGasMeterTempBase.TabIndex = 20
@@ -6264,7 +6208,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterPresBase
         '
-        Me.txtEquipGasMeterPresBase.Location = New System.Drawing.Point(344, 89)
+        Me.txtEquipGasMeterPresBase.Location = New System.Drawing.Point(570, 62)
         Me.txtEquipGasMeterPresBase.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterPresBase.Name = "txtEquipGasMeterPresBase"
         Me.txtEquipGasMeterPresBase.TabIndex = 21
@@ -6272,7 +6216,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterPlateSize
         '
-        Me.txtEquipGasMeterPlateSize.Location = New System.Drawing.Point(528, 63)
+        Me.txtEquipGasMeterPlateSize.Location = New System.Drawing.Point(118, 62)
         Me.txtEquipGasMeterPlateSize.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterPlateSize.Name = "txtEquipGasMeterPlateSize"
         Me.txtEquipGasMeterPlateSize.TabIndex = 22
@@ -6280,7 +6224,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterTubeDia
         '
-        Me.txtEquipGasMeterTubeDia.Location = New System.Drawing.Point(118, 89)
+        Me.txtEquipGasMeterTubeDia.Location = New System.Drawing.Point(344, 62)
         Me.txtEquipGasMeterTubeDia.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterTubeDia.Name = "txtEquipGasMeterTubeDia"
         Me.txtEquipGasMeterTubeDia.TabIndex = 23
@@ -6288,7 +6232,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterMeterNo
         '
-        Me.txtEquipGasMeterMeterNo.Location = New System.Drawing.Point(670, 36)
+        Me.txtEquipGasMeterMeterNo.Location = New System.Drawing.Point(118, 36)
         Me.txtEquipGasMeterMeterNo.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterMeterNo.Name = "txtEquipGasMeterMeterNo"
         Me.txtEquipGasMeterMeterNo.TabIndex = 24
@@ -6296,7 +6240,7 @@ Partial Class WinPumperPal
         '
         'txtEquipGasMeterCoefficient
         '
-        Me.txtEquipGasMeterCoefficient.Location = New System.Drawing.Point(118, 63)
+        Me.txtEquipGasMeterCoefficient.Location = New System.Drawing.Point(344, 36)
         Me.txtEquipGasMeterCoefficient.Size = New System.Drawing.Size(100, 20)
         Me.txtEquipGasMeterCoefficient.Name = "txtEquipGasMeterCoefficient"
         Me.txtEquipGasMeterCoefficient.TabIndex = 25
@@ -6304,7 +6248,7 @@ Partial Class WinPumperPal
         '
         'LabelControl8
         '
-        Me.LabelControl8.Location = New System.Drawing.Point(6, 118)
+        Me.LabelControl8.Location = New System.Drawing.Point(232, 91)
         Me.LabelControl8.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl8.Name = "LabelControl8"
         Me.LabelControl8.TabIndex = 26
@@ -6312,7 +6256,7 @@ Partial Class WinPumperPal
         '
         'LabelControl9
         '
-        Me.LabelControl9.Location = New System.Drawing.Point(232, 118)
+        Me.LabelControl9.Location = New System.Drawing.Point(458, 91)
         Me.LabelControl9.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl9.Name = "LabelControl9"
         Me.LabelControl9.TabIndex = 27
@@ -6320,7 +6264,7 @@ Partial Class WinPumperPal
         '
         'LabelControl10
         '
-        Me.LabelControl10.Location = New System.Drawing.Point(458, 118)
+        Me.LabelControl10.Location = New System.Drawing.Point(6, 117)
         Me.LabelControl10.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl10.Name = "LabelControl10"
         Me.LabelControl10.TabIndex = 28
@@ -6328,7 +6272,7 @@ Partial Class WinPumperPal
         '
         'lblEquipGasMeterTempBase
         '
-        Me.lblEquipGasMeterTempBase.Location = New System.Drawing.Point(458, 92)
+        Me.lblEquipGasMeterTempBase.Location = New System.Drawing.Point(6, 91)
         Me.lblEquipGasMeterTempBase.Size = New System.Drawing.Size(108, 17)
         Me.lblEquipGasMeterTempBase.Name = "lblEquipGasMeterTempBase"
         Me.lblEquipGasMeterTempBase.TabIndex = 29
@@ -6336,7 +6280,7 @@ Partial Class WinPumperPal
         '
         'lblEquipGasMeterPresBase
         '
-        Me.lblEquipGasMeterPresBase.Location = New System.Drawing.Point(232, 92)
+        Me.lblEquipGasMeterPresBase.Location = New System.Drawing.Point(458, 65)
         Me.lblEquipGasMeterPresBase.Size = New System.Drawing.Size(108, 17)
         Me.lblEquipGasMeterPresBase.Name = "lblEquipGasMeterPresBase"
         Me.lblEquipGasMeterPresBase.TabIndex = 30
@@ -6344,7 +6288,7 @@ Partial Class WinPumperPal
         '
         'LabelControl7
         '
-        Me.LabelControl7.Location = New System.Drawing.Point(6, 92)
+        Me.LabelControl7.Location = New System.Drawing.Point(232, 65)
         Me.LabelControl7.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl7.Name = "LabelControl7"
         Me.LabelControl7.TabIndex = 31
@@ -6352,7 +6296,7 @@ Partial Class WinPumperPal
         '
         'LabelControl6
         '
-        Me.LabelControl6.Location = New System.Drawing.Point(416, 66)
+        Me.LabelControl6.Location = New System.Drawing.Point(6, 65)
         Me.LabelControl6.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl6.Name = "LabelControl6"
         Me.LabelControl6.TabIndex = 32
@@ -6360,7 +6304,7 @@ Partial Class WinPumperPal
         '
         'LabelControl5
         '
-        Me.LabelControl5.Location = New System.Drawing.Point(6, 66)
+        Me.LabelControl5.Location = New System.Drawing.Point(232, 39)
         Me.LabelControl5.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl5.Name = "LabelControl5"
         Me.LabelControl5.TabIndex = 33
@@ -6368,7 +6312,7 @@ Partial Class WinPumperPal
         '
         'LabelControl4
         '
-        Me.LabelControl4.Location = New System.Drawing.Point(558, 39)
+        Me.LabelControl4.Location = New System.Drawing.Point(6, 39)
         Me.LabelControl4.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl4.Name = "LabelControl4"
         Me.LabelControl4.TabIndex = 34
@@ -6376,7 +6320,7 @@ Partial Class WinPumperPal
         '
         'LabelControl3
         '
-        Me.LabelControl3.Location = New System.Drawing.Point(282, 39)
+        Me.LabelControl3.Location = New System.Drawing.Point(736, 9)
         Me.LabelControl3.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl3.Name = "LabelControl3"
         Me.LabelControl3.TabIndex = 35
@@ -6384,7 +6328,7 @@ Partial Class WinPumperPal
         '
         'LabelControl2
         '
-        Me.LabelControl2.Location = New System.Drawing.Point(6, 39)
+        Me.LabelControl2.Location = New System.Drawing.Point(460, 9)
         Me.LabelControl2.Size = New System.Drawing.Size(108, 17)
         Me.LabelControl2.Name = "LabelControl2"
         Me.LabelControl2.TabIndex = 36
@@ -6395,13 +6339,13 @@ Partial Class WinPumperPal
         Me.pnlEquipTanks.Controls.Add(Me.grpEquipTanks)
         Me.pnlEquipTanks.AutoScroll = True
         Me.pnlEquipTanks.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlEquipTanks.Size = New System.Drawing.Size(750, 236)
+        Me.pnlEquipTanks.Size = New System.Drawing.Size(1204, 206)
         Me.pnlEquipTanks.Name = "pnlEquipTanks"
         Me.pnlEquipTanks.TabIndex = 0
         '
         'grdEquipTanks
         '
-        Me.grdEquipTanks.Location = New System.Drawing.Point(8, 50)
+        Me.grdEquipTanks.Location = New System.Drawing.Point(462, 20)
         Me.grdEquipTanks.Size = New System.Drawing.Size(700, 160)
         Me.grdEquipTanks.Name = "grdEquipTanks"
         Me.grdEquipTanks.TabIndex = 0
@@ -6422,7 +6366,7 @@ Partial Class WinPumperPal
         Me.pnlEquipOther.Controls.Add(Me.grpEquipOther)
         Me.pnlEquipOther.AutoScroll = True
         Me.pnlEquipOther.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlEquipOther.Size = New System.Drawing.Size(563, 228)
+        Me.pnlEquipOther.Size = New System.Drawing.Size(1015, 198)
         Me.pnlEquipOther.Name = "pnlEquipOther"
         Me.pnlEquipOther.TabIndex = 0
         '
@@ -6548,259 +6492,259 @@ Partial Class WinPumperPal
         '
         'm_txtDailyTankFtTop1
         '
-        Me.m_txtDailyTankFtTop1.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop1.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop1.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop1.Name = "m_txtDailyTankFtTop1"
         Me.m_txtDailyTankFtTop1.TabIndex = 0
         '
         'm_txtDailyTankInchTop1
         '
-        Me.m_txtDailyTankInchTop1.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop1.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop1.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop1.Name = "m_txtDailyTankInchTop1"
         Me.m_txtDailyTankInchTop1.TabIndex = 1
         '
         'm_txtDailyTankFtBottom1
         '
-        Me.m_txtDailyTankFtBottom1.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom1.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom1.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom1.Name = "m_txtDailyTankFtBottom1"
         Me.m_txtDailyTankFtBottom1.TabIndex = 2
         '
         'm_txtDailyTankInchBottom1
         '
-        Me.m_txtDailyTankInchBottom1.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom1.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom1.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom1.Name = "m_txtDailyTankInchBottom1"
         Me.m_txtDailyTankInchBottom1.TabIndex = 3
         '
         'm_txtDailyTankFtTop2
         '
-        Me.m_txtDailyTankFtTop2.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop2.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop2.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop2.Name = "m_txtDailyTankFtTop2"
         Me.m_txtDailyTankFtTop2.TabIndex = 0
         '
         'm_txtDailyTankInchTop2
         '
-        Me.m_txtDailyTankInchTop2.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop2.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop2.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop2.Name = "m_txtDailyTankInchTop2"
         Me.m_txtDailyTankInchTop2.TabIndex = 1
         '
         'm_txtDailyTankFtBottom2
         '
-        Me.m_txtDailyTankFtBottom2.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom2.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom2.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom2.Name = "m_txtDailyTankFtBottom2"
         Me.m_txtDailyTankFtBottom2.TabIndex = 2
         '
         'm_txtDailyTankInchBottom2
         '
-        Me.m_txtDailyTankInchBottom2.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom2.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom2.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom2.Name = "m_txtDailyTankInchBottom2"
         Me.m_txtDailyTankInchBottom2.TabIndex = 3
         '
         'm_txtDailyTankInchTop3
         '
-        Me.m_txtDailyTankInchTop3.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop3.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop3.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop3.Name = "m_txtDailyTankInchTop3"
         Me.m_txtDailyTankInchTop3.TabIndex = 0
         '
         'm_txtDailyTankFtTop3
         '
-        Me.m_txtDailyTankFtTop3.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop3.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop3.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop3.Name = "m_txtDailyTankFtTop3"
         Me.m_txtDailyTankFtTop3.TabIndex = 1
         '
         'm_txtDailyTankInchBottom3
         '
-        Me.m_txtDailyTankInchBottom3.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom3.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom3.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom3.Name = "m_txtDailyTankInchBottom3"
         Me.m_txtDailyTankInchBottom3.TabIndex = 2
         '
         'm_txtDailyTankFtBottom3
         '
-        Me.m_txtDailyTankFtBottom3.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom3.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom3.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom3.Name = "m_txtDailyTankFtBottom3"
         Me.m_txtDailyTankFtBottom3.TabIndex = 3
         '
         'm_txtDailyTankInchTop4
         '
-        Me.m_txtDailyTankInchTop4.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop4.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop4.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop4.Name = "m_txtDailyTankInchTop4"
         Me.m_txtDailyTankInchTop4.TabIndex = 0
         '
         'm_txtDailyTankFtTop4
         '
-        Me.m_txtDailyTankFtTop4.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop4.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop4.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop4.Name = "m_txtDailyTankFtTop4"
         Me.m_txtDailyTankFtTop4.TabIndex = 1
         '
         'm_txtDailyTankInchBottom4
         '
-        Me.m_txtDailyTankInchBottom4.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom4.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom4.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom4.Name = "m_txtDailyTankInchBottom4"
         Me.m_txtDailyTankInchBottom4.TabIndex = 2
         '
         'm_txtDailyTankFtBottom4
         '
-        Me.m_txtDailyTankFtBottom4.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom4.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom4.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom4.Name = "m_txtDailyTankFtBottom4"
         Me.m_txtDailyTankFtBottom4.TabIndex = 3
         '
         'm_txtDailyTankInchTop5
         '
-        Me.m_txtDailyTankInchTop5.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop5.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop5.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop5.Name = "m_txtDailyTankInchTop5"
         Me.m_txtDailyTankInchTop5.TabIndex = 0
         '
         'm_txtDailyTankFtTop5
         '
-        Me.m_txtDailyTankFtTop5.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop5.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop5.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop5.Name = "m_txtDailyTankFtTop5"
         Me.m_txtDailyTankFtTop5.TabIndex = 1
         '
         'm_txtDailyTankInchBottom5
         '
-        Me.m_txtDailyTankInchBottom5.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom5.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom5.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom5.Name = "m_txtDailyTankInchBottom5"
         Me.m_txtDailyTankInchBottom5.TabIndex = 2
         '
         'm_txtDailyTankFtBottom5
         '
-        Me.m_txtDailyTankFtBottom5.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom5.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom5.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom5.Name = "m_txtDailyTankFtBottom5"
         Me.m_txtDailyTankFtBottom5.TabIndex = 3
         '
         'm_txtDailyTankInchTop6
         '
-        Me.m_txtDailyTankInchTop6.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop6.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop6.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop6.Name = "m_txtDailyTankInchTop6"
         Me.m_txtDailyTankInchTop6.TabIndex = 0
         '
         'm_txtDailyTankFtTop6
         '
-        Me.m_txtDailyTankFtTop6.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop6.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop6.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop6.Name = "m_txtDailyTankFtTop6"
         Me.m_txtDailyTankFtTop6.TabIndex = 1
         '
         'm_txtDailyTankInchBottom6
         '
-        Me.m_txtDailyTankInchBottom6.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom6.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom6.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom6.Name = "m_txtDailyTankInchBottom6"
         Me.m_txtDailyTankInchBottom6.TabIndex = 2
         '
         'm_txtDailyTankFtBottom6
         '
-        Me.m_txtDailyTankFtBottom6.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom6.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom6.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom6.Name = "m_txtDailyTankFtBottom6"
         Me.m_txtDailyTankFtBottom6.TabIndex = 3
         '
         'm_txtDailyTankInchTop7
         '
-        Me.m_txtDailyTankInchTop7.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop7.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop7.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop7.Name = "m_txtDailyTankInchTop7"
         Me.m_txtDailyTankInchTop7.TabIndex = 0
         '
         'm_txtDailyTankFtTop7
         '
-        Me.m_txtDailyTankFtTop7.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop7.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop7.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop7.Name = "m_txtDailyTankFtTop7"
         Me.m_txtDailyTankFtTop7.TabIndex = 1
         '
         'm_txtDailyTankInchBottom7
         '
-        Me.m_txtDailyTankInchBottom7.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom7.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom7.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom7.Name = "m_txtDailyTankInchBottom7"
         Me.m_txtDailyTankInchBottom7.TabIndex = 2
         '
         'm_txtDailyTankFtBottom7
         '
-        Me.m_txtDailyTankFtBottom7.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom7.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom7.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom7.Name = "m_txtDailyTankFtBottom7"
         Me.m_txtDailyTankFtBottom7.TabIndex = 3
         '
         'm_txtDailyTankInchBottom10
         '
-        Me.m_txtDailyTankInchBottom10.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom10.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom10.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom10.Name = "m_txtDailyTankInchBottom10"
         Me.m_txtDailyTankInchBottom10.TabIndex = 3
         '
         'm_txtDailyTankInchTop11
         '
-        Me.m_txtDailyTankInchTop11.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop11.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop11.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop11.Name = "m_txtDailyTankInchTop11"
         Me.m_txtDailyTankInchTop11.TabIndex = 0
         '
         'm_txtDailyTankFtTop11
         '
-        Me.m_txtDailyTankFtTop11.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop11.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop11.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop11.Name = "m_txtDailyTankFtTop11"
         Me.m_txtDailyTankFtTop11.TabIndex = 1
         '
         'm_txtDailyTankInchBottom11
         '
-        Me.m_txtDailyTankInchBottom11.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom11.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom11.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom11.Name = "m_txtDailyTankInchBottom11"
         Me.m_txtDailyTankInchBottom11.TabIndex = 2
         '
         'm_txtDailyTankFtBottom11
         '
-        Me.m_txtDailyTankFtBottom11.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom11.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom11.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom11.Name = "m_txtDailyTankFtBottom11"
         Me.m_txtDailyTankFtBottom11.TabIndex = 3
         '
         'm_txtDailyTankInchTop12
         '
-        Me.m_txtDailyTankInchTop12.Location = New System.Drawing.Point(120, 37)
+        Me.m_txtDailyTankInchTop12.Location = New System.Drawing.Point(136, 37)
         Me.m_txtDailyTankInchTop12.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchTop12.Name = "m_txtDailyTankInchTop12"
         Me.m_txtDailyTankInchTop12.TabIndex = 0
         '
         'm_txtDailyTankFtTop12
         '
-        Me.m_txtDailyTankFtTop12.Location = New System.Drawing.Point(78, 37)
+        Me.m_txtDailyTankFtTop12.Location = New System.Drawing.Point(94, 37)
         Me.m_txtDailyTankFtTop12.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtTop12.Name = "m_txtDailyTankFtTop12"
         Me.m_txtDailyTankFtTop12.TabIndex = 1
         '
         'm_txtDailyTankInchBottom12
         '
-        Me.m_txtDailyTankInchBottom12.Location = New System.Drawing.Point(120, 60)
+        Me.m_txtDailyTankInchBottom12.Location = New System.Drawing.Point(136, 60)
         Me.m_txtDailyTankInchBottom12.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankInchBottom12.Name = "m_txtDailyTankInchBottom12"
         Me.m_txtDailyTankInchBottom12.TabIndex = 2
         '
         'm_txtDailyTankFtBottom12
         '
-        Me.m_txtDailyTankFtBottom12.Location = New System.Drawing.Point(78, 60)
+        Me.m_txtDailyTankFtBottom12.Location = New System.Drawing.Point(94, 60)
         Me.m_txtDailyTankFtBottom12.Size = New System.Drawing.Size(40, 20)
         Me.m_txtDailyTankFtBottom12.Name = "m_txtDailyTankFtBottom12"
         Me.m_txtDailyTankFtBottom12.TabIndex = 3
@@ -7094,7 +7038,7 @@ Partial Class WinPumperPal
         Me.m_pnlCompany.Controls.Add(Me.GroupBox4)
         Me.m_pnlCompany.AutoScroll = True
         Me.m_pnlCompany.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.m_pnlCompany.Size = New System.Drawing.Size(537, 325)
+        Me.m_pnlCompany.Size = New System.Drawing.Size(1013, 294)
         Me.m_pnlCompany.Name = "m_pnlCompany"
         Me.m_pnlCompany.TabIndex = 0
         '
@@ -7214,7 +7158,7 @@ Partial Class WinPumperPal
         Me.GroupBox4.Controls.Add(Me.Button20)
         Me.GroupBox4.Controls.Add(Me.Panel32)
         Me.GroupBox4.Location = New System.Drawing.Point(6, 114)
-        Me.GroupBox4.Size = New System.Drawing.Size(513, 201)
+        Me.GroupBox4.Size = New System.Drawing.Size(989, 170)
         Me.GroupBox4.Name = "GroupBox4"
         Me.GroupBox4.TabIndex = 1
         Me.GroupBox4.Text = "Contacts"
@@ -7239,7 +7183,7 @@ Partial Class WinPumperPal
         Me.Panel32.Controls.Add(Me.txtFaxNumber)
         Me.Panel32.Controls.Add(Me.Label37)
         Me.Panel32.Controls.Add(Me.txtContactMobileNumber)
-        Me.Panel32.Location = New System.Drawing.Point(8, 51)
+        Me.Panel32.Location = New System.Drawing.Point(509, 20)
         Me.Panel32.Size = New System.Drawing.Size(462, 140)
         Me.Panel32.Name = "Panel32"
         Me.Panel32.TabIndex = 0
@@ -7467,10 +7411,8 @@ Partial Class WinPumperPal
         '
         'm_bsDailySummary
         '
-        Me.m_bsDailySummary.Name = "m_bsDailySummary"
         Me.m_bsDailySummary.DataMember = "Daily"
         Me.m_bsDailySummary.DataSource = Me.m_dsWinPumperPal
-        Me.m_bsDailySummary.Sort = "Date DESC"
         '
         'lblWater
         '
@@ -7482,7 +7424,6 @@ Partial Class WinPumperPal
         '
         'ToolTipController1
         '
-        Me.ToolTipController1.Name = "ToolTipController1"
         '
         'lblOil
         '
@@ -7719,7 +7660,7 @@ Partial Class WinPumperPal
         Me.grpGasProp.Controls.Add(Me.txtEquipGasMeterMolePercentN2)
         Me.grpGasProp.Controls.Add(Me.Label42)
         Me.grpGasProp.Controls.Add(Me.txtEquipGasMeterSpecificGravity)
-        Me.grpGasProp.Location = New System.Drawing.Point(304, 168)
+        Me.grpGasProp.Location = New System.Drawing.Point(6, 166)
         Me.grpGasProp.Size = New System.Drawing.Size(464, 76)
         Me.grpGasProp.Name = "grpGasProp"
         Me.grpGasProp.TabIndex = 37
@@ -7802,8 +7743,8 @@ Partial Class WinPumperPal
         Me.grpGasMeterFlowCond.Controls.Add(Me.txtBetaRatio)
         Me.grpGasMeterFlowCond.Controls.Add(Me.lblEquipGasMeterCalcRateMcfd2)
         Me.grpGasMeterFlowCond.Controls.Add(Me.txtEquipGasMeterCalcRateMcfd)
-        Me.grpGasMeterFlowCond.Location = New System.Drawing.Point(6, 250)
-        Me.grpGasMeterFlowCond.Size = New System.Drawing.Size(464, 106)
+        Me.grpGasMeterFlowCond.Location = New System.Drawing.Point(484, 166)
+        Me.grpGasMeterFlowCond.Size = New System.Drawing.Size(570, 106)
         Me.grpGasMeterFlowCond.Name = "grpGasMeterFlowCond"
         Me.grpGasMeterFlowCond.TabIndex = 38
         Me.grpGasMeterFlowCond.Text = "Flow Conditions"
@@ -7858,7 +7799,7 @@ Partial Class WinPumperPal
         '
         'lblEquipGasMeterCalcRateMcfd2
         '
-        Me.lblEquipGasMeterCalcRateMcfd2.Location = New System.Drawing.Point(234, 79)
+        Me.lblEquipGasMeterCalcRateMcfd2.Location = New System.Drawing.Point(8, 79)
         Me.lblEquipGasMeterCalcRateMcfd2.Size = New System.Drawing.Size(108, 17)
         Me.lblEquipGasMeterCalcRateMcfd2.Name = "lblEquipGasMeterCalcRateMcfd2"
         Me.lblEquipGasMeterCalcRateMcfd2.TabIndex = 10
@@ -7866,14 +7807,12 @@ Partial Class WinPumperPal
         '
         'm_dsWinPumperPal
         '
-        Me.m_dsWinPumperPal.Name = "m_dsWinPumperPal"
         Me.m_dsWinPumperPal.DataSetName = "DSWinPumperPal"
         Me.m_dsWinPumperPal.EnforceConstraints = False
         Me.m_dsWinPumperPal.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
         '
         'm_bsDailyLACT
         '
-        Me.m_bsDailyLACT.Name = "m_bsDailyLACT"
         Me.m_bsDailyLACT.DataMember = "DailyLACT"
         Me.m_bsDailyLACT.DataSource = Me.m_dsWinPumperPal
         '
@@ -7920,7 +7859,7 @@ Partial Class WinPumperPal
         Me.grpTanks7Thru12.Controls.Add(Me.m_gbTank11)
         Me.grpTanks7Thru12.Controls.Add(Me.m_gbTank12)
         Me.grpTanks7Thru12.Location = New System.Drawing.Point(6, 194)
-        Me.grpTanks7Thru12.Size = New System.Drawing.Size(720, 212)
+        Me.grpTanks7Thru12.Size = New System.Drawing.Size(780, 212)
         Me.grpTanks7Thru12.Name = "grpTanks7Thru12"
         Me.grpTanks7Thru12.TabIndex = 15
         Me.grpTanks7Thru12.Text = "Tanks 7 - 12"
@@ -7953,7 +7892,7 @@ Partial Class WinPumperPal
         Me.grpEquipWell.Controls.Add(Me.WellCasingHeadMemoEdit)
         Me.grpEquipWell.Controls.Add(Me.Label497)
         Me.grpEquipWell.Controls.Add(Me.WellNotesMemoEdit)
-        Me.grpEquipWell.Location = New System.Drawing.Point(6, 36)
+        Me.grpEquipWell.Location = New System.Drawing.Point(559, 6)
         Me.grpEquipWell.Size = New System.Drawing.Size(864, 248)
         Me.grpEquipWell.Name = "grpEquipWell"
         Me.grpEquipWell.TabIndex = 4
@@ -8025,7 +7964,7 @@ Partial Class WinPumperPal
         Me.pnlEquipNotes.Controls.Add(Me.grpEquipNotes)
         Me.pnlEquipNotes.AutoScroll = True
         Me.pnlEquipNotes.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlEquipNotes.Size = New System.Drawing.Size(563, 136)
+        Me.pnlEquipNotes.Size = New System.Drawing.Size(1015, 106)
         Me.pnlEquipNotes.Name = "pnlEquipNotes"
         Me.pnlEquipNotes.TabIndex = 0
         '
@@ -8033,7 +7972,7 @@ Partial Class WinPumperPal
         '
         Me.grpEquipNotes.Controls.Add(Me.Label499)
         Me.grpEquipNotes.Controls.Add(Me.MemoEdit1)
-        Me.grpEquipNotes.Location = New System.Drawing.Point(6, 36)
+        Me.grpEquipNotes.Location = New System.Drawing.Point(559, 6)
         Me.grpEquipNotes.Size = New System.Drawing.Size(438, 90)
         Me.grpEquipNotes.Name = "grpEquipNotes"
         Me.grpEquipNotes.TabIndex = 4
@@ -8055,7 +7994,7 @@ Partial Class WinPumperPal
         Me.grpEquipOther.Controls.Add(Me.OtherTreatersMemoEdit)
         Me.grpEquipOther.Controls.Add(Me.Label89)
         Me.grpEquipOther.Controls.Add(Me.OtherTransPumpsMemoEdit)
-        Me.grpEquipOther.Location = New System.Drawing.Point(6, 36)
+        Me.grpEquipOther.Location = New System.Drawing.Point(559, 6)
         Me.grpEquipOther.Size = New System.Drawing.Size(438, 182)
         Me.grpEquipOther.Name = "grpEquipOther"
         Me.grpEquipOther.TabIndex = 4
@@ -8095,7 +8034,7 @@ Partial Class WinPumperPal
         '
         'chkEquipGasMeterCalcCoef
         '
-        Me.chkEquipGasMeterCalcCoef.Location = New System.Drawing.Point(232, 63)
+        Me.chkEquipGasMeterCalcCoef.Location = New System.Drawing.Point(458, 36)
         Me.chkEquipGasMeterCalcCoef.Size = New System.Drawing.Size(170, 19)
         Me.chkEquipGasMeterCalcCoef.Name = "chkEquipGasMeterCalcCoef"
         Me.chkEquipGasMeterCalcCoef.TabIndex = 39
@@ -8104,31 +8043,26 @@ Partial Class WinPumperPal
         '
         'm_bsEquipmentCompressor
         '
-        Me.m_bsEquipmentCompressor.Name = "m_bsEquipmentCompressor"
         Me.m_bsEquipmentCompressor.DataMember = "EquipmentCompressor"
         Me.m_bsEquipmentCompressor.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentPumpingUnit
         '
-        Me.m_bsEquipmentPumpingUnit.Name = "m_bsEquipmentPumpingUnit"
         Me.m_bsEquipmentPumpingUnit.DataMember = "EquipmentPumpingUnit"
         Me.m_bsEquipmentPumpingUnit.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentPlunger
         '
-        Me.m_bsEquipmentPlunger.Name = "m_bsEquipmentPlunger"
         Me.m_bsEquipmentPlunger.DataMember = "EquipmentPlunger"
         Me.m_bsEquipmentPlunger.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentSubPump
         '
-        Me.m_bsEquipmentSubPump.Name = "m_bsEquipmentSubPump"
         Me.m_bsEquipmentSubPump.DataMember = "EquipmentSubPump"
         Me.m_bsEquipmentSubPump.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsEquipmentWell
         '
-        Me.m_bsEquipmentWell.Name = "m_bsEquipmentWell"
         Me.m_bsEquipmentWell.DataMember = "EquipmentWell"
         Me.m_bsEquipmentWell.DataSource = Me.m_dsWinPumperPal
         '
@@ -8142,7 +8076,7 @@ Partial Class WinPumperPal
         Me.pnlEquipmentPlunger.Controls.Add(Me.grpEquipPlunger)
         Me.pnlEquipmentPlunger.AutoScroll = True
         Me.pnlEquipmentPlunger.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.pnlEquipmentPlunger.Size = New System.Drawing.Size(888, 268)
+        Me.pnlEquipmentPlunger.Size = New System.Drawing.Size(1441, 238)
         Me.pnlEquipmentPlunger.Name = "pnlEquipmentPlunger"
         Me.pnlEquipmentPlunger.TabIndex = 0
         '
@@ -8221,7 +8155,7 @@ Partial Class WinPumperPal
         Me.grpEquipTanks.Controls.Add(Me.btnSaveTanks)
         Me.grpEquipTanks.Controls.Add(Me.grdEquipTanks)
         Me.grpEquipTanks.Location = New System.Drawing.Point(6, 6)
-        Me.grpEquipTanks.Size = New System.Drawing.Size(726, 220)
+        Me.grpEquipTanks.Size = New System.Drawing.Size(1180, 190)
         Me.grpEquipTanks.Name = "grpEquipTanks"
         Me.grpEquipTanks.TabIndex = 0
         Me.grpEquipTanks.Text = "Tanks"
@@ -8276,7 +8210,7 @@ Partial Class WinPumperPal
         Me.grpEquipPlunger.Controls.Add(Me.PlungerMaintenanceMemoEdit)
         Me.grpEquipPlunger.Controls.Add(Me.Label459)
         Me.grpEquipPlunger.Controls.Add(Me.PlungerNotesMemoEdit)
-        Me.grpEquipPlunger.Location = New System.Drawing.Point(6, 36)
+        Me.grpEquipPlunger.Location = New System.Drawing.Point(559, 6)
         Me.grpEquipPlunger.Size = New System.Drawing.Size(864, 222)
         Me.grpEquipPlunger.Name = "grpEquipPlunger"
         Me.grpEquipPlunger.TabIndex = 2
@@ -8368,7 +8302,7 @@ Partial Class WinPumperPal
         Me.grpEquipPumpingUnitDriver.Controls.Add(Me.dtpPumpingUnitDriverLastOilChange)
         Me.grpEquipPumpingUnitDriver.Controls.Add(Me.Label451)
         Me.grpEquipPumpingUnitDriver.Controls.Add(Me.dtpPumpingUnitDriverLastOverhaul)
-        Me.grpEquipPumpingUnitDriver.Location = New System.Drawing.Point(484, 36)
+        Me.grpEquipPumpingUnitDriver.Location = New System.Drawing.Point(1037, 6)
         Me.grpEquipPumpingUnitDriver.Size = New System.Drawing.Size(484, 154)
         Me.grpEquipPumpingUnitDriver.Name = "grpEquipPumpingUnitDriver"
         Me.grpEquipPumpingUnitDriver.TabIndex = 6
@@ -9006,7 +8940,6 @@ Partial Class WinPumperPal
         '
         'imlValidation
         '
-        Me.imlValidation.Name = "imlValidation"
         Me.imlValidation.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.imlValidation.ImageSize = New System.Drawing.Size(16, 16)
         Me.imlValidation.TransparentColor = System.Drawing.Color.Transparent
@@ -9401,7 +9334,7 @@ Partial Class WinPumperPal
         Me.m_pnlDailyTanks.Controls.Add(Me.Label294)
         Me.m_pnlDailyTanks.AutoScroll = True
         Me.m_pnlDailyTanks.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.m_pnlDailyTanks.Size = New System.Drawing.Size(1172, 614)
+        Me.m_pnlDailyTanks.Size = New System.Drawing.Size(1232, 614)
         Me.m_pnlDailyTanks.Name = "m_pnlDailyTanks"
         Me.m_pnlDailyTanks.TabIndex = 0
         '
@@ -9418,7 +9351,7 @@ Partial Class WinPumperPal
         Me.m_gbTank1.Controls.Add(Me.m_txtDailyTankInchBottom1)
         Me.m_gbTank1.Controls.Add(Me.lblTankStock1)
         Me.m_gbTank1.Location = New System.Drawing.Point(6, 6)
-        Me.m_gbTank1.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank1.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank1.Name = "m_gbTank1"
         Me.m_gbTank1.TabIndex = 16
         Me.m_gbTank1.Text = "Tank 1"
@@ -9435,8 +9368,8 @@ Partial Class WinPumperPal
         Me.m_gbTank2.Controls.Add(Me.m_txtDailyTankFtBottom2)
         Me.m_gbTank2.Controls.Add(Me.m_txtDailyTankInchBottom2)
         Me.m_gbTank2.Controls.Add(Me.lblTankStock2)
-        Me.m_gbTank2.Location = New System.Drawing.Point(242, 6)
-        Me.m_gbTank2.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank2.Location = New System.Drawing.Point(262, 6)
+        Me.m_gbTank2.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank2.Name = "m_gbTank2"
         Me.m_gbTank2.TabIndex = 17
         Me.m_gbTank2.Text = "Tank 2"
@@ -9453,8 +9386,8 @@ Partial Class WinPumperPal
         Me.m_gbTank3.Controls.Add(Me.m_txtDailyTankFtBottom3)
         Me.m_gbTank3.Controls.Add(Me.m_txtDailyTankInchBottom3)
         Me.m_gbTank3.Controls.Add(Me.lblTankStock3)
-        Me.m_gbTank3.Location = New System.Drawing.Point(478, 6)
-        Me.m_gbTank3.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank3.Location = New System.Drawing.Point(518, 6)
+        Me.m_gbTank3.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank3.Name = "m_gbTank3"
         Me.m_gbTank3.TabIndex = 18
         Me.m_gbTank3.Text = "Tank 3"
@@ -9472,7 +9405,7 @@ Partial Class WinPumperPal
         Me.m_gbTank4.Controls.Add(Me.m_txtDailyTankInchBottom4)
         Me.m_gbTank4.Controls.Add(Me.lblTankStock4)
         Me.m_gbTank4.Location = New System.Drawing.Point(6, 100)
-        Me.m_gbTank4.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank4.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank4.Name = "m_gbTank4"
         Me.m_gbTank4.TabIndex = 19
         Me.m_gbTank4.Text = "Tank 4"
@@ -9489,8 +9422,8 @@ Partial Class WinPumperPal
         Me.m_gbTank5.Controls.Add(Me.m_txtDailyTankFtBottom5)
         Me.m_gbTank5.Controls.Add(Me.m_txtDailyTankInchBottom5)
         Me.m_gbTank5.Controls.Add(Me.lblTankStock5)
-        Me.m_gbTank5.Location = New System.Drawing.Point(242, 100)
-        Me.m_gbTank5.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank5.Location = New System.Drawing.Point(262, 100)
+        Me.m_gbTank5.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank5.Name = "m_gbTank5"
         Me.m_gbTank5.TabIndex = 20
         Me.m_gbTank5.Text = "Tank 5"
@@ -9507,8 +9440,8 @@ Partial Class WinPumperPal
         Me.m_gbTank6.Controls.Add(Me.m_txtDailyTankFtBottom6)
         Me.m_gbTank6.Controls.Add(Me.m_txtDailyTankInchBottom6)
         Me.m_gbTank6.Controls.Add(Me.lblTankStock6)
-        Me.m_gbTank6.Location = New System.Drawing.Point(478, 100)
-        Me.m_gbTank6.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank6.Location = New System.Drawing.Point(518, 100)
+        Me.m_gbTank6.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank6.Name = "m_gbTank6"
         Me.m_gbTank6.TabIndex = 21
         Me.m_gbTank6.Text = "Tank 6"
@@ -9526,7 +9459,7 @@ Partial Class WinPumperPal
         Me.m_gbTank7.Controls.Add(Me.m_txtDailyTankInchBottom7)
         Me.m_gbTank7.Controls.Add(Me.lblTankStock7)
         Me.m_gbTank7.Location = New System.Drawing.Point(8, 20)
-        Me.m_gbTank7.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank7.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank7.Name = "m_gbTank7"
         Me.m_gbTank7.TabIndex = 2
         Me.m_gbTank7.Text = "Tank 7"
@@ -9544,7 +9477,7 @@ Partial Class WinPumperPal
         Me.m_gbTank10.Controls.Add(Me.m_txtDailyTankInchBottom10)
         Me.m_gbTank10.Controls.Add(Me.lblTankStock10)
         Me.m_gbTank10.Location = New System.Drawing.Point(8, 114)
-        Me.m_gbTank10.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank10.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank10.Name = "m_gbTank10"
         Me.m_gbTank10.TabIndex = 3
         Me.m_gbTank10.Text = "Tank 10"
@@ -9561,8 +9494,8 @@ Partial Class WinPumperPal
         Me.m_gbTank11.Controls.Add(Me.m_txtDailyTankFtBottom11)
         Me.m_gbTank11.Controls.Add(Me.m_txtDailyTankInchBottom11)
         Me.m_gbTank11.Controls.Add(Me.lblTankStock11)
-        Me.m_gbTank11.Location = New System.Drawing.Point(244, 114)
-        Me.m_gbTank11.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank11.Location = New System.Drawing.Point(264, 114)
+        Me.m_gbTank11.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank11.Name = "m_gbTank11"
         Me.m_gbTank11.TabIndex = 4
         Me.m_gbTank11.Text = "Tank 11"
@@ -9579,8 +9512,8 @@ Partial Class WinPumperPal
         Me.m_gbTank12.Controls.Add(Me.m_txtDailyTankFtBottom12)
         Me.m_gbTank12.Controls.Add(Me.m_txtDailyTankInchBottom12)
         Me.m_gbTank12.Controls.Add(Me.lblTankStock12)
-        Me.m_gbTank12.Location = New System.Drawing.Point(480, 114)
-        Me.m_gbTank12.Size = New System.Drawing.Size(222, 88)
+        Me.m_gbTank12.Location = New System.Drawing.Point(520, 114)
+        Me.m_gbTank12.Size = New System.Drawing.Size(242, 88)
         Me.m_gbTank12.Name = "m_gbTank12"
         Me.m_gbTank12.TabIndex = 5
         Me.m_gbTank12.Text = "Tank 12"
@@ -9667,80 +9600,80 @@ Partial Class WinPumperPal
         '
         'm_lblDailyTankBbl1
         '
-        Me.m_lblDailyTankBbl1.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl1.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl1.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl1.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl1.Name = "m_lblDailyTankBbl1"
         Me.m_lblDailyTankBbl1.TabIndex = 5
         Me.m_lblDailyTankBbl1.Text = ""
         '
         'm_lblDailyTankBbl2
         '
-        Me.m_lblDailyTankBbl2.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl2.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl2.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl2.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl2.Name = "m_lblDailyTankBbl2"
         Me.m_lblDailyTankBbl2.TabIndex = 5
         Me.m_lblDailyTankBbl2.Text = ""
         '
         'm_lblDailyTankBbl3
         '
-        Me.m_lblDailyTankBbl3.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl3.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl3.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl3.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl3.Name = "m_lblDailyTankBbl3"
         Me.m_lblDailyTankBbl3.TabIndex = 5
         Me.m_lblDailyTankBbl3.Text = ""
         '
         'm_lblDailyTankBbl4
         '
-        Me.m_lblDailyTankBbl4.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl4.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl4.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl4.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl4.Name = "m_lblDailyTankBbl4"
         Me.m_lblDailyTankBbl4.TabIndex = 5
         Me.m_lblDailyTankBbl4.Text = ""
         '
         'm_lblDailyTankBbl5
         '
-        Me.m_lblDailyTankBbl5.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl5.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl5.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl5.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl5.Name = "m_lblDailyTankBbl5"
         Me.m_lblDailyTankBbl5.TabIndex = 5
         Me.m_lblDailyTankBbl5.Text = ""
         '
         'm_lblDailyTankBbl6
         '
-        Me.m_lblDailyTankBbl6.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl6.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl6.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl6.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl6.Name = "m_lblDailyTankBbl6"
         Me.m_lblDailyTankBbl6.TabIndex = 5
         Me.m_lblDailyTankBbl6.Text = ""
         '
         'm_lblDailyTankBbl7
         '
-        Me.m_lblDailyTankBbl7.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl7.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl7.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl7.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl7.Name = "m_lblDailyTankBbl7"
         Me.m_lblDailyTankBbl7.TabIndex = 6
         Me.m_lblDailyTankBbl7.Text = ""
         '
         'm_lblDailyTankBbl10
         '
-        Me.m_lblDailyTankBbl10.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl10.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl10.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl10.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl10.Name = "m_lblDailyTankBbl10"
         Me.m_lblDailyTankBbl10.TabIndex = 5
         Me.m_lblDailyTankBbl10.Text = ""
         '
         'm_lblDailyTankBbl11
         '
-        Me.m_lblDailyTankBbl11.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl11.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl11.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl11.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl11.Name = "m_lblDailyTankBbl11"
         Me.m_lblDailyTankBbl11.TabIndex = 5
         Me.m_lblDailyTankBbl11.Text = ""
         '
         'm_lblDailyTankBbl12
         '
-        Me.m_lblDailyTankBbl12.Location = New System.Drawing.Point(164, 40)
-        Me.m_lblDailyTankBbl12.Size = New System.Drawing.Size(50, 17)
+        Me.m_lblDailyTankBbl12.Location = New System.Drawing.Point(180, 40)
+        Me.m_lblDailyTankBbl12.Size = New System.Drawing.Size(56, 17)
         Me.m_lblDailyTankBbl12.Name = "m_lblDailyTankBbl12"
         Me.m_lblDailyTankBbl12.TabIndex = 5
         Me.m_lblDailyTankBbl12.Text = ""
@@ -9835,96 +9768,96 @@ Partial Class WinPumperPal
         '
         'lblTankStock1
         '
-        Me.lblTankStock1.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock1.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock1.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock1.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock1.Name = "lblTankStock1"
         Me.lblTankStock1.TabIndex = 7
         Me.lblTankStock1.Text = ""
         '
         'lblTankStock2
         '
-        Me.lblTankStock2.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock2.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock2.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock2.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock2.Name = "lblTankStock2"
         Me.lblTankStock2.TabIndex = 7
         Me.lblTankStock2.Text = ""
         '
         'lblTankStock3
         '
-        Me.lblTankStock3.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock3.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock3.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock3.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock3.Name = "lblTankStock3"
         Me.lblTankStock3.TabIndex = 7
         Me.lblTankStock3.Text = ""
         '
         'lblTankStock4
         '
-        Me.lblTankStock4.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock4.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock4.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock4.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock4.Name = "lblTankStock4"
         Me.lblTankStock4.TabIndex = 7
         Me.lblTankStock4.Text = ""
         '
         'lblTankStock5
         '
-        Me.lblTankStock5.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock5.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock5.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock5.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock5.Name = "lblTankStock5"
         Me.lblTankStock5.TabIndex = 7
         Me.lblTankStock5.Text = ""
         '
         'lblTankStock6
         '
-        Me.lblTankStock6.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock6.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock6.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock6.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock6.Name = "lblTankStock6"
         Me.lblTankStock6.TabIndex = 7
         Me.lblTankStock6.Text = ""
         '
         'lblTankStock7
         '
-        Me.lblTankStock7.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock7.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock7.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock7.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock7.Name = "lblTankStock7"
         Me.lblTankStock7.TabIndex = 7
         Me.lblTankStock7.Text = ""
         '
         'lblTankStock8
         '
-        Me.lblTankStock8.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock8.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock8.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock8.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock8.Name = "lblTankStock8"
         Me.lblTankStock8.TabIndex = 7
         Me.lblTankStock8.Text = ""
         '
         'lblTankStock9
         '
-        Me.lblTankStock9.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock9.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock9.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock9.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock9.Name = "lblTankStock9"
         Me.lblTankStock9.TabIndex = 7
         Me.lblTankStock9.Text = ""
         '
         'lblTankStock10
         '
-        Me.lblTankStock10.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock10.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock10.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock10.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock10.Name = "lblTankStock10"
         Me.lblTankStock10.TabIndex = 7
         Me.lblTankStock10.Text = ""
         '
         'lblTankStock11
         '
-        Me.lblTankStock11.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock11.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock11.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock11.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock11.Name = "lblTankStock11"
         Me.lblTankStock11.TabIndex = 7
         Me.lblTankStock11.Text = ""
         '
         'lblTankStock12
         '
-        Me.lblTankStock12.Location = New System.Drawing.Point(164, 63)
-        Me.lblTankStock12.Size = New System.Drawing.Size(50, 17)
+        Me.lblTankStock12.Location = New System.Drawing.Point(180, 63)
+        Me.lblTankStock12.Size = New System.Drawing.Size(56, 17)
         Me.lblTankStock12.Name = "lblTankStock12"
         Me.lblTankStock12.TabIndex = 7
         Me.lblTankStock12.Text = ""
@@ -10030,7 +9963,7 @@ Partial Class WinPumperPal
         '
         'cboReasons1
         '
-        Me.cboReasons1.Location = New System.Drawing.Point(234, 124)
+        Me.cboReasons1.Location = New System.Drawing.Point(120, 147)
         Me.cboReasons1.Size = New System.Drawing.Size(160, 20)
         Me.cboReasons1.Name = "cboReasons1"
         Me.cboReasons1.TabIndex = 23
@@ -10044,7 +9977,7 @@ Partial Class WinPumperPal
         '
         'cboReasons2
         '
-        Me.cboReasons2.Location = New System.Drawing.Point(120, 150)
+        Me.cboReasons2.Location = New System.Drawing.Point(406, 147)
         Me.cboReasons2.Size = New System.Drawing.Size(160, 20)
         Me.cboReasons2.Name = "cboReasons2"
         Me.cboReasons2.TabIndex = 24
@@ -10058,7 +9991,7 @@ Partial Class WinPumperPal
         '
         'txtFreq
         '
-        Me.txtFreq.Location = New System.Drawing.Point(120, 176)
+        Me.txtFreq.Location = New System.Drawing.Point(346, 173)
         Me.txtFreq.Size = New System.Drawing.Size(100, 20)
         Me.txtFreq.Name = "txtFreq"
         Me.txtFreq.TabIndex = 25
@@ -10066,7 +9999,7 @@ Partial Class WinPumperPal
         '
         'lblFreq
         '
-        Me.lblFreq.Location = New System.Drawing.Point(8, 179)
+        Me.lblFreq.Location = New System.Drawing.Point(234, 176)
         Me.lblFreq.Size = New System.Drawing.Size(108, 17)
         Me.lblFreq.Name = "lblFreq"
         Me.lblFreq.TabIndex = 26
@@ -10074,7 +10007,7 @@ Partial Class WinPumperPal
         '
         'btnClearCommentsAndReasons
         '
-        Me.btnClearCommentsAndReasons.Location = New System.Drawing.Point(8, 222)
+        Me.btnClearCommentsAndReasons.Location = New System.Drawing.Point(434, 199)
         Me.btnClearCommentsAndReasons.Size = New System.Drawing.Size(196, 24)
         Me.btnClearCommentsAndReasons.Name = "btnClearCommentsAndReasons"
         Me.btnClearCommentsAndReasons.TabIndex = 27
@@ -10349,6 +10282,7 @@ Partial Class WinPumperPal
         '
         Me.gvWelltest.Name = "gvWelltest"
         Me.gvWelltest.GridControl = Me.grdWelltest
+        Me.gvWelltest.OptionsView.ColumnAutoWidth = False
         Me.gvWelltest.OptionsView.ShowGroupPanel = False
         Me.gvWelltest.OptionsBehavior.Editable = False
         '
@@ -10489,7 +10423,7 @@ Partial Class WinPumperPal
         '
         'grdStatus
         '
-        Me.grdStatus.Location = New System.Drawing.Point(6, 66)
+        Me.grdStatus.Location = New System.Drawing.Point(6, 36)
         Me.grdStatus.Size = New System.Drawing.Size(700, 160)
         Me.grdStatus.Name = "grdStatus"
         Me.grdStatus.TabIndex = 7
@@ -10501,6 +10435,7 @@ Partial Class WinPumperPal
         '
         Me.gvStatus.Name = "gvStatus"
         Me.gvStatus.GridControl = Me.grdStatus
+        Me.gvStatus.OptionsView.ColumnAutoWidth = False
         Me.gvStatus.OptionsView.ShowGroupPanel = False
         Me.gvStatus.OptionsBehavior.Editable = False
         '
@@ -10515,7 +10450,7 @@ Partial Class WinPumperPal
         '
         'btnDeleteStatus
         '
-        Me.btnDeleteStatus.Location = New System.Drawing.Point(6, 36)
+        Me.btnDeleteStatus.Location = New System.Drawing.Point(184, 6)
         Me.btnDeleteStatus.Size = New System.Drawing.Size(75, 24)
         Me.btnDeleteStatus.Name = "btnDeleteStatus"
         Me.btnDeleteStatus.TabIndex = 9
@@ -10524,7 +10459,7 @@ Partial Class WinPumperPal
         '
         'btnStatusClearCommentsAndReasons
         '
-        Me.btnStatusClearCommentsAndReasons.Location = New System.Drawing.Point(6, 408)
+        Me.btnStatusClearCommentsAndReasons.Location = New System.Drawing.Point(6, 378)
         Me.btnStatusClearCommentsAndReasons.Size = New System.Drawing.Size(196, 24)
         Me.btnStatusClearCommentsAndReasons.Name = "btnStatusClearCommentsAndReasons"
         Me.btnStatusClearCommentsAndReasons.TabIndex = 10
@@ -10533,7 +10468,7 @@ Partial Class WinPumperPal
         '
         'txtStatusTbgPres
         '
-        Me.txtStatusTbgPres.Location = New System.Drawing.Point(118, 258)
+        Me.txtStatusTbgPres.Location = New System.Drawing.Point(118, 228)
         Me.txtStatusTbgPres.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusTbgPres.Name = "txtStatusTbgPres"
         Me.txtStatusTbgPres.TabIndex = 11
@@ -10541,7 +10476,7 @@ Partial Class WinPumperPal
         '
         'txtStatusCsgPres
         '
-        Me.txtStatusCsgPres.Location = New System.Drawing.Point(344, 258)
+        Me.txtStatusCsgPres.Location = New System.Drawing.Point(344, 228)
         Me.txtStatusCsgPres.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusCsgPres.Name = "txtStatusCsgPres"
         Me.txtStatusCsgPres.TabIndex = 12
@@ -10549,7 +10484,7 @@ Partial Class WinPumperPal
         '
         'txtStatusChoke
         '
-        Me.txtStatusChoke.Location = New System.Drawing.Point(118, 284)
+        Me.txtStatusChoke.Location = New System.Drawing.Point(118, 254)
         Me.txtStatusChoke.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusChoke.Name = "txtStatusChoke"
         Me.txtStatusChoke.TabIndex = 13
@@ -10557,7 +10492,7 @@ Partial Class WinPumperPal
         '
         'txtStatusSiPres
         '
-        Me.txtStatusSiPres.Location = New System.Drawing.Point(344, 284)
+        Me.txtStatusSiPres.Location = New System.Drawing.Point(344, 254)
         Me.txtStatusSiPres.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusSiPres.Name = "txtStatusSiPres"
         Me.txtStatusSiPres.TabIndex = 14
@@ -10565,7 +10500,7 @@ Partial Class WinPumperPal
         '
         'txtStatusSIHours
         '
-        Me.txtStatusSIHours.Location = New System.Drawing.Point(118, 310)
+        Me.txtStatusSIHours.Location = New System.Drawing.Point(118, 280)
         Me.txtStatusSIHours.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusSIHours.Name = "txtStatusSIHours"
         Me.txtStatusSIHours.TabIndex = 15
@@ -10573,7 +10508,7 @@ Partial Class WinPumperPal
         '
         'txtStatusDownTime
         '
-        Me.txtStatusDownTime.Location = New System.Drawing.Point(344, 310)
+        Me.txtStatusDownTime.Location = New System.Drawing.Point(344, 280)
         Me.txtStatusDownTime.Size = New System.Drawing.Size(100, 20)
         Me.txtStatusDownTime.Name = "txtStatusDownTime"
         Me.txtStatusDownTime.TabIndex = 16
@@ -10581,7 +10516,7 @@ Partial Class WinPumperPal
         '
         'txtStatusComment
         '
-        Me.txtStatusComment.Location = New System.Drawing.Point(344, 362)
+        Me.txtStatusComment.Location = New System.Drawing.Point(344, 332)
         Me.txtStatusComment.Size = New System.Drawing.Size(300, 40)
         Me.txtStatusComment.Name = "txtStatusComment"
         Me.txtStatusComment.TabIndex = 17
@@ -10589,7 +10524,7 @@ Partial Class WinPumperPal
         '
         'lblStatusDowntimeReason1
         '
-        Me.lblStatusDowntimeReason1.Location = New System.Drawing.Point(6, 339)
+        Me.lblStatusDowntimeReason1.Location = New System.Drawing.Point(6, 309)
         Me.lblStatusDowntimeReason1.Size = New System.Drawing.Size(108, 17)
         Me.lblStatusDowntimeReason1.Name = "lblStatusDowntimeReason1"
         Me.lblStatusDowntimeReason1.TabIndex = 18
@@ -10597,7 +10532,7 @@ Partial Class WinPumperPal
         '
         'lblStatusDowntimeReason2
         '
-        Me.lblStatusDowntimeReason2.Location = New System.Drawing.Point(292, 339)
+        Me.lblStatusDowntimeReason2.Location = New System.Drawing.Point(292, 309)
         Me.lblStatusDowntimeReason2.Size = New System.Drawing.Size(108, 17)
         Me.lblStatusDowntimeReason2.Name = "lblStatusDowntimeReason2"
         Me.lblStatusDowntimeReason2.TabIndex = 19
@@ -10774,6 +10709,7 @@ Partial Class WinPumperPal
         '
         Me.gvLeaseSummary.Name = "gvLeaseSummary"
         Me.gvLeaseSummary.GridControl = Me.grdLease
+        Me.gvLeaseSummary.OptionsView.ColumnAutoWidth = False
         Me.gvLeaseSummary.OptionsView.ShowGroupPanel = False
         '
         'txtLeaseNotes
@@ -11040,7 +10976,7 @@ Partial Class WinPumperPal
         '
         'cboEquipGasMeterTapType
         '
-        Me.cboEquipGasMeterTapType.Location = New System.Drawing.Point(394, 36)
+        Me.cboEquipGasMeterTapType.Location = New System.Drawing.Point(848, 6)
         Me.cboEquipGasMeterTapType.Size = New System.Drawing.Size(150, 21)
         Me.cboEquipGasMeterTapType.Name = "cboEquipGasMeterTapType"
         Me.cboEquipGasMeterTapType.TabIndex = 44
@@ -11052,7 +10988,7 @@ Partial Class WinPumperPal
         '
         'chkEquipGasMeterShowSpot
         '
-        Me.chkEquipGasMeterShowSpot.Location = New System.Drawing.Point(508, 141)
+        Me.chkEquipGasMeterShowSpot.Location = New System.Drawing.Point(6, 141)
         Me.chkEquipGasMeterShowSpot.Size = New System.Drawing.Size(170, 19)
         Me.chkEquipGasMeterShowSpot.Name = "chkEquipGasMeterShowSpot"
         Me.chkEquipGasMeterShowSpot.TabIndex = 45
@@ -11061,7 +10997,7 @@ Partial Class WinPumperPal
         '
         'chkEquipGasMeterShowScada
         '
-        Me.chkEquipGasMeterShowScada.Location = New System.Drawing.Point(6, 168)
+        Me.chkEquipGasMeterShowScada.Location = New System.Drawing.Point(190, 141)
         Me.chkEquipGasMeterShowScada.Size = New System.Drawing.Size(170, 19)
         Me.chkEquipGasMeterShowScada.Name = "chkEquipGasMeterShowScada"
         Me.chkEquipGasMeterShowScada.TabIndex = 46
@@ -11268,7 +11204,7 @@ Partial Class WinPumperPal
         '
         'CompressorNotesMemoEdit
         '
-        Me.CompressorNotesMemoEdit.Location = New System.Drawing.Point(1378, 62)
+        Me.CompressorNotesMemoEdit.Location = New System.Drawing.Point(118, 196)
         Me.CompressorNotesMemoEdit.Size = New System.Drawing.Size(300, 60)
         Me.CompressorNotesMemoEdit.Name = "CompressorNotesMemoEdit"
         Me.CompressorNotesMemoEdit.TabIndex = 10
@@ -11360,19 +11296,16 @@ Partial Class WinPumperPal
         '
         'm_bsDailyWaterMeter
         '
-        Me.m_bsDailyWaterMeter.Name = "m_bsDailyWaterMeter"
         Me.m_bsDailyWaterMeter.DataMember = "DailyWaterMeter"
         Me.m_bsDailyWaterMeter.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsTicketTypeLookup
         '
-        Me.m_bsTicketTypeLookup.Name = "m_bsTicketTypeLookup"
         Me.m_bsTicketTypeLookup.DataMember = "TicketTypeLookup"
         Me.m_bsTicketTypeLookup.DataSource = Me.m_dsWinPumperPal
         '
         'm_bsDispositionCodeLookup
         '
-        Me.m_bsDispositionCodeLookup.Name = "m_bsDispositionCodeLookup"
         Me.m_bsDispositionCodeLookup.DataMember = "DispositionCodeLookup"
         Me.m_bsDispositionCodeLookup.DataSource = Me.m_dsWinPumperPal
         '
@@ -11439,7 +11372,7 @@ Partial Class WinPumperPal
         'Label314
         '
         Me.Label314.Location = New System.Drawing.Point(6, 40)
-        Me.Label314.Size = New System.Drawing.Size(70, 17)
+        Me.Label314.Size = New System.Drawing.Size(86, 17)
         Me.Label314.Name = "Label314"
         Me.Label314.TabIndex = 8
         Me.Label314.Text = "Top (ft / in) :"
@@ -11447,7 +11380,7 @@ Partial Class WinPumperPal
         'Label315
         '
         Me.Label315.Location = New System.Drawing.Point(6, 63)
-        Me.Label315.Size = New System.Drawing.Size(70, 17)
+        Me.Label315.Size = New System.Drawing.Size(86, 17)
         Me.Label315.Name = "Label315"
         Me.Label315.TabIndex = 9
         Me.Label315.Text = "Bottom (ft / in) :"
@@ -11455,7 +11388,7 @@ Partial Class WinPumperPal
         'Label316
         '
         Me.Label316.Location = New System.Drawing.Point(6, 40)
-        Me.Label316.Size = New System.Drawing.Size(70, 17)
+        Me.Label316.Size = New System.Drawing.Size(86, 17)
         Me.Label316.Name = "Label316"
         Me.Label316.TabIndex = 8
         Me.Label316.Text = "Top (ft / in) :"
@@ -11463,7 +11396,7 @@ Partial Class WinPumperPal
         'Label317
         '
         Me.Label317.Location = New System.Drawing.Point(6, 63)
-        Me.Label317.Size = New System.Drawing.Size(70, 17)
+        Me.Label317.Size = New System.Drawing.Size(86, 17)
         Me.Label317.Name = "Label317"
         Me.Label317.TabIndex = 9
         Me.Label317.Text = "Bottom (ft / in) :"
@@ -11471,7 +11404,7 @@ Partial Class WinPumperPal
         'Label318
         '
         Me.Label318.Location = New System.Drawing.Point(6, 40)
-        Me.Label318.Size = New System.Drawing.Size(70, 17)
+        Me.Label318.Size = New System.Drawing.Size(86, 17)
         Me.Label318.Name = "Label318"
         Me.Label318.TabIndex = 8
         Me.Label318.Text = "Top (ft / in) :"
@@ -11479,7 +11412,7 @@ Partial Class WinPumperPal
         'Label319
         '
         Me.Label319.Location = New System.Drawing.Point(6, 63)
-        Me.Label319.Size = New System.Drawing.Size(70, 17)
+        Me.Label319.Size = New System.Drawing.Size(86, 17)
         Me.Label319.Name = "Label319"
         Me.Label319.TabIndex = 9
         Me.Label319.Text = "Bottom (ft / in) :"
@@ -11487,7 +11420,7 @@ Partial Class WinPumperPal
         'Label320
         '
         Me.Label320.Location = New System.Drawing.Point(6, 40)
-        Me.Label320.Size = New System.Drawing.Size(70, 17)
+        Me.Label320.Size = New System.Drawing.Size(86, 17)
         Me.Label320.Name = "Label320"
         Me.Label320.TabIndex = 8
         Me.Label320.Text = "Top (ft / in) :"
@@ -11495,7 +11428,7 @@ Partial Class WinPumperPal
         'Label321
         '
         Me.Label321.Location = New System.Drawing.Point(6, 63)
-        Me.Label321.Size = New System.Drawing.Size(70, 17)
+        Me.Label321.Size = New System.Drawing.Size(86, 17)
         Me.Label321.Name = "Label321"
         Me.Label321.TabIndex = 9
         Me.Label321.Text = "Bottom (ft / in) :"
@@ -11503,7 +11436,7 @@ Partial Class WinPumperPal
         'Label322
         '
         Me.Label322.Location = New System.Drawing.Point(6, 40)
-        Me.Label322.Size = New System.Drawing.Size(70, 17)
+        Me.Label322.Size = New System.Drawing.Size(86, 17)
         Me.Label322.Name = "Label322"
         Me.Label322.TabIndex = 8
         Me.Label322.Text = "Top (ft / in) :"
@@ -11511,7 +11444,7 @@ Partial Class WinPumperPal
         'Label323
         '
         Me.Label323.Location = New System.Drawing.Point(6, 63)
-        Me.Label323.Size = New System.Drawing.Size(70, 17)
+        Me.Label323.Size = New System.Drawing.Size(86, 17)
         Me.Label323.Name = "Label323"
         Me.Label323.TabIndex = 9
         Me.Label323.Text = "Bottom (ft / in) :"
@@ -11519,7 +11452,7 @@ Partial Class WinPumperPal
         'Label324
         '
         Me.Label324.Location = New System.Drawing.Point(6, 40)
-        Me.Label324.Size = New System.Drawing.Size(70, 17)
+        Me.Label324.Size = New System.Drawing.Size(86, 17)
         Me.Label324.Name = "Label324"
         Me.Label324.TabIndex = 8
         Me.Label324.Text = "Top (ft / in) :"
@@ -11527,7 +11460,7 @@ Partial Class WinPumperPal
         'Label325
         '
         Me.Label325.Location = New System.Drawing.Point(6, 63)
-        Me.Label325.Size = New System.Drawing.Size(70, 17)
+        Me.Label325.Size = New System.Drawing.Size(86, 17)
         Me.Label325.Name = "Label325"
         Me.Label325.TabIndex = 9
         Me.Label325.Text = "Bottom (ft / in) :"
@@ -11535,7 +11468,7 @@ Partial Class WinPumperPal
         'Label326
         '
         Me.Label326.Location = New System.Drawing.Point(6, 40)
-        Me.Label326.Size = New System.Drawing.Size(70, 17)
+        Me.Label326.Size = New System.Drawing.Size(86, 17)
         Me.Label326.Name = "Label326"
         Me.Label326.TabIndex = 8
         Me.Label326.Text = "Top (ft / in) :"
@@ -11543,7 +11476,7 @@ Partial Class WinPumperPal
         'Label327
         '
         Me.Label327.Location = New System.Drawing.Point(6, 63)
-        Me.Label327.Size = New System.Drawing.Size(70, 17)
+        Me.Label327.Size = New System.Drawing.Size(86, 17)
         Me.Label327.Name = "Label327"
         Me.Label327.TabIndex = 9
         Me.Label327.Text = "Bottom (ft / in) :"
@@ -11551,7 +11484,7 @@ Partial Class WinPumperPal
         'Label328
         '
         Me.Label328.Location = New System.Drawing.Point(6, 40)
-        Me.Label328.Size = New System.Drawing.Size(70, 17)
+        Me.Label328.Size = New System.Drawing.Size(86, 17)
         Me.Label328.Name = "Label328"
         Me.Label328.TabIndex = 8
         Me.Label328.Text = "Top (ft / in) :"
@@ -11559,7 +11492,7 @@ Partial Class WinPumperPal
         'Label329
         '
         Me.Label329.Location = New System.Drawing.Point(6, 63)
-        Me.Label329.Size = New System.Drawing.Size(70, 17)
+        Me.Label329.Size = New System.Drawing.Size(86, 17)
         Me.Label329.Name = "Label329"
         Me.Label329.TabIndex = 9
         Me.Label329.Text = "Bottom (ft / in) :"
@@ -11567,7 +11500,7 @@ Partial Class WinPumperPal
         'Label330
         '
         Me.Label330.Location = New System.Drawing.Point(6, 40)
-        Me.Label330.Size = New System.Drawing.Size(70, 17)
+        Me.Label330.Size = New System.Drawing.Size(86, 17)
         Me.Label330.Name = "Label330"
         Me.Label330.TabIndex = 8
         Me.Label330.Text = "Top (ft / in) :"
@@ -11575,7 +11508,7 @@ Partial Class WinPumperPal
         'Label331
         '
         Me.Label331.Location = New System.Drawing.Point(6, 63)
-        Me.Label331.Size = New System.Drawing.Size(70, 17)
+        Me.Label331.Size = New System.Drawing.Size(86, 17)
         Me.Label331.Name = "Label331"
         Me.Label331.TabIndex = 9
         Me.Label331.Text = "Bottom (ft / in) :"
@@ -11583,7 +11516,7 @@ Partial Class WinPumperPal
         'Label332
         '
         Me.Label332.Location = New System.Drawing.Point(6, 40)
-        Me.Label332.Size = New System.Drawing.Size(70, 17)
+        Me.Label332.Size = New System.Drawing.Size(86, 17)
         Me.Label332.Name = "Label332"
         Me.Label332.TabIndex = 8
         Me.Label332.Text = "Top (ft / in) :"
@@ -11591,7 +11524,7 @@ Partial Class WinPumperPal
         'Label333
         '
         Me.Label333.Location = New System.Drawing.Point(6, 63)
-        Me.Label333.Size = New System.Drawing.Size(70, 17)
+        Me.Label333.Size = New System.Drawing.Size(86, 17)
         Me.Label333.Name = "Label333"
         Me.Label333.TabIndex = 9
         Me.Label333.Text = "Bottom (ft / in) :"
@@ -11599,7 +11532,7 @@ Partial Class WinPumperPal
         'Label334
         '
         Me.Label334.Location = New System.Drawing.Point(6, 40)
-        Me.Label334.Size = New System.Drawing.Size(70, 17)
+        Me.Label334.Size = New System.Drawing.Size(86, 17)
         Me.Label334.Name = "Label334"
         Me.Label334.TabIndex = 8
         Me.Label334.Text = "Top (ft / in) :"
@@ -11607,7 +11540,7 @@ Partial Class WinPumperPal
         'Label335
         '
         Me.Label335.Location = New System.Drawing.Point(6, 63)
-        Me.Label335.Size = New System.Drawing.Size(70, 17)
+        Me.Label335.Size = New System.Drawing.Size(86, 17)
         Me.Label335.Name = "Label335"
         Me.Label335.TabIndex = 9
         Me.Label335.Text = "Bottom (ft / in) :"
@@ -11615,7 +11548,7 @@ Partial Class WinPumperPal
         'Label336
         '
         Me.Label336.Location = New System.Drawing.Point(6, 40)
-        Me.Label336.Size = New System.Drawing.Size(70, 17)
+        Me.Label336.Size = New System.Drawing.Size(86, 17)
         Me.Label336.Name = "Label336"
         Me.Label336.TabIndex = 8
         Me.Label336.Text = "Top (ft / in) :"
@@ -11623,7 +11556,7 @@ Partial Class WinPumperPal
         'Label337
         '
         Me.Label337.Location = New System.Drawing.Point(6, 63)
-        Me.Label337.Size = New System.Drawing.Size(70, 17)
+        Me.Label337.Size = New System.Drawing.Size(86, 17)
         Me.Label337.Name = "Label337"
         Me.Label337.TabIndex = 9
         Me.Label337.Text = "Bottom (ft / in) :"
@@ -12222,7 +12155,7 @@ Partial Class WinPumperPal
         '
         'Label412
         '
-        Me.Label412.Location = New System.Drawing.Point(6, 235)
+        Me.Label412.Location = New System.Drawing.Point(6, 205)
         Me.Label412.Size = New System.Drawing.Size(108, 17)
         Me.Label412.Name = "Label412"
         Me.Label412.TabIndex = 20
@@ -12230,7 +12163,7 @@ Partial Class WinPumperPal
         '
         'Label413
         '
-        Me.Label413.Location = New System.Drawing.Point(252, 235)
+        Me.Label413.Location = New System.Drawing.Point(252, 205)
         Me.Label413.Size = New System.Drawing.Size(108, 17)
         Me.Label413.Name = "Label413"
         Me.Label413.TabIndex = 21
@@ -12238,7 +12171,7 @@ Partial Class WinPumperPal
         '
         'Label414
         '
-        Me.Label414.Location = New System.Drawing.Point(6, 261)
+        Me.Label414.Location = New System.Drawing.Point(6, 231)
         Me.Label414.Size = New System.Drawing.Size(108, 17)
         Me.Label414.Name = "Label414"
         Me.Label414.TabIndex = 22
@@ -12246,7 +12179,7 @@ Partial Class WinPumperPal
         '
         'Label415
         '
-        Me.Label415.Location = New System.Drawing.Point(232, 261)
+        Me.Label415.Location = New System.Drawing.Point(232, 231)
         Me.Label415.Size = New System.Drawing.Size(108, 17)
         Me.Label415.Name = "Label415"
         Me.Label415.TabIndex = 23
@@ -12254,7 +12187,7 @@ Partial Class WinPumperPal
         '
         'Label416
         '
-        Me.Label416.Location = New System.Drawing.Point(6, 287)
+        Me.Label416.Location = New System.Drawing.Point(6, 257)
         Me.Label416.Size = New System.Drawing.Size(108, 17)
         Me.Label416.Name = "Label416"
         Me.Label416.TabIndex = 24
@@ -12262,7 +12195,7 @@ Partial Class WinPumperPal
         '
         'Label417
         '
-        Me.Label417.Location = New System.Drawing.Point(232, 287)
+        Me.Label417.Location = New System.Drawing.Point(232, 257)
         Me.Label417.Size = New System.Drawing.Size(108, 17)
         Me.Label417.Name = "Label417"
         Me.Label417.TabIndex = 25
@@ -12270,7 +12203,7 @@ Partial Class WinPumperPal
         '
         'Label418
         '
-        Me.Label418.Location = New System.Drawing.Point(6, 313)
+        Me.Label418.Location = New System.Drawing.Point(6, 283)
         Me.Label418.Size = New System.Drawing.Size(108, 17)
         Me.Label418.Name = "Label418"
         Me.Label418.TabIndex = 26
@@ -12278,7 +12211,7 @@ Partial Class WinPumperPal
         '
         'Label419
         '
-        Me.Label419.Location = New System.Drawing.Point(232, 313)
+        Me.Label419.Location = New System.Drawing.Point(232, 283)
         Me.Label419.Size = New System.Drawing.Size(108, 17)
         Me.Label419.Name = "Label419"
         Me.Label419.TabIndex = 27
@@ -12286,7 +12219,7 @@ Partial Class WinPumperPal
         '
         'Label420
         '
-        Me.Label420.Location = New System.Drawing.Point(232, 365)
+        Me.Label420.Location = New System.Drawing.Point(232, 335)
         Me.Label420.Size = New System.Drawing.Size(108, 17)
         Me.Label420.Name = "Label420"
         Me.Label420.TabIndex = 28
@@ -12542,7 +12475,7 @@ Partial Class WinPumperPal
         '
         'Label452
         '
-        Me.Label452.Location = New System.Drawing.Point(982, 39)
+        Me.Label452.Location = New System.Drawing.Point(6, 169)
         Me.Label452.Size = New System.Drawing.Size(108, 17)
         Me.Label452.Name = "Label452"
         Me.Label452.TabIndex = 8
@@ -12614,7 +12547,7 @@ Partial Class WinPumperPal
         '
         'Label461
         '
-        Me.Label461.Location = New System.Drawing.Point(6, 39)
+        Me.Label461.Location = New System.Drawing.Point(559, 9)
         Me.Label461.Size = New System.Drawing.Size(108, 17)
         Me.Label461.Name = "Label461"
         Me.Label461.TabIndex = 12
@@ -12622,7 +12555,7 @@ Partial Class WinPumperPal
         '
         'Label462
         '
-        Me.Label462.Location = New System.Drawing.Point(252, 39)
+        Me.Label462.Location = New System.Drawing.Point(805, 9)
         Me.Label462.Size = New System.Drawing.Size(108, 17)
         Me.Label462.Name = "Label462"
         Me.Label462.TabIndex = 13
@@ -12630,7 +12563,7 @@ Partial Class WinPumperPal
         '
         'Label463
         '
-        Me.Label463.Location = New System.Drawing.Point(478, 39)
+        Me.Label463.Location = New System.Drawing.Point(6, 39)
         Me.Label463.Size = New System.Drawing.Size(108, 17)
         Me.Label463.Name = "Label463"
         Me.Label463.TabIndex = 14
@@ -12638,7 +12571,7 @@ Partial Class WinPumperPal
         '
         'Label464
         '
-        Me.Label464.Location = New System.Drawing.Point(704, 39)
+        Me.Label464.Location = New System.Drawing.Point(232, 39)
         Me.Label464.Size = New System.Drawing.Size(108, 17)
         Me.Label464.Name = "Label464"
         Me.Label464.TabIndex = 15
@@ -12822,7 +12755,7 @@ Partial Class WinPumperPal
         '
         'Label487
         '
-        Me.Label487.Location = New System.Drawing.Point(1266, 65)
+        Me.Label487.Location = New System.Drawing.Point(6, 199)
         Me.Label487.Size = New System.Drawing.Size(108, 17)
         Me.Label487.Name = "Label487"
         Me.Label487.TabIndex = 16

@@ -422,7 +422,13 @@ Public Module modMain
             s1.Close()
             ShowRouteOptions()
             WinPumperPal.Show()
-            Application.Exit()
+            ' A route that Create Route made in the window's Load is worked in at once; any
+            ' other choice ends this start.
+            If RouteLoadOption = RouteLoadOptions.Create AndAlso FileExists(sLastRoute) Then
+                Application.Run()
+            Else
+                Application.Exit()
+            End If
         End If
     End Sub
 
@@ -466,7 +472,7 @@ Public Module modMain
 
                     ' backup database prior to roll off
                     Dim sdbFile As String = ""
-                    Dim aParts() As String = sConnString.Split(":"c)
+                    Dim aParts() As String = sConnString.Split("="c)
                     sdbFile = aParts(1).Trim
                     bResult = WinPumperPal.prvBackup(sdbFile, sBackupFolder, True, sBackupFileSpec, iBackupsToRetain)
                     If bResult Then
@@ -534,7 +540,7 @@ Public Module modMain
         sBackupFileSpec = ""
         Try
             Dim bDBExists As Boolean
-            Dim aParts() As String = sConnString.Split(":"c)
+            Dim aParts() As String = sConnString.Split("="c)
             sSqlDB = ""
             If aParts.Length > 1 Then
                 sSqlDB = aParts(1).Trim
