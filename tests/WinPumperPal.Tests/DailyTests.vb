@@ -130,6 +130,8 @@ Public Class DailyTests
         prvEquipment("EquipDatStatus", "EquipDatWellTest")
         prvExecute("INSERT INTO DailyWellTest (PropertyNumber, [Date], Bopd) VALUES (@p0, @p1, @p2)", LEASE, m_dtmEquip, 48.0)
         prvOpenDay()
+        ' The pumper works in the status fields, not in the status grid, as the window shows it.
+        m_frm.ActiveControl = CType(prvMember("txtStatusDownTime"), Control)
         prvInvoke("prvDailyStatusSelected")
 
         prvInvoke("prvAddDailyStatus")
