@@ -13,7 +13,13 @@ Public Class AppUpdateTests
         Directory.CreateDirectory(m_sFolder)
     End Sub
 
+    Private ReadOnly m_sUserFolder As String = sUserFolder
+    Private ReadOnly m_UserIni As IniFile = UserIni
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' The program's globals go back to what the other tests see.
+        sUserFolder = m_sUserFolder
+        UserIni = m_UserIni
         Directory.Delete(m_sFolder, True)
         If Directory.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, m_sName)) Then Directory.Delete(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, m_sName), True)
     End Sub
@@ -31,10 +37,13 @@ Public Class AppUpdateTests
         sUserFolder = m_sFolder & Path.DirectorySeparatorChar
         UserIni = New IniFile(Path.Combine(m_sFolder, "PumperPalUser.ini"))
         sAutoUpdateURL = sManifest
-        Dim iAsked As Integer
+        ' A question still open at the driver's next tick is handed over again: count each once.
+        ' Windows that other tests left open are not the update's question.
+        Dim asked As New HashSet(Of Form)
+        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
         Using New DialogDriver(Sub(f)
-                                   If Not TypeOf f Is AppUpdate Then
-                                       iAsked += 1
+                                   If Not TypeOf f Is AppUpdate AndAlso Not before.Contains(f) Then
+                                       asked.Add(f)
                                        f.DialogResult = DialogResult.Yes
                                    End If
                                End Sub)
@@ -46,7 +55,7 @@ Public Class AppUpdateTests
             Loop
         End Using
 
-        Assert.Equal(1, iAsked)
+        Assert.Equal(1, asked.Count)
         Assert.Equal("new", File.ReadAllText(sTarget))
         Assert.Equal(Now.ToString("MM/dd/yyyy"), UserIni.GetString("Settings", "AutoUpdateLastCheck"))
     End Sub
