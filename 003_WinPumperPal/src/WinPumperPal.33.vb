@@ -1,5 +1,3 @@
-Imports WinPumperPal_DataAccessPkg
-
 Partial Public Class WinPumperPal
     Inherits System.Windows.Forms.Form
 
@@ -7,12 +5,23 @@ Partial Public Class WinPumperPal
 
     ''' <summary>
     ''' Sets up what the designer can not: the date range ends on the working day (dtmNow, which
-    ''' follows TestDate and EndDateOffset) and starts 6 days earlier, and the validation icons
-    ''' that lblValidation shows by key are drawn.
+    ''' follows TestDate and EndDateOffset) and starts 6 days earlier; the leases list in their
+    ''' sort order and the days newest first (Next moves to the previous position); and the
+    ''' validation icons that lblValidation shows by key are drawn.
     ''' </summary>
     Private Sub prvInitializedControls()
         m_dtpEndDate.Value = dtmNow
         m_dtpBeginDate.Value = DateAdd(DateInterval.Day, -6, dtmNow)
+        ' The report dates start where their own checks accept them: no later than the working
+        ' day, and a month that is complete.
+        dtpReportEndDate.Value = dtmNow
+        dtpReportBeginDate.Value = dtmNow
+        dtpReportMonth.Value = GetPrevMonth(dtmNow)
+
+        m_bsLeaseSummary.Sort = "SortOrder,LeaseName"
+        m_bsDailySummary.Sort = "Date DESC"
+        m_bsDailyWellTest.Sort = "Date DESC"
+        m_bsDailyStatus.Sort = "Date DESC"
 
         If Not imlValidation.Images.ContainsKey("check2.ico") Then
             imlValidation.Images.Add("check2.ico", prvValidationImage(True))
@@ -70,20 +79,23 @@ Partial Public Class WinPumperPal
     End Sub
 
     ''' <summary>
-    ''' Writes every pending change of the route: the daily tables, the leases, the equipment, the
-    ''' pumper (with the route notes), the company and its contacts.
+    ''' Writes every pending change of the route: the daily tables and the equipment (they hold the
+    ''' current lease's rows, so only when there is a lease), the leases, the pumper (with the route
+    ''' notes), the company and its contacts.
     ''' </summary>
     Private Sub prvSaveAll()
         If bDB Then
-            prvSaveDailyTables()
+            If m_sPropertyNumber IsNot Nothing Then
+                prvSaveDailyTables()
+                prvSaveEquipmentTables(False)
+                prvSaveEquipmentPumpingUnit(False)
+                prvSaveEquipmentPlunger(False)
+                prvSaveEquipmentCompressor(False)
+                prvSaveEquipmentSubPump(False)
+                prvSaveEquipmentWell(False)
+                prvSaveEquipmentOther(False)
+            End If
             prvSaveLease()
-            prvSaveEquipmentTables(False)
-            prvSaveEquipmentPumpingUnit(False)
-            prvSaveEquipmentPlunger(False)
-            prvSaveEquipmentCompressor(False)
-            prvSaveEquipmentSubPump(False)
-            prvSaveEquipmentWell(False)
-            prvSaveEquipmentOther(False)
             prvSavePumper()
             prvSaveCompany()
             prvSaveContact()
