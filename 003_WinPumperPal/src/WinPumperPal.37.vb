@@ -6,9 +6,8 @@ Partial Public Class WinPumperPal
 #Region "Reports Tab"
 
     ''' <summary>
-    ''' On the first entry the report list is filled and the dates start on dtmNow (the month on the
-    ''' last complete one). Every entry reloads the lease list, so leases added or deactivated since
-    ''' show as they are now.
+    ''' On the first entry the report list is filled (the dates are set at load). Every entry
+    ''' reloads the lease list, so leases added or deactivated since show as they are now.
     ''' </summary>
     Private Sub prvReportSelected()
         If cboReportType.Items.Count = 0 Then
@@ -16,9 +15,6 @@ Partial Public Class WinPumperPal
                 Constants.SINGLE_DAY_REPORT_LEASE, Constants.SINGLE_DAY_REPORT_WELLS, Constants.MULTIPLE_DAY_REPORT_LEASE, Constants.MULTIPLE_DAY_REPORT_WELLS, _
                 Constants.MONTHLY_GAUGE_SHEET, Constants.MONTHLY_ONE_LINE_SUMMARY_REPORT, Constants.RUN_TICKET_REPORT, Constants.WELLTEST_REPORT, _
                 Constants.COMPRESSOR_REPORT, Constants.DEHYDRATOR_REPORT})
-            dtpReportBeginDate.Value = dtmNow.Date
-            dtpReportEndDate.Value = dtmNow.Date
-            dtpReportMonth.Value = GetPrevMonth(dtmNow)
             cboReportType.SelectedIndex = 0
         End If
 

@@ -5,7 +5,6 @@ Imports DevExpress.XtraEditors
 ' The Reports tab's jobs through the main window's own code, on a copy of the demo route
 ' (Templates\DEMO_0001.sdf: leases with daily gauges 8/1-8/5/2009), with the window shown as the
 ' start leaves it and the Reports tab selected.
-<Collection("Main window")>
 Public Class ReportsTests
     Implements IDisposable
 
@@ -13,7 +12,6 @@ Public Class ReportsTests
     Private ReadOnly m_sFolder As String = Path.Combine(Path.GetTempPath(), "reports-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly m_sRoute As String = Path.Combine(m_sFolder, "DEMO_0001.sdf")
     Private ReadOnly m_frm As Global.WinPumperPal.WinPumperPal
-    Private m_frmShown As Form
 
     Public Sub New()
         Dim sApp As String = AppDomain.CurrentDomain.BaseDirectory
@@ -138,7 +136,7 @@ Public Class ReportsTests
         Assert.False(lst.GetItemChecked(1))
         lst.SelectedIndex = 1
         lst.SetItemChecked(1, True)
-        Assert.Equal(New Object() {"0"}, lst.CheckedItems.Cast(Of Object)().ToArray())
+        Assert.Equal(New String() {"0"}, prvChecked(lst))
     End Sub
 
     <Fact>
@@ -147,8 +145,14 @@ Public Class ReportsTests
         CType(prvMember("cboReportBy"), ComboBox).Text = "Saved Group"
         Dim aLeases() As String = prvCheckTwoLeases().OrderBy(Function(x) x).ToArray()
 
-        prvAnswerInput("North")
-        CType(prvMember("btnSaveGroup"), Button).PerformClick()
+        Using New DialogDriver(Sub(f)
+                                   If TypeOf f Is InputDialog Then
+                                       f.Controls.Find("txtValue", True)(0).Text = "North"
+                                       DialogDriver.Button(f, "btnOK").PerformClick()
+                                   End If
+                               End Sub)
+            CType(prvMember("btnSaveGroup"), Button).PerformClick()
+        End Using
         Assert.Equal(aLeases.Select(Function(x) "North|" & x), prvGroupRows())
 
         ' Choosing the group again checks its leases and no others.
@@ -158,7 +162,7 @@ Public Class ReportsTests
         Dim cboList As ComboBox = CType(prvMember("cboReportByList"), ComboBox)
         cboList.SelectedIndex = -1
         cboList.SelectedIndex = cboList.FindStringExact("North")
-        Assert.Equal(aLeases, lst.CheckedItems.Cast(Of Object)().Select(Function(x) CStr(x)).OrderBy(Function(x) x))
+        Assert.Equal(aLeases, prvChecked(lst).OrderBy(Function(x) x))
 
         CType(prvMember("btnDeleteGroup"), Button).PerformClick()
         Assert.Empty(prvGroupRows())
@@ -178,33 +182,28 @@ Public Class ReportsTests
             lst.SetItemChecked(i, True)
         Next
         Assert.Equal(2, lst.CheckedItems.Count)
-        Return New String() {CStr(lst.GetItemValue(2)), CStr(lst.GetItemValue(3))}
+        Return New String() {CStr(CType(lst.Items(2), DataRowView)("PropertyNumber")), CStr(CType(lst.Items(3), DataRowView)("PropertyNumber"))}
     End Function
 
-    ' Runs the report; the viewer it opens is taken and closed once it shows on top (again at each
-    ' tick, as a close while it still loads does not end it). A message box
-    ' on the way is noted and closed, so the test fails on it rather than waiting.
+    ' Runs the report; the viewer it opens is taken and closed. A message box on the way is noted
+    ' and closed, so the test fails on it rather than waiting.
     Private Function prvRunReport() As Form
-        m_frmShown = Nothing
+        Dim frmShown As Form = Nothing
         Dim sMessages As String = ""
-        Dim tmr As New Timer
-        tmr.Interval = 50
-        AddHandler tmr.Tick, Sub()
-                                 Dim f As Form = Application.OpenForms(Application.OpenForms.Count - 1)
-                                 If f Is m_frm OrElse Not f.Visible Then Exit Sub
-                                 If TypeOf f Is Global.WinPumperPal.frmReport OrElse TypeOf f Is Global.WinPumperPal.frmDataViewer Then
-                                     m_frmShown = f
-                                 Else
-                                     sMessages &= f.Text & ": " & prvMessageText(f) & vbCrLf
-                                 End If
-                                 f.Close()
-                             End Sub
-        tmr.Start()
-        m_frm.RunReport_Click()
-        tmr.Dispose()
+        Using New DialogDriver(Sub(f)
+                                   If TypeOf f Is Global.WinPumperPal.frmReport OrElse TypeOf f Is Global.WinPumperPal.frmDataViewer Then
+                                       frmShown = f
+                                       f.Close()
+                                   ElseIf f IsNot m_frm AndAlso f.Visible Then
+                                       sMessages &= f.Text & ": " & prvMessageText(f) & vbCrLf
+                                       f.Close()
+                                   End If
+                               End Sub)
+            m_frm.RunReport_Click()
+        End Using
         Assert.Equal("", sMessages)
-        Assert.NotNull(m_frmShown)
-        Return m_frmShown
+        Assert.NotNull(frmShown)
+        Return frmShown
     End Function
 
     Private Shared Function prvMessageText(ByVal f As Form) As String
@@ -213,27 +212,15 @@ Public Class ReportsTests
         Return CStr(fi.GetValue(f))
     End Function
 
+    ' The property numbers of the checked leases.
+    Private Shared Function prvChecked(ByVal lst As CheckedListBoxControl) As String()
+        Return Enumerable.Range(0, lst.CheckedItems.Count).Select(Function(i) CStr(lst.CheckedItems(i))).ToArray()
+    End Function
+
     Private Function prvDatesShown() As Boolean()
         Return New Boolean() {CType(prvMember("dtpReportBeginDate"), Control).Visible, CType(prvMember("dtpReportEndDate"), Control).Visible, _
                               CType(prvMember("dtpReportMonth"), Control).Visible}
     End Function
-
-    ' The saved group's name, typed into the prompt the save opens.
-    Private Sub prvAnswerInput(ByVal sValue As String)
-        Dim tmr As New Timer
-        tmr.Interval = 50
-        AddHandler tmr.Tick, Sub()
-                                 For Each f As Form In Application.OpenForms
-                                     If TypeOf f Is InputDialog AndAlso f.Visible Then
-                                         tmr.Dispose()
-                                         f.Controls.Find("txtValue", True)(0).Text = sValue
-                                         CType(f.Controls.Find("btnOK", True)(0), Button).PerformClick()
-                                         Exit For
-                                     End If
-                                 Next
-                             End Sub
-        tmr.Start()
-    End Sub
 
     Private Function prvGroupRows() As String()
         Dim ta As New WinPumperPal_DataAccessPkg.DSWinPumperPalTableAdapters.GroupTableAdapter
