@@ -38,11 +38,9 @@ Public Class AppUpdateTests
         UserIni = New IniFile(Path.Combine(m_sFolder, "PumperPalUser.ini"))
         sAutoUpdateURL = sManifest
         ' A question still open at the driver's next tick is handed over again: count each once.
-        ' Windows that other tests left open are not the update's question.
         Dim asked As New HashSet(Of Form)
-        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
         Using New DialogDriver(Sub(f)
-                                   If Not TypeOf f Is AppUpdate AndAlso Not before.Contains(f) Then
+                                   If Not TypeOf f Is AppUpdate Then
                                        asked.Add(f)
                                        f.DialogResult = DialogResult.Yes
                                    End If

@@ -2,12 +2,14 @@ Imports System.Windows.Forms
 
 ' Answers the program's dialogs while its code runs on the test's thread: on each tick of a timer every
 ' open form is handed to the test's answer, which runs after the tick (Mono fires no tick while one
-' runs, and an answer may open a further dialog).
+' runs, and an answer may open a further dialog). Windows already open when the driver starts, which
+' other tests left behind, are not handed over.
 Friend Class DialogDriver
     Implements IDisposable
 
     Private ReadOnly m_Timer As New Timer With {.Interval = 250}
     Private ReadOnly m_Answer As Action(Of Form)
+    Private ReadOnly m_Before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
 
     Public Sub New(ByVal answer As Action(Of Form))
         m_Answer = answer
@@ -17,7 +19,7 @@ Friend Class DialogDriver
 
     Private Sub prvTick(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            If f.Visible Then f.BeginInvoke(m_Answer, f)
+            If f.Visible AndAlso Not m_Before.Contains(f) Then f.BeginInvoke(m_Answer, f)
         Next
     End Sub
 
