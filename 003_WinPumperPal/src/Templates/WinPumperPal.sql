@@ -68,6 +68,15 @@ CREATE TABLE [Contact] (
     [PumperNo] int NOT NULL,
     [IsActive] bit,
     [CompanyName] nvarchar(50),
+    [ContactName] nvarchar(50),
+    [Address] nvarchar(50),
+    [City] nvarchar(50),
+    [State] nvarchar(10),
+    [ZipCode] nvarchar(10),
+    [WorkPhone] nvarchar(50),
+    [HomePhone] nvarchar(50),
+    [FaxNumber] nvarchar(50),
+    [MobileNumber] nvarchar(50),
     CONSTRAINT [PK_Contact] PRIMARY KEY ([PumperNo])
 )
 GO
@@ -677,5 +686,5 @@ CREATE TABLE [EquipmentWell] (
     CONSTRAINT [FK_Lease_EquipmentWell] FOREIGN KEY ([PropertyNumber]) REFERENCES [Lease] ([PropertyNumber]) ON DELETE CASCADE ON UPDATE CASCADE
 )
 GO
-INSERT INTO [Settings] ([DatabaseVersion], [LookupVersion]) VALUES (1, 0)
+INSERT INTO [Settings] ([DatabaseVersion], [LookupVersion]) VALUES (2, 0)
 GO
