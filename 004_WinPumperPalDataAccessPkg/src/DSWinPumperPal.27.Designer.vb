@@ -1660,6 +1660,24 @@ Partial Public Class DSWinPumperPal
         
         Private columnCompanyName As Global.System.Data.DataColumn
         
+        Private columnContactName As Global.System.Data.DataColumn
+        
+        Private columnAddress As Global.System.Data.DataColumn
+        
+        Private columnCity As Global.System.Data.DataColumn
+        
+        Private columnState As Global.System.Data.DataColumn
+        
+        Private columnZipCode As Global.System.Data.DataColumn
+        
+        Private columnWorkPhone As Global.System.Data.DataColumn
+        
+        Private columnHomePhone As Global.System.Data.DataColumn
+        
+        Private columnFaxNumber As Global.System.Data.DataColumn
+        
+        Private columnMobileNumber As Global.System.Data.DataColumn
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
@@ -1720,6 +1738,78 @@ Partial Public Class DSWinPumperPal
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ContactNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContactName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property AddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCity
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property StateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnState
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ZipCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZipCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property WorkPhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWorkPhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HomePhoneColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHomePhone
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property FaxNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFaxNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property MobileNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMobileNumber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1756,9 +1846,9 @@ Partial Public Class DSWinPumperPal
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddContactRow(ByVal parentPumperRowByRel_Pumper_Contact As PumperRow, ByVal IsActive As Boolean, ByVal CompanyName As String) As ContactRow
+        Public Overloads Function AddContactRow(ByVal parentPumperRowByRel_Pumper_Contact As PumperRow, ByVal IsActive As Boolean, ByVal CompanyName As String, ByVal ContactName As String, ByVal Address As String, ByVal City As String, ByVal State As String, ByVal ZipCode As String, ByVal WorkPhone As String, ByVal HomePhone As String, ByVal FaxNumber As String, ByVal MobileNumber As String) As ContactRow
             Dim rowContactRow As ContactRow = CType(Me.NewRow,ContactRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, IsActive, CompanyName}
+            Dim columnValuesArray() As Object = New Object() {Nothing, IsActive, CompanyName, ContactName, Address, City, State, ZipCode, WorkPhone, HomePhone, FaxNumber, MobileNumber}
             If (Not (parentPumperRowByRel_Pumper_Contact) Is Nothing) Then
                 columnValuesArray(0) = parentPumperRowByRel_Pumper_Contact(0)
             End If
@@ -1793,6 +1883,15 @@ Partial Public Class DSWinPumperPal
             Me.columnPumperNo = MyBase.Columns("PumperNo")
             Me.columnIsActive = MyBase.Columns("IsActive")
             Me.columnCompanyName = MyBase.Columns("CompanyName")
+            Me.columnContactName = MyBase.Columns("ContactName")
+            Me.columnAddress = MyBase.Columns("Address")
+            Me.columnCity = MyBase.Columns("City")
+            Me.columnState = MyBase.Columns("State")
+            Me.columnZipCode = MyBase.Columns("ZipCode")
+            Me.columnWorkPhone = MyBase.Columns("WorkPhone")
+            Me.columnHomePhone = MyBase.Columns("HomePhone")
+            Me.columnFaxNumber = MyBase.Columns("FaxNumber")
+            Me.columnMobileNumber = MyBase.Columns("MobileNumber")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1804,10 +1903,37 @@ Partial Public Class DSWinPumperPal
             MyBase.Columns.Add(Me.columnIsActive)
             Me.columnCompanyName = New Global.System.Data.DataColumn("CompanyName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCompanyName)
+            Me.columnContactName = New Global.System.Data.DataColumn("ContactName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnContactName)
+            Me.columnAddress = New Global.System.Data.DataColumn("Address", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAddress)
+            Me.columnCity = New Global.System.Data.DataColumn("City", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCity)
+            Me.columnState = New Global.System.Data.DataColumn("State", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnState)
+            Me.columnZipCode = New Global.System.Data.DataColumn("ZipCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnZipCode)
+            Me.columnWorkPhone = New Global.System.Data.DataColumn("WorkPhone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWorkPhone)
+            Me.columnHomePhone = New Global.System.Data.DataColumn("HomePhone", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHomePhone)
+            Me.columnFaxNumber = New Global.System.Data.DataColumn("FaxNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFaxNumber)
+            Me.columnMobileNumber = New Global.System.Data.DataColumn("MobileNumber", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMobileNumber)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPumperNo}, true))
             Me.columnPumperNo.AllowDBNull = false
             Me.columnPumperNo.Unique = true
             Me.columnCompanyName.MaxLength = 50
+            Me.columnContactName.MaxLength = 50
+            Me.columnAddress.MaxLength = 50
+            Me.columnCity.MaxLength = 50
+            Me.columnState.MaxLength = 10
+            Me.columnZipCode.MaxLength = 10
+            Me.columnWorkPhone.MaxLength = 50
+            Me.columnHomePhone.MaxLength = 50
+            Me.columnFaxNumber.MaxLength = 50
+            Me.columnMobileNumber.MaxLength = 50
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -60,4 +60,43 @@ Public Class CheckDBTests
         End Using
     End Sub
 
+    ' A version 1 route, whose Contact table has no name, address or phones, gets them at start.
+    <Fact>
+    Public Sub Version1Route_GetsTheContactsNameAddressAndPhones()
+        Dim sConn As String = "Data Source=" & Path.Combine(m_sFolder, "ACME_0001.sdf")
+        Using engine As New SqlCeEngine(sConn)
+            engine.CreateDatabase()
+        End Using
+        Using conn As New SqlCeConnection(sConn)
+            conn.Open()
+            Dim cmd As New SqlCeCommand()
+            cmd.Connection = conn
+            cmd.CommandText = "CREATE TABLE [Settings] ([DatabaseVersion] int, [LookupVersion] int)"
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "INSERT INTO [Settings] ([DatabaseVersion], [LookupVersion]) VALUES (1, 0)"
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "CREATE TABLE [Contact] ([PumperNo] int NOT NULL, [IsActive] bit, [CompanyName] nvarchar(50))"
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "INSERT INTO [Contact] ([PumperNo], [IsActive], [CompanyName]) VALUES (1, 1, 'Acme Oil')"
+            cmd.ExecuteNonQuery()
+        End Using
+
+        Assert.True(CheckDB(sConn))
+
+        Dim dt As New DataTable
+        Using conn As New SqlCeConnection(sConn)
+            conn.Open()
+            Dim cmd As New SqlCeCommand()
+            cmd.Connection = conn
+            cmd.CommandText = "SELECT [CompanyName], [ContactName], [Address], [City], [State], [ZipCode], [WorkPhone], [HomePhone], [FaxNumber], [MobileNumber] FROM [Contact] WHERE [PumperNo] = 1"
+            Dim da As New SqlCeDataAdapter(cmd)
+            da.Fill(dt)
+        End Using
+        Assert.Equal(1, dt.Rows.Count)
+        Assert.Equal("Acme Oil", dt.Rows(0).Item("CompanyName"))
+        For i As Integer = 1 To 9
+            Assert.True(IsDBNull(dt.Rows(0).Item(i)))
+        Next
+    End Sub
+
 End Class

@@ -239,6 +239,51 @@ Public Class TableAdapterTests
         End Using
     End Sub
 
+    ' The Company tab's contact: its name, address and phones go in and, changed, back out through the
+    ' Contact adapter.
+    <Fact>
+    Public Sub ContactsNameAddressAndPhonesWrittenThroughItsAdapterReadBack()
+        Using route As New RouteDatabase()
+            Dim dt As New DSWinPumperPal.ContactDataTable
+            Dim dr As DSWinPumperPal.ContactRow = dt.NewContactRow
+            dr.PumperNo = 1
+            dr.IsActive = True
+            dr.CompanyName = "Acme Oil"
+            dr.ContactName = "Jim Smith"
+            dr.Address = "12 Main St"
+            dr.City = "Midland"
+            dr.State = "TX"
+            dr.ZipCode = "79701"
+            dr.WorkPhone = "432-555-0100"
+            dr.HomePhone = "432-555-0101"
+            dr.MobileNumber = "432-555-0102"
+            dt.AddContactRow(dr)
+            prvAdapter(Of ContactTableAdapter)(route).Update(dt)
+
+            Dim dtRead As New DSWinPumperPal.ContactDataTable
+            prvAdapter(Of ContactTableAdapter)(route).Fill(dtRead)
+            Assert.Equal(1, dtRead.Count)
+            Assert.Equal("Jim Smith", dtRead(0).ContactName)
+            Assert.Equal("12 Main St", dtRead(0).Address)
+            Assert.Equal("Midland", dtRead(0).City)
+            Assert.Equal("TX", dtRead(0).State)
+            Assert.Equal("79701", dtRead(0).ZipCode)
+            Assert.Equal("432-555-0100", dtRead(0).WorkPhone)
+            Assert.Equal("432-555-0101", dtRead(0).HomePhone)
+            Assert.Equal("432-555-0102", dtRead(0).MobileNumber)
+            Assert.True(dtRead(0).IsFaxNumberNull)
+
+            dtRead(0).FaxNumber = "432-555-0103"
+            dtRead(0).City = "Odessa"
+            prvAdapter(Of ContactTableAdapter)(route).Update(dtRead)
+            Dim dtAgain As New DSWinPumperPal.ContactDataTable
+            prvAdapter(Of ContactTableAdapter)(route).Fill(dtAgain)
+            Assert.Equal("432-555-0103", dtAgain(0).FaxNumber)
+            Assert.Equal("Odessa", dtAgain(0).City)
+            Assert.Equal("Jim Smith", dtAgain(0).ContactName)
+        End Using
+    End Sub
+
     ' Every adapter's queries run on a new route database: each Fill method, with empty arguments, into
     ' the tables of a DataSet set up as the main window's.
     <Fact>
