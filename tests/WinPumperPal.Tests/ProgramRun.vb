@@ -335,7 +335,7 @@ Public Class ProgramRun
     End Function
 
     ''' <summary>
-    ''' Ends the programs this run started: those whose command line names this run's folder.
+    ''' Ends the programs this run started: WinPumperPal.exe with this run's HOME.
     ''' </summary>
     Private Sub prvEndRestarted()
         For Each sDir As String In Directory.GetDirectories("/proc")
@@ -343,7 +343,8 @@ Public Class ProgramRun
             If Not Integer.TryParse(Path.GetFileName(sDir), iPid) OrElse iPid = Process.GetCurrentProcess().Id Then Continue For
             Try
                 Dim sCmdLine As String = File.ReadAllText(sDir & "/cmdline")
-                If sCmdLine.Contains("WinPumperPal.exe") AndAlso sCmdLine.Contains(Home) Then
+                Dim sEnviron As String = File.ReadAllText(sDir & "/environ")
+                If sCmdLine.Contains("WinPumperPal.exe") AndAlso sEnviron.Contains("HOME=" & Home & vbNullChar) Then
                     Dim pr As Process = Process.GetProcessById(iPid)
                     pr.Kill()
                     pr.WaitForExit(10000)
