@@ -9,14 +9,14 @@ Public Class RouteJobsTests
 
     <Fact>
     Public Sub CreateRoute_AtTheStart_TheNewRouteHoldsItsCompanyAndPumper()
-        Using p As New ProgramRun()
-            ProgramRun.SetGlobal("RouteLoadOption", RouteLoadOptions.Create)
+        Using p As New RouteRun()
+            RouteRun.SetGlobal("RouteLoadOption", RouteLoadOptions.Create)
             p.Answer(Of dfrmCreateRoute)(Sub(d)
-                                             ProgramRun.SetText(d, "m_txtCompanyName", "NEWCO")
-                                             ProgramRun.SetText(d, "m_txtCompanyNumber", "3")
-                                             ProgramRun.SetText(d, "m_txtPumperName", "Joe")
-                                             ProgramRun.SetText(d, "m_txtPumperNumber", "42")
-                                             ProgramRun.PerformClick(d, "OK_Button")
+                                             RouteRun.SetText(d, "m_txtCompanyName", "NEWCO")
+                                             RouteRun.SetText(d, "m_txtCompanyNumber", "3")
+                                             RouteRun.SetText(d, "m_txtPumperName", "Joe")
+                                             RouteRun.SetText(d, "m_txtPumperNumber", "42")
+                                             RouteRun.PerformClick(d, "OK_Button")
                                          End Sub)
             p.Start("", Today)
 
@@ -30,22 +30,22 @@ Public Class RouteJobsTests
 
     <Fact>
     Public Sub Lease_AddedRenumberedAndDeleted()
-        Using p As New ProgramRun()
+        Using p As New RouteRun()
             Dim sRoute As String = p.NewRoute("ACME", 7)
             p.Start(sRoute, Today)
             p.SelectTab("m_tbMain", 1)
 
             p.Answer(Of dfrmAddLease)(Sub(d)
-                                          ProgramRun.SetText(d, "txtPropertyNumber", "P100")
-                                          ProgramRun.SetText(d, "txtLeaseName", "Smith 1")
-                                          ProgramRun.PerformClick(d, "btnOK")
+                                          RouteRun.SetText(d, "txtPropertyNumber", "P100")
+                                          RouteRun.SetText(d, "txtLeaseName", "Smith 1")
+                                          RouteRun.PerformClick(d, "btnOK")
                                       End Sub)
             p.Click("m_btnAddLease")
             Assert.Equal("Smith 1", p.Scalar(sRoute, "SELECT LeaseName FROM Lease WHERE PropertyNumber = @p1", "P100"))
 
             p.Answer(Of dfrmChangePropertyNumber)(Sub(d)
-                                                      ProgramRun.SetText(d, "txtNewPropertyNumber", "P200")
-                                                      ProgramRun.PerformClick(d, "btnOK")
+                                                      RouteRun.SetText(d, "txtNewPropertyNumber", "P200")
+                                                      RouteRun.PerformClick(d, "btnOK")
                                                   End Sub)
             p.Click("tsChangePropertyNumber")
             Assert.Equal("Smith 1", p.Scalar(sRoute, "SELECT LeaseName FROM Lease WHERE PropertyNumber = @p1", "P200"))
@@ -59,7 +59,7 @@ Public Class RouteJobsTests
 
     <Fact>
     Public Sub Backup_RestoredOverTheChangedRoute()
-        Using p As New ProgramRun()
+        Using p As New RouteRun()
             Dim sRoute As String = p.NewRoute("ACME", 7)
             p.Sql(sRoute, "INSERT INTO Lease (PropertyNumber, LeaseName, SortOrder) VALUES (@p1, @p2, @p3)", "P1", "Backed up", 1)
             p.Start(sRoute, Today)
@@ -70,9 +70,9 @@ Public Class RouteJobsTests
 
             p.Sql(sRoute, "INSERT INTO Lease (PropertyNumber, LeaseName, SortOrder) VALUES (@p1, @p2, @p3)", "P2", "Added after the backup", 2)
             p.Answer(Of dfrmRestore)(Sub(d)
-                                         Dim lst As ListBox = CType(ProgramRun.Member(d, "lstBackups"), ListBox)
+                                         Dim lst As ListBox = CType(RouteRun.Member(d, "lstBackups"), ListBox)
                                          lst.SelectedIndex = lst.Items.Cast(Of String)().ToList().FindIndex(Function(s) s.StartsWith(sBackup))
-                                         ProgramRun.PerformClick(d, "btnOK")
+                                         RouteRun.PerformClick(d, "btnOK")
                                      End Sub)
             p.AnswerMessage("Want to restore?", DialogResult.Yes)
             p.Click("tsRestore")
@@ -85,7 +85,7 @@ Public Class RouteJobsTests
 
     <Fact>
     Public Sub RollOff_DeletesTheDailyRowsBeforeTheCutOffAndKeepsTheRest()
-        Using p As New ProgramRun()
+        Using p As New RouteRun()
             Dim sRoute As String = p.NewRoute("ACME", 7)
             p.Sql(sRoute, "INSERT INTO Lease (PropertyNumber, LeaseName, SortOrder) VALUES (@p1, @p2, @p3)", "P1", "Smith 1", 1)
             For Each d As Date In {#3/31/2009#, #4/29/2009#, #4/30/2009#, #5/1/2009#, #8/4/2009#}
@@ -95,8 +95,8 @@ Public Class RouteJobsTests
 
             ' Three months kept on 8/5/2009: the data before the end of April goes.
             p.Answer(Of InputDialog)(Sub(d)
-                                         ProgramRun.SetText(d, "txtValue", "3")
-                                         ProgramRun.PerformClick(d, "btnOK")
+                                         RouteRun.SetText(d, "txtValue", "3")
+                                         RouteRun.PerformClick(d, "btnOK")
                                      End Sub)
             p.Click("tsRollOff")
 
@@ -109,7 +109,7 @@ Public Class RouteJobsTests
     <Fact>
     Public Sub SendRoute_ThenRetrieveRoute_BringsBackTheSentRoute()
         Dim ftp As New TestFtpServer()
-        Using p As New ProgramRun()
+        Using p As New RouteRun()
             Dim sRoute As String = p.NewRoute("ACME", 7)
             p.Sql(sRoute, "INSERT INTO Lease (PropertyNumber, LeaseName, SortOrder) VALUES (@p1, @p2, @p3)", "P1", "Sent", 1)
             ftp.WriteSettings(p.UserIni, "ACME")
@@ -119,7 +119,7 @@ Public Class RouteJobsTests
             Assert.Contains("ACME_" & Now.ToString("yyMMdd") & "_0007.zip", ftp.List())
 
             p.Sql(sRoute, "INSERT INTO Lease (PropertyNumber, LeaseName, SortOrder) VALUES (@p1, @p2, @p3)", "P2", "Not sent", 2)
-            p.Answer(Of dfrmRetrieveRoute)(Sub(d) ProgramRun.PerformClick(d, "btnRetrieveRoute"))
+            p.Answer(Of dfrmRetrieveRoute)(Sub(d) RouteRun.PerformClick(d, "btnRetrieveRoute"))
             p.Click("tsRetrieveRoute")
             ' The program starts again to copy the retrieved route into Data.
             p.WaitForRestart(Function() CInt(p.Scalar(sRoute, "SELECT COUNT(*) FROM Lease")) = 1)
@@ -131,7 +131,7 @@ Public Class RouteJobsTests
 
     <Fact>
     Public Sub TransferLeases_MovesTheLeaseWithItsDailyRowsToTheOtherRoute()
-        Using p As New ProgramRun()
+        Using p As New RouteRun()
             Dim sRoute As String = p.NewRoute("ACME", 7)
             Dim sTarget As String = p.NewRoute("ACME", 8)
             p.Sql(sRoute, "INSERT INTO Lease (PropertyNumber, LeaseName, SortOrder) VALUES (@p1, @p2, @p3)", "P1", "Moved", 1)
@@ -142,14 +142,14 @@ Public Class RouteJobsTests
             p.Start(sRoute, Today)
 
             p.Answer(Of dfrmTransferLeases)(Sub(d)
-                                                Dim lst As CheckedListBox = CType(ProgramRun.Member(d, "lstLeases"), CheckedListBox)
+                                                Dim lst As CheckedListBox = CType(RouteRun.Member(d, "lstLeases"), CheckedListBox)
                                                 Dim iMoved As Integer = Enumerable.Range(0, lst.Items.Count).First(Function(i) CStr(CType(lst.Items(i), DataRowView)("PropertyNumber")) = "P1")
                                                 lst.SelectedIndex = iMoved
                                                 For i As Integer = 0 To lst.Items.Count - 1
                                                     lst.SetItemChecked(i, i = iMoved)
                                                 Next
-                                                ProgramRun.SetText(d, "txtTransferTo", sTarget)
-                                                ProgramRun.PerformClick(d, "btnOk")
+                                                RouteRun.SetText(d, "txtTransferTo", sTarget)
+                                                RouteRun.PerformClick(d, "btnOk")
                                             End Sub)
             p.Click("tsTransferLeases")
 
