@@ -26,6 +26,7 @@ Public Class RouteRun
     Private ReadOnly m_Replies As New List(Of Reply)
     Private ReadOnly m_Answered As New HashSet(Of Form)
     Private ReadOnly m_HomeBefore As String = Environment.GetEnvironmentVariable("HOME")
+    Private ReadOnly m_GlobalsBefore As New Dictionary(Of FieldInfo, Object)
     Private ReadOnly m_Started As New ManualResetEvent(False)
     Private m_Thread As Thread
     Private m_Window As Form
@@ -45,6 +46,10 @@ Public Class RouteRun
             Directory.CreateDirectory(UserFolder & sFolder)
         Next
         Environment.SetEnvironmentVariable("HOME", Home)
+        ' The program's settings as they were, given back at the end for the tests that follow.
+        For Each fi As FieldInfo In s_Program.GetType("WinPumperPal.modMain").GetFields(BindingFlags.Static Or BindingFlags.Public)
+            m_GlobalsBefore(fi) = fi.GetValue(Nothing)
+        Next
 
         SetGlobal("sAppFolder", AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "/")
         SetGlobal("sUserFolder", UserFolder)
@@ -364,6 +369,9 @@ Public Class RouteRun
         Dim bEnded As Boolean = m_Thread Is Nothing OrElse m_Thread.Join(TimeSpan.FromSeconds(30))
         prvEndRestarted()
         Environment.SetEnvironmentVariable("HOME", m_HomeBefore)
+        For Each kv As KeyValuePair(Of FieldInfo, Object) In m_GlobalsBefore
+            kv.Key.SetValue(Nothing, kv.Value)
+        Next
         Try
             Directory.Delete(Home, True)
         Catch ex As Exception
