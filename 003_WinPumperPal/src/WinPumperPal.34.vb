@@ -997,7 +997,7 @@ Partial Public Class WinPumperPal
         Call DataTableAddColumn(dt, "ReportEndDate", DataType.DateTime, True)
 
         dr = dt.NewRow
-        dr("PumperPalVersion") = VersionNumber(sAppFolder & "pumperpal.exe", dtmVersionDate)
+        dr("PumperPalVersion") = VersionNumber(sAppFolder & "WinPumperPal.exe", dtmVersionDate)
         dr("PumperPalDate") = dtmVersionDate
         dr("ReportTime") = Now
         dr("ReportBegDate") = dtmBegDate
