@@ -226,10 +226,10 @@ Namespace DevExpress.XtraGrid
             If m_InitCount > 0 Then Return
             Dim view As GridView = TryCast(m_MainView, GridView)
             If view IsNot Nothing Then view.BuildColumns()
-            If m_Grid.DataSource IsNot m_DataSource OrElse m_Grid.DataMember <> m_DataMember Then
+            If m_Grid.DataSource IsNot m_DataSource OrElse m_Grid.DataMember <> BoundMember() Then
                 m_Grid.DataMember = ""
                 m_Grid.DataSource = m_DataSource
-                m_Grid.DataMember = m_DataMember
+                m_Grid.DataMember = BoundMember()
             End If
             If view IsNot Nothing Then
                 view.ApplyOptions()
@@ -241,12 +241,12 @@ Namespace DevExpress.XtraGrid
         Friend Function GetCurrencyManager() As CurrencyManager
             If m_DataSource Is Nothing Then Return Nothing
             Dim provider As ICurrencyManagerProvider = TryCast(m_DataSource, ICurrencyManagerProvider)
-            If provider IsNot Nothing AndAlso m_DataMember.Length = 0 Then Return provider.CurrencyManager
+            If provider IsNot Nothing AndAlso BoundMember().Length = 0 Then Return provider.CurrencyManager
             Dim bc As BindingContext = m_Grid.BindingContext
             If bc Is Nothing Then bc = BindingContext
             If bc Is Nothing Then Return Nothing
             Try
-                Return TryCast(bc(m_DataSource, m_DataMember), CurrencyManager)
+                Return TryCast(bc(m_DataSource, BoundMember()), CurrencyManager)
             Catch ex As ArgumentException
                 Return Nothing
             End Try
@@ -257,7 +257,17 @@ Namespace DevExpress.XtraGrid
             Dim cm As CurrencyManager = GetCurrencyManager()
             If cm IsNot Nothing Then Return cm.List
             If m_DataSource Is Nothing Then Return Nothing
-            Return TryCast(ListBindingHelper.GetList(m_DataSource, m_DataMember), IList)
+            Return TryCast(ListBindingHelper.GetList(m_DataSource, BoundMember()), IList)
+        End Function
+
+        ''' <summary>
+        ''' The data member the rows come from: a member the data source doesn't have (a table given
+        ''' as the source itself, its designer's member left set) shows the source's own rows.
+        ''' </summary>
+        Private Function BoundMember() As String
+            If m_DataMember.Length = 0 OrElse m_DataSource Is Nothing Then Return m_DataMember
+            If ListBindingHelper.GetListItemProperties(m_DataSource).Find(m_DataMember, True) Is Nothing Then Return ""
+            Return m_DataMember
         End Function
 
         Private ReadOnly Property View() As GridView
