@@ -6345,7 +6345,7 @@ Partial Class WinPumperPal
         '
         'grdEquipTanks
         '
-        Me.grdEquipTanks.Location = New System.Drawing.Point(462, 20)
+        Me.grdEquipTanks.Location = New System.Drawing.Point(10, 52)
         Me.grdEquipTanks.Size = New System.Drawing.Size(700, 160)
         Me.grdEquipTanks.Name = "grdEquipTanks"
         Me.grdEquipTanks.TabIndex = 0
@@ -6354,7 +6354,7 @@ Partial Class WinPumperPal
         Me.grdEquipTanks.AutoGenerateColumns = False
         Me.grdEquipTanks.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TankNumber, Me.[Type], Me.CalcMethod, Me.Width2, Me.Height2, Me.BarrelsPerInch, Me.Description, Me.Use, Me.PurchaseNumber, Me.CalcVolume, Me.TankStrap})
         Me.grdEquipTanks.DataSource = Me.m_bsEquipmentTank
-        Me.grdEquipTanks.Size = New System.Drawing.Size(860, 300)
+        Me.grdEquipTanks.Size = New System.Drawing.Size(1066, 300)
         '
         'pnlEquipOther
         '
@@ -8155,7 +8155,7 @@ Partial Class WinPumperPal
         Me.grpEquipTanks.Controls.Add(Me.btnSaveTanks)
         Me.grpEquipTanks.Controls.Add(Me.grdEquipTanks)
         Me.grpEquipTanks.Location = New System.Drawing.Point(6, 6)
-        Me.grpEquipTanks.Size = New System.Drawing.Size(1180, 190)
+        Me.grpEquipTanks.Size = New System.Drawing.Size(1082, 362)
         Me.grpEquipTanks.Name = "grpEquipTanks"
         Me.grpEquipTanks.TabIndex = 0
         Me.grpEquipTanks.Text = "Tanks"
