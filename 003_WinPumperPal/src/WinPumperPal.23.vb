@@ -607,6 +607,9 @@ Partial Public Class WinPumperPal
             'Do not reload form after this is called
             If Not m_bCreatingDailySummary And Not m_bIsDailyChangingDate And Not m_bIsDailySummarySelected _
             And Not m_bClearDailySummary Then
+                ' The day's editors show the new row before it is worked on (Mono's binding shows it
+                ' only after this event).
+                For Each b As Binding In m_bsDailySummary.CurrencyManager.Bindings : b.ReadValue() : Next
                 prvDailySummary_SelectionChanged()
             End If
         Catch ex As Exception
