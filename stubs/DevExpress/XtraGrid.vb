@@ -1355,6 +1355,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If handle = m_FocusedRowHandle Then Return
             Dim prev As Integer = m_FocusedRowHandle
             m_FocusedRowHandle = handle
+            ' The editors bound to the grid's rows show the focused row when the handlers run, as
+            ' with DevExpress (Mono's bindings would show it only later).
+            Dim cm As CurrencyManager = GridControl.GetCurrencyManager()
+            If cm IsNot Nothing AndAlso cm.Position = handle Then
+                For Each b As Binding In cm.Bindings
+                    b.ReadValue()
+                Next
+            End If
             RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, handle))
         End Sub
 
