@@ -183,7 +183,7 @@ Partial Public Class WinPumperPal
 
         Select Case ProducingMethod.Trim
             Case "FLOWING", "PUMPING", "PUMPINGE", "PUMPINGG", _
-                "PLUNGER", "PLUNGERDS", "PLUNGERGL", "HYDRAULIC", "GAS LIFT", _
+                "PLUNGER", "PLUNGERDS", "PLUNGERGLA", "HYDRAULIC", "GAS LIFT", _
                 "SUB PUMP", "INTERMIT", "INJECTION", "SUPPLY"
                 Return False
             Case "", "<None>"

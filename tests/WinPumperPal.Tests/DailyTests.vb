@@ -174,12 +174,15 @@ Public Class DailyTests
         Assert.False(m_frm.prvValidateDailyStatus())
     End Sub
 
-    <Fact>
-    Public Sub WellheadDay_WithoutTubingPressure_IsMarkedE()
+    ' A plunger lifted with gas is a well, not a facility: its pressures are required too.
+    <Theory>
+    <InlineData("FLOWING")>
+    <InlineData("PLUNGERGLA")>
+    Public Sub WellheadDay_WithoutTubingPressure_IsMarkedE(ByVal sProducingMethod As String)
         prvEquipment("EquipDatWellhead")
         prvExecute("INSERT INTO Daily (PropertyNumber, [Date], Status, ProducingMethod, CasingPressure, ChokeSize, HoursProduced, " & _
                    "Reason1, ShutInPressure, ShutInHours, Comments) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10)", _
-                   LEASE, m_dtmDay, "SI", "FLOWING", 150.0, 0.0, 0.0, "MECH", 150.0, 24.0, "OLD|pump noisy")
+                   LEASE, m_dtmDay, "SI", sProducingMethod, 150.0, 0.0, 0.0, "MECH", 150.0, 24.0, "OLD|pump noisy")
 
         Dim sMsg As String = ""
         Assert.False(m_frm.prvCalcAndValidate(sMsg, True, LEASE, m_dtmDay))
