@@ -16,14 +16,14 @@ Public Class DayMoveTests
         Directory.CreateDirectory(m_sFolder)
         Dim sRoute As String = Path.Combine(m_sFolder, "DEMO_0001.sdf")
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates", "DEMO_0001.sdf"), sRoute)
-        prvSetGlobal("sAppFolder", AppDomain.CurrentDomain.BaseDirectory)
-        prvSetGlobal("sLastRoute", sRoute)
-        prvSetGlobal("sDataFileSpec", sRoute)
-        prvSetGlobal("sConnString", "Data Source=" & sRoute)
-        prvSetGlobal("bDB", True)
-        prvSetGlobal("dtmNow", #8/5/2009#)
-        prvSetGlobal("AppIni", New Global.WinPumperPal.IniFile(Path.Combine(m_sFolder, "PumperPal.ini")))
-        prvSetGlobal("UserIni", New Global.WinPumperPal.IniFile(Path.Combine(m_sFolder, "PumperPalUser.ini")))
+        Global.WinPumperPal.modMain.sAppFolder = AppDomain.CurrentDomain.BaseDirectory
+        Global.WinPumperPal.modMain.sLastRoute = sRoute
+        Global.WinPumperPal.modMain.sDataFileSpec = sRoute
+        Global.WinPumperPal.modMain.sConnString = "Data Source=" & sRoute
+        Global.WinPumperPal.modMain.bDB = True
+        Global.WinPumperPal.modMain.dtmNow = #8/5/2009#
+        Global.WinPumperPal.modMain.AppIni = New Global.WinPumperPal.IniFile(Path.Combine(m_sFolder, "PumperPal.ini"))
+        Global.WinPumperPal.modMain.UserIni = New Global.WinPumperPal.IniFile(Path.Combine(m_sFolder, "PumperPalUser.ini"))
         m_frm = New Global.WinPumperPal.WinPumperPal()
         m_frm.Show()
         Application.DoEvents()
@@ -51,10 +51,6 @@ Public Class DayMoveTests
         Dim lGas As List(Of String) = bs.List.Cast(Of DataRowView)().Where(Function(drv) Not IsDBNull(drv("GasProduction"))) _
             .OrderBy(Function(drv) CDate(drv("Date"))).Select(Function(drv) CDate(drv("Date")).ToString("M/d") & " " & CDbl(drv("GasProduction")).ToString()).ToList()
         Assert.Equal(New String() {"8/1 34", "8/2 36", "8/3 33", "8/4 35", "8/5 37"}, lGas)
-    End Sub
-
-    Private Shared Sub prvSetGlobal(ByVal sName As String, ByVal value As Object)
-        GetType(Global.WinPumperPal.WinPumperPal).Assembly.GetType("WinPumperPal.modMain").GetField(sName, BindingAll).SetValue(Nothing, value)
     End Sub
 
     Private Function prvMember(Of T)(ByVal sName As String) As T
