@@ -21,8 +21,9 @@ Namespace System.Data.SqlServerCe
             prvReadTypes()
         End Sub
 
-        ' The .NET type of each column, from its declared type, or a date for an expression whose first value
-        ' is a stored date; Nothing where SQLite's own type stands.
+        ' The .NET type of each column, from its declared type, or for an expression a date where its first value
+        ' is a stored date and an int where it is an integer (COUNT(*) and sums of int columns are int to SQL
+        ' Server Compact, 64-bit to SQLite); Nothing where SQLite's own type stands.
         Private Sub prvReadTypes()
             m_blnFirstPending = False
             If m_objInner.IsClosed Then
@@ -39,9 +40,9 @@ Namespace System.Data.SqlServerCe
             For i As Integer = 0 To m_objInner.FieldCount - 1
                 Dim strDeclared As String = m_objInner.GetDataTypeName(i)
                 m_arrTypes(i) = SqlCeDialect.TypeOfDeclared(strDeclared)
-                If String.IsNullOrEmpty(strDeclared) AndAlso m_blnFirstRead AndAlso Not m_objInner.IsDBNull(i) AndAlso
-                   SqlCeDialect.IsStoredDate(m_objInner.GetValue(i)) Then
-                    m_arrTypes(i) = GetType(Date)
+                If String.IsNullOrEmpty(strDeclared) AndAlso m_blnFirstRead AndAlso Not m_objInner.IsDBNull(i) Then
+                    If SqlCeDialect.IsStoredDate(m_objInner.GetValue(i)) Then m_arrTypes(i) = GetType(Date)
+                    If TypeOf m_objInner.GetValue(i) Is Long Then m_arrTypes(i) = GetType(Integer)
                 End If
             Next
         End Sub

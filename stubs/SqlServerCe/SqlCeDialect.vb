@@ -4,7 +4,8 @@
 '              'yyyy-MM-dd' literals in SQL text), read back as Date for datetime columns;
 '   booleans   INTEGER 0/1, read back as Boolean for bit columns;
 '              (so is an expression without declared type whose first value is a stored date, e.g. Max([Date]));
-'   real       REAL, read back as Single; float as Double; int as Integer;
+'   real       REAL, read back as Single; float as Double; int as Integer (so is an integer expression without
+'              declared type, e.g. COUNT(*));
 '   text       columns made by CREATE/ALTER TABLE compare without regard to case (COLLATE NOCASE).
 ' Translated: TOP (n) / TOP n (to LIMIT n), LEN (length), one-argument isnull(x) ((x) IS NULL), + beside a
 ' string literal (||), INFORMATION_SCHEMA.TABLES/COLUMNS/INDEXES (views over sqlite_master).

@@ -320,4 +320,14 @@ Public Class TableAdapterTests
         End Using
     End Sub
 
+    ' A count comes back as SQL Server Compact's int, which the program unboxes as Integer? (run tickets'
+    ' existing-ticket check, WinPumperPal.12.vb).
+    <Fact>
+    Public Sub CheckExistingRunTicketCountsAsAnInt()
+        Using route As New RouteDatabase()
+            Dim nCount As Integer? = prvAdapter(Of DailyRunTicketTableAdapter)(route).CheckExistingRunTicket("1001", #8/5/2009#, 1, "T100")
+            Assert.Equal(0, nCount.Value)
+        End Using
+    End Sub
+
 End Class

@@ -1,0 +1,110 @@
+Imports System.Data.SqlServerCe
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DevExpress.XtraTab
+Imports WinPumperPal_DataAccessPkg
+
+' Daily pages on a copy of the demo route (lease 42-001, Smith Ranch #1, days 8/1 to 8/5/2009) with the
+' Welltest and Water Hauls pages ticked in its Data Collected, worked on 8/3/2009 through the window's
+' buttons and keys; its dialogs are answered as a user would.
+Public Class DailyDemoTests
+    Implements IDisposable
+
+    Private Const BindingAll As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+    Private Const LEASE As String = "42-001"
+
+    Private ReadOnly m_sFolder As String = Path.Combine(Path.GetTempPath(), "demo-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly m_sConnString As String
+    Private ReadOnly m_frm As Global.WinPumperPal.WinPumperPal
+
+    Public Sub New()
+        Directory.CreateDirectory(m_sFolder)
+        Dim sRoute As String = Path.Combine(m_sFolder, "DEMO_0001.sdf")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates", "DEMO_0001.sdf"), sRoute)
+        m_sConnString = "Data Source=" & sRoute
+        prvExecute("UPDATE EquipmentDataCollected SET EquipDatWellTest = @p0, EquipDatWaterHauls = @p0 WHERE PropertyNumber = @p1", True, LEASE)
+
+        Global.WinPumperPal.modMain.sAppFolder = AppDomain.CurrentDomain.BaseDirectory
+        Global.WinPumperPal.modMain.sLastRoute = sRoute
+        Global.WinPumperPal.modMain.sDataFileSpec = sRoute
+        Global.WinPumperPal.modMain.sConnString = m_sConnString
+        Global.WinPumperPal.modMain.bDB = True
+        Global.WinPumperPal.modMain.dtmNow = #8/5/2009#
+        Global.WinPumperPal.modMain.AppIni = New Global.WinPumperPal.IniFile(Path.Combine(m_sFolder, "PumperPal.ini"))
+        Global.WinPumperPal.modMain.UserIni = New Global.WinPumperPal.IniFile(Path.Combine(m_sFolder, "PumperPalUser.ini"))
+        m_frm = New Global.WinPumperPal.WinPumperPal()
+        m_frm.Show()
+        Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        m_frm.Dispose()
+        Try
+            Directory.Delete(m_sFolder, True)
+        Catch ex As IOException
+        End Try
+    End Sub
+
+    ' Add asks for the test's date (the day has no test yet); the test is saved, read back from the
+    ' route and deleted after the question.
+    <Fact>
+    Public Sub WellTest_AddedSavedReadBackAndDeleted()
+        prvOpenPage("tpDailyWelltest")
+        Dim ta As New DSWinPumperPalTableAdapters.DailyWellTestTableAdapter
+        ta.Connection.ConnectionString = m_sConnString
+        Dim dt As New DSWinPumperPal.DailyWellTestDataTable
+        Using New DialogDriver(Sub(f)
+                                   If TypeOf f Is Global.WinPumperPal.dfrmGetDate Then CType(f, Global.WinPumperPal.dfrmGetDate).Date = #8/3/2009#
+                                   f.DialogResult = If(TypeOf f Is Global.WinPumperPal.dfrmGetDate, DialogResult.OK, DialogResult.Yes)
+                               End Sub)
+            prvClick("btnAddWelltest")
+            Dim drv As DataRowView = CType(prvMember(Of BindingSource)("m_bsDailyWellTest").Current, DataRowView)
+            drv("SimpleTestBo") = 12.0F
+            drv("SimpleTestBw") = 30.0F
+            prvClick("btnSaveWelltest")
+
+            ta.FillByWelltest(dt, #8/3/2009#, LEASE)
+            Assert.Equal(1, dt.Count)
+            Assert.Equal(12.0F, dt(0).SimpleTestBo)
+            Assert.Equal(30.0F, dt(0).SimpleTestBw)
+
+            prvClick("btnDeleteWelltest")
+        End Using
+        dt.Clear()
+        ta.FillByWelltest(dt, #8/3/2009#, LEASE)
+        Assert.Equal(0, dt.Count)
+    End Sub
+
+    ' The window on 8/3/2009 (two days back from the demo's last), showing one of its Daily pages.
+    Private Sub prvOpenPage(ByVal sPage As String)
+        prvClick("btnPrevious")
+        prvClick("btnPrevious")
+        prvMember(Of XtraTabControl)("m_tbDaily").SelectedTabPage = prvMember(Of XtraTabPage)(sPage)
+        Application.DoEvents()
+    End Sub
+
+    Private Function prvMember(Of T)(ByVal sName As String) As T
+        Dim p As PropertyInfo = GetType(Global.WinPumperPal.WinPumperPal).GetProperty(sName, BindingAll)
+        If p IsNot Nothing Then Return CType(p.GetValue(m_frm), T)
+        Return CType(GetType(Global.WinPumperPal.WinPumperPal).GetField(sName, BindingAll).GetValue(m_frm), T)
+    End Function
+
+    Private Sub prvClick(ByVal sButton As String)
+        prvMember(Of Button)(sButton).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Sub prvExecute(ByVal sSql As String, ByVal ParamArray aValues() As Object)
+        Using conn As New SqlCeConnection(m_sConnString)
+            conn.Open()
+            Dim cmd As New SqlCeCommand()
+            cmd.Connection = conn
+            cmd.CommandText = sSql
+            For i As Integer = 0 To aValues.Length - 1
+                cmd.Parameters.Add(New SqlCeParameter("@p" & i, aValues(i)))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+End Class
