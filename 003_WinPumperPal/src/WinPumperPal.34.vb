@@ -1123,7 +1123,10 @@ Partial Public Class WinPumperPal
 
     Private Sub cboWaterTicketType_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboWaterTicketType.KeyDown
         If (e.KeyCode = Keys.Delete Or e.KeyCode = Keys.Space) Then
-            ' Delete or Space clears the ticket type, and with it the required highlighting.
+            ' Delete or Space clears the ticket type, and with it the required highlighting. Mono's list
+            ' control moves the type list to its first row for -1 and selects that row; from there a
+            ' second -1 leaves the list where it is and the box empty.
+            cboWaterTicketType.SelectedIndex = -1
             cboWaterTicketType.SelectedIndex = -1
             prvHighlightRequiredForWaterHauls(Nothing)
         End If

@@ -75,6 +75,25 @@ Public Class DailyDemoTests
         Assert.Equal(0, dt.Count)
     End Sub
 
+    ' Delete in the water ticket type box clears a TKI haul's type, in the box and in its row.
+    <Fact>
+    Public Sub WaterTicketType_DeleteKey_ClearsTheHaulsType()
+        prvExecute("INSERT INTO DailyTicket (PropertyNumber, [Date], TankNumber, TicketNumber, DispositionCode, TicketType, TicketDate, Bbls) " &
+                   "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p1, @p6)", LEASE, #8/3/2009#, 1, "W1", "WTRHAUL", "TKI", 20.0)
+        prvOpenPage("tpDailyWaterHauls")
+        Dim cbo As ComboBox = prvMember(Of ComboBox)("cboWaterTicketType")
+        Assert.Equal("TKI", cbo.SelectedValue)
+
+        m_frm.ActiveControl = cbo
+        GetType(Control).GetMethod("OnKeyDown", BindingAll).Invoke(cbo, New Object() {New KeyEventArgs(Keys.Delete)})
+        ' Leaving the box for the ticket number writes its value into the haul.
+        m_frm.ActiveControl = prvMember(Of Control)("txtTicketNoWaterHaul")
+
+        Assert.Equal(-1, cbo.SelectedIndex)
+        Assert.Equal("", cbo.Text)
+        Assert.True(IsDBNull(CType(prvMember(Of BindingSource)("m_bsDailyWaterHauls").Current, DataRowView)("TicketType")))
+    End Sub
+
     ' The window on 8/3/2009 (two days back from the demo's last), showing one of its Daily pages.
     Private Sub prvOpenPage(ByVal sPage As String)
         prvClick("btnPrevious")
