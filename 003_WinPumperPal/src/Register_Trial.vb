@@ -2,7 +2,9 @@ Imports OneWayX
 
 ''' <summary>
 ''' The caller does not decide whether this dialog appears. CheckRegistration reads the stored
-''' license state and then closes the form, shows it modally, or exits the application.
+''' license state and then hides the form, shows it modally, or exits the application. It hides
+''' rather than closes: closing a form never shown disposes it, and Change Registration shows the
+''' instance that was checked.
 ''' </summary>
 Public Class Register_Trial
 #Region "Variable Declaration"
@@ -61,7 +63,7 @@ Public Class Register_Trial
                 Case OneWayX.TxAppStatus.txRegistered
                     sLicenseStatus = "Registered"
                     ' Registered users never see the dialog.
-                    Me.Close()
+                    Me.Hide()
 
                 Case OneWayX.TxAppStatus.txRegisteredExpired
                     sLicenseStatus = "Registration Expired. Please contact Evlaria Engineering at 555-0100 to register."
@@ -90,19 +92,19 @@ Public Class Register_Trial
                         iAppDaysLeft = ow.AppDaysLeft
                         sLicenseStatus = "Trial - " & Trim(iAppDaysLeft.ToString) & " days remaining"
 
-                        ' For example, with 20 days left the form closes silently; with 15 days
+                        ' For example, with 20 days left the form is hidden silently; with 15 days
                         ' left the warning is shown.
                         If iAppDaysLeft <= iWarningDays Then
                             lblStatus.Text = "There are " & Trim(iAppDaysLeft.ToString) & " days remaining in your trial period"
                             Me.ShowDialog()
                         Else
-                            Me.Close()
+                            Me.Hide()
                         End If
                     Else
                         bSuccess = Register(sLicenseName, sLicenseKey)
 
                         If bSuccess Then
-                            Me.Close()
+                            Me.Hide()
                         Else
                             btnTry.Enabled = False
                             Me.ShowDialog()
@@ -129,7 +131,7 @@ Public Class Register_Trial
                         bSuccess = Register(sLicenseName, sLicenseKey)
 
                         If bSuccess Then
-                            Me.Close()
+                            Me.Hide()
                         Else
                             btnTry.Enabled = False
                             Me.ShowDialog()

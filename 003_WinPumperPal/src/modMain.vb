@@ -248,10 +248,11 @@ Public Module modMain
 
         ' The licence is checked on every start, restarts with arguments too, before any setting
         ' is read or window shown: the name and key that Register saved are checked again, and an
-        ' exit chosen in the check ends the start here.
+        ' exit chosen in the check ends the start here. The check runs on the dialog's default
+        ' instance, which Change Registration shows.
         sLicenseName = UserIni.GetString("Settings", "LicenseName")
         sLicenseKey = UserIni.GetString("Settings", "LicenseKey")
-        Dim dfrmRegister As New Register_Trial
+        Dim dfrmRegister As Register_Trial = My.Forms.Register_Trial
         dfrmRegister.CheckRegistration()
         If dfrmRegister.bExit Then Exit Sub
 

@@ -89,6 +89,42 @@ Public Class StartTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Start_ChangeRegistration_ShowsTheDialogTheStartChecked()
+        prvRunChild("Child_ChangeRegistration")
+    End Sub
+
+    ' A trial with days left: the start's check shows nothing. Change Registration is chosen from the
+    ' main window's menu when the start offers the route options (no route is answered).
+    <ChildFact>
+    Public Sub Child_ChangeRegistration()
+        Dim sConfig As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "config")
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", sConfig)
+        WriteTrial(sConfig, Today)
+        Dim sTitle As String = Nothing
+        Dim bChosen As Boolean
+        Global.WinPumperPal.modMain.bTest = True
+        Using New DialogDriver(Sub(f)
+                                   If TypeOf f Is Global.WinPumperPal.Register_Trial Then
+                                       sTitle = f.Text
+                                       DialogDriver.Button(f, "btnTry").PerformClick()
+                                   ElseIf TypeOf f Is Global.WinPumperPal.dfrmRouteOptions Then
+                                       If Not bChosen Then
+                                           bChosen = True
+                                           Dim oForms As Object = GetType(Global.WinPumperPal.WinPumperPal).Assembly.GetType("WinPumperPal.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing, Nothing)
+                                           RouteRun.PerformClick(oForms.GetType().GetProperty("WinPumperPal").GetValue(oForms, Nothing), "tsChangeRegistration")
+                                       End If
+                                       f.Close()
+                                   ElseIf RouteRun.IsMessage(f) Then
+                                       f.Close()
+                                   End If
+                               End Sub)
+            Global.WinPumperPal.modMain.Main()
+        End Using
+
+        Assert.Equal("PumperPal Trial", sTitle)
+    End Sub
+
 End Class
 
 ''' <summary>
