@@ -123,18 +123,18 @@ Partial Public Class WinPumperPal
                 ddfrm.Prompt = "Enter date to use for testing :"
                 ddfrm.Date = dtmNow
                 r = ddfrm.ShowDialog()
-                ' If the date dialog is cancelled, dtmDate1 keeps the value it already had, and
-                ' that value is still written below.
+                ' Only a date chosen with OK is written; a cancelled date dialog leaves TestDate
+                ' as it was.
                 If r = System.Windows.Forms.DialogResult.OK Then
                     Try
                         dtmDate1 = ddfrm.Date
                     Catch ex As Exception
                         ErrMsg(ex.Message, "")
                     End Try
-                End If
 
-                ' Written as M/d/yyyy with no leading zeros.
-                UserIni.WriteString("Settings", "TestDate", dtmDate1.ToString("M/d/yyyy"))
+                    ' Written as M/d/yyyy with no leading zeros.
+                    UserIni.WriteString("Settings", "TestDate", dtmDate1.ToString("M/d/yyyy"))
+                End If
 
             Case Else
                 ' Any answer other than Yes clears TestDate.

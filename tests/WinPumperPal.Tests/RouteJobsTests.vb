@@ -160,4 +160,18 @@ Public Class RouteJobsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SetDateForTesting_DateCancelled_WritesNoDate()
+        Using p As New RouteRun()
+            p.Start(p.NewRoute("ACME", 7), Today)
+            p.AnswerMessage("Want to set date for testing", DialogResult.Yes)
+            p.Answer(Of dfrmGetDate)(Sub(d) RouteRun.PerformClick(d, "btnCancel"))
+            p.Click("tsSetDateForTesting")
+            ' The program starts again, whatever the answer.
+            p.WaitForRestart(Function() True)
+
+            Assert.Equal("", p.UserIni.GetString("Settings", "TestDate"))
+        End Using
+    End Sub
+
 End Class
