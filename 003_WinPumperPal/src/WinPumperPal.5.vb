@@ -920,6 +920,13 @@ NextLease:
                             Call prvLoadEquipmentCompressorWhere(dtEC, sLeaseWhereClause)
                             dsPumperPal.Tables.Add(dtEC)
 
+                            'DAILY DEHYDRATOR readings of the leases and dates, for D
+                            If sReportCode = "D" Then
+                                Dim dtDailyDehydrator As New DSWinPumperPal.DailyDehydratorDataTable
+                                Call prvLoadDailyDehydratorWhere(dtDailyDehydrator, sWhereClause)
+                                dsPumperPal.Tables.Add(dtDailyDehydrator)
+                            End If
+
                         Case Else
                             'add additional tables for header
                             'DailyTickets

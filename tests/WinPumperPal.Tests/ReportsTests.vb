@@ -168,6 +168,25 @@ Public Class ReportsTests
         Assert.Empty(prvGroupRows())
     End Sub
 
+    ' The dehydrator report holds the dehydrator readings of the days and leases that collect them.
+    <Fact>
+    Public Sub Dehydrator_HoldsTheDehydratorReadings()
+        prvReportType(Constants.DEHYDRATOR_REPORT)
+        CType(prvMember("dtpReportBeginDate"), DateTimePicker).Value = m_dtmDay
+        CType(prvMember("dtpReportEndDate"), DateTimePicker).Value = m_dtmDay
+        Dim aLeases() As String = prvCheckTwoLeases()
+        Dim db As New WinPumperPal_DataAccessPkg.SqlDBCE("Data Source=" & m_sRoute)
+        db.ExecuteNonQueryWithParameters("UPDATE EquipmentDataCollected SET EquipDatDehydrator = @p1", {New System.Data.SqlServerCe.SqlCeParameter("@p1", True)}, False)
+        db.ExecuteNonQueryWithParameters("INSERT INTO DailyDehydrator (PropertyNumber, [Date], TowerPress) VALUES (@p1, @p2, @p3)", _
+            {New System.Data.SqlServerCe.SqlCeParameter("@p1", aLeases(0)), New System.Data.SqlServerCe.SqlCeParameter("@p2", m_dtmDay), New System.Data.SqlServerCe.SqlCeParameter("@p3", 250.0)}, False)
+
+        Dim frm As Global.WinPumperPal.frmReport = CType(prvRunReport(), Global.WinPumperPal.frmReport)
+
+        Dim dr As DataRow = Assert.Single(frm.ReportData.Tables("DailyDehydrator").Rows.Cast(Of DataRow)())
+        Assert.Equal(aLeases(0), CStr(dr("PropertyNumber")))
+        Assert.Equal(250.0, CDbl(dr("TowerPress")))
+    End Sub
+
     ' The report list as the user picks from it.
     Private Sub prvReportType(ByVal sReportName As String)
         Dim cbo As ComboBox = CType(prvMember("cboReportType"), ComboBox)
