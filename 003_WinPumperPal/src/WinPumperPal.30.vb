@@ -403,6 +403,8 @@ Partial Public Class WinPumperPal
             s.ExecuteNonQuery("DELETE FROM [Group] WHERE GroupName='" & Replace(sGroupName, "'", "''") & "'", False)
             For i = 0 To m_lstReportLeases.CheckedItems.Count - 1
                 sLeaseVal = m_lstReportLeases.CheckedItems.Item(i)
+                ' The "(All)" and "(None)" rows (PropertyNumber '0') are no leases of the group.
+                If sLeaseVal = "0" Then Continue For
                 drGroup = dtGroup.NewGroupRow
                 drGroup.GroupName = sGroupName
                 drGroup.PropertyNumber = sLeaseVal

@@ -90,9 +90,10 @@ Partial Public Class WinPumperPal
                     sPropertyNumber = ""
 
                     ' Builds a quoted list for SQL IN and a plain list. For example, O'Neil and A1
-                    ' give 'O''Neil','A1' and O'Neil,A1. Empty items are skipped.
+                    ' give 'O''Neil','A1' and O'Neil,A1. Empty items and the "(All)" and "(None)"
+                    ' rows (PropertyNumber '0') are skipped.
                     For i = 0 To checkedItems2.Count - 1
-                        If checkedItems2.Item(i) <> "" Then
+                        If checkedItems2.Item(i) <> "" And checkedItems2.Item(i) <> "0" Then
                             If sPropertyNumber = "" Then
                                 sPropertyNumber = "'" & Replace(checkedItems2.Item(i).ToString, "'", "''") & "'"
                                 sPropertyList = checkedItems2.Item(i).ToString

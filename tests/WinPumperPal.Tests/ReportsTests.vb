@@ -187,6 +187,44 @@ Public Class ReportsTests
         Assert.Equal(250.0, CDbl(dr("TowerPress")))
     End Sub
 
+    ' With only "(None)" checked no lease is chosen, and the report does not run.
+    <Fact>
+    Public Sub NoneOnly_MustSelectALease()
+        prvReportType(Constants.SINGLE_DAY_REPORT_LEASE)
+        Dim lst As CheckedListBoxControl = CType(prvMember("m_lstReportLeases"), CheckedListBoxControl)
+        lst.SelectedIndex = 1
+        lst.SetItemChecked(1, True)
+        Dim lShown As New List(Of String)
+        Using New DialogDriver(Sub(f)
+                                   lShown.Add(prvMessageText(f))
+                                   f.Close()
+                               End Sub)
+            m_frm.RunReport_Click()
+        End Using
+        Assert.Equal(New String() {"Must select a lease"}, lShown)
+    End Sub
+
+    ' A group saved with "(All)" checked holds the leases, not the "(All)" row.
+    <Fact>
+    Public Sub SavedGroup_FromAll_HoldsTheLeasesOnly()
+        CType(prvMember("chkReportAdvancedLeaseSelection"), CheckBox).Checked = True
+        CType(prvMember("cboReportBy"), ComboBox).Text = "Saved Group"
+        Dim lst As CheckedListBoxControl = CType(prvMember("m_lstReportLeases"), CheckedListBoxControl)
+        lst.SelectedIndex = 0
+        lst.SetItemChecked(0, True)
+        Using New DialogDriver(Sub(f)
+                                   If TypeOf f Is InputDialog Then
+                                       f.Controls.Find("txtValue", True)(0).Text = "All"
+                                       DialogDriver.Button(f, "btnOK").PerformClick()
+                                   Else
+                                       f.Close()
+                                   End If
+                               End Sub)
+            CType(prvMember("btnSaveGroup"), Button).PerformClick()
+        End Using
+        Assert.Equal(New String() {"All|42-001", "All|42-002", "All|42-003"}, prvGroupRows())
+    End Sub
+
     ' The report list as the user picks from it.
     Private Sub prvReportType(ByVal sReportName As String)
         Dim cbo As ComboBox = CType(prvMember("cboReportType"), ComboBox)
