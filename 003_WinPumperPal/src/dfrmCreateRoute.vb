@@ -178,6 +178,7 @@ Public Class dfrmCreateRoute
         ' name then starts with the underscore.
         If String.IsNullOrEmpty(m_txtCompanyName.Text) Then
             Me.m_dxErrorProvider.SetError(m_txtCompanyName, "Field is required")
+            e.Cancel = True
         Else
             Me.m_dxErrorProvider.SetError(m_txtCompanyName, Nothing)
         End If
@@ -193,6 +194,7 @@ Public Class dfrmCreateRoute
         ' pumper number map to the same file.
         If String.IsNullOrEmpty(m_txtCompanyNumber.Text) Then
             Me.m_dxErrorProvider.SetError(m_txtCompanyNumber, "Field is required")
+            e.Cancel = True
         Else
             Me.m_dxErrorProvider.SetError(m_txtCompanyNumber, Nothing)
         End If
@@ -206,6 +208,7 @@ Public Class dfrmCreateRoute
 
         If String.IsNullOrEmpty(m_txtPumperName.Text) Then
             Me.m_dxErrorProvider.SetError(m_txtPumperName, "Field is required")
+            e.Cancel = True
         Else
             Me.m_dxErrorProvider.SetError(m_txtPumperName, Nothing)
         End If
@@ -219,6 +222,7 @@ Public Class dfrmCreateRoute
 
         If String.IsNullOrEmpty(m_txtPumperNumber.Text) Then
             Me.m_dxErrorProvider.SetError(m_txtPumperNumber, "Field is required")
+            e.Cancel = True
         Else
             Me.m_dxErrorProvider.SetError(m_txtPumperNumber, Nothing)
         End If

@@ -174,4 +174,30 @@ Public Class RouteJobsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CreateRoute_NoCompanyName_FieldIsRequired_AndNoRoute()
+        Using p As New RouteRun()
+            Dim sRoute As String = p.NewRoute("ACME", 7)
+            p.Start(sRoute, Today)
+            Dim sError As String = Nothing
+            Dim result As DialogResult = DialogResult.Abort
+            p.Answer(Of dfrmCreateRoute)(Sub(d)
+                                             RouteRun.SetText(d, "m_txtCompanyNumber", "1")
+                                             RouteRun.SetText(d, "m_txtPumperName", "Joe")
+                                             RouteRun.SetText(d, "m_txtPumperNumber", "5")
+                                             RouteRun.PerformClick(d, "OK_Button")
+                                             result = d.DialogResult
+                                             sError = CType(RouteRun.Member(d, "m_dxErrorProvider"), ErrorProvider).GetError(CType(RouteRun.Member(d, "m_txtCompanyName"), Control))
+                                             RouteRun.PerformClick(d, "Cancel_Button")
+                                         End Sub)
+            p.Click("tsCreateRoute")
+
+            ' Still open after OK, with the field's error.
+            Assert.Equal(DialogResult.None, result)
+            Assert.Equal("Field is required", sError)
+            Assert.Equal(New String() {"ACME_0007.sdf"}, Directory.GetFiles(p.UserFolder & "Data").Select(Function(s) Path.GetFileName(s)).ToArray())
+            Assert.Equal(sRoute, p.UserIni.GetString("Settings", "LastRoute"))
+        End Using
+    End Sub
+
 End Class
