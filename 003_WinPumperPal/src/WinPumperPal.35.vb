@@ -99,7 +99,7 @@ Partial Public Class WinPumperPal
     End Sub
 
     Private Sub prvEquipmentDataCollectedDeselected()
-        prvSaveEquipmentTablesChanged()
+        prvSaveEquipmentTablesChanged(True)
         m_bIsEquipmentDataCollectedSelected = False
     End Sub
 
@@ -109,7 +109,7 @@ Partial Public Class WinPumperPal
     End Sub
 
     Private Sub prvEquipmentGasMeterDeselected()
-        prvSaveEquipmentTablesChanged()
+        prvSaveEquipmentTablesChanged(True)
         m_bIsEquipmentGasMeterSelected = False
     End Sub
 
@@ -119,16 +119,21 @@ Partial Public Class WinPumperPal
     End Sub
 
     Private Sub prvEquipmentTanksDeselected()
-        prvSaveEquipmentTablesChanged()
+        prvSaveEquipmentTablesChanged(True)
         m_bIsEquipmentTanksSelected = False
     End Sub
 
     ''' <summary>
     ''' Pending changes of the shown set are saved, after the usual question, when its sub-tab is
-    ''' left (tpEquip_Validating has already saved them when the page lost the focus).
+    ''' left (tpEquip_Validating has already saved them when the page lost the focus). With
+    ''' EquipSaveDatePrompt on, leaving the sub-tab (bLeaving) saves only through
+    ''' tpEquip_Validating's date branch, which asks the date: here when it has not run for the
+    ''' page yet (it clears the page's flag when it runs).
     ''' </summary>
-    Private Sub prvSaveEquipmentTablesChanged()
-        If m_bsEquipmentDataCollected.Count > 0 AndAlso prvCheckForChangesEquipment() Then
+    Private Sub prvSaveEquipmentTablesChanged(Optional ByVal bLeaving As Boolean = False)
+        If bLeaving And bEquipSaveDatePrompt Then
+            If m_bIsEquipmentDataCollectedSelected Or m_bIsEquipmentGasMeterSelected Or m_bIsEquipmentTanksSelected Then tpEquip_Validating(Me, New System.ComponentModel.CancelEventArgs)
+        ElseIf m_bsEquipmentDataCollected.Count > 0 AndAlso prvCheckForChangesEquipment() Then
             prvSaveEquipmentTables(True)
         End If
     End Sub

@@ -182,6 +182,24 @@ Public Class EquipmentTests
         Assert.Equal(New String() {"True True"}, prvStored("SELECT EquipDatGasMeter, EquipDatTanks FROM EquipmentDataCollected WHERE PropertyNumber = '42-001'"))
     End Sub
 
+    ' With EquipSaveDatePrompt on, a change on Data Collected is saved, when the sub-tab is left, on
+    ' the date asked for, with no other question; the set of 7/1 stays as it was.
+    <Fact>
+    Public Sub SaveDatePrompt_LeavingTheSubTab_SavesOnTheDateAsked()
+        prvSetGlobal("bEquipSaveDatePrompt", True)
+        Try
+            prvControl(Of BindingSource)("m_bsEquipmentDataCollected").Current("EquipDatWaterMeter") = True
+            m_dtmAnswer = #8/3/2009#
+            prvControl(Of TabControl)("m_tbEquipment").SelectedIndex = 1
+            Application.DoEvents()
+        Finally
+            prvSetGlobal("bEquipSaveDatePrompt", False)
+        End Try
+
+        Assert.Empty(m_lstQuestions)
+        Assert.Equal(New String() {"7/1/2009 False", "8/3/2009 True"}, prvStored("SELECT [Date], EquipDatWaterMeter FROM EquipmentDataCollected WHERE PropertyNumber = '42-001' ORDER BY [Date]"))
+    End Sub
+
     '--- helpers ----------------------------------------------------------------------------------
 
     Private Shared Sub prvSetGlobal(ByVal sName As String, ByVal value As Object)
