@@ -225,6 +225,24 @@ Public Class ReportsTests
         Assert.Equal(New String() {"All|42-001", "All|42-002", "All|42-003"}, prvGroupRows())
     End Sub
 
+    ' The gauge sheet for July recalculates 7/31, whose gauges give the demo's opening stock: 8/1,
+    ' calculated again after it, is valid and sent.
+    <Fact>
+    Public Sub GaugeSheetForJuly_LeavesAugustFirstValid()
+        prvReportType(Constants.MONTHLY_GAUGE_SHEET)
+        CType(prvMember("dtpReportMonth"), DateTimePicker).Value = #7/15/2009#
+        prvCheckTwoLeases()
+        prvRunReport()
+        prvReportType(Constants.DATA_VIEWER_DAILY)
+        CType(prvMember("dtpReportBeginDate"), DateTimePicker).Value = #8/1/2009#
+        prvRunReport()
+
+        Dim sXml As String = Assert.Single(Directory.GetFiles(Path.Combine(m_sFolder, "FTP"), "DEMO_0001_*_S_*.xml").Where(Function(s) Not s.EndsWith("_Temp.xml")))
+        Dim ds As New DataSet
+        ds.ReadXml(sXml)
+        Assert.Equal(New String() {"O", "O"}, ds.Tables("Daily").Rows.Cast(Of DataRow)().Select(Function(dr) CStr(dr("ProcessingStatus"))).ToArray())
+    End Sub
+
     ' The report list as the user picks from it.
     Private Sub prvReportType(ByVal sReportName As String)
         Dim cbo As ComboBox = CType(prvMember("cboReportType"), ComboBox)
