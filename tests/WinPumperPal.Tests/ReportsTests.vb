@@ -168,6 +168,81 @@ Public Class ReportsTests
         Assert.Empty(prvGroupRows())
     End Sub
 
+    ' The dehydrator report holds the dehydrator readings of the days and leases that collect them.
+    <Fact>
+    Public Sub Dehydrator_HoldsTheDehydratorReadings()
+        prvReportType(Constants.DEHYDRATOR_REPORT)
+        CType(prvMember("dtpReportBeginDate"), DateTimePicker).Value = m_dtmDay
+        CType(prvMember("dtpReportEndDate"), DateTimePicker).Value = m_dtmDay
+        Dim aLeases() As String = prvCheckTwoLeases()
+        Dim db As New WinPumperPal_DataAccessPkg.SqlDBCE("Data Source=" & m_sRoute)
+        db.ExecuteNonQueryWithParameters("UPDATE EquipmentDataCollected SET EquipDatDehydrator = @p1", {New System.Data.SqlServerCe.SqlCeParameter("@p1", True)}, False)
+        db.ExecuteNonQueryWithParameters("INSERT INTO DailyDehydrator (PropertyNumber, [Date], TowerPress) VALUES (@p1, @p2, @p3)", _
+            {New System.Data.SqlServerCe.SqlCeParameter("@p1", aLeases(0)), New System.Data.SqlServerCe.SqlCeParameter("@p2", m_dtmDay), New System.Data.SqlServerCe.SqlCeParameter("@p3", 250.0)}, False)
+
+        Dim frm As Global.WinPumperPal.frmReport = CType(prvRunReport(), Global.WinPumperPal.frmReport)
+
+        Dim dr As DataRow = Assert.Single(frm.ReportData.Tables("DailyDehydrator").Rows.Cast(Of DataRow)())
+        Assert.Equal(aLeases(0), CStr(dr("PropertyNumber")))
+        Assert.Equal(250.0, CDbl(dr("TowerPress")))
+    End Sub
+
+    ' With only "(None)" checked no lease is chosen, and the report does not run.
+    <Fact>
+    Public Sub NoneOnly_MustSelectALease()
+        prvReportType(Constants.SINGLE_DAY_REPORT_LEASE)
+        Dim lst As CheckedListBoxControl = CType(prvMember("m_lstReportLeases"), CheckedListBoxControl)
+        lst.SelectedIndex = 1
+        lst.SetItemChecked(1, True)
+        Dim lShown As New List(Of String)
+        Using New DialogDriver(Sub(f)
+                                   lShown.Add(prvMessageText(f))
+                                   f.Close()
+                               End Sub)
+            m_frm.RunReport_Click()
+        End Using
+        Assert.Equal(New String() {"Must select a lease"}, lShown)
+    End Sub
+
+    ' A group saved with "(All)" checked holds the leases, not the "(All)" row.
+    <Fact>
+    Public Sub SavedGroup_FromAll_HoldsTheLeasesOnly()
+        CType(prvMember("chkReportAdvancedLeaseSelection"), CheckBox).Checked = True
+        CType(prvMember("cboReportBy"), ComboBox).Text = "Saved Group"
+        Dim lst As CheckedListBoxControl = CType(prvMember("m_lstReportLeases"), CheckedListBoxControl)
+        lst.SelectedIndex = 0
+        lst.SetItemChecked(0, True)
+        Using New DialogDriver(Sub(f)
+                                   If TypeOf f Is InputDialog Then
+                                       f.Controls.Find("txtValue", True)(0).Text = "All"
+                                       DialogDriver.Button(f, "btnOK").PerformClick()
+                                   Else
+                                       f.Close()
+                                   End If
+                               End Sub)
+            CType(prvMember("btnSaveGroup"), Button).PerformClick()
+        End Using
+        Assert.Equal(New String() {"All|42-001", "All|42-002", "All|42-003"}, prvGroupRows())
+    End Sub
+
+    ' The gauge sheet for July recalculates 7/31, whose gauges give the demo's opening stock: 8/1,
+    ' calculated again after it, is valid and sent.
+    <Fact>
+    Public Sub GaugeSheetForJuly_LeavesAugustFirstValid()
+        prvReportType(Constants.MONTHLY_GAUGE_SHEET)
+        CType(prvMember("dtpReportMonth"), DateTimePicker).Value = #7/15/2009#
+        prvCheckTwoLeases()
+        prvRunReport()
+        prvReportType(Constants.DATA_VIEWER_DAILY)
+        CType(prvMember("dtpReportBeginDate"), DateTimePicker).Value = #8/1/2009#
+        prvRunReport()
+
+        Dim sXml As String = Assert.Single(Directory.GetFiles(Path.Combine(m_sFolder, "FTP"), "DEMO_0001_*_S_*.xml").Where(Function(s) Not s.EndsWith("_Temp.xml")))
+        Dim ds As New DataSet
+        ds.ReadXml(sXml)
+        Assert.Equal(New String() {"O", "O"}, ds.Tables("Daily").Rows.Cast(Of DataRow)().Select(Function(dr) CStr(dr("ProcessingStatus"))).ToArray())
+    End Sub
+
     ' The report list as the user picks from it.
     Private Sub prvReportType(ByVal sReportName As String)
         Dim cbo As ComboBox = CType(prvMember("cboReportType"), ComboBox)
