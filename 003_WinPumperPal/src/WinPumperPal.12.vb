@@ -297,6 +297,8 @@ Partial Public Class WinPumperPal
                 m_bIsCrudOperOnRunTickets = True
 
                 m_bsDailyRunTicket.AddNew()
+                ' Mono's BindingSource leaves Current where it was; the new row is the list's last one.
+                m_bsDailyRunTicket.Position = m_bsDailyRunTicket.Count - 1
                 Dim drCurrentDailyRunTicket As DSWinPumperPal.DailyRunTicketRow = CType(CType(m_bsDailyRunTicket.Current, System.Data.DataRowView).Row, DSWinPumperPal.DailyRunTicketRow)
 
                 ' Key fields come from the current daily summary row, and without one no ticket is

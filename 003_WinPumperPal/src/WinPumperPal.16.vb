@@ -278,10 +278,12 @@ Partial Public Class WinPumperPal
             If Not drDailySummary Is Nothing Then
                 m_bIsCrudOperOnWaterHauls = True
 
-                ' AddNew makes the new row current, so the next call returns it. The row then
+                ' The new row is made current (Mono's AddNew leaves Current where it was; the new
+                ' row is the list's last one), so the next call returns it. The row then
                 ' takes its property and date from the Daily Summary and gets the WTRHAUL and WH
                 ' defaults.
                 m_bsDailyWaterHauls.AddNew()
+                m_bsDailyWaterHauls.Position = m_bsDailyWaterHauls.Count - 1
 
                 Dim drDailyWaterHauls As DSWinPumperPal.DailyWaterHaulsRow = prvGetCurrentDailyWaterHaulsRow()
                 drDailyWaterHauls.PropertyNumber = drDailySummary.PropertyNumber

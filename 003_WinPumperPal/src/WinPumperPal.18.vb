@@ -248,6 +248,8 @@ Partial Public Class WinPumperPal
 		End If
 
 		m_bsDailyWellTest.AddNew()
+		' Mono's BindingSource leaves Current where it was; the new row is the list's last one.
+		m_bsDailyWellTest.Position = m_bsDailyWellTest.Count - 1
 		dr = CType(CType(m_bsDailyWellTest.Current, DataRowView).Row, DSWinPumperPal.DailyWellTestRow)
 		dr.PropertyNumber = m_sPropertyNumber
 		dr._Date = dtm

@@ -118,6 +118,8 @@ Partial Public Class WinPumperPal
                     Exit Sub
                 End If
                 m_bsLeaseSummary.AddNew()
+                ' Mono's BindingSource leaves Current where it was; the new row is the list's last one.
+                m_bsLeaseSummary.Position = m_bsLeaseSummary.Count - 1
                 drLease = prvGetCurrentLeaseRow()
                 drLease.PropertyNumber = dfrmAdd.PropertyNumber
                 drLease.LeaseName = dfrmAdd.LeaseName

@@ -28,6 +28,8 @@ Partial Public Class WinPumperPal
         Dim iPumperNo As Integer = MNInt(m_dsWinPumperPal.Contact.Compute("MAX(PumperNo)", "")) + 1
         Dim drCompany As DSWinPumperPal.CompanyRow = prvGetCurrentCompanyRow()
         m_bsContact.AddNew()
+        ' Mono's BindingSource leaves Current where it was; the new row is the list's last one.
+        m_bsContact.Position = m_bsContact.Count - 1
         m_bsContact.Current("PumperNo") = iPumperNo
         m_bsContact.Current("IsActive") = True
         If drCompany IsNot Nothing Then m_bsContact.Current("CompanyName") = drCompany("CompanyName")
