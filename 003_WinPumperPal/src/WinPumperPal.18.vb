@@ -271,10 +271,12 @@ Partial Public Class WinPumperPal
 		Dim dr As DSWinPumperPal.DailyWellTestRow
 
 		prvCheckForChangesDailyWellTest = False
+		dr = prvGetCurrentDailyWellTestRow()
 		' EndEdit first, so uncommitted edits are reflected in RowState.
 		m_bsDailyWellTest.EndEdit()
-		dr = prvGetCurrentDailyWellTestRow()
 		If Not dr Is Nothing Then
+			' Mono's CurrencyManager does not follow a new test that the date order moves when it is committed.
+			m_bsDailyWellTest.Position = m_bsDailyWellTest.Find("Date", dr._Date)
 			' Added rows always count as changed. Unchanged or Deleted rows, or no current row,
 			' return False.
 			Select Case dr.RowState
