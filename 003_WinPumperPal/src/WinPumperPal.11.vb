@@ -328,7 +328,7 @@ Partial Public Class WinPumperPal
                 If bOilRunCalcBbls Then
                     txtBblsOil.Text = Format(dblBbls, "0.0")
                 End If
-                ' This checks the row's Bbls value, not the text just formatted into the box.
+                ' This checks the row's Bbls value, which the text formatted into the box sets.
                 If IsDBNull(drCurr.Item("Bbls")) Then
                     Msg2.ErrMsg("Bbls is required for Run Tickets", sApp)
                     bOk = True

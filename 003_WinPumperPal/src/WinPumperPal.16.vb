@@ -74,7 +74,7 @@ Partial Public Class WinPumperPal
         End If
 
         ' The result is shown with one decimal, so 125.46 becomes "125.5". The Bbls check below
-        ' reads the row column, not this textbox.
+        ' reads the row column, which this textbox sets.
         txtBblsWater.Text = Format(fVolume, "0.0")
         If IsDBNull(drWaterHauls("Bbls")) Then
             m_dxErrorProvider.SetError(Me.txtBblsWater, "Bbls is required for Water Hauls")

@@ -15,6 +15,7 @@ Namespace DevExpress.XtraEditors
         Inherits ComboBox
 
         Private ReadOnly m_Properties As RepositoryItemComboBox
+        Private ReadOnly m_Binding As EditValueBinding
         Private m_EditValue As Object
         Private m_Showing As Boolean
         Private m_IsModified As Boolean
@@ -24,6 +25,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             m_Properties = New RepositoryItemComboBox()
+            m_Binding = New EditValueBinding(Me)
             DropDownStyle = ComboBoxStyle.DropDown
             AddHandler m_Properties.PropertiesChanged, AddressOf OnPropertiesChanged
             AddHandler m_Properties.ItemsChanged, AddressOf OnItemsChanged
@@ -42,8 +44,10 @@ Namespace DevExpress.XtraEditors
                 Return m_EditValue
             End Get
             Set(ByVal value As Object)
+                m_Binding.BeginSet()
                 m_IsModified = False
                 SetValue(value, True)
+                m_Binding.EndSet()
             End Set
         End Property
 
@@ -71,6 +75,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overridable Sub OnEditValueChanged(ByVal e As EventArgs)
+            m_Binding.ValueChanged()
             RaiseEvent EditValueChanged(Me, e)
         End Sub
 
@@ -200,6 +205,7 @@ Namespace DevExpress.XtraEditors
         Inherits ComboBox
 
         Private ReadOnly m_Properties As RepositoryItemLookUpEdit
+        Private ReadOnly m_Binding As EditValueBinding
         Private ReadOnly m_Values As New List(Of Object)
         Private m_List As IList
         Private m_EditValue As Object
@@ -213,6 +219,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             m_Properties = New RepositoryItemLookUpEdit()
+            m_Binding = New EditValueBinding(Me)
             DropDownStyle = ComboBoxStyle.DropDownList
             AddHandler m_Properties.PropertiesChanged, AddressOf OnPropertiesChanged
             AddHandler m_Properties.DataChanged, AddressOf OnDataChanged
@@ -231,6 +238,7 @@ Namespace DevExpress.XtraEditors
                 Return m_EditValue
             End Get
             Set(ByVal value As Object)
+                m_Binding.BeginSet()
                 Dim changed As Boolean = Not SameValue(value, m_EditValue)
                 If changed Then
                     m_OldEditValue = m_EditValue
@@ -238,6 +246,7 @@ Namespace DevExpress.XtraEditors
                 End If
                 ShowValue()
                 If changed Then OnEditValueChanged(EventArgs.Empty)
+                m_Binding.EndSet()
             End Set
         End Property
 
@@ -297,6 +306,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overridable Sub OnEditValueChanged(ByVal e As EventArgs)
+            m_Binding.ValueChanged()
             RaiseEvent EditValueChanged(Me, e)
         End Sub
 

@@ -21,11 +21,13 @@ Namespace DevExpress.XtraEditors
         Inherits CheckBox
 
         Private ReadOnly m_Properties As RepositoryItemCheckEdit
+        Private ReadOnly m_Binding As EditValueBinding
 
         Public Event EditValueChanged As EventHandler
 
         Public Sub New()
             m_Properties = New RepositoryItemCheckEdit()
+            m_Binding = New EditValueBinding(Me)
             Text = m_Properties.Caption
             AddHandler m_Properties.PropertiesChanged, AddressOf OnPropertiesChanged
         End Sub
@@ -43,7 +45,9 @@ Namespace DevExpress.XtraEditors
                 Return Checked
             End Get
             Set(ByVal value As Object)
+                m_Binding.BeginSet()
                 Checked = ToChecked(value)
+                m_Binding.EndSet()
             End Set
         End Property
 
@@ -65,6 +69,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Sub OnCheckedChanged(ByVal e As EventArgs)
+            m_Binding.ValueChanged()
             MyBase.OnCheckedChanged(e)
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
@@ -86,6 +91,7 @@ Namespace DevExpress.XtraEditors
         Inherits Panel
 
         Private ReadOnly m_Properties As RepositoryItemRadioGroup
+        Private ReadOnly m_Binding As EditValueBinding
         Private ReadOnly m_Buttons As New List(Of RadioButton)
         Private m_SelectedIndex As Integer = -1
         Private m_Updating As Boolean
@@ -95,6 +101,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             m_Properties = New RepositoryItemRadioGroup()
+            m_Binding = New EditValueBinding(Me)
             BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
             AddHandler m_Properties.ItemsChanged, AddressOf OnItemsChanged
             AddHandler m_Properties.PropertiesChanged, AddressOf OnPropertiesChanged
@@ -124,6 +131,7 @@ Namespace DevExpress.XtraEditors
                 Finally
                     m_Updating = False
                 End Try
+                m_Binding.ValueChanged()
                 RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
@@ -136,7 +144,9 @@ Namespace DevExpress.XtraEditors
                 Return m_Properties.Items(m_SelectedIndex).Value
             End Get
             Set(ByVal value As Object)
+                m_Binding.BeginSet()
                 SelectedIndex = m_Properties.Items.GetItemIndexByValue(value)
+                m_Binding.EndSet()
             End Set
         End Property
 

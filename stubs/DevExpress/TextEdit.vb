@@ -1,5 +1,6 @@
 ' Stands in for the text editors of DevExpress.XtraEditors (DevExpress WinForms): TextEdit, MemoEdit,
-' DateEdit, TimeEdit and SpinEdit, over System.Windows.Forms.TextBox.
+' DateEdit, TimeEdit and SpinEdit, over System.Windows.Forms.TextBox; and for how the editors' EditValue
+' binding behaves under .NET (EditValueBinding, which all the editors use).
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
@@ -46,6 +47,67 @@ Namespace DevExpress.XtraEditors
     End Module
 
     ''' <summary>
+    ''' An editor's EditValue binding, carried as DevExpress's editors are carried by .NET's binding where
+    ''' Mono's differs. .NET's Binding marks itself modified on EditValueChanged (not while it sets the value
+    ''' itself) and writes it when the row's edit ends; Mono's writes only when the editor is validated. So a
+    ''' value set by code (EditValue, or the text of an editor the user is not in) goes to the bound row at
+    ''' once; what the user types or picks is written when the editor is validated, as before. And .NET's
+    ''' CurrencyManager shows a change of the current row in its editors; Mono's does so only in the first
+    ''' edit after the list is filled. So a change of the row is read into the editors the user is not in.
+    ''' </summary>
+    Friend Class EditValueBinding
+        Private ReadOnly m_Editor As Control
+        Private m_Manager As CurrencyManager
+        Private m_bPushing As Boolean
+        Private m_bSetting As Boolean
+
+        Friend Sub New(ByVal editor As Control)
+            m_Editor = editor
+            AddHandler editor.DataBindings.CollectionChanged, AddressOf OnBindingsChanged
+        End Sub
+
+        Private Sub OnBindingsChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+            Dim b As Binding = TryCast(e.Element, Binding)
+            If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing AndAlso b.PropertyName = "EditValue" Then AddHandler b.Format, AddressOf OnFormat
+        End Sub
+
+        ''' <summary>A binding formats the row's value just before it sets EditValue to it.</summary>
+        Private Sub OnFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            m_bPushing = True
+            If sender IsNot m_Editor.DataBindings("EditValue") Then Return
+            Dim cm As CurrencyManager = TryCast(DirectCast(sender, Binding).BindingManagerBase, CurrencyManager)
+            If cm Is m_Manager Then Return
+            If m_Manager IsNot Nothing Then RemoveHandler m_Manager.ListChanged, AddressOf OnListChanged
+            m_Manager = cm
+            If cm IsNot Nothing Then AddHandler cm.ListChanged, AddressOf OnListChanged
+        End Sub
+
+        ''' <summary>The start of the EditValue setter.</summary>
+        Friend Sub BeginSet()
+            m_bSetting = True
+        End Sub
+
+        ''' <summary>The end of the EditValue setter (a value the binding set is in).</summary>
+        Friend Sub EndSet()
+            m_bPushing = False
+            m_bSetting = False
+        End Sub
+
+        ''' <summary>EditValue changed: a value set by code, not by the binding, goes to the row.</summary>
+        Friend Sub ValueChanged()
+            If m_bPushing OrElse (m_Editor.ContainsFocus AndAlso Not m_bSetting) Then Return
+            Dim b As Binding = m_Editor.DataBindings("EditValue")
+            If b IsNot Nothing AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()
+        End Sub
+
+        Private Sub OnListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            Dim b As Binding = m_Editor.DataBindings("EditValue")
+            If e.ListChangedType <> ListChangedType.ItemChanged OrElse b Is Nothing OrElse b.BindingManagerBase IsNot sender Then Return
+            If e.NewIndex = m_Manager.Position AndAlso Not m_bSetting AndAlso Not m_Editor.ContainsFocus Then b.ReadValue()
+        End Sub
+    End Class
+
+    ''' <summary>
     ''' A one-line text editor whose value is EditValue. Typed text goes through ParseEditValue (a handler can
     ''' set e.Value and e.Handled) and then the editor's own conversion (a Numeric mask gives a Decimal) into
     ''' EditValue, raising EditValueChanged. The value is shown with Properties.DisplayFormat, and with
@@ -56,6 +118,7 @@ Namespace DevExpress.XtraEditors
         Inherits TextBox
 
         Private ReadOnly m_Properties As RepositoryItemTextEdit
+        Private ReadOnly m_Binding As EditValueBinding
         Private m_EditValue As Object
         Private m_ShowingValue As Boolean
         Private m_IsModified As Boolean
@@ -79,6 +142,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             m_Properties = CreateProperties()
+            m_Binding = New EditValueBinding(Me)
             AddHandler m_Properties.PropertiesChanged, AddressOf OnPropertiesChanged
         End Sub
 
@@ -99,8 +163,10 @@ Namespace DevExpress.XtraEditors
                 Return m_EditValue
             End Get
             Set(ByVal value As Object)
+                m_Binding.BeginSet()
                 m_IsModified = False
                 SetValue(value, True)
+                m_Binding.EndSet()
             End Set
         End Property
 
@@ -143,6 +209,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overridable Sub OnEditValueChanged(ByVal e As EventArgs)
+            m_Binding.ValueChanged()
             RaiseEvent EditValueChanged(Me, e)
         End Sub
 
