@@ -501,6 +501,8 @@ Partial Public Class WinPumperPal
             'Add the new row to the DailyWater Meter DataTable.  
             m_dsWinPumperPal.DailyWaterMeter.AddDailyWaterMeterRow(addRow)
             prvSetPreviousMeterReadingToDailyWaterMeter(sPropertyNumber, dtmDate)
+            ' Mono's binding shows the prior reading set on the new row (in its label) only on a reset.
+            m_bsDailyWaterMeter.ResetBindings(False)
         End If
     End Sub
 
