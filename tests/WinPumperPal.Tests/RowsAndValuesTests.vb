@@ -1,0 +1,253 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports WinPumperPal
+
+' Rows the program adds and values its code sets on bound editors, from the program's start on the
+' demo route (lease 42-001 with tanks 1 and 2 of 1.67 bbl/in, day 8/5/2009), read back from the
+' route file.
+Public Class RowsAndValuesTests
+
+    Private Shared ReadOnly Today As Date = #8/5/2009#
+
+    <Fact>
+    Public Sub Lease_AddedTwice_BothBesideTheCurrentLease()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvStartDemo(p)
+            Dim sDays As String = "SELECT COUNT(*) FROM Daily WHERE PropertyNumber = @p1"
+            Dim iDays As Integer = CInt(p.Scalar(sRoute, sDays, "42-001"))
+            p.SelectTab("m_tbMain", 1)
+            For Each aLease() As String In {New String() {"42-004", "Taylor Estate #4"}, New String() {"42-005", "Green #5"}}
+                Dim a() As String = aLease
+                p.Answer(Of dfrmAddLease)(Sub(d)
+                                              RouteRun.SetText(d, "txtPropertyNumber", a(0))
+                                              RouteRun.SetText(d, "txtLeaseName", a(1))
+                                              RouteRun.PerformClick(d, "btnOK")
+                                          End Sub)
+                p.Click("m_btnAddLease")
+            Next
+
+            Assert.Equal({"42-001 Smith Ranch #1", "42-002 Jones Unit #2", "42-003 Brown #3", "42-004 Taylor Estate #4", "42-005 Green #5"},
+                         prvRows(p, sRoute, "SELECT PropertyNumber, LeaseName FROM Lease ORDER BY PropertyNumber"))
+            Assert.Equal(iDays, CInt(p.Scalar(sRoute, sDays, "42-001")))
+            Assert.Empty(p.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Contacts_SecondAdded_BothSaved()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvStartDemo(p)
+            p.SelectTab("m_tbMain", 6)
+            For Each sName As String In {"Ann Lee", "Bob Ray"}
+                Dim s As String = sName
+                p.Click("Button18")
+                p.Do(Sub(w) CType(RouteRun.Member(w, "m_bsContact"), BindingSource).Current("ContactName") = s)
+                p.Click("Button19")
+            Next
+
+            Assert.Equal({"1 Ann Lee", "2 Bob Ray"}, prvRows(p, sRoute, "SELECT PumperNo, ContactName FROM Contact ORDER BY PumperNo"))
+        End Using
+    End Sub
+
+    ' With OilRunCalcBbls the barrels calculated from the gauges are saved, the second ticket's too.
+    <Fact>
+    Public Sub RunTickets_TwoOnADay_CalculatedBarrelsSaved()
+        Using p As New RouteRun()
+            RouteRun.SetGlobal("bOilRunCalcBbls", True)
+            Dim sRoute As String = prvStartDemo(p)
+            p.SelectTab("m_tbDaily", 3)
+            For Each aTicket() As String In {New String() {"T101", "9", "6", "60.1"}, New String() {"T102", "6", "4", "40.1"}}
+                Dim a() As String = aTicket
+                p.Click("btnAddRunTicket")
+                p.Do(Sub(w)
+                         RouteRun.Member(w, "cboRunTicketTankNumber").EditValue = 1
+                         RouteRun.Member(w, "txtTicketNoRunTicket").EditValue = a(0)
+                         prvGauges(w, "m_txtRunTicket", a(1), a(2))
+                         prvCall(w, "OilRunCalcBbls", Nothing, EventArgs.Empty)
+                         Assert.Equal(a(3), RouteRun.Member(w, "txtBblsOil").Text)
+                     End Sub)
+                p.Click("btnSaveRunTicket")
+            Next
+
+            Assert.Equal({"T101 60.1", "T102 40.1"}, prvRows(p, sRoute, "SELECT TicketNumber, Bbls FROM DailyTicket WHERE DispositionCode = 'OILRUN' ORDER BY TicketNumber"))
+        End Using
+    End Sub
+
+    ' The barrels filled in from the gauges of tank 2 are saved, the second haul's too.
+    <Fact>
+    Public Sub WaterHauls_TwoOnADay_BarrelsFromGaugesSaved()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvStartDemo(p, "UPDATE EquipmentDataCollected SET EquipDatWaterHauls = @p1", True)
+            p.SelectTab("m_tbDaily", 4)
+            For Each aHaul() As String In {New String() {"W1", "8", "3", "100.2"}, New String() {"W2", "3", "1", "40.1"}}
+                Dim a() As String = aHaul
+                p.Click("btnAddWaterHaul")
+                p.Do(Sub(w)
+                         RouteRun.Member(w, "cboWaterHaulTankNumber").EditValue = 2
+                         RouteRun.Member(w, "txtTicketNoWaterHaul").EditValue = a(0)
+                         prvGauges(w, "m_txtWaterHauls", a(1), a(2))
+                         prvCall(w, "WaterHaulsCalcBbls", Nothing, EventArgs.Empty)
+                         Assert.Equal(a(3), RouteRun.Member(w, "txtBblsWater").Text)
+                     End Sub)
+                p.Click("btnSaveWaterHaul")
+            Next
+
+            Assert.Equal({"W1 100.2", "W2 40.1"}, prvRows(p, sRoute, "SELECT TicketNumber, Bbls FROM DailyTicket WHERE DispositionCode = 'WTRHAUL' ORDER BY TicketNumber"))
+        End Using
+    End Sub
+
+    ' SQ ROOT chart, flange taps, 1.25 in plate in a 3.068 in tube, ranges 1000 and 100, gravity 0.65.
+    <Fact>
+    Public Sub GasMeter_CalculatedCoefficient_Saved()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvStartDemo(p)
+            p.SelectTab("m_tbMain", 2)
+            p.SelectTab("m_tbEquipment", 1)
+            p.Do(Sub(w)
+                     CType(RouteRun.Member(w, "cboEquipGasMeterType"), ComboBox).SelectedValue = "SQ ROOT"
+                     RouteRun.Member(w, "chkEquipGasMeterCalcCoef").Checked = True
+                     RouteRun.SetText(w, "cboEquipGasMeterCalcType", "SIMPLE")
+                     CType(RouteRun.Member(w, "cboEquipGasMeterTapType"), ComboBox).SelectedValue = "FLANGE"
+                     RouteRun.SetText(w, "txtEquipGasMeterTubeDia", "3.068")
+                     RouteRun.SetText(w, "txtEquipGasMeterPlateSize", "1.25")
+                     RouteRun.SetText(w, "txtEquipGasMeterLPRange", "1000")
+                     RouteRun.SetText(w, "txtEquipGasMeterDiffRange", "100")
+                     RouteRun.SetText(w, "txtEquipGasMeterSpecificGravity", "0.65")
+                 End Sub)
+            p.Click("btnEquipGasMeterCalcCoef")
+            p.Click("btnSaveGasMeter")
+
+            Assert.Equal(30.48, CDbl(p.Scalar(sRoute, "SELECT GasCoefficient FROM EquipmentGasMeter WHERE PropertyNumber = @p1", "42-001")), 2)
+        End Using
+    End Sub
+
+    ' A gas engine as the pumping unit's driver brings its default fuel basis and rate.
+    <Fact>
+    Public Sub PumpingUnit_GasDriverDefaults_Saved()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvStartDemo(p)
+            p.SelectTab("m_tbMain", 2)
+            p.SelectTab("m_tbEquipment", 3)
+            p.Answer(Of dfrmEquipmentDate2)(Sub(d)
+                                                d.EquipmentDate = #8/1/2009#
+                                                d.DialogResult = DialogResult.OK
+                                            End Sub)
+            p.Click("btnAddPumpingUnit")
+            p.Do(Sub(w) RouteRun.Member(w, "cboEquipPumpingUnitDriverType").EditValue = "GAS")
+            p.Click("btnSavePumpingUnit")
+
+            Assert.Equal({"GAS MMBTU/BHP-HR 0.008"}, prvRows(p, sRoute, "SELECT PumpingUnitDriverType, PumpingUnitFuelBasis, PumpingUnitDriverFuelRate FROM EquipmentPumpingUnit"))
+        End Using
+    End Sub
+
+    ' Odometer readings 1000 on 8/4 and 1500 on 8/5 with a factor of 1.1: 550 bbl on 8/5.
+    <Fact>
+    Public Sub WaterMeter_OdometerBarrels_Saved()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvStartDemo(p, "UPDATE EquipmentDataCollected SET EquipDatWaterMeter = @p1", True)
+            p.SelectTab("m_tbDaily", 5)
+            prvMoveDay(p, "btnPrevious")
+            For Each aDay() As String In {New String() {"1000", "1", "", "btnNext"}, New String() {"1500", "1.1", "550", "btnPrevious"}}
+                Dim a() As String = aDay
+                p.Do(Sub(w)
+                         RouteRun.Member(w, "chkDailyWaterMeterUseOdometer").Checked = True
+                         RouteRun.SetText(w, "txtDailyWaterMeterReading", a(0))
+                         RouteRun.SetText(w, "txtDailyWaterMeterFactor", a(1))
+                         prvCall(w, "txtDailyWaterMeter_Leave", Nothing, EventArgs.Empty)
+                         Assert.Equal(a(2), RouteRun.Member(w, "txtDailyWaterMeterBbls").Text)
+                     End Sub)
+                prvMoveDay(p, a(3))
+            Next
+
+            Assert.Equal({"8/4 1000.0", "8/5 1500.0 550.0"}, prvRows(p, sRoute, "SELECT [Date], MtrReading, Bbls FROM DailyTicket WHERE DispositionCode = 'WTRMTR' ORDER BY [Date]"))
+        End Using
+    End Sub
+
+    ' Clear Comments and Reasons on the Status tab and on the Wellhead tab, for a day with 6 hours
+    ' down, then saved: the day's comments, reasons and downtime are gone.
+    <Theory>
+    <InlineData(True, "btnStatusClearCommentsAndReasons", "btnSaveStatus", "SELECT Status, Reason1, Comments, Downtime FROM DailyStatus WHERE [Date] = @p1")>
+    <InlineData(False, "btnClearCommentsAndReasons", "btnPrevious", "SELECT Status, Reason1, Comments, 24 - HoursProduced FROM Daily WHERE [Date] = @p1 AND PropertyNumber = @p2")>
+    Public Sub ClearCommentsAndReasons_Saved(ByVal bStatus As Boolean, ByVal sClear As String, ByVal sSave As String, ByVal sSql As String)
+        Using p As New RouteRun()
+            Dim sRoute As String = prvDemo(p)
+            p.Sql(sRoute, "UPDATE EquipmentDataCollected SET EquipDatStatus = @p1, EquipDatWellhead = @p2", bStatus, Not bStatus)
+            If bStatus Then
+                p.Sql(sRoute, "INSERT INTO DailyStatus (PropertyNumber, [Date], Status, ProducingMethod, TbgPressure, CsgPressure, Choke, Downtime, Reason1, Comments) " &
+                              "VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10)", "42-001", Today, "PR", "FLOWING", 100, 200, 16, 6, "MECH", "pump noisy")
+            Else
+                p.Sql(sRoute, "UPDATE Daily SET Status = @p1, HoursProduced = @p2, Reason1 = @p3, Comments = @p4 WHERE [Date] = @p5 AND PropertyNumber = @p6", "PR", 18, "MECH", "pump noisy", Today, "42-001")
+            End If
+            p.Start(sRoute, Today)
+            p.SelectTab("m_tbDaily", If(bStatus, 10, 2))
+            p.AnswerMessage("Want to clear comments and reasons?", DialogResult.Yes)
+            p.Click(sClear)
+            prvMoveDay(p, sSave)
+
+            Assert.Equal({If(bStatus, "PR", "PR 0.0")}, prvRows(p, sRoute, sSql, Today, "42-001"))
+        End Using
+    End Sub
+
+    ' Autofill copies the day before's compressor readings into the day's new record, and the tab
+    ' shows them at once.
+    <Fact>
+    Public Sub Compressor_Autofill_ShowsTheCopiedValues()
+        Using p As New RouteRun()
+            RouteRun.SetGlobal("bCompressorAllowAutofill", True)
+            Dim sRoute As String = prvStartDemo(p, "UPDATE EquipmentDataCollected SET EquipDatCompressor = @p1", True)
+            p.Sql(sRoute, "INSERT INTO DailyCompressor (PropertyNumber, [Date], SuctionPres, DischargePres) VALUES (@p1, @p2, @p3, @p4)", "42-001", Today.AddDays(-1), 50, 300)
+            p.SelectTab("m_tbDaily", 6)
+            p.Do(Sub(w) Assert.Equal("", RouteRun.Member(w, "txtSuctionPres").Text))
+            p.Click("btnCompAutofill")
+
+            p.Do(Sub(w) Assert.Equal({"50", "300"}, {RouteRun.Member(w, "txtSuctionPres").Text, RouteRun.Member(w, "txtDischargePres").Text}))
+        End Using
+    End Sub
+
+#Region "Helpers"
+
+    ' The demo route in the user folder.
+    Private Shared Function prvDemo(ByVal p As RouteRun) As String
+        Dim sRoute As String = p.UserFolder & "Data\DEMO_0001.sdf"
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates", "DEMO_0001.sdf"), sRoute)
+        Return sRoute
+    End Function
+
+    ' The demo route, a statement run on it (the statement, then its values @p1, ...), and the
+    ' program started on it.
+    Private Shared Function prvStartDemo(ByVal p As RouteRun, ByVal ParamArray aSql() As Object) As String
+        Dim sRoute As String = prvDemo(p)
+        If aSql.Length > 0 Then p.Sql(sRoute, CStr(aSql(0)), aSql.Skip(1).ToArray())
+        p.Start(sRoute, Today)
+        Return sRoute
+    End Function
+
+    ' Previous or Next, with the day's calculation run again at once (the window skips one that
+    ' follows the last within a tenth of a second).
+    Private Shared Sub prvMoveDay(ByVal p As RouteRun, ByVal sButton As String)
+        RouteRun.SetGlobal("dtmLastCalcTime", Date.MinValue)
+        p.Click(sButton)
+    End Sub
+
+    ' Opening and closing gauges in whole feet, typed into the feet and inch boxes.
+    Private Shared Sub prvGauges(ByVal w As Form, ByVal sPrefix As String, ByVal sOpenFeet As String, ByVal sCloseFeet As String)
+        RouteRun.SetText(w, sPrefix & "OpenGaugeFeet", sOpenFeet)
+        RouteRun.SetText(w, sPrefix & "OpenGaugeInch", "0")
+        RouteRun.SetText(w, sPrefix & "CloseGaugeFeet", sCloseFeet)
+        RouteRun.SetText(w, sPrefix & "CloseGaugeInch", "0")
+    End Sub
+
+    ' A handler of the window, called as its event calls it.
+    Private Shared Sub prvCall(ByVal w As Form, ByVal sMethod As String, ByVal ParamArray args() As Object)
+        w.GetType().GetMethod(sMethod, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(w, args)
+    End Sub
+
+    ' The rows of a query, each as its values joined by spaces (empty values left out, dates as M/d).
+    Private Shared Function prvRows(ByVal p As RouteRun, ByVal sRoute As String, ByVal sSql As String, ByVal ParamArray values() As Object) As String()
+        Return p.Table(sRoute, sSql, values).Rows.Cast(Of DataRow)().Select(Function(dr) String.Join(" ", dr.ItemArray.Where(Function(o) Not IsDBNull(o) AndAlso Not "".Equals(o)) _
+            .Select(Function(o) If(TypeOf o Is Date, CDate(o).ToString("M/d"), If(TypeOf o Is Double, CDbl(o).ToString("0.0##"), o.ToString()))))).ToArray()
+    End Function
+
+#End Region
+
+End Class
