@@ -125,10 +125,11 @@ Partial Public Class WinPumperPal
                 drLease.LeaseName = dfrmAdd.LeaseName
                 ' Count already includes the row just created by AddNew.
                 drLease.SortOrder = m_bsLeaseSummary.List.Count + 1
-                m_bsLeaseSummary.ResetBindings(False)
                 ' EndEdit must come before GetChanges so the new row is committed into the table
                 ' and included in the changes.
                 m_bsLeaseSummary.EndEdit()
+                ' After EndEdit, as Mono's grid shows a committed new row twice until the list is reset.
+                m_bsLeaseSummary.ResetBindings(False)
                 ' Taken before Update, because a successful Update accepts the changes and
                 ' GetChanges would then return Nothing.
                 dtLease = m_dsWinPumperPal.Lease.GetChanges
