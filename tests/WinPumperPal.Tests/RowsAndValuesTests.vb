@@ -30,6 +30,7 @@ Public Class RowsAndValuesTests
                          prvRows(p, sRoute, "SELECT PropertyNumber, LeaseName FROM Lease ORDER BY PropertyNumber"))
             Assert.Equal(iDays, CInt(p.Scalar(sRoute, sDays, "42-001")))
             Assert.Empty(p.Messages)
+            p.Do(Sub(w) Assert.Equal(5, CType(RouteRun.Member(w, "grdLease"), Control).Controls.OfType(Of DataGridView)().Single().Rows.Count))
         End Using
     End Sub
 
