@@ -53,13 +53,16 @@ Namespace DevExpress.XtraEditors
     ''' value set by code (EditValue, or the text of an editor the user is not in) goes to the bound row at
     ''' once; what the user types or picks is written when the editor is validated, as before. And .NET's
     ''' CurrencyManager shows a change of the current row in its editors; Mono's does so only in the first
-    ''' edit after the list is filled. So a change of the row is read into the editors the user is not in.
+    ''' edit after the list is filled, and not at all while the row is being edited (Mono's binding writes
+    ''' into the row whenever an editor is validated). So a change of the row's field is read into the
+    ''' editor the user is not in.
     ''' </summary>
     Friend Class EditValueBinding
         Private ReadOnly m_Editor As Control
-        Private m_Manager As CurrencyManager
+        Private m_Table As DataTable
         Private m_bPushing As Boolean
         Private m_bSetting As Boolean
+        Private m_bWriting As Boolean
 
         Friend Sub New(ByVal editor As Control)
             m_Editor = editor
@@ -74,12 +77,11 @@ Namespace DevExpress.XtraEditors
         ''' <summary>A binding formats the row's value just before it sets EditValue to it.</summary>
         Private Sub OnFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
             m_bPushing = True
-            If sender IsNot m_Editor.DataBindings("EditValue") Then Return
-            Dim cm As CurrencyManager = TryCast(DirectCast(sender, Binding).BindingManagerBase, CurrencyManager)
-            If cm Is m_Manager Then Return
-            If m_Manager IsNot Nothing Then RemoveHandler m_Manager.ListChanged, AddressOf OnListChanged
-            m_Manager = cm
-            If cm IsNot Nothing Then AddHandler cm.ListChanged, AddressOf OnListChanged
+            Dim drv As DataRowView = TryCast(DirectCast(sender, Binding).BindingManagerBase.Current, DataRowView)
+            If drv Is Nothing OrElse drv.Row.Table Is m_Table Then Return
+            If m_Table IsNot Nothing Then RemoveHandler m_Table.ColumnChanged, AddressOf OnColumnChanged
+            m_Table = drv.Row.Table
+            AddHandler m_Table.ColumnChanged, AddressOf OnColumnChanged
         End Sub
 
         ''' <summary>The start of the EditValue setter.</summary>
@@ -97,13 +99,18 @@ Namespace DevExpress.XtraEditors
         Friend Sub ValueChanged()
             If m_bPushing OrElse (m_Editor.ContainsFocus AndAlso Not m_bSetting) Then Return
             Dim b As Binding = m_Editor.DataBindings("EditValue")
-            If b IsNot Nothing AndAlso b.DataSourceUpdateMode <> DataSourceUpdateMode.Never Then b.WriteValue()
+            If b Is Nothing OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Return
+            m_bWriting = True
+            b.WriteValue()
+            m_bWriting = False
         End Sub
 
-        Private Sub OnListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+        ''' <summary>A field of the current row changed (not by this editor's own write): the editor shows it.</summary>
+        Private Sub OnColumnChanged(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
             Dim b As Binding = m_Editor.DataBindings("EditValue")
-            If e.ListChangedType <> ListChangedType.ItemChanged OrElse b Is Nothing OrElse b.BindingManagerBase IsNot sender Then Return
-            If e.NewIndex = m_Manager.Position AndAlso Not m_bSetting AndAlso Not m_Editor.ContainsFocus Then b.ReadValue()
+            If b Is Nothing OrElse m_bSetting OrElse m_bWriting OrElse m_Editor.ContainsFocus OrElse b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Position < 0 Then Return
+            Dim drv As DataRowView = TryCast(b.BindingManagerBase.Current, DataRowView)
+            If drv IsNot Nothing AndAlso drv.Row Is e.Row AndAlso e.Column.ColumnName = b.BindingMemberInfo.BindingField Then b.ReadValue()
         End Sub
     End Class
 
