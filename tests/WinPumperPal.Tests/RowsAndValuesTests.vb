@@ -189,16 +189,20 @@ Public Class RowsAndValuesTests
         End Using
     End Sub
 
-    ' Autofill copies the day before's compressor readings into the day's new record, and the tab
-    ' shows them at once.
+    ' Autofill copies the day before's compressor readings into the day's record, and the tab shows
+    ' them at once, also after the pumper left a box of the tab (its binding wrote it into the row).
     <Fact>
     Public Sub Compressor_Autofill_ShowsTheCopiedValues()
         Using p As New RouteRun()
             RouteRun.SetGlobal("bCompressorAllowAutofill", True)
-            Dim sRoute As String = prvStartDemo(p, "UPDATE EquipmentDataCollected SET EquipDatCompressor = @p1", True)
-            p.Sql(sRoute, "INSERT INTO DailyCompressor (PropertyNumber, [Date], SuctionPres, DischargePres) VALUES (@p1, @p2, @p3, @p4)", "42-001", Today.AddDays(-1), 50, 300)
+            Dim sRoute As String = prvDemo(p)
+            p.Sql(sRoute, "UPDATE EquipmentDataCollected SET EquipDatCompressor = @p1", True)
+            For Each aDay() As Object In {New Object() {Today.AddDays(-1), 50, 300}, New Object() {Today, 40, 280}}
+                p.Sql(sRoute, "INSERT INTO DailyCompressor (PropertyNumber, [Date], SuctionPres, DischargePres) VALUES (@p1, @p2, @p3, @p4)", "42-001", aDay(0), aDay(1), aDay(2))
+            Next
+            p.Start(sRoute, Today)
             p.SelectTab("m_tbDaily", 6)
-            p.Do(Sub(w) Assert.Equal("", RouteRun.Member(w, "txtSuctionPres").Text))
+            p.Do(Sub(w) CType(RouteRun.Member(w, "txtInletSepPres"), Control).DataBindings("EditValue").WriteValue())
             p.Click("btnCompAutofill")
 
             p.Do(Sub(w) Assert.Equal({"50", "300"}, {RouteRun.Member(w, "txtSuctionPres").Text, RouteRun.Member(w, "txtDischargePres").Text}))
