@@ -74,7 +74,7 @@ Partial Public Class WinPumperPal
         End If
 
         ' The result is shown with one decimal, so 125.46 becomes "125.5". The Bbls check below
-        ' reads the row column, not this textbox.
+        ' reads the row column, which this textbox sets.
         txtBblsWater.Text = Format(fVolume, "0.0")
         If IsDBNull(drWaterHauls("Bbls")) Then
             m_dxErrorProvider.SetError(Me.txtBblsWater, "Bbls is required for Water Hauls")
@@ -278,10 +278,12 @@ Partial Public Class WinPumperPal
             If Not drDailySummary Is Nothing Then
                 m_bIsCrudOperOnWaterHauls = True
 
-                ' AddNew makes the new row current, so the next call returns it. The row then
+                ' The new row is made current (Mono's AddNew leaves Current where it was; the new
+                ' row is the list's last one), so the next call returns it. The row then
                 ' takes its property and date from the Daily Summary and gets the WTRHAUL and WH
                 ' defaults.
                 m_bsDailyWaterHauls.AddNew()
+                m_bsDailyWaterHauls.Position = m_bsDailyWaterHauls.Count - 1
 
                 Dim drDailyWaterHauls As DSWinPumperPal.DailyWaterHaulsRow = prvGetCurrentDailyWaterHaulsRow()
                 drDailyWaterHauls.PropertyNumber = drDailySummary.PropertyNumber
@@ -499,6 +501,8 @@ Partial Public Class WinPumperPal
             'Add the new row to the DailyWater Meter DataTable.  
             m_dsWinPumperPal.DailyWaterMeter.AddDailyWaterMeterRow(addRow)
             prvSetPreviousMeterReadingToDailyWaterMeter(sPropertyNumber, dtmDate)
+            ' Mono's binding shows the prior reading set on the new row (in its label) only on a reset.
+            m_bsDailyWaterMeter.ResetBindings(False)
         End If
     End Sub
 

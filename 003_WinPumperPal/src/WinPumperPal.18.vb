@@ -248,6 +248,8 @@ Partial Public Class WinPumperPal
 		End If
 
 		m_bsDailyWellTest.AddNew()
+		' Mono's BindingSource leaves Current where it was; the new row is the list's last one.
+		m_bsDailyWellTest.Position = m_bsDailyWellTest.Count - 1
 		dr = CType(CType(m_bsDailyWellTest.Current, DataRowView).Row, DSWinPumperPal.DailyWellTestRow)
 		dr.PropertyNumber = m_sPropertyNumber
 		dr._Date = dtm
@@ -269,10 +271,12 @@ Partial Public Class WinPumperPal
 		Dim dr As DSWinPumperPal.DailyWellTestRow
 
 		prvCheckForChangesDailyWellTest = False
+		dr = prvGetCurrentDailyWellTestRow()
 		' EndEdit first, so uncommitted edits are reflected in RowState.
 		m_bsDailyWellTest.EndEdit()
-		dr = prvGetCurrentDailyWellTestRow()
 		If Not dr Is Nothing Then
+			' Mono's CurrencyManager does not follow a new test that the date order moves when it is committed.
+			m_bsDailyWellTest.Position = m_bsDailyWellTest.Find("Date", dr._Date)
 			' Added rows always count as changed. Unchanged or Deleted rows, or no current row,
 			' return False.
 			Select Case dr.RowState

@@ -118,15 +118,18 @@ Partial Public Class WinPumperPal
                     Exit Sub
                 End If
                 m_bsLeaseSummary.AddNew()
+                ' Mono's BindingSource leaves Current where it was; the new row is the list's last one.
+                m_bsLeaseSummary.Position = m_bsLeaseSummary.Count - 1
                 drLease = prvGetCurrentLeaseRow()
                 drLease.PropertyNumber = dfrmAdd.PropertyNumber
                 drLease.LeaseName = dfrmAdd.LeaseName
                 ' Count already includes the row just created by AddNew.
                 drLease.SortOrder = m_bsLeaseSummary.List.Count + 1
-                m_bsLeaseSummary.ResetBindings(False)
                 ' EndEdit must come before GetChanges so the new row is committed into the table
                 ' and included in the changes.
                 m_bsLeaseSummary.EndEdit()
+                ' After EndEdit, as Mono's grid shows a committed new row twice until the list is reset.
+                m_bsLeaseSummary.ResetBindings(False)
                 ' Taken before Update, because a successful Update accepts the changes and
                 ' GetChanges would then return Nothing.
                 dtLease = m_dsWinPumperPal.Lease.GetChanges

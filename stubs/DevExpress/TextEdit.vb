@@ -1,5 +1,6 @@
 ' Stands in for the text editors of DevExpress.XtraEditors (DevExpress WinForms): TextEdit, MemoEdit,
-' DateEdit, TimeEdit and SpinEdit, over System.Windows.Forms.TextBox.
+' DateEdit, TimeEdit and SpinEdit, over System.Windows.Forms.TextBox; and for how the editors' EditValue
+' binding behaves under .NET (EditValueBinding, which all the editors use).
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
@@ -46,6 +47,74 @@ Namespace DevExpress.XtraEditors
     End Module
 
     ''' <summary>
+    ''' An editor's EditValue binding, carried as DevExpress's editors are carried by .NET's binding where
+    ''' Mono's differs. .NET's Binding marks itself modified on EditValueChanged (not while it sets the value
+    ''' itself) and writes it when the row's edit ends; Mono's writes only when the editor is validated. So a
+    ''' value set by code (EditValue, or the text of an editor the user is not in) goes to the bound row at
+    ''' once; what the user types or picks is written when the editor is validated, as before. And .NET's
+    ''' CurrencyManager shows a change of the current row in its editors; Mono's does so only in the first
+    ''' edit after the list is filled, and not at all while the row is being edited (Mono's binding writes
+    ''' into the row whenever an editor is validated). So a change of the row's field is read into the
+    ''' editor the user is not in.
+    ''' </summary>
+    Friend Class EditValueBinding
+        Private ReadOnly m_Editor As Control
+        Private m_Table As DataTable
+        Private m_bPushing As Boolean
+        Private m_bSetting As Boolean
+        Private m_bWriting As Boolean
+
+        Friend Sub New(ByVal editor As Control)
+            m_Editor = editor
+            AddHandler editor.DataBindings.CollectionChanged, AddressOf OnBindingsChanged
+        End Sub
+
+        Private Sub OnBindingsChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+            Dim b As Binding = TryCast(e.Element, Binding)
+            If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing AndAlso b.PropertyName = "EditValue" Then AddHandler b.Format, AddressOf OnFormat
+        End Sub
+
+        ''' <summary>A binding formats the row's value just before it sets EditValue to it.</summary>
+        Private Sub OnFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            m_bPushing = True
+            Dim drv As DataRowView = TryCast(DirectCast(sender, Binding).BindingManagerBase.Current, DataRowView)
+            If drv Is Nothing OrElse drv.Row.Table Is m_Table Then Return
+            If m_Table IsNot Nothing Then RemoveHandler m_Table.ColumnChanged, AddressOf OnColumnChanged
+            m_Table = drv.Row.Table
+            AddHandler m_Table.ColumnChanged, AddressOf OnColumnChanged
+        End Sub
+
+        ''' <summary>The start of the EditValue setter.</summary>
+        Friend Sub BeginSet()
+            m_bSetting = True
+        End Sub
+
+        ''' <summary>The end of the EditValue setter (a value the binding set is in).</summary>
+        Friend Sub EndSet()
+            m_bPushing = False
+            m_bSetting = False
+        End Sub
+
+        ''' <summary>EditValue changed: a value set by code, not by the binding, goes to the row.</summary>
+        Friend Sub ValueChanged()
+            If m_bPushing OrElse (m_Editor.ContainsFocus AndAlso Not m_bSetting) Then Return
+            Dim b As Binding = m_Editor.DataBindings("EditValue")
+            If b Is Nothing OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Return
+            m_bWriting = True
+            b.WriteValue()
+            m_bWriting = False
+        End Sub
+
+        ''' <summary>A field of the current row changed (not by this editor's own write): the editor shows it.</summary>
+        Private Sub OnColumnChanged(ByVal sender As Object, ByVal e As DataColumnChangeEventArgs)
+            Dim b As Binding = m_Editor.DataBindings("EditValue")
+            If b Is Nothing OrElse m_bSetting OrElse m_bWriting OrElse m_Editor.ContainsFocus OrElse b.BindingManagerBase Is Nothing OrElse b.BindingManagerBase.Position < 0 Then Return
+            Dim drv As DataRowView = TryCast(b.BindingManagerBase.Current, DataRowView)
+            If drv IsNot Nothing AndAlso drv.Row Is e.Row AndAlso e.Column.ColumnName = b.BindingMemberInfo.BindingField Then b.ReadValue()
+        End Sub
+    End Class
+
+    ''' <summary>
     ''' A one-line text editor whose value is EditValue. Typed text goes through ParseEditValue (a handler can
     ''' set e.Value and e.Handled) and then the editor's own conversion (a Numeric mask gives a Decimal) into
     ''' EditValue, raising EditValueChanged. The value is shown with Properties.DisplayFormat, and with
@@ -56,6 +125,7 @@ Namespace DevExpress.XtraEditors
         Inherits TextBox
 
         Private ReadOnly m_Properties As RepositoryItemTextEdit
+        Private ReadOnly m_Binding As EditValueBinding
         Private m_EditValue As Object
         Private m_ShowingValue As Boolean
         Private m_IsModified As Boolean
@@ -79,6 +149,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             m_Properties = CreateProperties()
+            m_Binding = New EditValueBinding(Me)
             AddHandler m_Properties.PropertiesChanged, AddressOf OnPropertiesChanged
         End Sub
 
@@ -99,8 +170,10 @@ Namespace DevExpress.XtraEditors
                 Return m_EditValue
             End Get
             Set(ByVal value As Object)
+                m_Binding.BeginSet()
                 m_IsModified = False
                 SetValue(value, True)
+                m_Binding.EndSet()
             End Set
         End Property
 
@@ -143,6 +216,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overridable Sub OnEditValueChanged(ByVal e As EventArgs)
+            m_Binding.ValueChanged()
             RaiseEvent EditValueChanged(Me, e)
         End Sub
 
