@@ -45,33 +45,42 @@ Public Class DailyDemoTests
         End Try
     End Sub
 
-    ' Add asks for the test's date (the day has no test yet); the test is saved, read back from the
-    ' route and deleted after the question.
+    ' Add asks for the test's date (the day has no test yet); the test is saved with the 24 hours that Add
+    ' sets and read back from the route, a second test on an earlier day is saved beside it, and the test
+    ' shown is deleted after the question.
     <Fact>
     Public Sub WellTest_AddedSavedReadBackAndDeleted()
         prvOpenPage("tpDailyWelltest")
         Dim ta As New DSWinPumperPalTableAdapters.DailyWellTestTableAdapter
         ta.Connection.ConnectionString = m_sConnString
         Dim dt As New DSWinPumperPal.DailyWellTestDataTable
+        Dim dtmTest As Date = #8/3/2009#
         Using New DialogDriver(Sub(f)
-                                   If TypeOf f Is Global.WinPumperPal.dfrmGetDate Then CType(f, Global.WinPumperPal.dfrmGetDate).Date = #8/3/2009#
+                                   If TypeOf f Is Global.WinPumperPal.dfrmGetDate Then CType(f, Global.WinPumperPal.dfrmGetDate).Date = dtmTest
                                    f.DialogResult = If(TypeOf f Is Global.WinPumperPal.dfrmGetDate, DialogResult.OK, DialogResult.Yes)
                                End Sub)
-            prvClick("btnAddWelltest")
-            Dim drv As DataRowView = CType(prvMember(Of BindingSource)("m_bsDailyWellTest").Current, DataRowView)
-            drv("SimpleTestBo") = 12.0F
-            drv("SimpleTestBw") = 30.0F
-            prvClick("btnSaveWelltest")
+            For Each dtmTest In {#8/3/2009#, #8/2/2009#}
+                prvClick("btnAddWelltest")
+                Dim drv As DataRowView = CType(prvMember(Of BindingSource)("m_bsDailyWellTest").Current, DataRowView)
+                drv("SimpleTestBo") = CSng(dtmTest.Day)
+                drv("SimpleTestBw") = 30.0F
+                prvClick("btnSaveWelltest")
+            Next
 
             ta.FillByWelltest(dt, #8/3/2009#, LEASE)
             Assert.Equal(1, dt.Count)
-            Assert.Equal(12.0F, dt(0).SimpleTestBo)
+            Assert.Equal(3.0F, dt(0).SimpleTestBo)
             Assert.Equal(30.0F, dt(0).SimpleTestBw)
+            Assert.Equal(24.0F, dt(0).TimedTestHrs)
+            dt.Clear()
+            ta.FillByWelltest(dt, #8/2/2009#, LEASE)
+            Assert.Equal(2.0F, dt(0).SimpleTestBo)
 
+            dtmTest = CDate(CType(prvMember(Of BindingSource)("m_bsDailyWellTest").Current, DataRowView)("Date"))
             prvClick("btnDeleteWelltest")
         End Using
         dt.Clear()
-        ta.FillByWelltest(dt, #8/3/2009#, LEASE)
+        ta.FillByWelltest(dt, dtmTest, LEASE)
         Assert.Equal(0, dt.Count)
     End Sub
 
