@@ -130,7 +130,7 @@ Partial Public Class WinPumperPal
         dfrm.CompanyName_ = sIniSection
         dfrm.PumperNo = prvGetCurrentPumperNo()
         dfrm.DatabaseFileSpec = m_sDataFileSpec
-        dfrm.ShowDialog()
+        If dfrm.ShowDialog() = DialogResult.OK Then Application.Exit()
     End Sub
 
 #End Region

@@ -78,7 +78,7 @@ Public Class dfrmRetrieveRoute
             Msg2.InfoMsg("Retrieve Route Successful" & vbCrLf & vbCrLf & "Route was sent on " & d.ToString("MM/dd/yy") & " at " & d.ToString("hh:mm tt"), sApp)
             UserIni.WriteString("Settings", "LastRoute", sLocalFileSpec)
             Util.Run(sAppFolder & "WinPumperPal.exe", "RetrieveRouteFileSpec=""" & m_RetrieveRouteName & """ RouteFileSpec=""" & sLocalFileSpec & """")
-            Application.Exit()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
         End If
 
     End Sub
