@@ -110,7 +110,7 @@ Partial Public Class WinPumperPal
         prvBackup(sLastRoute, sBackupFolder, True, sTemp, iBackupsToRetain)
 
         Dim doa As New dfrmRestore
-        doa.ShowDialog()
+        If doa.ShowDialog() = DialogResult.OK Then Application.Exit()
 
     End Sub
 

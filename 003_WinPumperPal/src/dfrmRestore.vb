@@ -61,7 +61,7 @@ Public Class dfrmRestore
 
         UserIni.WriteString("Settings", "LastRoute", sRouteFileSpec)
         Util.Run(sAppFolder & "WinPumperPal.exe", "RetrieveRouteFileSpec=""" & aRoutes(0) & """ RouteFileSpec=""" & sRouteFileSpec & """")
-        Application.Exit()
+        Me.DialogResult = DialogResult.OK
     End Sub
 
 End Class
