@@ -33,6 +33,7 @@ Public Class RouteRun
     Private m_Error As Exception
     Private m_Timer As System.Windows.Forms.Timer
     Private m_bEnd As Boolean
+    Private m_bClosedInDialog As Boolean
 
     Private Class Reply
         Public Matches As Func(Of Form, Boolean)
@@ -140,10 +141,12 @@ Public Class RouteRun
             Dim oForms As Object = s_Program.GetType("WinPumperPal.My.MyProject").GetProperty("Forms", AnyMember).GetValue(Nothing, Nothing)
             m_Window = CType(oForms.GetType().GetProperty("WinPumperPal", AnyMember).GetValue(oForms, Nothing), Form)
             m_Window.Show()
+            AddHandler m_Window.FormClosing, Sub() m_bClosedInDialog = Application.OpenForms.Cast(Of Form)().Any(Function(f) f.Modal AndAlso f.Visible)
             m_Started.Set()
             ' The window's message loop, as Main's Application.Run, until the program closes its
-            ' window (Application.Exit) or the test ends.
-            Do Until m_bEnd OrElse m_Window.IsDisposed
+            ' window (Application.Exit) or the test ends. Under Mono, Application.Exit inside a modal
+            ' dialog ends only the dialog's loop: Main's loop goes on after the window has closed.
+            Do Until m_bEnd OrElse (m_Window.IsDisposed AndAlso Not m_bClosedInDialog)
                 Application.DoEvents()
                 Thread.Sleep(20)
             Loop
@@ -318,11 +321,11 @@ Public Class RouteRun
 
     ''' <summary>
     ''' After a job that ends by starting the program again (Util.Run, then Application.Exit): waits
-    ''' until this window has closed and the new program has done what its arguments ask, then ends
+    ''' until this program has ended and the new program has done what its arguments ask, then ends
     ''' the new program.
     ''' </summary>
     Public Sub WaitForRestart(ByVal bDone As Func(Of Boolean))
-        If m_Thread IsNot Nothing Then m_Thread.Join(TimeSpan.FromSeconds(60))
+        If m_Thread IsNot Nothing AndAlso Not m_Thread.Join(TimeSpan.FromSeconds(60)) Then Throw New TimeoutException("the program did not end; messages: " & String.Join(" | ", Messages))
         Dim dtmEnd As Date = Now.AddSeconds(120)
         Do Until prvDone(bDone)
             If Now > dtmEnd Then Throw New TimeoutException("the program started again did not do its job; messages: " & String.Join(" | ", Messages))
