@@ -42,7 +42,7 @@ Public Class dfrmTankTable
                 ' Only vertical tanks get a barrels-per-inch figure. All other types store 0.
                 WinPumperPal.m_dsWinPumperPal.EquipmentTank(WinPumperPal.m_bsEquipmentTank.Position)("BblPerInch") = 0
             End If
-            Me.Dispose()
+            Me.Close()
         Else
             Call ErrMsg("Tank strap table is invalid. The table can not be saved until the errors or corrected.", sApp)
         End If
@@ -171,7 +171,7 @@ Public Class dfrmTankTable
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
         ' Closes without writing to EquipmentTank, so the tank record keeps its previous strap and
         ' volume.
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnAddRow_Click(sender As System.Object, e As System.EventArgs) Handles btnAddRow.Click
