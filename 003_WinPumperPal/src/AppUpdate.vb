@@ -161,7 +161,7 @@ Public Class AppUpdate
                     pbProgress.Minimum = 0
                     pbProgress.Maximum = TotalDownloads
 
-                    ' Blocks until a Dispose in DownloadDone or UpdateDone closes the form.
+                    ' Blocks until DownloadDone or UpdateDone closes the form.
                     Me.ShowDialog()
                     'run downloaded programs and exit
                 Else
@@ -191,7 +191,7 @@ Public Class AppUpdate
             Update1.Update()
         Else
             Msg2.ErrMsg(ErrorText, "")
-            Dispose()
+            Close()
         End If
     End Sub
 
@@ -223,8 +223,8 @@ Public Class AppUpdate
         Else
             Msg2.ErrMsg(ErrorText, "")
         End If
-        ' Every outcome disposes, which closes the dialog opened in CheckDone.
-        Dispose()
+        ' Every outcome closes the dialog opened in CheckDone.
+        Close()
     End Sub
 
 End Class

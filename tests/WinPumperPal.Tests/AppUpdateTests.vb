@@ -74,4 +74,32 @@ Public Class AppUpdateTests
         Assert.True(RunUntil(Path.Combine(m_sFolder, "home"), Path.Combine(m_sFolder, "config"), "", Path.Combine(sUser, "UpdateDebug.log"), m_sName & "\Probe.txt|"))
     End Sub
 
+    <Fact>
+    Public Sub CheckForUpdates_FromTheMenu_TheWindowTakesInputAfterTheUpdate()
+        ' The window on a copy of the demo route, as Main shows it.
+        Dim sRoute As String = Path.Combine(m_sFolder, "DEMO_0001.sdf")
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates", "DEMO_0001.sdf"), sRoute)
+        sAppFolder = AppDomain.CurrentDomain.BaseDirectory
+        sLastRoute = sRoute : sDataFileSpec = sRoute : sConnString = "Data Source=" & sRoute : bDB = True : dtmNow = #8/5/2009#
+        sUserFolder = m_sFolder & Path.DirectorySeparatorChar
+        UserIni = New IniFile(Path.Combine(m_sFolder, "PumperPalUser.ini"))
+        File.WriteAllText(Path.Combine(m_sFolder, "Probe.txt"), "new")
+        sAutoUpdateURL = Path.Combine(m_sFolder, "manifest.txt")
+        File.WriteAllText(sAutoUpdateURL, m_sName & "\Probe.txt||" & Today.ToString("yyyy-MM-dd") & "|Probe.txt" & vbLf)
+
+        Using frm As New Global.WinPumperPal.WinPumperPal()
+            Using New DialogDriver(Sub(f) If RouteRun.IsMessage(f) Then f.DialogResult = DialogResult.Yes)
+                frm.Show()
+                RouteRun.PerformClick(frm, "tsCheckForUpdates")
+                Dim sw As Stopwatch = Stopwatch.StartNew()
+                Do Until (UserIni.GetString("Settings", "AutoUpdateLastCheck") <> "" AndAlso frm.Enabled) OrElse sw.Elapsed.TotalSeconds > 60
+                    Application.DoEvents()
+                    Threading.Thread.Sleep(20)
+                Loop
+            End Using
+            Assert.Equal("new", File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, m_sName, "Probe.txt")))
+            Assert.True(frm.Enabled)
+        End Using
+    End Sub
+
 End Class
