@@ -14,6 +14,7 @@ Public Class AppUpdate
     Private FileTotal As Integer
     Private TotalDownloads As Integer
     Private m_CheckForUpdate As Boolean
+    Private m_CloseApp As Boolean
     Private WithEvents Update1 As solmenixAppUpdateCom
 
     ''' <summary>
@@ -164,6 +165,7 @@ Public Class AppUpdate
                     ' Blocks until DownloadDone or UpdateDone closes the form.
                     Me.ShowDialog()
                     'run downloaded programs and exit
+                    If m_CloseApp Then Application.Exit() : End
                 Else
                     'just exit
                     Dispose()
@@ -182,7 +184,7 @@ Public Class AppUpdate
     End Sub
 
     Private Sub Update1_CloseApp() Handles Update1.CloseApp
-        Application.Exit()
+        m_CloseApp = True
     End Sub
 
     Private Sub Update1_DownloadDone(ByVal ErrorCode As Integer, ByVal ErrorText As String) Handles Update1.DownloadDone
