@@ -11,8 +11,10 @@
 ' Check marks a file NeedReplace when it is missing locally, when both versions read as version numbers
 ' and the offered one is higher, or else when the offered date is later than the local file's.
 ' Download fetches the marked files into a folder named UpdaterName under the temporary folder; Update
-' puts them in place. The work runs on a worker thread and every event is raised on the thread that
-' created this object (through its WindowsFormsSynchronizationContext), after the call has returned.
+' puts them in place, and where the running program's own file was replaced it raises CloseApp and starts
+' the program anew once it has ended (RestartApp). The work runs on a worker thread and every event is
+' raised on the thread that created this object (through its WindowsFormsSynchronizationContext), after
+' the call has returned.
 
 Imports System.Diagnostics
 Imports System.Runtime.InteropServices
@@ -127,7 +129,7 @@ Public Class AppUpdateServer
 
     ''' <summary>
     ''' Puts the downloaded files in place and raises UpdateDone; where the running program's own file
-    ''' was replaced it then raises CloseApp, so that the program ends and is started anew.
+    ''' was replaced it then raises CloseApp, so that the program ends, and starts it anew (RestartApp).
     ''' </summary>
     Public Sub Update() Implements IwodAppUpdateCom.Update
         RunWorker(Sub()
@@ -153,6 +155,7 @@ Public Class AppUpdateServer
                                ' where UpdateDone's handler disconnects them.
                                Dim closeApp As _IwodAppUpdateComEvents_CloseAppEventHandler = CloseAppEvent
                                RaiseEvent UpdateDone(0, "")
+                               If bOwnFile Then RestartApp()
                                If bOwnFile AndAlso closeApp IsNot Nothing Then closeApp.Invoke()
                            End Sub)
                   End Sub)
@@ -176,8 +179,15 @@ Public Class AppUpdateServer
         Throw New NotSupportedException("This update server has no About box.")
     End Sub
 
+    ''' <summary>
+    ''' Starts the running program's file anew, under mono, once this process has ended: a shell waits
+    ''' for the process to end, then takes its place with the program.
+    ''' </summary>
     Public Sub RestartApp() Implements IwodAppUpdateCom.RestartApp
-        Throw New NotSupportedException("This update server does not restart programs.")
+        Dim psi As New ProcessStartInfo("/bin/sh", "-c ""while kill -0 $0 2>/dev/null; do sleep 0.2; done; exec mono \""$1\"""" " &
+                                        Process.GetCurrentProcess().Id & " """ & Reflection.Assembly.GetEntryAssembly().Location & """")
+        psi.UseShellExecute = False
+        Process.Start(psi)
     End Sub
 
     ''' <summary>Texts for the component's own dialog, which this server does not show; kept by index.</summary>
