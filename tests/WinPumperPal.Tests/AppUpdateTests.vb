@@ -102,4 +102,70 @@ Public Class AppUpdateTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ExeUpdate_FromTheCheckForUpdatesArgument_EndsTheProgramAndTheNewOneStarts()
+        ' The program from a folder of its own, offered its own exe anew (one byte longer).
+        Dim sApp As String = Path.Combine(m_sFolder, "app")
+        For Each sFile As String In Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*", SearchOption.AllDirectories)
+            Dim sTo As String = sApp & sFile.Substring(AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c).Length)
+            Directory.CreateDirectory(Path.GetDirectoryName(sTo))
+            File.Copy(sFile, sTo)
+        Next
+        Dim sExe As String = Path.Combine(sApp, "WinPumperPal.exe")
+        File.WriteAllBytes(Path.Combine(m_sFolder, "WinPumperPal.exe"), File.ReadAllBytes(sExe).Concat({CByte(0)}).ToArray())
+        File.WriteAllText(Path.Combine(m_sFolder, "manifest.txt"), "WinPumperPal.exe|99.0.0.0||WinPumperPal.exe" & vbLf)
+        Dim sUser As String = Path.Combine(m_sFolder, "home", "PumperPal")
+        Directory.CreateDirectory(Path.Combine(sUser, "Data"))
+        File.Copy(Path.Combine(sApp, "Templates", "DEMO_0001.sdf"), Path.Combine(sUser, "Data", "DEMO_0001.sdf"))
+        File.WriteAllText(Path.Combine(sUser, "PumperPal.ini"), "[Settings]" & vbLf & "AutoUpdateURL=" & Path.Combine(m_sFolder, "manifest.txt") & vbLf)
+        File.WriteAllText(Path.Combine(sUser, "PumperPalUser.ini"), "[Settings]" & vbLf & "LastRoute=" & Path.Combine(sUser, "Data", "DEMO_0001.sdf") & vbLf)
+        WriteTrial(Path.Combine(m_sFolder, "config"), Today)
+
+        Dim psi As New ProcessStartInfo("mono", """" & sExe & """ CheckForUpdates") With {.UseShellExecute = False}
+        psi.EnvironmentVariables("HOME") = Path.Combine(m_sFolder, "home")
+        psi.EnvironmentVariables("XDG_CONFIG_HOME") = Path.Combine(m_sFolder, "config")
+        psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        Try
+            Using pr As Process = Process.Start(psi)
+                Assert.True(prvClick("Yes"), "the update was not offered")
+                Assert.True(pr.WaitForExit(60000), "the program did not end")
+            End Using
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do Until prvRunning(sApp, "mono").Count > 0 OrElse sw.Elapsed.TotalSeconds > 60
+                Threading.Thread.Sleep(200)
+            Loop
+            Assert.NotEmpty(prvRunning(sApp, "mono"))
+            Assert.Equal(File.ReadAllBytes(Path.Combine(m_sFolder, "WinPumperPal.exe")), File.ReadAllBytes(sExe))
+        Finally
+            For Each pr As Process In prvRunning(sApp, "")
+                pr.Kill()
+            Next
+        End Try
+    End Sub
+
+    ''' <summary>Clicks the visible window of that name on this display (xdotool) once it shows, at most 90 seconds.</summary>
+    Private Shared Function prvClick(ByVal sName As String) As Boolean
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do Until sw.Elapsed.TotalSeconds > 90
+            Dim psi As New ProcessStartInfo("xdotool", "search --onlyvisible --name ^" & sName & "$") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+            Dim sIds As String = Process.Start(psi).StandardOutput.ReadToEnd().Trim()
+            If sIds <> "" Then Return Process.Start("xdotool", "mousemove --window " & sIds.Split(ControlChars.Lf)(0) & " 5 5 click 1").WaitForExit(10000)
+            Threading.Thread.Sleep(300)
+        Loop
+        Return False
+    End Function
+
+    ''' <summary>The processes whose command line starts with sStart and names the folder.</summary>
+    Private Shared Function prvRunning(ByVal sApp As String, ByVal sStart As String) As List(Of Process)
+        Dim l As New List(Of Process)
+        For Each pr As Process In Process.GetProcesses()
+            Try
+                Dim sCmdLine As String = File.ReadAllText("/proc/" & pr.Id & "/cmdline")
+                If sCmdLine.StartsWith(sStart) AndAlso sCmdLine.Contains(sApp) Then l.Add(pr)
+            Catch ex As Exception
+            End Try
+        Next
+        Return l
+    End Function
+
 End Class
