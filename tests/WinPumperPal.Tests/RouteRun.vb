@@ -370,6 +370,9 @@ Public Class RouteRun
     Public Sub Dispose() Implements IDisposable.Dispose
         m_bEnd = True
         Dim bEnded As Boolean = m_Thread Is Nothing OrElse m_Thread.Join(TimeSpan.FromSeconds(30))
+        ' Mono posts the quit of an Application.Exit made outside a dialog on the window's thread to the
+        ' first thread of WinForms, the tests' own: taken here, so that it ends no dialog of a later test.
+        Application.DoEvents()
         prvEndRestarted()
         Environment.SetEnvironmentVariable("HOME", m_HomeBefore)
         For Each kv As KeyValuePair(Of FieldInfo, Object) In m_GlobalsBefore
