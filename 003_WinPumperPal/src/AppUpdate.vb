@@ -14,6 +14,7 @@ Public Class AppUpdate
     Private FileTotal As Integer
     Private TotalDownloads As Integer
     Private m_CheckForUpdate As Boolean
+    Private m_CloseApp As Boolean
     Private WithEvents Update1 As solmenixAppUpdateCom
 
     ''' <summary>
@@ -161,9 +162,10 @@ Public Class AppUpdate
                     pbProgress.Minimum = 0
                     pbProgress.Maximum = TotalDownloads
 
-                    ' Blocks until a Dispose in DownloadDone or UpdateDone closes the form.
+                    ' Blocks until DownloadDone or UpdateDone closes the form.
                     Me.ShowDialog()
                     'run downloaded programs and exit
+                    If m_CloseApp Then Application.Exit() : End
                 Else
                     'just exit
                     Dispose()
@@ -182,7 +184,7 @@ Public Class AppUpdate
     End Sub
 
     Private Sub Update1_CloseApp() Handles Update1.CloseApp
-        Application.Exit()
+        m_CloseApp = True
     End Sub
 
     Private Sub Update1_DownloadDone(ByVal ErrorCode As Integer, ByVal ErrorText As String) Handles Update1.DownloadDone
@@ -191,7 +193,7 @@ Public Class AppUpdate
             Update1.Update()
         Else
             Msg2.ErrMsg(ErrorText, "")
-            Dispose()
+            Close()
         End If
     End Sub
 
@@ -223,8 +225,8 @@ Public Class AppUpdate
         Else
             Msg2.ErrMsg(ErrorText, "")
         End If
-        ' Every outcome disposes, which closes the dialog opened in CheckDone.
-        Dispose()
+        ' Every outcome closes the dialog opened in CheckDone.
+        Close()
     End Sub
 
 End Class
