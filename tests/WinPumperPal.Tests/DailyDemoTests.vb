@@ -5,8 +5,8 @@ Imports DevExpress.XtraTab
 Imports WinPumperPal_DataAccessPkg
 
 ' Daily pages on a copy of the demo route (lease 42-001, Smith Ranch #1, days 8/1 to 8/5/2009) with the
-' Welltest and Water Hauls pages ticked in its Data Collected, worked on 8/3/2009 through the window's
-' buttons and keys; its dialogs are answered as a user would.
+' Welltest and Water Hauls pages ticked in its Data Collected, worked through the window's buttons and
+' keys; its dialogs are answered as a user would.
 Public Class DailyDemoTests
     Implements IDisposable
 
@@ -43,6 +43,24 @@ Public Class DailyDemoTests
             Directory.Delete(m_sFolder, True)
         Catch ex As IOException
         End Try
+    End Sub
+
+    ' Moving through the days with Previous and Next (lease 42-001 has an electronic gas meter), with the gas
+    ' meter tab showing: each day is worked on with its own values, the rate the editors show included.
+    <Fact>
+    Public Sub PreviousAndNext_KeepEachDaysGas()
+        Dim bs As BindingSource = prvMember(Of BindingSource)("m_bsDailySummary")
+        Assert.Equal(#8/5/2009#, bs.Current("Date"))
+        prvClick("btnPrevious")
+        prvClick("btnPrevious")
+        Assert.Equal(#8/3/2009#, bs.Current("Date"))
+        Assert.Equal(33.0, CDbl(bs.Current("GasProduction")))
+        Assert.Equal("33", prvMember(Of Control)("m_txtDailyGasMeterMcfdFlow").Text)
+        prvClick("btnNext")
+
+        Dim lGas As List(Of String) = bs.List.Cast(Of DataRowView)().Where(Function(drv) Not IsDBNull(drv("GasProduction"))) _
+            .OrderBy(Function(drv) CDate(drv("Date"))).Select(Function(drv) CDate(drv("Date")).ToString("M/d") & " " & CDbl(drv("GasProduction")).ToString()).ToList()
+        Assert.Equal(New String() {"8/1 34", "8/2 36", "8/3 33", "8/4 35", "8/5 37"}, lGas)
     End Sub
 
     ' Add asks for the test's date (the day has no test yet); the test is saved with the 24 hours that Add
