@@ -82,6 +82,11 @@ Partial Public Class WinPumperPal
             ' The window title uses the route file name without its extension. For example,
             ' "North.sdf" gives "PumperPal 4 -> North Route".
             Me.Text = "PumperPal 4 -> " & GetFileNameWithoutExtension(m_sDataFileSpec) & " Route"
+            ' Mono's Binding pulls a label's text back into the row also while showing the row, and can't parse
+            ' the "" of an empty number: as under .NET, "" goes into the row as the column's null.
+            For Each lbl As Label In {lblBopd, lblBwpd, lblPumpEfficiency}
+                AddHandler lbl.DataBindings("Text").Parse, Sub(o As Object, ev As ConvertEventArgs) If Equals(ev.Value, "") Then ev.Value = DBNull.Value
+            Next
             prvInitializedControls()
             Try
                 prvLoadAll()

@@ -55,11 +55,15 @@ Namespace DevExpress.XtraEditors
     ''' CurrencyManager shows a change of the current row in its editors; Mono's does so only in the first
     ''' edit after the list is filled, and not at all while the row is being edited (Mono's binding writes
     ''' into the row whenever an editor is validated). So a change of the row's field is read into the
-    ''' editor the user is not in.
+    ''' editor the user is not in. A value set by code while the editor still shows another record (another
+    ''' editor's push of the new record runs the code) stays in the editor until its own push shows the
+    ''' record's value, as under .NET. And, as under .NET, an empty value goes into a column that is no text
+    ''' as the column's null (Mono's Binding cannot parse "").
     ''' </summary>
     Friend Class EditValueBinding
         Private ReadOnly m_Editor As Control
         Private m_Table As DataTable
+        Private m_Row As DataRow
         Private m_bPushing As Boolean
         Private m_bSetting As Boolean
         Private m_bWriting As Boolean
@@ -71,13 +75,20 @@ Namespace DevExpress.XtraEditors
 
         Private Sub OnBindingsChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
             Dim b As Binding = TryCast(e.Element, Binding)
-            If e.Action = CollectionChangeAction.Add AndAlso b IsNot Nothing AndAlso b.PropertyName = "EditValue" Then AddHandler b.Format, AddressOf OnFormat
+            If e.Action <> CollectionChangeAction.Add OrElse b Is Nothing OrElse b.PropertyName <> "EditValue" Then Return
+            AddHandler b.Format, AddressOf OnFormat
+            AddHandler b.Parse, AddressOf OnParse
+        End Sub
+
+        Private Sub OnParse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            If e.DesiredType IsNot GetType(String) AndAlso Equals(e.Value, "") Then e.Value = DBNull.Value
         End Sub
 
         ''' <summary>A binding formats the row's value just before it sets EditValue to it.</summary>
         Private Sub OnFormat(ByVal sender As Object, ByVal e As ConvertEventArgs)
             m_bPushing = True
             Dim drv As DataRowView = TryCast(DirectCast(sender, Binding).BindingManagerBase.Current, DataRowView)
+            m_Row = If(drv Is Nothing, Nothing, drv.Row)
             If drv Is Nothing OrElse drv.Row.Table Is m_Table Then Return
             If m_Table IsNot Nothing Then RemoveHandler m_Table.ColumnChanged, AddressOf OnColumnChanged
             m_Table = drv.Row.Table
@@ -100,6 +111,8 @@ Namespace DevExpress.XtraEditors
             If m_bPushing OrElse (m_Editor.ContainsFocus AndAlso Not m_bSetting) Then Return
             Dim b As Binding = m_Editor.DataBindings("EditValue")
             If b Is Nothing OrElse b.DataSourceUpdateMode = DataSourceUpdateMode.Never Then Return
+            Dim m As BindingManagerBase = b.BindingManagerBase
+            If m IsNot Nothing AndAlso m.Position >= 0 AndAlso TypeOf m.Current Is DataRowView AndAlso DirectCast(m.Current, DataRowView).Row IsNot m_Row Then Return
             m_bWriting = True
             b.WriteValue()
             m_bWriting = False
