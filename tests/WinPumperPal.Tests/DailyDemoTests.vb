@@ -64,8 +64,8 @@ Public Class DailyDemoTests
     End Sub
 
     ' Add asks for the test's date (the day has no test yet); the test is saved with the 24 hours that Add
-    ' sets and read back from the route, a second test on an earlier day is saved beside it, and the test
-    ' shown is deleted after the question.
+    ' sets and read back from the route, a second test on an earlier day is added while the first one's
+    ' rates show and saved beside it, and the test shown is deleted after the question.
     <Fact>
     Public Sub WellTest_AddedSavedReadBackAndDeleted()
         prvOpenPage("tpDailyWelltest")
@@ -79,9 +79,12 @@ Public Class DailyDemoTests
                                End Sub)
             For Each dtmTest In {#8/3/2009#, #8/2/2009#}
                 prvClick("btnAddWelltest")
-                Dim drv As DataRowView = CType(prvMember(Of BindingSource)("m_bsDailyWellTest").Current, DataRowView)
-                drv("SimpleTestBo") = CSng(dtmTest.Day)
-                drv("SimpleTestBw") = 30.0F
+                ' Typed into Bo (where Add puts the focus) and Bw; leaving a box shows the test's rates in the
+                ' labels bound to it.
+                For Each a() As String In {New String() {"txtBo", CStr(dtmTest.Day)}, New String() {"txtBw", "30"}, New String() {"txtHours", "24"}}
+                    m_frm.ActiveControl = prvMember(Of Control)(a(0))
+                    prvMember(Of Control)(a(0)).Text = a(1)
+                Next
                 prvClick("btnSaveWelltest")
             Next
 
@@ -90,6 +93,7 @@ Public Class DailyDemoTests
             Assert.Equal(3.0F, dt(0).SimpleTestBo)
             Assert.Equal(30.0F, dt(0).SimpleTestBw)
             Assert.Equal(24.0F, dt(0).TimedTestHrs)
+            Assert.Equal(3.0F, dt(0).Bopd)
             dt.Clear()
             ta.FillByWelltest(dt, #8/2/2009#, LEASE)
             Assert.Equal(2.0F, dt(0).SimpleTestBo)

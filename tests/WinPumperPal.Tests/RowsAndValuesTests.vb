@@ -104,17 +104,7 @@ Public Class RowsAndValuesTests
             Dim sRoute As String = prvStartDemo(p)
             p.SelectTab("m_tbMain", 2)
             p.SelectTab("m_tbEquipment", 1)
-            p.Do(Sub(w)
-                     CType(RouteRun.Member(w, "cboEquipGasMeterType"), ComboBox).SelectedValue = "SQ ROOT"
-                     RouteRun.Member(w, "chkEquipGasMeterCalcCoef").Checked = True
-                     RouteRun.SetText(w, "cboEquipGasMeterCalcType", "SIMPLE")
-                     CType(RouteRun.Member(w, "cboEquipGasMeterTapType"), ComboBox).SelectedValue = "FLANGE"
-                     RouteRun.SetText(w, "txtEquipGasMeterTubeDia", "3.068")
-                     RouteRun.SetText(w, "txtEquipGasMeterPlateSize", "1.25")
-                     RouteRun.SetText(w, "txtEquipGasMeterLPRange", "1000")
-                     RouteRun.SetText(w, "txtEquipGasMeterDiffRange", "100")
-                     RouteRun.SetText(w, "txtEquipGasMeterSpecificGravity", "0.65")
-                 End Sub)
+            p.Do(Sub(w) prvGasMeterInputs(w, "1.25"))
             p.Click("btnEquipGasMeterCalcCoef")
             p.Click("btnSaveGasMeter")
 
@@ -209,6 +199,90 @@ Public Class RowsAndValuesTests
         End Using
     End Sub
 
+    ' A saved SI day set back to PR: leaving the status box blanks the SI pressure and hours, and PR is
+    ' saved with them empty.
+    <Fact>
+    Public Sub Status_SavedSIBackToPR_SavedWithoutShutInValues()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvDemo(p)
+            p.Sql(sRoute, "UPDATE EquipmentDataCollected SET EquipDatStatus = @p1, EquipDatWellhead = @p2", True, False)
+            p.Sql(sRoute, "INSERT INTO DailyStatus (PropertyNumber, [Date], Status, ProducingMethod, TbgPressure, CsgPressure, Choke, Downtime, ShutInPressure, ShutInHours, Reason1, Comments) " &
+                          "VALUES (@p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12)", "42-001", Today, "SI", "FLOWING", 100, 200, 16, 24, 250, 24, "WEATHER", "shut in for storm")
+            p.Start(sRoute, Today)
+            p.SelectTab("m_tbDaily", 10)
+            p.Do(Sub(w)
+                     RouteRun.Member(w, "cboStatusStatus").EditValue = "PR"
+                     RouteRun.SetText(w, "txtStatusDownTime", "0")
+                     prvCall(w, "cboStatusStatus_Validating", RouteRun.Member(w, "cboStatusStatus"), New System.ComponentModel.CancelEventArgs())
+                 End Sub)
+            p.Click("btnSaveStatus")
+
+            Assert.Equal({"PR 0"}, prvRows(p, sRoute, "SELECT Status, Downtime, ShutInPressure, ShutInHours FROM DailyStatus WHERE [Date] = @p1", Today))
+        End Using
+    End Sub
+
+    ' An electric compressor burns no fuel: the day before is shown with its fuel blanked, with no
+    ' error, and the window goes on to the next day.
+    <Fact>
+    Public Sub Compressor_ElectricDriver_DaysMoveWithoutError()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvDemo(p)
+            p.Sql(sRoute, "UPDATE EquipmentDataCollected SET EquipDatCompressor = @p1", True)
+            p.Sql(sRoute, "INSERT INTO EquipmentCompressor (PropertyNumber, [Date], CompressorDriverType) VALUES (@p1, @p2, @p3)", "42-001", #7/1/2009#, "ELECTRIC")
+            p.Start(sRoute, Today)
+            p.SelectTab("m_tbDaily", 6)
+            prvMoveDay(p, "btnPrevious")
+            prvMoveDay(p, "btnNext")
+
+            Assert.Empty(p.Messages)
+            p.Do(Sub(w) Assert.Equal(Today, CType(RouteRun.Member(w, "m_bsDailySummary"), BindingSource).Current("Date")))
+        End Using
+    End Sub
+
+    ' Calculate with the plate size left blank says in its results that the coefficient can't be
+    ' calculated, and empties the coefficient.
+    <Fact>
+    Public Sub GasMeter_BlankPlate_SaysWhatIsWrong()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvStartDemo(p)
+            p.SelectTab("m_tbMain", 2)
+            p.SelectTab("m_tbEquipment", 1)
+            p.Do(Sub(w) prvGasMeterInputs(w, ""))
+            p.Click("btnEquipGasMeterCalcCoef")
+
+            Assert.Contains("can not be calculated", File.ReadAllText(p.UserFolder & "GasMeterCoef.txt"))
+            p.Do(Sub(w) Assert.True(IsDBNull(CType(RouteRun.Member(w, "m_bsEquipmentGasMeter"), BindingSource).Current("GasCoefficient"))))
+        End Using
+    End Sub
+
+    ' A gas driver's saved fuel rate stays when the pumper goes to another lease, comes back and
+    ' chooses the record's date: no save question, and the rate is shown and kept.
+    <Theory>
+    <InlineData("EquipmentPumpingUnit", "PumpingUnitDriverType", "PumpingUnitFuelBasis", "PumpingUnitDriverFuelRate", 3, "cboEquipmentPumpingUnitDate", "txtPumpingUnitDriverFuelRate", 0.012)>
+    <InlineData("EquipmentCompressor", "CompressorDriverType", "CompressorFuelBasis", "CompressorFuelRate", 5, "cboEquipmentCompressorDate", "txtEquipCompressorDriverFuelRate", 0.02)>
+    Public Sub GasDriver_OtherLeaseAndBack_KeepsTheSavedFuelRate(ByVal sTable As String, ByVal sType As String, ByVal sBasis As String, ByVal sRate As String,
+                                                                 ByVal iTab As Integer, ByVal sDates As String, ByVal sRateBox As String, ByVal dRate As Double)
+        Using p As New RouteRun()
+            Dim sRoute As String = prvDemo(p)
+            For Each dtm As Date In {#7/1/2009#, #8/1/2009#}
+                p.Sql(sRoute, String.Format("INSERT INTO {0} (PropertyNumber, [Date], {1}, {2}, {3}) VALUES (@p1, @p2, @p3, @p4, @p5)", sTable, sType, sBasis, sRate), "42-001", dtm, "GAS", "MMBTU/BHP-HR", dRate)
+            Next
+            p.Sql(sRoute, String.Format("INSERT INTO {0} (PropertyNumber, [Date]) VALUES (@p1, @p2)", sTable), "42-002", #7/1/2009#)
+            p.Start(sRoute, Today)
+            p.SelectTab("m_tbMain", 2)
+            p.SelectTab("m_tbEquipment", iTab)
+            For Each sLease As String In {"42-002", "42-001"}
+                Dim s As String = sLease
+                p.Do(Sub(w) RouteRun.Member(w, "cboLeaseSummary").EditValue = s)
+            Next
+            p.Do(Sub(w) RouteRun.Member(w, sDates).EditValue = #8/1/2009#)
+
+            Assert.Empty(p.Messages)
+            p.Do(Sub(w) Assert.Equal(dRate, CDbl(RouteRun.Member(w, sRateBox).EditValue), 3))
+            Assert.Equal({dRate, dRate}, p.Table(sRoute, String.Format("SELECT {0} FROM {1} WHERE PropertyNumber = @p1", sRate, sTable), "42-001").Rows.Cast(Of DataRow)().Select(Function(dr) Math.Round(CDbl(dr(0)), 3)))
+        End Using
+    End Sub
+
 #Region "Helpers"
 
     ' The demo route in the user folder.
@@ -232,6 +306,20 @@ Public Class RowsAndValuesTests
     Private Shared Sub prvMoveDay(ByVal p As RouteRun, ByVal sButton As String)
         RouteRun.SetGlobal("dtmLastCalcTime", Date.MinValue)
         p.Click(sButton)
+    End Sub
+
+    ' A SQ ROOT chart's coefficient to calculate: flange taps, the plate in a 3.068 in tube, ranges 1000
+    ' and 100, gravity 0.65.
+    Private Shared Sub prvGasMeterInputs(ByVal w As Form, ByVal sPlateSize As String)
+        CType(RouteRun.Member(w, "cboEquipGasMeterType"), ComboBox).SelectedValue = "SQ ROOT"
+        RouteRun.Member(w, "chkEquipGasMeterCalcCoef").Checked = True
+        RouteRun.SetText(w, "cboEquipGasMeterCalcType", "SIMPLE")
+        CType(RouteRun.Member(w, "cboEquipGasMeterTapType"), ComboBox).SelectedValue = "FLANGE"
+        RouteRun.SetText(w, "txtEquipGasMeterTubeDia", "3.068")
+        RouteRun.SetText(w, "txtEquipGasMeterPlateSize", sPlateSize)
+        RouteRun.SetText(w, "txtEquipGasMeterLPRange", "1000")
+        RouteRun.SetText(w, "txtEquipGasMeterDiffRange", "100")
+        RouteRun.SetText(w, "txtEquipGasMeterSpecificGravity", "0.65")
     End Sub
 
     ' Opening and closing gauges in whole feet, typed into the feet and inch boxes.
