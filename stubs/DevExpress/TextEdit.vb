@@ -63,7 +63,7 @@ Namespace DevExpress.XtraEditors
     Friend Class EditValueBinding
         Private ReadOnly m_Editor As Control
         Private m_Table As DataTable
-        Private m_Row As DataRow
+        Private m_Row As DataRow            ' the record the binding last showed
         Private m_bPushing As Boolean
         Private m_bSetting As Boolean
         Private m_bWriting As Boolean
@@ -80,6 +80,7 @@ Namespace DevExpress.XtraEditors
             AddHandler b.Parse, AddressOf OnParse
         End Sub
 
+        ''' <summary>The binding parses the editor's value before it writes it: "" into a column that is no text is its null.</summary>
         Private Sub OnParse(ByVal sender As Object, ByVal e As ConvertEventArgs)
             If e.DesiredType IsNot GetType(String) AndAlso Equals(e.Value, "") Then e.Value = DBNull.Value
         End Sub
