@@ -98,13 +98,31 @@ Public Class RowsAndValuesTests
     End Sub
 
     ' SQ ROOT chart, flange taps, 1.25 in plate in a 3.068 in tube, ranges 1000 and 100, gravity 0.65.
+    ' Calculated first with the plate size left blank, the results say that the coefficient can't be
+    ' calculated, and the coefficient is emptied.
     <Fact>
-    Public Sub GasMeter_CalculatedCoefficient_Saved()
+    Public Sub GasMeter_BlankPlateRefused_ThenCalculatedCoefficientSaved()
         Using p As New RouteRun()
             Dim sRoute As String = prvStartDemo(p)
             p.SelectTab("m_tbMain", 2)
             p.SelectTab("m_tbEquipment", 1)
-            p.Do(Sub(w) prvGasMeterInputs(w, "1.25"))
+            p.Do(Sub(w)
+                     CType(RouteRun.Member(w, "cboEquipGasMeterType"), ComboBox).SelectedValue = "SQ ROOT"
+                     RouteRun.Member(w, "chkEquipGasMeterCalcCoef").Checked = True
+                     RouteRun.SetText(w, "cboEquipGasMeterCalcType", "SIMPLE")
+                     CType(RouteRun.Member(w, "cboEquipGasMeterTapType"), ComboBox).SelectedValue = "FLANGE"
+                     RouteRun.SetText(w, "txtEquipGasMeterTubeDia", "3.068")
+                     RouteRun.SetText(w, "txtEquipGasMeterPlateSize", "")
+                     RouteRun.SetText(w, "txtEquipGasMeterLPRange", "1000")
+                     RouteRun.SetText(w, "txtEquipGasMeterDiffRange", "100")
+                     RouteRun.SetText(w, "txtEquipGasMeterSpecificGravity", "0.65")
+                 End Sub)
+            p.Click("btnEquipGasMeterCalcCoef")
+            Assert.Contains("can not be calculated", File.ReadAllText(p.UserFolder & "GasMeterCoef.txt"))
+            p.Do(Sub(w)
+                     Assert.True(IsDBNull(CType(RouteRun.Member(w, "m_bsEquipmentGasMeter"), BindingSource).Current("GasCoefficient")))
+                     RouteRun.SetText(w, "txtEquipGasMeterPlateSize", "1.25")
+                 End Sub)
             p.Click("btnEquipGasMeterCalcCoef")
             p.Click("btnSaveGasMeter")
 
@@ -239,22 +257,6 @@ Public Class RowsAndValuesTests
         End Using
     End Sub
 
-    ' Calculate with the plate size left blank says in its results that the coefficient can't be
-    ' calculated, and empties the coefficient.
-    <Fact>
-    Public Sub GasMeter_BlankPlate_SaysWhatIsWrong()
-        Using p As New RouteRun()
-            Dim sRoute As String = prvStartDemo(p)
-            p.SelectTab("m_tbMain", 2)
-            p.SelectTab("m_tbEquipment", 1)
-            p.Do(Sub(w) prvGasMeterInputs(w, ""))
-            p.Click("btnEquipGasMeterCalcCoef")
-
-            Assert.Contains("can not be calculated", File.ReadAllText(p.UserFolder & "GasMeterCoef.txt"))
-            p.Do(Sub(w) Assert.True(IsDBNull(CType(RouteRun.Member(w, "m_bsEquipmentGasMeter"), BindingSource).Current("GasCoefficient"))))
-        End Using
-    End Sub
-
     ' A gas driver's saved fuel rate stays when the pumper goes to another lease, comes back and
     ' chooses the record's date: no save question, and the rate is shown and kept.
     <Theory>
@@ -306,20 +308,6 @@ Public Class RowsAndValuesTests
     Private Shared Sub prvMoveDay(ByVal p As RouteRun, ByVal sButton As String)
         RouteRun.SetGlobal("dtmLastCalcTime", Date.MinValue)
         p.Click(sButton)
-    End Sub
-
-    ' A SQ ROOT chart's coefficient to calculate: flange taps, the plate in a 3.068 in tube, ranges 1000
-    ' and 100, gravity 0.65.
-    Private Shared Sub prvGasMeterInputs(ByVal w As Form, ByVal sPlateSize As String)
-        CType(RouteRun.Member(w, "cboEquipGasMeterType"), ComboBox).SelectedValue = "SQ ROOT"
-        RouteRun.Member(w, "chkEquipGasMeterCalcCoef").Checked = True
-        RouteRun.SetText(w, "cboEquipGasMeterCalcType", "SIMPLE")
-        CType(RouteRun.Member(w, "cboEquipGasMeterTapType"), ComboBox).SelectedValue = "FLANGE"
-        RouteRun.SetText(w, "txtEquipGasMeterTubeDia", "3.068")
-        RouteRun.SetText(w, "txtEquipGasMeterPlateSize", sPlateSize)
-        RouteRun.SetText(w, "txtEquipGasMeterLPRange", "1000")
-        RouteRun.SetText(w, "txtEquipGasMeterDiffRange", "100")
-        RouteRun.SetText(w, "txtEquipGasMeterSpecificGravity", "0.65")
     End Sub
 
     ' Opening and closing gauges in whole feet, typed into the feet and inch boxes.
