@@ -1,4 +1,5 @@
 Imports System.Data.SqlServerCe
+Imports System.Text.RegularExpressions
 
 Public Interface ISqlCEDatabaseCreator
 
@@ -86,13 +87,16 @@ Public Class SqlCEDatabaseCreator
 
         Using conn As New SqlCeConnection(strConnString)
 
-            ' Split matches the separator case-sensitively wherever it occurs, so the default "go"
-            ' does not split on "GO"; adjacent separators yield no empty statements.
-            Dim arrQueries() As String =
-                  strDatabaseSchema.Split(New String() {m_strCommandSeparator},
-                                          StringSplitOptions.RemoveEmptyEntries)
+            ' Split matches the separator case-sensitively where it is not part of a longer word, so
+            ' the default "go" does not split on "GO"; empty statements are skipped below.
+            ' The word checks apply only at a word-character end of the separator, so "GO" & vbCrLf
+            ' still splits before the next statement's first word.
+            Dim strPattern As String = Regex.Escape(m_strCommandSeparator)
+            If Regex.IsMatch(m_strCommandSeparator, "\A\w") Then strPattern = "(?<!\w)" + strPattern
+            If Regex.IsMatch(m_strCommandSeparator, "\w\z") Then strPattern += "(?!\w)"
+            Dim arrQueries() As String = Regex.Split(strDatabaseSchema, strPattern)
 
-            Dim objCmd As SqlCeCommand = New SqlCeCommand()
+            Using objCmd As SqlCeCommand = New SqlCeCommand()
             objCmd.Connection = conn
 
             ' Open failures are not caught and reach the caller.
@@ -123,6 +127,7 @@ Public Class SqlCEDatabaseCreator
             If blnError Then
                 m_strErrorsLog = objErrorsLog.ToString()
             End If
+            End Using
 
         End Using
 
