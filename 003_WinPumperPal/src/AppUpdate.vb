@@ -86,7 +86,7 @@ Public Class AppUpdate
             Else
                 'see if we should check for updates
                 Dim dtmLastCheck As Date
-                If DateTime.TryParse(m_UpdateLastCheck, dtmLastCheck) Then
+                If DateTime.TryParseExact(m_UpdateLastCheck, "MM/dd/yyyy", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, dtmLastCheck) Then
                     ' Days drops partial days, so 7 days 23 hours counts as 7.
                     Dim ts As TimeSpan = dtmNow.Subtract(dtmLastCheck)
                     lDaysSinceLastCheck = ts.Days
