@@ -79,7 +79,7 @@ Public Class CSVReader : Implements IDisposable
     Public Sub New(ByVal filename As String, ByVal enc As Encoding)
         ' FileMode.Open throws if the file does not exist. The stream opened here is closed by
         ' Dispose.
-        Me.New(New FileStream(filename, FileMode.Open), enc)
+        Me.New(New FileStream(filename, FileMode.Open, FileAccess.Read), enc)
     End Sub
 #End Region
 
