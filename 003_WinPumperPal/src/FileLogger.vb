@@ -38,6 +38,13 @@ Public Class FileLogger
                 'Contine needs to be set True so loops stop
                 [COntinue] = True
             Catch ex As Exception
+                If FileWriter IsNot Nothing Then
+                    Try
+                        FileWriter.Close()
+                    Catch
+                    End Try
+                    FileWriter = Nothing
+                End If
                 Util.Sleep(250)
                 If i = 3 Then 'Toss ther final Exception should 3 fail
                     Throw ex
