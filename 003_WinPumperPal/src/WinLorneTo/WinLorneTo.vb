@@ -332,7 +332,7 @@ Partial Public Class WinPumperPal
         Dim sString As String = ""
         If Not String.IsNullOrEmpty(txtDailyTankFtTop.Text) And Not String.IsNullOrEmpty(txtDailyTankInchTop.Text) And Not String.IsNullOrEmpty(txtDailyTankFtBottom.Text) And Not String.IsNullOrEmpty(txtDailyTankInchBottom.Text) Then
             sString = String.Format("{0}-{1}/{2}-{3}", txtDailyTankFtTop.Text, txtDailyTankInchTop.Text, txtDailyTankFtBottom.Text, txtDailyTankInchBottom.Text)
-        ElseIf Not String.IsNullOrEmpty(txtDailyTankFtTop.Text) And Not String.IsNullOrEmpty(txtDailyTankInchTop.Text) And String.IsNullOrEmpty(txtDailyTankFtBottom.Text) Then
+        ElseIf Not String.IsNullOrEmpty(txtDailyTankFtTop.Text) And Not String.IsNullOrEmpty(txtDailyTankInchTop.Text) Then
             sString = String.Format("{0}-{1}", txtDailyTankFtTop.Text, txtDailyTankInchTop.Text)
         ElseIf Not String.IsNullOrEmpty(txtDailyTankFtBottom.Text) And Not String.IsNullOrEmpty(txtDailyTankInchBottom.Text) Then
             sString = String.Format("/{0}-{1}", txtDailyTankFtBottom.Text, txtDailyTankInchBottom.Text)
