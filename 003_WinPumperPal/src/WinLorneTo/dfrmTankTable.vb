@@ -77,7 +77,7 @@ Public Class dfrmTankTable
     Private Sub btnCalc_Click(sender As System.Object, e As System.EventArgs) Handles btnCalc.Click
         If SaveGrid(MaxIncrements) Then
             iFtOil = Int(MaxIncrements / (12 * 4))
-            iInOil = Int(MaxIncrements - (iFtOil * 12 * 4)) / 4
+            iInOil = (MaxIncrements - (iFtOil * 12 * 4)) \ 4
             iQtrOil = MaxIncrements - ((iFtOil * 12) + (iInOil)) * 4
 
             Call TankStockFromStrap(sTankStrap, iFtOil, iInOil, iQtrOil, fBblOil, 0, 0, 0, fBblWtr)
@@ -360,7 +360,9 @@ Public Class dfrmTankTable
                         ' A Bbl column is cumulative, so it is turned into barrels per quarter by
                         ' the difference from the previous row. The first row's difference is from
                         ' 0. Example: 60 bbl at 48 then 150 at 96 gives 1.25, then 1.875.
-                        dBblPerIncr = (dBbl - dPrevBbl) / (iQtrIncr - iPrevQtrIncr)
+                        If iQtrIncr <> iPrevQtrIncr Then
+                            dBblPerIncr = (dBbl - dPrevBbl) / (iQtrIncr - iPrevQtrIncr)
+                        End If
                     End If
                 End If
                 ' When both Bbl and BblPerIncr are present, BblPerIncr wins.
