@@ -121,13 +121,13 @@ Public Class frmReport
                 Case "Single Day - Leases"
                     ' The title becomes a quoted string literal in the report's Title1 formula.
                     ' For example, a title of Jan becomes 'Jan'.
-                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & _sTitle & "'"
+                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & Replace(_sTitle, "'", "''") & "'"
                 Case "Single Day - Wells"
-                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & _sTitle & "'"
+                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & Replace(_sTitle, "'", "''") & "'"
                 Case "Multiple Day - Leases"
-                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & _sTitle & "'"
+                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & Replace(_sTitle, "'", "''") & "'"
                 Case "Multiple Day - Wells"
-                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & _sTitle & "'"
+                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & Replace(_sTitle, "'", "''") & "'"
                 Case "Monthly Gauge Sheet"
                     ' if allow user to select alternating line colors
                     chkAlternatingLineColors.Visible = True
@@ -143,13 +143,13 @@ Public Class frmReport
                         rpt.DataDefinition.FormulaFields("UseOperatorForCompany").Text = "'N'"
                     End If
                 Case "Monthly One Line Summary"
-                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & _sTitle & "'"
+                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & Replace(_sTitle, "'", "''") & "'"
                 Case "Run Tickets"
-                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & _sTitle & "'"
+                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & Replace(_sTitle, "'", "''") & "'"
                 Case "Welltests"
-                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & _sTitle & "'"
+                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & Replace(_sTitle, "'", "''") & "'"
                 Case "Compressor"
-                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & _sTitle & "'"
+                    rpt.DataDefinition.FormulaFields("Title1").Text = "'" & Replace(_sTitle, "'", "''") & "'"
                 ' The Dehydrator report gets no Title1 formula.
                 Case "Dehydrator"
             End Select
@@ -161,7 +161,7 @@ Public Class frmReport
                 If Me.FormulaFieldName(i) Is Nothing Then Exit For
                 ' The text is wrapped in single quotes so Crystal reads it as a string literal.
                 ' For example, a value of Jan becomes 'Jan'.
-                rpt.DataDefinition.FormulaFields(Me.FormulaFieldName(i)).Text = "'" & Me.FormulaFieldText(i) & "'"
+                rpt.DataDefinition.FormulaFields(Me.FormulaFieldName(i)).Text = "'" & Replace(Me.FormulaFieldText(i), "'", "''") & "'"
             Next
         Catch ex As Exception
             ErrMsg(ex, "")
@@ -234,6 +234,7 @@ Public Class frmReport
                         ' The existing file is removed before Export writes to the same path.
                         DeleteFile(sPDFFile)
                     Else
+                        Exit Sub
                     End If
                 End If
 
@@ -282,6 +283,7 @@ Public Class frmReport
                         End If
                         DeleteFile(sFile)
                     Else
+                        Exit Sub
                     End If
                 End If
 
