@@ -156,6 +156,7 @@ Partial Public Class WinPumperPal
             Case Else
                 grpDailyCompressorDriverInfo.Enabled = True
                 txtCompFuel.Enabled = True
+                txtCompFuel.Properties.ReadOnly = False
         End Select
 
     End Sub
