@@ -407,7 +407,7 @@ Partial Public Class WinPumperPal
 
                                 If Not drDailySummary Is Nothing Then
 
-                                    sbuff = drDailySummary.Item("TankGauge" & iTank.ToString.Trim)
+                                    sbuff = Util.MNStr(drDailySummary.Item("TankGauge" & iTank.ToString.Trim))
 
                                     ' check for ft/in format in string
 
