@@ -534,7 +534,11 @@ Partial Public Class WinPumperPal
 
             drCurrentDailyOilMeter.Delete()
 
-            prvSaveDailyOilMeter()
+            If bDB Then
+                Dim daDailyOilMeter As New WinPumperPal_DataAccessPkg.DSWinPumperPalTableAdapters.DailyOilMeterTableAdapter
+                daDailyOilMeter.Connection.ConnectionString = sConnString
+                daDailyOilMeter.Update(drCurrentDailyOilMeter)
+            End If
 
         End If
 
@@ -723,7 +727,11 @@ Partial Public Class WinPumperPal
 
             drCurrentDailyLact.Delete()
 
-            prvSaveDailyLACT()
+            If bDB Then
+                Dim daDailyLact As New WinPumperPal_DataAccessPkg.DSWinPumperPalTableAdapters.DailyLACTTableAdapter
+                daDailyLact.Connection.ConnectionString = sConnString
+                daDailyLact.Update(drCurrentDailyLact)
+            End If
 
         End If
 
