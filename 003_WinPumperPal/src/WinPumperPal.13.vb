@@ -257,6 +257,7 @@ Partial Public Class WinPumperPal
         ' The flag is set only for the span of the insert and save.
         m_bCreatingDailySummary = True
         Dim drNewDaily As DSWinPumperPal.DailyRow = Nothing
+        Try
         drNewDaily = m_dsWinPumperPal.Daily.NewDailyRow()
         drNewDaily.PropertyNumber = sPropertyNumber
         drNewDaily._Date = dtValue
@@ -267,7 +268,9 @@ Partial Public Class WinPumperPal
         Dim ta As New DSWinPumperPalTableAdapters.DailyTableAdapter
         ta.Connection.ConnectionString = sConnString
         ta.Update(m_dsWinPumperPal.Daily)
-        m_bCreatingDailySummary = False
+        Finally
+            m_bCreatingDailySummary = False
+        End Try
         Return drNewDaily
     End Function
     Private Sub prvAutoFillNoData(ByRef drDaily As DSWinPumperPal.DailyRow)

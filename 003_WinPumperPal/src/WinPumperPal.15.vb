@@ -243,6 +243,7 @@ Partial Public Class WinPumperPal
 
         dtIterativeDate = dtBeginDate
         m_bCreatingDailySummary = True
+        Try
 
         Do While dtIterativeDate <= dtEndDate
             If prvGetDailySummaryCount(sPropertyNumber, dtIterativeDate) = 0 Then
@@ -260,7 +261,9 @@ Partial Public Class WinPumperPal
             ta.Update(m_dsWinPumperPal.Daily)
         End If
 
-        m_bCreatingDailySummary = False
+        Finally
+            m_bCreatingDailySummary = False
+        End Try
 
     End Sub
 
