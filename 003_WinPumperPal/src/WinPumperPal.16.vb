@@ -311,12 +311,11 @@ Partial Public Class WinPumperPal
         If bDB Then
             Dim drDailySummary As DSWinPumperPal.DailyRow = prvGetCurrentDailySummaryRow()
             If Not drDailySummary Is Nothing Then
-
-            End If
-            ' A reload happens only when the flag is still True from an earlier call. The first
-            ' call after prvDailyWaterHaulsDeselected only sets the flag.
-            If m_bIsDailyWaterHaulsSelected Then
-                prvLoadDailyWaterHauls(drDailySummary.PropertyNumber, drDailySummary._Date)
+                ' A reload happens only when the flag is still True from an earlier call. The first
+                ' call after prvDailyWaterHaulsDeselected only sets the flag.
+                If m_bIsDailyWaterHaulsSelected Then
+                    prvLoadDailyWaterHauls(drDailySummary.PropertyNumber, drDailySummary._Date)
+                End If
             End If
         End If
 
@@ -441,7 +440,11 @@ Partial Public Class WinPumperPal
 
         If Not drDailyWaterMeter Is Nothing Then
             drDailyWaterMeter.Delete()
-            prvSaveDailyWaterMeter()
+            If bDB Then
+                Dim _TableAdapter As New DSWinPumperPalTableAdapters.DailyWaterMeterTableAdapter()
+                _TableAdapter.Connection.ConnectionString = sConnString
+                _TableAdapter.Update(m_dsWinPumperPal.DailyWaterMeter)
+            End If
         End If
     End Sub
 
