@@ -438,6 +438,7 @@ Partial Public Class WinPumperPal
                     txtGasMeter2LinePres.BackColor = Yellow
                     txtGasMeter2Differential.BackColor = Yellow
                 End If
+                txtGasMeter2Rate.BackColor = SystemColors.Control
                 txtGasMeter2LinePres.Enabled = True
                 txtGasMeter2Differential.Enabled = True
                 txtGasMeter2Rate.Enabled = False
