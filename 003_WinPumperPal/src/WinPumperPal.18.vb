@@ -28,6 +28,8 @@ Partial Public Class WinPumperPal
 		m_dxErrorProvider.SetError(txtOilCut, "")
 		m_dxErrorProvider.SetError(txtTotalFluid, "")
 
+		If drCurrent Is Nothing Then Exit Function
+
 		Dim dBo As Double = MNDbl(drCurrent("SimpleTestBo"))
 		Dim dBw As Double = MNDbl(drCurrent("SimpleTestBw"))
 		Dim dMcf As Double = MNDbl(drCurrent("SimpleTestMcf"))
@@ -660,7 +662,7 @@ Partial Public Class WinPumperPal
 			dFuelOnRate = MNDbl(m_bsEquipmentPumpingUnit.Current("PumpingUnitDriverFuelRate"))
 			dHorsepower = MNDbl(m_bsEquipmentPumpingUnit.Current("PumpingUnitDriverHP"))
 
-			dDiv = MNDbl(m_bsEquipmentGasMeter.Current("BTUFactor"))
+			If m_bsEquipmentGasMeter.Current IsNot Nothing Then dDiv = MNDbl(m_bsEquipmentGasMeter.Current("BTUFactor"))
 			' A zero factor would divide by zero, so the rate is used unscaled.
 			If dDiv = 0.0 Then dDiv = 1.0
 
