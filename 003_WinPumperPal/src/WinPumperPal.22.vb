@@ -267,6 +267,7 @@ Partial Public Class WinPumperPal
         drvA = CType(m_bsLeaseSummary.Current, DataRowView)
         iPosA = m_bsLeaseSummary.Position
 
+        iPosB = iPosA
         If iPosA < m_bsLeaseSummary.List.Count - 1 Then
             iPosB = iPosA + 1
             drvB = CType(m_bsLeaseSummary.List(iPosB), DataRowView)
