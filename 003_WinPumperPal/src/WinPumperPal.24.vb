@@ -154,6 +154,7 @@ Partial Public Class WinPumperPal
         Dim r As DialogResult
 
         drv = CType(m_bsDailyRunTicket.Current, DataRowView)
+        If drv Is Nothing Then Exit Sub
         ' A Detached row was never added to the table, so cancelling the edit removes it without
         ' asking.
         If drv.Row.RowState = DataRowState.Detached Then
@@ -221,6 +222,7 @@ Partial Public Class WinPumperPal
         Dim r As DialogResult
 
         drv = CType(m_bsDailyWaterHauls.Current, DataRowView)
+        If drv Is Nothing Then Exit Sub
         ' An unsaved new water haul is dropped without a prompt. A saved one needs a Yes to the
         ' confirmation, which defaults to No.
         If drv.Row.RowState = DataRowState.Detached Then
@@ -301,6 +303,7 @@ Partial Public Class WinPumperPal
         Dim r As DialogResult
 
         drv = CType(m_bsDailyStatus.Current, DataRowView)
+        If drv Is Nothing Then Exit Sub
         If drv.Row.RowState = DataRowState.Detached Then
             Try
                 m_bsDailyStatus.CancelEdit()
@@ -1130,12 +1133,13 @@ Partial Public Class WinPumperPal
             ' Val reads leading digits only: "12A" gives 12 and "" gives 0. CType then rounds the
             ' Double to the nearest even integer, so "2.5" gives tank 2 and "3.5" gives tank 4.
             bResult = prvCalcOilRunOrWaterHaul(CType(Val(cboWaterHaulTankNumber.Text), Integer), sTicketType, sOpenGauge, sCloseGauge, dRun, sMsg)
-            ' The result is written before bResult is checked, so a failed calculation still fills
-            ' the field with whatever dRun holds. Format "0.0" keeps one decimal, so 12.34 shows
+            ' The result is written only when the calculation succeeds, so a failed calculation
+            ' leaves the field as it was. Format "0.0" keeps one decimal, so 12.34 shows
             ' as "12.3".
-            txtBblsWater.Text = Format(dRun, "0.0")
             If bResult = False Then
                 ErrMsg(sMsg, sApp)
+            Else
+                txtBblsWater.Text = Format(dRun, "0.0")
             End If
         End If
     End Sub

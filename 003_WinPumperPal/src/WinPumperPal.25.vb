@@ -38,6 +38,8 @@ Partial Public Class WinPumperPal
         ' changes nothing.
         If Not String.IsNullOrEmpty(sGaugeOpen) And Not String.IsNullOrEmpty(sGaugeClose) Then
             bResult = prvCalcOilRunOrWaterHaul(Val(cboRunTicketTankNumber.Text), sTicketType, sGaugeOpen, sGaugeClose, dOilBlbs, sMsg)
+            ' A failed calculation shows its message and leaves the barrels box as it was.
+            If Not bResult Then Msg2.ErrMsg(sMsg, sApp) : Exit Sub
             Select Case sTicketType
                 Case "SA", "FTS", "LACTD"
                     'we don't substract BS&W from oil barrels, since it is already known oil. Only substract for crude sales and LACTD
@@ -85,9 +87,6 @@ Partial Public Class WinPumperPal
                 ' Any other ticket type, such as RT or CIO, leaves the barrels box untouched.
                 Case Else
             End Select
-            ' The error is shown after the barrels box may already have been written, so a failed
-            ' calculation can still leave a figure on screen.
-            If Not bResult Then Msg2.ErrMsg(sMsg, sApp)
         End If
         
     End Sub
