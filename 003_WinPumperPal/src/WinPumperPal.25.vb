@@ -382,6 +382,7 @@ Partial Public Class WinPumperPal
 
     Private Sub btnDeleteWelltest_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDeleteWelltest.Click
         Dim view As DataRowView = m_bsDailyWellTest.Current()
+        If view Is Nothing Then Exit Sub
         ' A Detached row was never added to the table, so CancelEdit drops it without asking. A
         ' stored row needs a Yes, and the default button is No.
         If view.Row.RowState = DataRowState.Detached Then
