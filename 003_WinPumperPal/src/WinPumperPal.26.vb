@@ -122,6 +122,8 @@ Partial Public Class WinPumperPal
         If Not IsNumeric(txtTbgPres.Text) Then
             If Not IsFacility(cboProducingMethod_.Text) Then
                 m_dxErrorProvider.SetError(sender, "Tubing Pressure is required")
+            Else
+                m_dxErrorProvider.SetError(sender, Nothing)
             End If
         ElseIf txtTbgPres.EditValue < -30 Or txtTbgPres.EditValue > 20000 Then
             m_dxErrorProvider.SetError(sender, "Tubing Pressure must be between -30 and 20000")
@@ -134,6 +136,8 @@ Partial Public Class WinPumperPal
         If Not IsNumeric(txtCsgPres.Text) Then
             If Not IsFacility(cboProducingMethod_.Text) Then
                 m_dxErrorProvider.SetError(sender, "Casing Pressure is required")
+            Else
+                m_dxErrorProvider.SetError(sender, Nothing)
             End If
         ElseIf txtCsgPres.EditValue < -30 Or txtCsgPres.EditValue > 20000 Then
             m_dxErrorProvider.SetError(sender, "Casing Pressure must be between -30 and 20000")
@@ -149,6 +153,8 @@ Partial Public Class WinPumperPal
         If Not IsNumeric(txtChokeSize.Text) Then
             If Not IsFacility(cboProducingMethod_.Text) Then
                 m_dxErrorProvider.SetError(sender, "Choke Size is required")
+            Else
+                m_dxErrorProvider.SetError(sender, Nothing)
             End If
         ElseIf txtChokeSize.EditValue > 64 Then
             m_dxErrorProvider.SetError(sender, "Choke Size can not exceed 64")
@@ -585,6 +591,7 @@ Partial Public Class WinPumperPal
                 ' is attached in that case.
                 If Not m_gridEquipmentTanks_cboxType Is Nothing Then
                     ' Add an event handler for the ComboBox control.
+                    RemoveHandler m_gridEquipmentTanks_cboxType.SelectedIndexChanged, AddressOf prvTypeComboBox_SelectedIndexChanged
                     AddHandler m_gridEquipmentTanks_cboxType.SelectedIndexChanged, AddressOf prvTypeComboBox_SelectedIndexChanged
                 End If
             ElseIf Me.grdEquipTanks.CurrentCell.ColumnIndex = Me.grdEquipTanks.Columns("CalcMethod").Index Then
@@ -593,6 +600,7 @@ Partial Public Class WinPumperPal
 
                 If Not m_gridEquipmentTanks_cboxCalcMethod Is Nothing Then
                     'Add an event handler for the ComboBox control.
+                    RemoveHandler m_gridEquipmentTanks_cboxCalcMethod.SelectedIndexChanged, AddressOf prvCalcMethodComboBox_SelectedIndexChanged
                     AddHandler m_gridEquipmentTanks_cboxCalcMethod.SelectedIndexChanged, AddressOf prvCalcMethodComboBox_SelectedIndexChanged
                 End If
             End If
