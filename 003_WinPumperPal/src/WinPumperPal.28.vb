@@ -78,6 +78,7 @@ Partial Public Class WinPumperPal
                         If dfrmDate.ShowDialog = System.Windows.Forms.DialogResult.OK And sSelectedEquipLease IsNot Nothing Then
 
                             dtmDateSave = dfrmDate.EquipmentDate
+                            dfrmDate.Dispose()
                             Dim dtmEquipmentDate As Date = dtmDateSave.Date
                             ' A future date exits without saving, without setting e.Cancel, and
                             ' without clearing the selected flag.
@@ -120,6 +121,8 @@ Partial Public Class WinPumperPal
                                 Exit Sub
                             End If
 
+                        Else
+                            dfrmDate.Dispose()
                         End If
                     End If
                     ' The flag for the tab being left is cleared so the tab is treated as newly
@@ -341,6 +344,7 @@ Partial Public Class WinPumperPal
                 Msg2.ErrMsg(ex.Message, "")
             End Try
         End If
+        dfrmEng.Dispose()
     End Sub
 
 
@@ -362,6 +366,7 @@ Partial Public Class WinPumperPal
                 Msg2.ErrMsg(ex.Message, "")
             End Try
         End If
+        dfrmEng.Dispose()
     End Sub
 
     Private Sub chkEquipCompressorFuelMetered_CheckedChanged(sender As Object, e As EventArgs) Handles chkEquipCompressorFuelMetered.CheckedChanged
@@ -511,6 +516,9 @@ Partial Public Class WinPumperPal
             ' already had.
             If bFuelMetered Then
 
+            ElseIf bError Then
+                ' Downtime out of range leaves no running hours to work fuel from.
+                txtCompFuel.EditValue = DBNull.Value
             Else
                 Select Case sDriverType
                     Case "ELECTRIC"
@@ -648,6 +656,7 @@ Partial Public Class WinPumperPal
                 Msg2.ErrMsg(ex.Message, "")
             End Try
         End If
+        dfrmEng.Dispose()
     End Sub
 
     Private Sub cboEquipCompressorFuelBasis_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboEquipCompressorFuelBasis.SelectedIndexChanged
