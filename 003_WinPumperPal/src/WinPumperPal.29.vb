@@ -32,6 +32,8 @@ Partial Public Class WinPumperPal
                     Else
                         Me.m_dxErrorProvider.SetError(Me.cboDailyPumpingUnitReason, "")
                     End If
+                Else
+                    Me.m_dxErrorProvider.SetError(Me.cboDailyPumpingUnitReason, "")
                 End If
             End If
         Else
@@ -436,7 +438,7 @@ Partial Public Class WinPumperPal
                         r = Msg2.YesNoWarningMsg("Want to save Run Ticket?", sApp, MessageBoxDefaultButton.Button1)
                         If r = DialogResult.Yes Then
                             bResult = prvValidateRunTicket()
-                            If bResult Then prvSaveDailyRunTicket() Else : Msg2.WarnMsg("Problems must be corrected to save run tickets", sApp) : Exit Sub
+                            If bResult Then prvSaveDailyRunTicket() Else : Msg2.WarnMsg("Problems must be corrected to save run tickets", sApp) : e.Allow = False : Exit Sub
                         Else
                             ' On No, edits are dropped by reloading the stored tickets, and the
                             ' daily tabs are flagged to reload.
