@@ -404,7 +404,11 @@ Partial Public Class WinPumperPal
             drDaily("TubingPressure") = drDailyStatus("TbgPressure")
             drDaily("CasingPressure") = drDailyStatus("CsgPressure")
             drDaily("ChokeSize") = drDailyStatus("Choke")
-            drDaily("DownTimeHours") = drDailyStatus("Downtime")
+            If drDailyStatus("Date") = dtmDate Then
+                drDaily("DownTimeHours") = drDailyStatus("Downtime")
+            Else
+                drDaily("DownTimeHours") = 24.0 - HoursProduced
+            End If
             drDaily("BHP") = drDailyStatus("BHP")
 
             ' Shut-in pressure and hours are copied only from a status dated the same day as this
