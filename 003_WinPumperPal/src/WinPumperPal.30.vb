@@ -111,7 +111,7 @@ Partial Public Class WinPumperPal
         ' 15th, choosing the current month gives an end of the 30th or 31st, which is later than
         ' today, so the month is rejected.
         If Util.GetEndOfMonth(dtpReportMonth.Value) > dtmNow.Date Then
-            ErrMsg("The Monthly report can not be generated because it would be incomplete.  The last day of the month will be on " & Util.GetEndOfMonth(dtmNow.Date).ToString("MM/dd/yy"), "")
+            ErrMsg("The Monthly report can not be generated because it would be incomplete.  The last day of the month will be on " & Util.GetEndOfMonth(dtpReportMonth.Value).ToString("MM/dd/yy"), "")
             ' Falls back to the month before dtmNow, which is always complete.
             dtpReportMonth.Value = GetPrevMonth(dtmNow)
         End If
