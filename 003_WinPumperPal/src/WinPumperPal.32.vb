@@ -470,11 +470,11 @@ Exit1:
                 Continue While
             Else
                 If IsNumeric(sTemp) Then
-                    iMonthsDataToRetain = sTemp
-                    If iMonthsDataToRetain < 3 Then
+                    If CInt(sTemp) < 3 Then
                         Msg2.ErrMsg("Must be greater than 3", "")
                         Continue While
                     End If
+                    iMonthsDataToRetain = sTemp
                     bOk = True
                 Else
                     Msg2.ErrMsg("Must be numeric and greater than 3", "")
