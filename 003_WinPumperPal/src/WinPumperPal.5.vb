@@ -108,8 +108,8 @@ Partial Public Class WinPumperPal
                 ' Status INA, TA, PA or SD is excluded, and a null status is included.
                 Case "Operator", "Group", "Group 2"
 
-                    ' An exception here is caught with no message. If no property was added, the
-                    ' empty-list check below stops the report.
+                    ' An exception here is passed on to the outer handler, which shows it and
+                    ' stops the report.
                     Try
                         sqldbce = New SqlDBCE(sConnString)
 
@@ -142,6 +142,9 @@ Partial Public Class WinPumperPal
                         Next
 
                     Catch ex As Exception
+                        Throw
+                    Finally
+                        If Not sqldbce Is Nothing Then sqldbce.CloseConnection()
                     End Try
 
             End Select
@@ -336,13 +339,13 @@ Partial Public Class WinPumperPal
                         'insert "no data" records
 
                         If sReportCode = "C" Then
-                            If MNBln(drLease("EquipDatCompressor")) Then
+                            If Not MNBln(drLease("EquipDatCompressor")) Then
                                 GoTo NextLease
                             End If
                         End If
 
                         If sReportCode = "D" Then
-                            If MNBln(drLease("EquipDatDehydrator")) Then
+                            If Not MNBln(drLease("EquipDatDehydrator")) Then
                                 GoTo NextLease
                             End If
                         End If
@@ -565,7 +568,7 @@ NextLease:
                             bEndOilStockExists = False
 
                             ' Sorted by date alone, so Find at 559 takes just the date.
-                            dvDaily = New DataView(dtDaily, "PropertyNumber='" & sLeasePropertyNumber & "'", "[Date]", DataViewRowState.CurrentRows)
+                            dvDaily = New DataView(dtDaily, "PropertyNumber='" & Replace(sLeasePropertyNumber, "'", "''") & "'", "[Date]", DataViewRowState.CurrentRows)
 
                             'get monthly data from DAILY
 

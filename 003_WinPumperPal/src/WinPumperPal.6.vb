@@ -132,7 +132,7 @@ Partial Public Class WinPumperPal
             iNumTanks = Util.MNInt(drvLease("NoTanks"))
 
             ' Get daily data for lease
-            Dim drDailyArray As DataRow() = dtDailyCopy.Select("PropertyNumber='" & drvLease("PropertyNumber") & "'", "Date")
+            Dim drDailyArray As DataRow() = dtDailyCopy.Select("PropertyNumber='" & Replace(drvLease("PropertyNumber"), "'", "''") & "'", "Date")
 
             ' PageRow numbering restarts at 1 for each lease and then runs on across all of its
             ' days, giving the print order within the lease.
@@ -167,7 +167,7 @@ Partial Public Class WinPumperPal
                 End If
 
                 ' Process run tickets
-                sWhere = "PropertyNumber='" & drDaily("PropertyNumber") & "' AND [Date]=" & Util.Sd2(dtDate) & " AND [DispositionCode] IN ('WTRHAUL','OILRUN','ADJUSTMENT','DRAWOFF','LACT')"
+                sWhere = "PropertyNumber='" & Replace(drDaily("PropertyNumber"), "'", "''") & "' AND [Date]=" & Util.Sd2(dtDate) & " AND [DispositionCode] IN ('WTRHAUL','OILRUN','ADJUSTMENT','DRAWOFF','LACT')"
                 ' Only these disposition codes appear on the sheet. With no sort, the tickets
                 ' follow their order in DailyTicket, and the first one goes on the day row.
                 dvDailyTicket = New DataView(dsPumperPal.Tables("DailyTicket"), sWhere, "", DataViewRowState.CurrentRows)

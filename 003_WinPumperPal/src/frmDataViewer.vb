@@ -425,10 +425,10 @@ Public Class frmDataViewer
 
                                 m_Filter = ""
                             Else
-                                m_Filter = "PropertyNumber='" & cboLease.EditValue & "'"
+                                m_Filter = "PropertyNumber='" & Replace(cboLease.EditValue, "'", "''") & "'"
                             End If
                         Else
-                            m_Filter = "PropertyNumber='" & cboLease.EditValue & "'"
+                            m_Filter = "PropertyNumber='" & Replace(cboLease.EditValue, "'", "''") & "'"
                         End If
 
                     End If
