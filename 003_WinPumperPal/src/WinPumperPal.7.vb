@@ -231,7 +231,7 @@ Partial Public Class WinPumperPal
                 Case "WIDTH", "BBL/INCH"
                     'Only time bbls is zero if tank is setup for WIDTH or BBL/INCH               
                     dOpenBbls = dOpengaugeINCHES * MNDbl(oTank.BblPerInch)  '2025
-                    dCloseBbls = dClosegaugeINCHES * MNSng(oTank.BblPerInch)  '2025
+                    dCloseBbls = dClosegaugeINCHES * MNDbl(oTank.BblPerInch)  '2025
                     dBbls = dOpenBbls - dCloseBbls  '2025
 
                 ' An empty strapping table still sets the error flag, so the final check below
