@@ -52,6 +52,7 @@ Partial Public Class WinPumperPal
         m_bIsDailyWellHeadSelected = False
         m_bIsDailyRunTicketSelected = False
         m_bIsDailyWaterHaulsSelected = False
+        m_bIsDailyWaterMeterSelected = False
         m_bIsDailyPlungerSelected = False
         m_bIsDailyCompressorSelected = False
         m_bIsDailyDehydratorSelected = False
