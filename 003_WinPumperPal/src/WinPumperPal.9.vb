@@ -620,9 +620,9 @@ Partial Public Class WinPumperPal
             ' Update writes it.
             m_bsDailyCompressor.EndEdit()
 
-            ' Only the first row gets the downtime reasons folded into Comments. A zero count
-            ' skips the merge, but Update still runs.
-            If m_dsWinPumperPal.DailyCompressor.Rows.Count Then
+            ' Only the first row gets the downtime reasons folded into Comments. A zero count or
+            ' a deleted first row skips the merge, but Update still runs.
+            If m_dsWinPumperPal.DailyCompressor.Rows.Count > 0 AndAlso m_dsWinPumperPal.DailyCompressor.Rows(0).RowState <> DataRowState.Deleted Then
                 m_dsWinPumperPal.DailyCompressor.Rows(0)("Comments") = _
                 prvAddOtherCommentInfo(Util.MNStr(m_dsWinPumperPal.DailyCompressor.Rows(0)("Comments")), _
                 Util.MNStr(m_dsWinPumperPal.DailyCompressor.Rows(0)("MechDowntimeReason")), _
