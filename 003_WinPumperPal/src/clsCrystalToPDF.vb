@@ -16,6 +16,7 @@ Public Class clsCrystalToPDF
     ''' </summary>
     Public Sub Create()
 
+        Try
         oRpt.Load(_CrystalReportFilePath)
         oRpt.RecordSelectionFormula = _RecSelFormula
         dfdo.DiskFileName = _PdfFileDestinationPath
@@ -30,6 +31,10 @@ Public Class clsCrystalToPDF
 
         oRpt.SetDataSource(_dsReportData)
         oRpt.Export()
+        Finally
+            ' Release the engine job and temp files; the document can be loaded again on the next call.
+            oRpt.Close()
+        End Try
 
     End Sub
 

@@ -48,6 +48,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
             m_DataSource = dataSet
         End Sub
 
+        ''' <summary>Forgets the loaded report and its data; Load may be called again.</summary>
+        Public Sub Close()
+            m_FileName = ""
+            m_DataSource = Nothing
+        End Sub
+
         Public Sub Refresh()
             RaiseEvent Refreshed(Me, EventArgs.Empty)
         End Sub
