@@ -162,7 +162,7 @@ Public Class dfrmAutoFill
                         bResult = My.Forms.WinPumperPal.prvCalcAndValidate(sMessage2, True, kLease, dateAutofill, False)
 
                         If bResult Then
-                            l2.LineGreen = "Autofilled successfully"
+                            If kLeaseProperty.Trim.Length = 0 Then l2.LineGreen = "Autofilled successfully"
                         Else
                             l2.LineRed = "*** " & sMessage2
                         End If
