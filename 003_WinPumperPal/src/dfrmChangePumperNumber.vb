@@ -19,7 +19,9 @@ Public Class dfrmChangePumperNumber
         Get
             ' Reads the editor on every get, so a value set through the setter is replaced by the
             ' typed value. Decimal to Integer rounds half to even, so 12.5 becomes 12.
-            m_NewPumperNumber = txtNewPumperNumber.EditValue
+            If Not IsDBNull(txtNewPumperNumber.EditValue) Then
+                m_NewPumperNumber = txtNewPumperNumber.EditValue
+            End If
 
             Return m_NewPumperNumber
         End Get
@@ -59,6 +61,8 @@ Public Class dfrmChangePumperNumber
             Try
                 e.Value = Convert.ToDecimal(e.Value)
             Catch Ex
+                e.Value = DBNull.Value
+                e.Handled = True
             End Try
         End If
     End Sub
