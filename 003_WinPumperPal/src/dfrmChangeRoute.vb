@@ -64,9 +64,10 @@ Public Class dfrmChangeRoute
             For Each f As FileInfo In lstFiles
                 lstRoutes.Items.Add(f.Name)
 
-                ' Ordinal, case-sensitive comparison: the current route is preselected only when
-                ' its full path matches exactly.
-                If f.FullName.Equals(sCurrent) Then
+                ' The current route is preselected when its full path matches; a path that
+                ' differs only in letter case is taken when no file matches exactly, as on a
+                ' case-sensitive file system two such files are different routes.
+                If f.FullName.Equals(sCurrent) OrElse (lstRoutes.SelectedItem Is Nothing AndAlso f.FullName.Equals(sCurrent, StringComparison.OrdinalIgnoreCase)) Then
                     lstRoutes.SelectedItem = f.Name
                 End If
             Next
