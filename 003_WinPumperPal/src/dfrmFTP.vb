@@ -91,6 +91,8 @@ Public Class dfrmFTP
                         Else
                             m_FTPSuccess = False
                         End If
+                    Else
+                        m_FTPSuccess = True
                     End If
                 Else
                     m_FTPSuccess = False
@@ -110,6 +112,8 @@ Public Class dfrmFTP
                         Else
                             m_FTPSuccess = False
                         End If
+                    Else
+                        m_FTPSuccess = True
                     End If
                 Else
                     m_FTPSuccess = False
@@ -316,12 +320,12 @@ Public Class dfrmFTP
         success2 = ftp.PutFile(m_FTPLocalFilename, AddForwardSlash(m_FTPInitialFolder) & m_FTPRemoteFilename)
         If Not success2 Then
             ErrMsg(ftp.LastErrorText, "")
-            ftp.Dispose()
             If bDebug Then
                 ftp.SaveLastError(sUserFolder & "FTPLastError.xml")
                 Dim x As String = ftp.SessionLog
                 bResult = SaveTextToFile(x, sUserFolder & "FTPSessionLog.txt", True, "")
             End If
+            ftp.Dispose()
             Return False
         End If
 
@@ -612,6 +616,7 @@ Public Class dfrmFTP
             ' A negative count means the listing itself failed. Zero means nothing matched.
             If FilenameCount < 0 Then
                 ErrMsg(ftp.LastErrorText, "")
+                ftp.Disconnect()
                 Return False
             End If
 
@@ -633,6 +638,7 @@ Public Class dfrmFTP
                 ftp.Dispose()
                 DialogResult = Windows.Forms.DialogResult.No
                 Close()
+                Return False
             End If
 
             ' No sort is done here, so the preselected item is the last one in server order. It is
@@ -782,6 +788,7 @@ Public Class dfrmFTP
         FilenameCount = ftp.NumFilesAndDirs
         If FilenameCount < 0 Then
             ErrMsg(ftp.LastErrorText, "")
+            ftp.Disconnect()
             Return False
         End If
 
@@ -800,7 +807,8 @@ Public Class dfrmFTP
 
         End If
 
-        If FilenameCount > 0 Then
+        If FileList.Count > 0 Then
+            Dim UnsortedList As New ArrayList(FileList)
             FileList.Sort()
             m_FTPRemoteFilename = FileList(FileList.Count - 1)
             ' The name comes from the server listing and is joined onto the local folder next.
@@ -815,7 +823,7 @@ Public Class dfrmFTP
             ' Local target is the local folder plus the server name, e.g. "C:\In" and "report.zip"
             ' give "C:\In\report.zip".
             m_FTPLocalFilename = AddBackSlash(m_FTPLocalFolder) & m_FTPRemoteFilename
-            m_FTPRemoteFileDate = FileDateList(FileList.Count - 1)
+            m_FTPRemoteFileDate = FileDateList(UnsortedList.IndexOf(m_FTPRemoteFilename))
 
             If m_FTPSecure Then
                 ' Clear the control channel so we don't get a timeout.  It is possible for an FTP server to timeout the control
@@ -944,6 +952,7 @@ Public Class dfrmFTP
         numFilesUnzipped = zip.Unzip(outDir)
         If numFilesUnzipped < 0 Then
             ErrMsg(zip.LastErrorText, "")
+            zip.CloseZip()
             Return False
         End If
 
@@ -1243,6 +1252,8 @@ Public Class dfrmFTP
                 Else
                     m_FTPSuccess = False
                 End If
+            Else
+                m_FTPSuccess = True
             End If
         Else
             m_FTPSuccess = False
