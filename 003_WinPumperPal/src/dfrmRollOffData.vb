@@ -173,8 +173,13 @@ Public Class dfrmRollOffData
                 End If
 
                 myFileLogger.AddText("")
-                myFileLogger.AddText("Roll Off of Data Successful")
-                RaiseEvent Progress(100, "Roll Off of Data Successful")
+                If bResult = True Then
+                    myFileLogger.AddText("Roll Off of Data Successful")
+                    RaiseEvent Progress(100, "Roll Off of Data Successful")
+                Else
+                    myFileLogger.AddText("Roll Off of Data Failed")
+                    RaiseEvent Progress(100, "Roll Off of Data Failed")
+                End If
                 ' The pause keeps the final status visible before Done closes the dialog.
                 Util.Sleep(2000)
 
@@ -184,7 +189,9 @@ Public Class dfrmRollOffData
                 Util.Sleep(2000)
                 bResult = False
             Finally
-                cn.CloseConnection()
+                If cn IsNot Nothing Then
+                    cn.CloseConnection()
+                End If
                 RaiseEvent Done()
             End Try
 
