@@ -458,10 +458,11 @@ Public Class dfrmTransferLeases
                 dtDaily.AddDailyRow(r)
                 ' Update sends only rows still pending. Rows it saves are accepted and not sent
                 ' again, so dtDaily can keep growing across the loop. A row whose insert fails
-                ' stays pending and goes out again with the next Update.
+                ' is dropped from dtDaily so it does not go out again with the next Update.
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -492,6 +493,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -522,6 +524,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -552,6 +555,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -582,6 +586,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -612,6 +617,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -641,6 +647,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -670,6 +677,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -699,6 +707,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -728,6 +737,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -757,6 +767,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -786,6 +797,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -815,6 +827,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -844,6 +857,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -873,6 +887,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -902,6 +917,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -931,6 +947,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -960,6 +977,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
@@ -989,6 +1007,7 @@ Public Class dfrmTransferLeases
                 ta.Update(dtDaily)
                 l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
+                dtDaily.RejectChanges()
                 l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
                 l2.LineRed = ex.Message
             End Try
