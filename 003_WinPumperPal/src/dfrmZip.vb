@@ -129,6 +129,7 @@ Public Class dfrmZip
         ' A negative count means failure. Zero files unzipped still counts as success.
         If (numFilesUnzipped < 0) Then
             Msg2.ErrMsg(zip.LastErrorText, "")
+            zip.CloseZip()
             Exit Sub
         End If
         m_Success = True
