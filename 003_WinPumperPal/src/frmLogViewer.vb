@@ -160,10 +160,6 @@ Public Class frmLogViewer
         Me.LineRed = "********************"
         Me.LineRed = " Error    : " & Msg
         Me.LineRed = "********************"
-
-        m_Logger.AddText("********************")
-        m_Logger.AddText(" Error    : " & Msg)
-        m_Logger.AddText("********************")
     End Sub
 
     Public Sub ErrMsg(ByVal Title As String, ByVal ex As Exception)
@@ -174,9 +170,6 @@ Public Class frmLogViewer
         Me.LineGreen = "~~~~~~~~~~~~~~~~~~~~"
         Me.LineGreen = " Warning  : " & Msg
         Me.LineGreen = "~~~~~~~~~~~~~~~~~~~~"
-        m_Logger.AddText("~~~~~~~~~~~~~~~~~~~~")
-        m_Logger.AddText(" Warning  : " & Msg)
-        m_Logger.AddText("~~~~~~~~~~~~~~~~~~~~")
     End Sub
 
     Public Sub ErrMsg(ByVal Title As String, ByVal sqlex As SqlClient.SqlException)
@@ -295,7 +288,9 @@ Public Class frmLogViewer
             e.DrawFocusRectangle()
             ' The colour is read at the same index as the text, so every item must have been added
             ' through AddItemWithColor.
-            e.Graphics.DrawString(CStr(lstLog.Items(e.Index)), New Font(FontFamily.GenericMonospace, 8), New SolidBrush(arrListbox1ItemColor(e.Index)), e.Bounds)
+            Using fnt As New Font(FontFamily.GenericMonospace, 8), br As New SolidBrush(arrListbox1ItemColor(e.Index))
+                e.Graphics.DrawString(CStr(lstLog.Items(e.Index)), fnt, br, e.Bounds)
+            End Using
         End If
     End Sub
 
