@@ -195,7 +195,7 @@ Partial Public Class WinPumperPal
                                         ' 10 in, 1.67 bbl/in gives 183.7 bbl oil and 16.7 bbl
                                         ' water.
                                         dTankOilStock = dOilInches * MNDbl(datTanks.BblPerInch)
-                                        dTankWaterStock = dInchesBottom * MNSng(datTanks.BblPerInch)
+                                        dTankWaterStock = dInchesBottom * MNDbl(datTanks.BblPerInch)
 
                                     Case "HORIZONTAL"
                                         bIsValid = prvCalcHorizontalStock(dOilInches + dInchesBottom, _
