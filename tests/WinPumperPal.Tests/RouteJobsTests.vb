@@ -107,6 +107,34 @@ Public Class RouteJobsTests
     End Sub
 
     <Fact>
+    Public Sub Autofill_DayAlreadyHoldsData_LogSaysNotAutofilledOnly()
+        Using p As New RouteRun()
+            Dim sRoute As String = p.NewRoute("ACME", 7)
+            p.Sql(sRoute, "INSERT INTO Lease (PropertyNumber, LeaseName, SortOrder) VALUES (@p1, @p2, @p3)", "P1", "Smith 1", 1)
+            For Each d As Date In {#8/4/2009#, #8/5/2009#}
+                p.Sql(sRoute, "INSERT INTO Daily (PropertyNumber, [Date], Status) VALUES (@p1, @p2, @p3)", "P1", d, "PR")
+            Next
+            p.Start(sRoute, Today)
+
+            p.Answer(Of dfrmAutoFill)(Sub(d)
+                                          Dim lst As CheckedListBox = CType(RouteRun.Member(d, "lstLeases"), CheckedListBox)
+                                          Dim iLease As Integer = Enumerable.Range(0, lst.Items.Count).First(Function(i) CStr(CType(lst.Items(i), DataRowView)("PropertyNumber")) = "P1")
+                                          lst.SelectedIndex = iLease
+                                          For i As Integer = 0 To lst.Items.Count - 1
+                                              lst.SetItemChecked(i, i = iLease)
+                                          Next
+                                          CType(RouteRun.Member(d, "dtpAutofillDate"), DateTimePicker).Value = Today
+                                          RouteRun.PerformClick(d, "btnOk")
+                                      End Sub)
+            p.Click("tsAutomaticAutofill")
+
+            Dim sLog As String = File.ReadAllText(p.UserFolder & "Autofill.txt")
+            Assert.Contains("Not Autofilled, record to be autofilled may contain data", sLog)
+            Assert.DoesNotContain("Autofilled successfully", sLog)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SendRoute_ThenRetrieveRoute_BringsBackTheSentRoute()
         Dim ftp As New TestFtpServer()
         Using p As New RouteRun()
