@@ -243,6 +243,25 @@ Public Class ReportsTests
         Assert.Equal(New String() {"O", "O"}, ds.Tables("Daily").Rows.Cast(Of DataRow)().Select(Function(dr) CStr(dr("ProcessingStatus"))).ToArray())
     End Sub
 
+    ' A property number with an apostrophe, as O'Neil, is quoted in the gauge sheet's filters.
+    <Fact>
+    Public Sub GaugeSheet_LeaseWithAnApostrophe_HoldsItsDays()
+        Dim db As New WinPumperPal_DataAccessPkg.SqlDBCE("Data Source=" & m_sRoute)
+        db.ExecuteNonQueryWithParameters("UPDATE Lease SET PropertyNumber = @p1 WHERE PropertyNumber = @p2", _
+            {New System.Data.SqlServerCe.SqlCeParameter("@p1", "42'003"), New System.Data.SqlServerCe.SqlCeParameter("@p2", "42-003")}, False)
+        ' Choosing Lease again reloads the lease list from the route.
+        Dim cboBy As ComboBox = CType(prvMember("cboReportBy"), ComboBox)
+        cboBy.Text = "Saved Group"
+        cboBy.Text = "Lease"
+        prvReportType(Constants.MONTHLY_GAUGE_SHEET)
+        CType(prvMember("dtpReportMonth"), DateTimePicker).Value = #7/15/2009#
+        Assert.Contains("42'003", prvCheckTwoLeases())
+
+        Dim frm As Global.WinPumperPal.frmReport = CType(prvRunReport(), Global.WinPumperPal.frmReport)
+
+        Assert.Equal(31, frm.ReportData.Tables("Daily").Select("PropertyNumber='42''003'").Length)
+    End Sub
+
     ' The report list as the user picks from it.
     Private Sub prvReportType(ByVal sReportName As String)
         Dim cbo As ComboBox = CType(prvMember("cboReportType"), ComboBox)
