@@ -262,6 +262,26 @@ Public Class ReportsTests
         Assert.Equal(31, frm.ReportData.Tables("Daily").Select("PropertyNumber='42''003'").Length)
     End Sub
 
+    ' The compressor report adds the days missing in the range to the leases with a compressor, which
+    ' it shows, and writes none to the leases without one, which it leaves out.
+    <Fact>
+    Public Sub Compressor_AddsTheMissingDaysOfTheLeasesWithACompressorOnly()
+        prvReportType(Constants.COMPRESSOR_REPORT)
+        CType(prvMember("dtpReportBeginDate"), DateTimePicker).Value = #8/1/2009#
+        CType(prvMember("dtpReportEndDate"), DateTimePicker).Value = #8/7/2009#
+        Dim aLeases() As String = prvCheckTwoLeases()
+        Dim db As New WinPumperPal_DataAccessPkg.SqlDBCE("Data Source=" & m_sRoute)
+        db.ExecuteNonQueryWithParameters("UPDATE EquipmentDataCollected SET EquipDatCompressor = @p1 WHERE PropertyNumber = @p2", _
+            {New System.Data.SqlServerCe.SqlCeParameter("@p1", True), New System.Data.SqlServerCe.SqlCeParameter("@p2", aLeases(0))}, False)
+
+        Dim frm As Global.WinPumperPal.frmReport = CType(prvRunReport(), Global.WinPumperPal.frmReport)
+
+        Assert.Equal(7, frm.ReportData.Tables("Daily").Select("PropertyNumber='" & aLeases(0) & "'").Length)
+        Dim dt As DataTable = db.ExecuteDtWithParameters("SELECT COUNT(*) FROM Daily WHERE PropertyNumber = @p1 AND [Date] > @p2", _
+            {New System.Data.SqlServerCe.SqlCeParameter("@p1", aLeases(1)), New System.Data.SqlServerCe.SqlCeParameter("@p2", m_dtmDay)})
+        Assert.Equal(0, CInt(dt.Rows(0)(0)))
+    End Sub
+
     ' The report list as the user picks from it.
     Private Sub prvReportType(ByVal sReportName As String)
         Dim cbo As ComboBox = CType(prvMember("cboReportType"), ComboBox)
