@@ -285,6 +285,69 @@ Public Class RowsAndValuesTests
         End Using
     End Sub
 
+    ' An oil run's closing gauge taken to a tank whose gauge the day has not yet got: the day's gauge
+    ' becomes the closing gauge, with no error.
+    <Fact>
+    Public Sub RunTicket_ClosingGaugeToAnUngaugedTank_Transferred()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvStartDemo(p, "UPDATE Daily SET TankGauge1 = NULL WHERE [Date] = @p1", Today)
+            p.SelectTab("m_tbDaily", 3)
+            p.Click("btnAddRunTicket")
+            p.Do(Sub(w)
+                     RouteRun.Member(w, "cboRunTicketTankNumber").EditValue = 1
+                     RouteRun.Member(w, "txtTicketNoRunTicket").EditValue = "T101"
+                     RouteRun.Member(w, "txtBblsOil").EditValue = 60.1
+                     prvGauges(w, "m_txtRunTicket", "9", "6")
+                 End Sub)
+            p.AnswerMessage("Want to transfer closing gauge to Tank No 1?", DialogResult.Yes)
+            p.Click("btnSaveRunTicket")
+
+            Assert.Empty(p.Messages.Where(Function(m) Not m.Contains("transfer closing gauge")))
+            p.Do(Sub(w) Assert.Equal("6-0.0", CType(RouteRun.Member(w, "m_bsDailySummary"), BindingSource).Current("TankGauge1")))
+        End Using
+    End Sub
+
+    ' A gas pumping unit's fuel of 30 Mcfd on a lease with no gas meter: 6 hours down burn 22.5 Mcf,
+    ' with no error.
+    <Fact>
+    Public Sub PumpingUnit_McfdFuelWithoutAGasMeter_Calculated()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvDemo(p)
+            p.Sql(sRoute, "DELETE FROM EquipmentGasMeter WHERE PropertyNumber = @p1", "42-001")
+            p.Sql(sRoute, "UPDATE EquipmentDataCollected SET EquipDatWellhead = @p1, EquipDatGasMeter = @p2", True, False)
+            p.Sql(sRoute, "INSERT INTO EquipmentPumpingUnit (PropertyNumber, [Date], PumpingUnitDriverType, PumpingUnitFuelBasis, PumpingUnitDriverFuelRate) VALUES (@p1, @p2, @p3, @p4, @p5)",
+                  "42-001", #7/1/2009#, "GAS", "MCFD", 30)
+            p.Start(sRoute, Today)
+            p.SelectTab("m_tbDaily", 2)
+            p.Do(Sub(w)
+                     RouteRun.Member(w, "txtDailyPumpingUnitDowntime").EditValue = 6
+                     RouteRun.SetText(w, "cboDailyPumpingUnitReason", "MECH")
+                     prvCall(w, "txtDailyPumpingUnitDowntime_Validating", RouteRun.Member(w, "txtDailyPumpingUnitDowntime"), New System.ComponentModel.CancelEventArgs())
+                 End Sub)
+
+            Assert.Empty(p.Messages)
+            p.Do(Sub(w) Assert.Equal("22.5", RouteRun.Member(w, "txtPumpingUnitDriverFuel").Text))
+        End Using
+    End Sub
+
+    ' A compressor that was electric and from 8/5 has no driver type set: after the electric day, the
+    ' fuel box of 8/5 takes typing again.
+    <Fact>
+    Public Sub Compressor_AfterAnElectricDay_FuelCanBeTyped()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvDemo(p)
+            p.Sql(sRoute, "UPDATE EquipmentDataCollected SET EquipDatCompressor = @p1", True)
+            p.Sql(sRoute, "INSERT INTO EquipmentCompressor (PropertyNumber, [Date], CompressorDriverType) VALUES (@p1, @p2, @p3)", "42-001", #7/1/2009#, "ELECTRIC")
+            p.Sql(sRoute, "INSERT INTO EquipmentCompressor (PropertyNumber, [Date]) VALUES (@p1, @p2)", "42-001", Today)
+            p.Start(sRoute, Today)
+            p.SelectTab("m_tbDaily", 6)
+            prvMoveDay(p, "btnPrevious")
+            prvMoveDay(p, "btnNext")
+
+            p.Do(Sub(w) Assert.False(RouteRun.Member(w, "txtCompFuel").Properties.ReadOnly))
+        End Using
+    End Sub
+
 #Region "Helpers"
 
     ' The demo route in the user folder.
