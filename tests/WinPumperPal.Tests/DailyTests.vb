@@ -66,6 +66,19 @@ Public Class DailyTests
         Assert.Equal("216.0 / 24.0", CType(prvMember("lblTankStock1"), Control).Text)
     End Sub
 
+    ' A bottom gauge left half typed (feet, no inches) is left out, and the top gauge is kept.
+    <Fact>
+    Public Sub TanksTab_BottomInchesBlank_KeepsTheTopGauge()
+        prvEquipment("EquipDatTanks")
+        prvTank(1, "VERTICAL", "BBL/INCH", 20, 0, 2)
+        prvOpenDay()
+        prvType("m_txtDailyTankFtTop1", "10") : prvType("m_txtDailyTankInchTop1", "6")
+        prvType("m_txtDailyTankFtBottom1", "1")
+        m_frm.prvCalcAndValidate("")
+
+        Assert.Equal("10-6", prvDaily().TankGauge1)
+    End Sub
+
     <Fact>
     Public Sub HorizontalTank_HalfFull_HoldsHalfItsCylinder()
         prvEquipment("EquipDatTanks")

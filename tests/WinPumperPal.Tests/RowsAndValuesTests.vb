@@ -257,6 +257,29 @@ Public Class RowsAndValuesTests
         End Using
     End Sub
 
+    ' A gas compressor down 20 hours for mechanics and 10 for conditions has no running hours left:
+    ' no fuel is worked out for the day, and none is saved.
+    <Fact>
+    Public Sub Compressor_DownMoreThanADay_SavesNoFuel()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvDemo(p)
+            p.Sql(sRoute, "UPDATE EquipmentDataCollected SET EquipDatCompressor = @p1", True)
+            p.Sql(sRoute, "INSERT INTO EquipmentCompressor (PropertyNumber, [Date], CompressorDriverType, CompressorFuelBasis, CompressorFuelRate) VALUES (@p1, @p2, @p3, @p4, @p5)",
+                  "42-001", #7/1/2009#, "GAS", "MCFD", 120)
+            p.Start(sRoute, Today)
+            p.SelectTab("m_tbDaily", 6)
+            p.Do(Sub(w)
+                     RouteRun.Member(w, "txtMechDowntime").EditValue = 20
+                     RouteRun.Member(w, "txtCondDowntime").EditValue = 10
+                     prvCall(w, "CompValidation_Validating", RouteRun.Member(w, "txtCondDowntime"), New System.ComponentModel.CancelEventArgs())
+                 End Sub)
+            p.SelectTab("m_tbDaily", 0)
+
+            Assert.True(p.Said("can not exceed 24 hours"))
+            Assert.Equal({"20 10"}, prvRows(p, sRoute, "SELECT MechDowntime, CondDowntime, CompFuel FROM DailyCompressor WHERE [Date] = @p1", Today))
+        End Using
+    End Sub
+
     ' A gas driver's saved fuel rate stays when the pumper goes to another lease, comes back and
     ' chooses the record's date: no save question, and the rate is shown and kept.
     <Theory>

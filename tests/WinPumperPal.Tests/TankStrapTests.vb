@@ -36,4 +36,35 @@ Public Class TankStrapTests
         End Using
     End Sub
 
+    ' A file of cumulative barrels from the tank's floor (0 ft, 0 bbl) loaded into tank 1's strap, as
+    ' Load CSV loads the file chosen: 60 bbl at 1 ft and 150 at 2 ft.
+    <Fact>
+    Public Sub Strap_LoadedFromBarrelsFromTheFloor_SavesTheTanksVolume()
+        Using p As New RouteRun()
+            Dim sRoute As String = p.UserFolder & "Data\DEMO_0001.sdf"
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates", "DEMO_0001.sdf"), sRoute)
+            Dim sCsv As String = p.UserFolder & "Tank-Floor.csv"
+            File.WriteAllText(sCsv, "Ft,In,Bbl" & vbCrLf & "0,0,0" & vbCrLf & "1,0,60" & vbCrLf & "2,0,150" & vbCrLf)
+            p.Start(sRoute, #8/5/2009#)
+            p.SelectTab("m_tbMain", 2)
+            p.SelectTab("m_tbEquipment", 2)
+
+            p.Answer(Of dfrmTankTable)(Sub(d)
+                                           d.GetType().GetMethod("ImportTankTableCSV", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(d, {sCsv})
+                                           RouteRun.PerformClick(d, "btnOK")
+                                       End Sub)
+            p.Do(Sub(w)
+                     Dim grd As DataGridView = CType(RouteRun.Member(w, "grdEquipTanks"), DataGridView)
+                     CType(grd.Rows(0).DataBoundItem, DataRowView)("CalcMethod") = "STRAPPING"
+                     GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic) _
+                         .Invoke(grd, {New DataGridViewCellEventArgs(grd.Columns("TankStrap").Index, 0)})
+                 End Sub)
+            p.Click("btnSaveTanks")
+
+            Dim dr As DataRow = p.Table(sRoute, "SELECT TankStrap, CalcVolume FROM EquipmentTank WHERE PropertyNumber = @p1 AND TankNo = 1", "42-001").Rows(0)
+            Assert.Equal("3|0|0|48|1.25|96|1.875|", dr("TankStrap").ToString())
+            Assert.Equal(150.0, CDbl(dr("CalcVolume")), 2)
+        End Using
+    End Sub
+
 End Class
