@@ -114,39 +114,39 @@ namespace MelviTix
     {
         [DispId(0)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        void CloseApp([MarshalAs(UnmanagedType.Interface), In] solmenixAppUpdateCom Owner);
+        void CloseApp([MarshalAs(UnmanagedType.Interface), In] wodAppUpdateCom Owner);
 
         [MethodImpl(MethodImplOptions.InternalCall)]
         [DispId(1)]
-        void CheckDone([MarshalAs(UnmanagedType.Interface), In] solmenixAppUpdateCom Owner, [In] int NewFiles, [In] int ErrorCode, [In, MarshalAs(UnmanagedType.BStr)] string ErrorText);
+        void CheckDone([MarshalAs(UnmanagedType.Interface), In] wodAppUpdateCom Owner, [In] int NewFiles, [In] int ErrorCode, [In, MarshalAs(UnmanagedType.BStr)] string ErrorText);
 
         [DispId(2)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        void StateChange([In, MarshalAs(UnmanagedType.Interface)] solmenixAppUpdateCom Owner, [In] UpdateStates OldState);
+        void StateChange([In, MarshalAs(UnmanagedType.Interface)] wodAppUpdateCom Owner, [In] UpdateStates OldState);
 
         [DispId(3)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        void UpdateDone([MarshalAs(UnmanagedType.Interface), In] solmenixAppUpdateCom Owner, [In] int ErrorCode, [MarshalAs(UnmanagedType.BStr), In] string ErrorText);
+        void UpdateDone([MarshalAs(UnmanagedType.Interface), In] wodAppUpdateCom Owner, [In] int ErrorCode, [MarshalAs(UnmanagedType.BStr), In] string ErrorText);
 
         [DispId(4)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        void FileStart([MarshalAs(UnmanagedType.Interface), In] solmenixAppUpdateCom Owner, [MarshalAs(UnmanagedType.Interface), In] UpdFile File);
+        void FileStart([MarshalAs(UnmanagedType.Interface), In] wodAppUpdateCom Owner, [MarshalAs(UnmanagedType.Interface), In] UpdFile File);
 
         [DispId(5)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        void FileProgress([MarshalAs(UnmanagedType.Interface), In] solmenixAppUpdateCom Owner, [MarshalAs(UnmanagedType.Interface), In] UpdFile File, [In] int Position, [In] int Total);
+        void FileProgress([MarshalAs(UnmanagedType.Interface), In] wodAppUpdateCom Owner, [MarshalAs(UnmanagedType.Interface), In] UpdFile File, [In] int Position, [In] int Total);
 
         [DispId(6)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        void FileDone([In, MarshalAs(UnmanagedType.Interface)] solmenixAppUpdateCom Owner, [In, MarshalAs(UnmanagedType.Interface)] UpdFile File, [In] int ErrorCode, [In, MarshalAs(UnmanagedType.BStr)] string ErrorText);
+        void FileDone([In, MarshalAs(UnmanagedType.Interface)] wodAppUpdateCom Owner, [In, MarshalAs(UnmanagedType.Interface)] UpdFile File, [In] int ErrorCode, [In, MarshalAs(UnmanagedType.BStr)] string ErrorText);
 
         [DispId(7)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        void DownloadDone([In, MarshalAs(UnmanagedType.Interface)] solmenixAppUpdateCom Owner, [In] int ErrorCode, [In, MarshalAs(UnmanagedType.BStr)] string ErrorText);
+        void DownloadDone([In, MarshalAs(UnmanagedType.Interface)] wodAppUpdateCom Owner, [In] int ErrorCode, [In, MarshalAs(UnmanagedType.BStr)] string ErrorText);
 
         [DispId(8)]
         [MethodImpl(MethodImplOptions.InternalCall)]
-        void PrevDetected([MarshalAs(UnmanagedType.Interface), In] solmenixAppUpdateCom Owner);
+        void PrevDetected([MarshalAs(UnmanagedType.Interface), In] wodAppUpdateCom Owner);
     }
 
     /// <summary>
@@ -324,9 +324,9 @@ namespace MelviTix
     [TypeLibType(2)]
     [ClassInterface(ClassInterfaceType.None)]
     [ComSourceInterfaces(typeof(_IwodAppUpdateComEvents))]
-    public partial class solmenixAppUpdateComClass :
+    public partial class wodAppUpdateComClass :
         IwodAppUpdateCom,
-        solmenixAppUpdateCom,
+        wodAppUpdateCom,
         _IwodAppUpdateComEvents_Event
     {
         /// <summary>

@@ -11,8 +11,8 @@ namespace MelviTix
     /// </summary>
     [ComImport]
     [Guid("F010706B-267E-44A3-A673-68BE63886D2F")]
-    [CoClass(typeof(solmenixAppUpdateComClass))]
-    public interface solmenixAppUpdateCom : IwodAppUpdateCom, _IwodAppUpdateComEvents_Event
+    [CoClass(typeof(wodAppUpdateComClass))]
+    public interface wodAppUpdateCom : IwodAppUpdateCom, _IwodAppUpdateComEvents_Event
     {
         string LicenseKey { get; set; }
 
@@ -113,19 +113,19 @@ namespace MelviTix
     /// server registered under its CLSID: the class of that Guid in the server assembly beside the
     /// program (stubs/wodAppUpdate).
     /// </summary>
-    public partial class solmenixAppUpdateComClass
+    public partial class wodAppUpdateComClass
     {
         private const string ServerAssembly = "wodAppUpdate";
-        private readonly solmenixAppUpdateCom server;
+        private readonly wodAppUpdateCom server;
 
-        public solmenixAppUpdateComClass()
+        public wodAppUpdateComClass()
         {
-            Guid clsid = typeof(solmenixAppUpdateComClass).GUID;
+            Guid clsid = typeof(wodAppUpdateComClass).GUID;
             foreach (Type t in Assembly.Load(ServerAssembly).GetExportedTypes())
             {
-                if (t.GUID == clsid && typeof(solmenixAppUpdateCom).IsAssignableFrom(t))
+                if (t.GUID == clsid && typeof(wodAppUpdateCom).IsAssignableFrom(t))
                 {
-                    server = (solmenixAppUpdateCom)Activator.CreateInstance(t);
+                    server = (wodAppUpdateCom)Activator.CreateInstance(t);
                     return;
                 }
             }

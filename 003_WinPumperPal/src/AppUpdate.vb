@@ -15,7 +15,7 @@ Public Class AppUpdate
     Private TotalDownloads As Integer
     Private m_CheckForUpdate As Boolean
     Private m_CloseApp As Boolean
-    Private WithEvents Update1 As solmenixAppUpdateCom
+    Private WithEvents Update1 As wodAppUpdateCom
 
     ''' <summary>
     ''' With the default of 0, any check at least one day after the last one goes ahead.
@@ -101,7 +101,7 @@ Public Class AppUpdate
             ' runs it. A requested check skips the date test and leaves the count at 0.
             If lDaysSinceLastCheck > m_UpdateEveryNoDays Or m_CheckForUpdate Then
                 'time to check for an update
-                Update1 = New solmenixAppUpdateComClass()
+                Update1 = New wodAppUpdateComClass()
                 Update1.LicenseKey = "YOUR-LICENSE-KEY"
                 Update1.UpdaterName = Now.ToString("yyMMddhhmmss")
 

@@ -1,5 +1,5 @@
 ' Stand-in for the auto-update component's COM server (the object behind part 002's coclass
-' solmenixAppUpdateComClass, found by its CLSID) and for the update server it talks to.
+' wodAppUpdateComClass, found by its CLSID) and for the update server it talks to.
 '
 ' The update URL names a plain manifest: a local file path, a file:// address or an http(s) address.
 ' Each line that is not blank and does not start with # lists one file:
@@ -23,7 +23,7 @@ Imports MelviTix
 
 <Guid("49A09BDC-BD7B-4669-B8C5-22005A62E847")>
 Public Class AppUpdateServer
-    Implements solmenixAppUpdateCom
+    Implements wodAppUpdateCom
 
     Public Event CloseApp As _IwodAppUpdateComEvents_CloseAppEventHandler Implements _IwodAppUpdateComEvents_Event.CloseApp
     Public Event CheckDone As _IwodAppUpdateComEvents_CheckDoneEventHandler Implements _IwodAppUpdateComEvents_Event.CheckDone
@@ -46,12 +46,12 @@ Public Class AppUpdateServer
     End Sub
 
     ''' <summary>Kept; this server asks for no licence.</summary>
-    Public Property LicenseKey As String = "" Implements solmenixAppUpdateCom.LicenseKey
+    Public Property LicenseKey As String = "" Implements wodAppUpdateCom.LicenseKey
 
     ''' <summary>Names the folder the downloads are kept in until Update.</summary>
-    Public Property UpdaterName As String = "" Implements solmenixAppUpdateCom.UpdaterName
+    Public Property UpdaterName As String = "" Implements wodAppUpdateCom.UpdaterName
 
-    Public ReadOnly Property Files As UpdFiles Implements solmenixAppUpdateCom.Files
+    Public ReadOnly Property Files As UpdFiles Implements wodAppUpdateCom.Files
         Get
             Return m_Files
         End Get
