@@ -56,11 +56,11 @@ Public Class AppUpdate
         Update1 = Nothing
     End Sub
 
-    Private d5 As FileLogger
+    Private UpdateDebugLogger As FileLogger
 
-    Private Sub d3(ByVal msg As String)
-        ' d5 is created in Check, so Check must run before any debug message is written.
-        If bDebug Then d5.AddText(msg)
+    Private Sub DebugMessage(ByVal msg As String)
+        ' UpdateDebugLogger is created in Check, so Check must run before any debug message is written.
+        If bDebug Then UpdateDebugLogger.AddText(msg)
     End Sub
 
     Private Sub AppUpdate_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -74,13 +74,13 @@ Public Class AppUpdate
         ' The log is deleted on every call, so it only holds the latest run.
         sTemp = sUserFolder & "UpdateDebug.log"
         Util.DeleteFile(sTemp)
-        d5 = New FileLogger(sTemp)
+        UpdateDebugLogger = New FileLogger(sTemp)
 
         Dim lDaysSinceLastCheck As Integer
 
         If m_URL.Trim().Length > 0 Then
-            d3("Checking for updates")
-            d3(m_URL)
+            DebugMessage("Checking for updates")
+            DebugMessage(m_URL)
             If m_CheckForUpdate Then
                 'do nothing...don't check if they checked previously
             Else
@@ -146,7 +146,7 @@ Public Class AppUpdate
                     sLocalPath = Update1.Files(I).Path
                     sNewVersion = Update1.Files(I).NewVersion
                 End If
-                d3(Update1.Files(I).Name & "|" & sDate & "|" & sVersion & "|" & sLocalPath & "|" & sNewVersion & "|" & sReleaseNotes & "|" & Update1.Files(I).NeedReplace.ToString())
+                DebugMessage(Update1.Files(I).Name & "|" & sDate & "|" & sVersion & "|" & sLocalPath & "|" & sNewVersion & "|" & sReleaseNotes & "|" & Update1.Files(I).NeedReplace.ToString())
             Next
 
             If NewFiles > 0 Then

@@ -130,7 +130,7 @@ Partial Public Class WinPumperPal
             lblVersion.Text = "ver " & sVersion & vbNewLine & dt.ToString("MM/dd/yy")
 
             'Ensure splash form is displayed for 2 seconds
-            If Not IsNothing(s1) Then
+            If Not IsNothing(Splash) Then
                 ' This keeps the splash up for at least 2 seconds. If load took 0.5 seconds, the
                 ' UI thread sleeps for 1500 ms before the splash is closed.
                 Dim nSeconds As Double = sw.Elapsed.TotalSeconds
@@ -138,7 +138,7 @@ Partial Public Class WinPumperPal
                 If nSeconds < 2 Then
                     Sleep(CInt((2 - nSeconds) * 1000))
                 End If
-                s1.Close()
+                Splash.Close()
             End If
 
             ' The screen position is restored after the splash closes. SaveScreenPos in

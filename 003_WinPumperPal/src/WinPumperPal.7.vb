@@ -20,7 +20,7 @@ Partial Public Class WinPumperPal
     ''' Checks one oil run or water haul entry and works out its barrels. Gauges are in
     ''' Feet-Inch.Qtr form, so "5-3.2" is 5*12 + 3 + 2*0.25 = 63.5 inches. It returns True with
     ''' dBbls set only when every check passes. On any failure it returns False and sMsg receives
-    ''' the text collected in v4.
+    ''' the text collected in sValidationMsgs.
     ''' </summary>
     Private Function prvCalcOilRunOrWaterHaul(ByVal iTankNo As Integer, _
                                               ByVal sTicketType As String, _
@@ -44,7 +44,7 @@ Partial Public Class WinPumperPal
         Dim sTankStrap As String = ""
 
         'Reset the validation messages
-        v4 = ""
+        sValidationMsgs = ""
         dBbls = 0 '2025
         oTank = Nothing
         Dim sArray(), sArray2(), sArray3(), sArray4() As String 'Feet-Inch.Qtr form for closing gauge and opening gauge
@@ -91,7 +91,7 @@ Partial Public Class WinPumperPal
         ' This exit must come before the gauges are parsed, because Split cannot be called on a
         ' gauge string that is Nothing.
         If bTankError Then
-            sMsg = v4
+            sMsg = sValidationMsgs
             Exit Function
         End If
 
@@ -216,7 +216,7 @@ Partial Public Class WinPumperPal
             ' This exit comes before the barrel math, so dBbls stays 0 whenever a setup or gauge
             ' check has failed.
             If bTankError Then
-                sMsg = v4
+                sMsg = sValidationMsgs
                 Exit Function
             End If
 
@@ -264,7 +264,7 @@ Partial Public Class WinPumperPal
 
         ' This is the last gate; only an entry with no flagged error reaches the success return.
         If bTankError Then
-            sMsg = v4
+            sMsg = sValidationMsgs
             Exit Function
         End If
 

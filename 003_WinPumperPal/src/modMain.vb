@@ -16,9 +16,9 @@ Public Module modMain
     Public bResult As Boolean
     Public sAutoUpdateURL As String = ""
     Public sTemp As String
-    Public d3, v3 As FileLogger
+    Public DebugLogger, ValidateLogger As FileLogger
     Public sLogFileSpec As String
-    Public s1 As frmSplash = New frmSplash
+    Public Splash As frmSplash = New frmSplash
     Public sw As Stopwatch = New Stopwatch
     Public bLoaded As Object = False
     Public sApp As String = "PumperPal"
@@ -37,7 +37,7 @@ Public Module modMain
     Public bOilRunCalcBblsWithAdj As Boolean
     Public bShowValidationMsg As Boolean
     Public sLastRoute As String
-    Public v4 As String = ""
+    Public sValidationMsgs As String = ""
     Public et As TimeSpan
     Public sDataFolder As String
     Public sFTPHostname As String
@@ -166,10 +166,10 @@ Public Module modMain
         sTemp = sUserFolder & "PumperPalDebug.log"
         ' The debug log is deleted on every start, so it holds only the current session.
         DeleteFile(sTemp)
-        d3 = New FileLogger(sTemp)
+        DebugLogger = New FileLogger(sTemp)
 
         sValidateLogFileSpec = sUserFolder & "Validate.txt"
-        v3 = New FileLogger(sValidateLogFileSpec)
+        ValidateLogger = New FileLogger(sValidateLogFileSpec)
 
         sHelpFileSpec = sAppFolder & "Help\WinPumperPal.chm"
 
@@ -360,11 +360,11 @@ Public Module modMain
             End If
             ' The splash is not shown when running in the IDE.
             If Not bIDE Then
-                s1.Title = "PumperPal"
-                s1.SubTitle1 = "Field Data Collection and Reporting System"
-                s1.SubTitle2 = "Application for the management and reporting of production operations"
-                s1.Copyright_ = "Sample Software Co. Copyright @ 1997-2020"
-                s1.Show()
+                Splash.Title = "PumperPal"
+                Splash.SubTitle1 = "Field Data Collection and Reporting System"
+                Splash.SubTitle2 = "Application for the management and reporting of production operations"
+                Splash.Copyright_ = "Sample Software Co. Copyright @ 1997-2020"
+                Splash.Show()
                 sw.Start()
             End If
         End If
@@ -420,7 +420,7 @@ Public Module modMain
             End Try
         Else
             ' open startup dialog to choose an action
-            s1.Close()
+            Splash.Close()
             ShowRouteOptions()
             WinPumperPal.Show()
             ' A route that Create Route made in the window's Load is worked in at once; any
@@ -778,7 +778,7 @@ Public Module modMain
     Sub d(ByVal msg As String)
         ' Writes only when Debug is set in the ini. Other messages are dropped.
         If bDebug Then
-            d3.AddText(msg)
+            DebugLogger.AddText(msg)
         End If
     End Sub
 
@@ -787,8 +787,8 @@ Public Module modMain
     End Sub
 
     Sub v(ByVal msg As String)
-        ' Messages accumulate in v4 for the whole run and are never cleared here.
-        v4 += msg & vbNewLine
+        ' Messages accumulate in sValidationMsgs for the whole run and are never cleared here.
+        sValidationMsgs += msg & vbNewLine
     End Sub
 
     Function FTPBackup(Optional ByVal BackupsToRetain As Integer = 0) As Boolean

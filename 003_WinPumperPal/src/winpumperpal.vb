@@ -24,8 +24,8 @@ Partial Public Class WinPumperPal
             End If
         End If
 
-        ' v4 is cleared so that the message text returned on error comes only from this run.
-        v4 = ""
+        ' sValidationMsgs is cleared so that the message text returned on error comes only from this run.
+        sValidationMsgs = ""
         sMsg = ""
 
         Dim dOilAdjustment, dOilDisposition As Double
@@ -599,7 +599,7 @@ Partial Public Class WinPumperPal
                 sMsg = ""
             Else
                 datDaily("ProcessingStatus") = "E"
-                sMsg = v4
+                sMsg = sValidationMsgs
             End If
 
             ' The message is cut to 255 characters before it is stored.
