@@ -501,7 +501,7 @@ NextLease:
                     If sReportCode = "G" Then  'load monthly in prod 2 to display header values
                         Dim dOilProduction As Double
                         Dim dGasProduction As Double
-                        Dim dWaterSales As Double
+                        Dim dWaterProduction As Double
                         Dim dHoursProduced As Double
                         Dim dBegOilStock As Double
                         Dim dEndOilStock As Double
@@ -576,7 +576,7 @@ NextLease:
 
                             dGasProduction = 0
                             dOilProduction = 0
-                            dWaterSales = 0
+                            dWaterProduction = 0
                             dHoursProduced = 0
                             dBegOilStock = 0
                             dEndOilStock = 0
@@ -598,8 +598,8 @@ NextLease:
                             Dim dGas1 As Double = 0
                             Dim dGas2 As Double = 0
                             Dim dGas3 As Double = 0
-                            Dim dChill As Double = 0
-                            Dim dStartStop As Double = 0
+                            Dim dGasInjection As Double = 0
+                            Dim dGasFlare As Double = 0
                             Dim dFuelGas As Double = 0
                             Dim dWaterInjection As Double = 0
                             Dim dWaterSupply As Double = 0
@@ -703,7 +703,7 @@ NextLease:
 
                                         dGasProduction = dGasProduction + MNDbl(dvDaily(i)("GasProduction"))
                                         dOilProduction = dOilProduction + MNDbl(dvDaily(i)("OilProduction"))
-                                        dWaterSales = dWaterSales + MNDbl(dvDaily(i)("WaterProduction"))
+                                        dWaterProduction = dWaterProduction + MNDbl(dvDaily(i)("WaterProduction"))
                                         ' HoursProduced is summed as days: 12 hours adds 0.5 to
                                         ' DaysProduced.
                                         dHoursProduced = dHoursProduced + (MNDbl(dvDaily(i)("HoursProduced")) / 24)
@@ -717,8 +717,8 @@ NextLease:
                                         dGas1 = dGas1 + MNDbl(dvDaily(i)("GasMeter1Rate"))
                                         dGas2 = dGas2 + MNDbl(dvDaily(i)("GasMeter2Rate"))
                                         dGas3 = dGas3 + MNDbl(dvDaily(i)("GasMeter3Rate"))
-                                        dChill = dChill + MNDbl(dvDaily(i)("GasInjection"))
-                                        dStartStop = dStartStop + MNDbl(dvDaily(i)("GasFlare"))
+                                        dGasInjection = dGasInjection + MNDbl(dvDaily(i)("GasInjection"))
+                                        dGasFlare = dGasFlare + MNDbl(dvDaily(i)("GasFlare"))
                                         dFuelGas = dFuelGas + MNDbl(dvDaily(i)("FuelGas"))
                                         dWaterInjection = dWaterInjection + MNDbl(dvDaily(i)("WaterInjection"))
                                         dWaterSupply = dWaterSupply + MNDbl(dvDaily(i)("WaterSupply"))
@@ -812,7 +812,7 @@ NextLease:
                             ' = 215. Water is end − begin + disposition − transfer on.
                             If bCalcMonthlyUsingEndingStock Then
                                 dOilProduction = dEndOilStock - dBegOilStock + dOilSales + dWaterDrawoff + dOilAdjustment - dOilTransferOn
-                                dWaterSales = iEndWaterStock - iBegWaterStock + dWaterDisposition - dWaterTransferOn
+                                dWaterProduction = iEndWaterStock - iBegWaterStock + dWaterDisposition - dWaterTransferOn
                             End If
 
                             ' Treating oil is taken off the monthly oil unless
@@ -824,7 +824,7 @@ NextLease:
                             End If
 
                             drMonthly("OilProduction") = dOilProduction
-                            drMonthly("WaterProduction") = dWaterSales
+                            drMonthly("WaterProduction") = dWaterProduction
 
                             drMonthly("DaysProduced") = dHoursProduced
                             drMonthly("OilSales") = dOilSales
@@ -841,16 +841,16 @@ NextLease:
                             ' reported. For example, 3100 / 31 = 100.
                             drMonthly("AvgGasProduction") = dGasProduction / iDaysInMonth
                             drMonthly("AvgOilProduction") = dOilProduction / iDaysInMonth
-                            drMonthly("AvgWaterProduction") = dWaterSales / iDaysInMonth
+                            drMonthly("AvgWaterProduction") = dWaterProduction / iDaysInMonth
                             drMonthly("MonthlyComment") = Strings.Left(sProductionComment, 255)
                             drMonthly("PumperComment") = sGaugeNotes
 
                             drMonthly("GasMeter1Rate") = dGas1
                             drMonthly("GasMeter2Rate") = dGas2
                             drMonthly("GasMeter3Rate") = dGas3
-                            drMonthly("GasInjection") = dChill
+                            drMonthly("GasInjection") = dGasInjection
 
-                            drMonthly("GasFlare") = dStartStop
+                            drMonthly("GasFlare") = dGasFlare
                             drMonthly("FuelGas") = dFuelGas
                             drMonthly("WaterInjection") = dWaterInjection
                             drMonthly("WaterSupply") = dWaterSupply
