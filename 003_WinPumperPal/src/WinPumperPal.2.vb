@@ -162,20 +162,20 @@ Partial Public Class WinPumperPal
                 Select Case rowEquipmentGasMeter.GasMeterType
                     Case "LINEAR"
 
-                        Dim dblPatmadd, dblDISPLACfactor, dblCoefficient, dblM, dblSalesTime, dblHours2, dblMcf As Double
+                        Dim dblPatmadd, dblTemperature, dblCoefficient, dblLinePressure, dblSalesTime, dblHours2, dblDifferential As Double
                         dblPatmadd = Util.MNDbl(rowEquipmentGasMeter("PatmAdd"))
                         ' Hours left in the day after HoursProduced; 20 hours produced gives 4.
                         dblHours2 = 24 - Util.MNDbl(drDaily("HoursProduced"))
                         dblSalesTime = Util.MNDbl(drDaily("SalesTime"))
                         dblCoefficient = Util.MNDbl(rowEquipmentGasMeter("GasCoefficient"))
-                        dblM = Util.MNDbl(drDaily("LinePressure"))
-                        dblMcf = Util.MNDbl(drDaily("GasDifferential"))
-                        dblDISPLACfactor = Util.MNDbl(drDaily("GasTemperature"))
+                        dblLinePressure = Util.MNDbl(drDaily("LinePressure"))
+                        dblDifferential = Util.MNDbl(drDaily("GasDifferential"))
+                        dblTemperature = Util.MNDbl(drDaily("GasTemperature"))
 
                         ' With CalcGas off, the stored GasMeter1Rate is used as it is.
                         If bTempGas Then
                             Dim Calculator = New GasMeterCalculator(dblCoefficient, dblPatmadd, dblSalesTime, dblHours2)
-                            drDaily.GasMeter1Rate = CDbl(Calculator.Calculate(EChartType.Linear, CDec(dblM), CDec(dblMcf), CDec(dblDISPLACfactor), 0, 0))
+                            drDaily.GasMeter1Rate = CDbl(Calculator.Calculate(EChartType.Linear, CDec(dblLinePressure), CDec(dblDifferential), CDec(dblTemperature), 0, 0))
                         End If
                         dblGasMeterMcfVol1 = Util.MNDbl(drDaily("GasMeter1Rate"))
                     Case "SQ ROOT"
@@ -216,13 +216,13 @@ Partial Public Class WinPumperPal
                 If bNeedMoreThanOneGasMeter Then
                     Select Case sGasMeter2Type
                         Case "LINEAR"
-                            Dim dblCoefficient, dblMcf, dblM As Double
+                            Dim dblCoefficient, dblDifferential, dblLinePressure As Double
                             Dim dblHours2 As Double
 
                             dblCoefficient = Util.cDbl2(rowEquipmentGasMeter("GasMeter2Coefficient"))
                             dblHours2 = 0
-                            dblM = Util.MNDbl(drDaily("GasLinePressure2"))
-                            dblMcf = Util.MNDbl(drDaily("GasDifferential2"))
+                            dblLinePressure = Util.MNDbl(drDaily("GasLinePressure2"))
+                            dblDifferential = Util.MNDbl(drDaily("GasDifferential2"))
 
                             If dblCoefficient > 0 Then
                                 Dim calculator = New GasMeterCalculator(dblCoefficient, 0, 0, 0)
@@ -235,7 +235,7 @@ Partial Public Class WinPumperPal
                                         ' then fails the required-rate check further down unless
                                         ' the meter is BUYBACK.
                                         If Util.IsNothing2(drDaily("GasLinePressure2")) = False And Util.IsNothing2(drDaily("GasDifferential2")) = False Then
-                                            drDaily("GasMeter2Rate") = calculator.Calculate(EChartType.Linear, CDec(dblM), CDec(dblMcf), CDec(dblHours2), 0, 0)
+                                            drDaily("GasMeter2Rate") = calculator.Calculate(EChartType.Linear, CDec(dblLinePressure), CDec(dblDifferential), CDec(dblHours2), 0, 0)
                                         Else
                                             drDaily("GasMeter2Rate") = System.DBNull.Value
                                         End If
@@ -245,13 +245,13 @@ Partial Public Class WinPumperPal
 
                     Select Case sGasMeter3Type
                         Case "LINEAR"
-                            Dim dblCoefficient, dblMcf, dblM As Double
+                            Dim dblCoefficient, dblDifferential, dblLinePressure As Double
                             Dim dblHours2 As Double
 
                             dblCoefficient = Util.cDbl2(rowEquipmentGasMeter("GasMeter3Coefficient"))
                             dblHours2 = 0
-                            dblM = Util.MNDbl(drDaily("GasLinePressure3"))
-                            dblMcf = Util.MNDbl(drDaily("GasDifferential3"))
+                            dblLinePressure = Util.MNDbl(drDaily("GasLinePressure3"))
+                            dblDifferential = Util.MNDbl(drDaily("GasDifferential3"))
 
                             If dblCoefficient > 0 Then
                                 Dim calculator = New GasMeterCalculator(dblCoefficient, 0, 0, 0)
@@ -260,7 +260,7 @@ Partial Public Class WinPumperPal
                                 Select Case sGasMeterType
                                     Case "LINEAR"
                                         If Util.IsNothing2(drDaily("GasLinePressure3")) = False And Util.IsNothing2(drDaily("GasDifferential3")) = False Then
-                                            drDaily("GasMeter3Rate") = calculator.Calculate(EChartType.Linear, CDec(dblM), CDec(dblMcf), CDec(dblHours2), 0, 0)
+                                            drDaily("GasMeter3Rate") = calculator.Calculate(EChartType.Linear, CDec(dblLinePressure), CDec(dblDifferential), CDec(dblHours2), 0, 0)
                                         Else
                                             drDaily("GasMeter3Rate") = System.DBNull.Value
                                         End If
