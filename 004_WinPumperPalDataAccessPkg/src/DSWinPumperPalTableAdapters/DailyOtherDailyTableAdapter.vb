@@ -4,28 +4,28 @@ Namespace DSWinPumperPalTableAdapters
 
         Public Function FillByWhere(ByVal dataTable As DSWinPumperPal.DailyOtherDailyDataTable, ByVal WhereClause As String) As Integer
             Dim pos As Integer
-            Dim OriginalCommand As String = ""
-            Dim WInWhere As String = CommandCollection(0).CommandText
+            Dim commandText As String = ""
+            Dim selectText As String = CommandCollection(0).CommandText
             Try
                 If WhereClause.Trim.Length > 0 Then
-                    pos = InStr(WInWhere, "ORDER BY")
+                    pos = InStr(selectText, "ORDER BY")
                     If pos > 0 Then
-                        OriginalCommand = _
-                            WInWhere.Substring(0, pos - 1) & _
+                        commandText = _
+                            selectText.Substring(0, pos - 1) & _
                             " WHERE (" & WhereClause & ")" & _
-                            WInWhere.Substring(pos - 1)
+                            selectText.Substring(pos - 1)
                     Else
-                        OriginalCommand = WInWhere & " WHERE (" & WhereClause & ")"
+                        commandText = selectText & " WHERE (" & WhereClause & ")"
                     End If
                 Else
-                    OriginalCommand = WInWhere
+                    commandText = selectText
                 End If
-                CommandCollection(0).CommandText = OriginalCommand
+                CommandCollection(0).CommandText = commandText
                 Return Fill(dataTable)
             Catch ex As System.Exception
                 Throw ex
             Finally
-                CommandCollection(0).CommandText = WInWhere
+                CommandCollection(0).CommandText = selectText
             End Try
         End Function
 
