@@ -2,25 +2,25 @@ Namespace DSWinPumperPalTableAdapters
 
     Partial Public Class DailyStatusTableAdapter
         Public Function FillByWhere(ByVal dataTable As DSWinPumperPal.DailyStatusDataTable, ByVal WhereClause As String) As Integer
-            Dim tmp1 As Integer
+            Dim intOrder As Integer
 
-            Dim newText As String = ""
-            Dim tmpText As String = Me.CommandCollection(0).CommandText
+            Dim commandText As String = ""
+            Dim selectText As String = Me.CommandCollection(0).CommandText
 
             Try
 
                 If WhereClause.Trim.Length > 0 Then
-                    tmp1 = InStr(tmpText, "ORDER BY")
-                    If tmp1 > 0 Then
-                        newText = tmpText.Substring(0, tmp1 - 1) & " WHERE (" & WhereClause & ")" & tmpText.Substring(tmp1 - 1)
+                    intOrder = InStr(selectText, "ORDER BY")
+                    If intOrder > 0 Then
+                        commandText = selectText.Substring(0, intOrder - 1) & " WHERE (" & WhereClause & ")" & selectText.Substring(intOrder - 1)
                     Else
-                        newText = tmpText & " WHERE (" & WhereClause & ")"
+                        commandText = selectText & " WHERE (" & WhereClause & ")"
                     End If
                 Else
-                    newText = tmpText
+                    commandText = selectText
                 End If
 
-                Me.CommandCollection(0).CommandText = newText
+                Me.CommandCollection(0).CommandText = commandText
 
                 Return Me.Fill(dataTable)
 
@@ -30,7 +30,7 @@ Namespace DSWinPumperPalTableAdapters
 
             Finally
 
-                Me.CommandCollection(0).CommandText = tmpText
+                Me.CommandCollection(0).CommandText = selectText
 
             End Try
 
