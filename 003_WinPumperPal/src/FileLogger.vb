@@ -13,7 +13,7 @@ Public Class FileLogger
     ''' while another writer holds the file. The third failure is rethrown.
     ''' </summary>
     Public Sub AddText(ByVal sMessage As String)
-        Dim [COntinue] As Boolean
+        Dim bWritten As Boolean
         Dim i As Integer
         'Try to write to the file up to 3 times
 
@@ -35,8 +35,8 @@ Public Class FileLogger
                 FileWriter.Write(buffer, 0, buffer.Length)
                 FileWriter.Flush()
                 FileWriter.Close()
-                'Contine needs to be set True so loops stop
-                [COntinue] = True
+                'A write that got through ends the loop
+                bWritten = True
             Catch ex As Exception
                 If FileWriter IsNot Nothing Then
                     Try
@@ -53,7 +53,7 @@ Public Class FileLogger
 
             End Try
 
-        Loop Until (i = 3) Or [COntinue]
+        Loop Until (i = 3) Or bWritten
 
     End Sub
 End Class

@@ -384,7 +384,7 @@ Partial Public Class WinPumperPal
 	'''  Highlight required fields in DailyWellhead. 
 	''' </summary>
 	Private Sub prvHighlightRequiredForWellhead()
-		Dim dHorus As Double
+		Dim dHours As Double
 
 		m_dxErrorProvider.SetError(txtTbgPres, Nothing)
 		m_dxErrorProvider.SetError(txtCsgPres, Nothing)
@@ -423,8 +423,8 @@ Partial Public Class WinPumperPal
 			lblFreq.Visible = False
 		End If
 
-		dHorus = MNDbl(m_txtDailyWellheadDownTime.EditValue)
-		If dHorus = 0.0 Then
+		dHours = MNDbl(m_txtDailyWellheadDownTime.EditValue)
+		If dHours = 0.0 Then
 			cboReasons1.BackColor = SystemColors.Window
 			' A second downtime reason is only used when the downtime type is "C".
 			If sDowntimeType = "C" Then
@@ -438,9 +438,9 @@ Partial Public Class WinPumperPal
 			End If
 		End If
 
-		dHorus = MNDbl(m_txtDailyWellheadDownTime.EditValue)
+		dHours = MNDbl(m_txtDailyWellheadDownTime.EditValue)
 		' A full day down means the well was shut in, so shut-in pressure and hours are required.
-		If dHorus = 24.0 Then
+		If dHours = 24.0 Then
 			txtSIPressure.BackColor = Color.Yellow
 			txtSIHours.BackColor = Color.Yellow
 		Else

@@ -109,8 +109,8 @@ Partial Public Class WinPumperPal
 
         prvBackup(sLastRoute, sBackupFolder, True, sTemp, iBackupsToRetain)
 
-        Dim doa As New dfrmRestore
-        If doa.ShowDialog() = DialogResult.OK Then Application.Exit()
+        Dim dfrmRestoreBackup As New dfrmRestore
+        If dfrmRestoreBackup.ShowDialog() = DialogResult.OK Then Application.Exit()
 
     End Sub
 

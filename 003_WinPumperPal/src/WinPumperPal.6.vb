@@ -115,7 +115,7 @@ Partial Public Class WinPumperPal
         Dim iOutRow As Integer = 0
         Dim iTempRow As Integer
         Dim aryGaugeComments() As String = Nothing
-        Dim sRdgOilOilLevelCdDesc As String
+        Dim sDispositionCode As String
         Dim dtDate As DateTime
 
         Dim sWhere As String
@@ -176,12 +176,12 @@ Partial Public Class WinPumperPal
                 ' Add first run ticket to row
                 If iNumRunTickets > 0 Then
                     drvDailyTicket = dvDailyTicket.Item(0)
-                    sRdgOilOilLevelCdDesc = Util.MNStr(drvDailyTicket("DispositionCode"))
+                    sDispositionCode = Util.MNStr(drvDailyTicket("DispositionCode"))
 
                     ' The tank column shows the code's first letter and the tank number, for
                     ' example "O-2" for an oil run from tank 2. LACT shows "LM" with no ticket
                     ' number.
-                    Select Case sRdgOilOilLevelCdDesc
+                    Select Case sDispositionCode
                         Case "WTRHAUL"
                             drDaily("TkNo") = "W" & "-" & drvDailyTicket("TankNumber").ToString().Trim()
                             drDaily("TicketNo") = drvDailyTicket("TicketNumber")
@@ -241,9 +241,9 @@ Partial Public Class WinPumperPal
 
                     If iTempRow <= iNumRunTickets - 1 Then
                         drvDailyTicket = dvDailyTicket.Item(iTempRow)
-                        sRdgOilOilLevelCdDesc = Util.MNStr(drvDailyTicket("DispositionCode"))
+                        sDispositionCode = Util.MNStr(drvDailyTicket("DispositionCode"))
 
-                        Select Case sRdgOilOilLevelCdDesc
+                        Select Case sDispositionCode
                             Case "WTRHAUL"
                                 drNew("TkNo") = "W" & "-" & drvDailyTicket("TankNumber").ToString().Trim()
                                 drNew("TicketNo") = drvDailyTicket("TicketNumber")

@@ -91,7 +91,7 @@ Public Class dfrmCreateRoute
         ' Just concatenate the data folder, company name and pumper number to get the file name
         m_sDataFileSpec = String.Format("{0}{1}_{2:0000}.sdf", sDataFolder, m_txtCompanyName.Text.Trim, CInt(m_txtPumperNumber.Text))
 
-        Dim Thingy As SqlCEDatabaseCreator.SqlCEDatabaseCreator
+        Dim DatabaseCreator As SqlCEDatabaseCreator.SqlCEDatabaseCreator
         Dim sSqlScript As String
 
         sSqlScript = ".\Templates\WinPumperPal.sql" ' wouldn't surprise me at all if this changes!
@@ -111,15 +111,15 @@ Public Class dfrmCreateRoute
             End If
         End If
 
-        Thingy = New SqlCEDatabaseCreator.SqlCEDatabaseCreator
+        DatabaseCreator = New SqlCEDatabaseCreator.SqlCEDatabaseCreator
         ' The template script must split its batches with GO followed by CR LF; a GO followed by
         ' any other line ending is not matched by this separator.
-        Thingy.CommandSeparator = ("GO" & vbCrLf)
+        DatabaseCreator.CommandSeparator = ("GO" & vbCrLf)
 
         ' create it baby!
-        If Thingy.Create(m_sDataFileSpec, sSqlScript) = False Then
+        If DatabaseCreator.Create(m_sDataFileSpec, sSqlScript) = False Then
             ' Error creating database.  Show what happened!
-            MessageBox.Show(Thingy.ErrorsLog, "Error Creating the Route", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(DatabaseCreator.ErrorsLog, "Error Creating the Route", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Cleared here so DatabaseFileSpec is Nothing whenever IsError is True.
             m_sDataFileSpec = Nothing
             m_bIsError = True
