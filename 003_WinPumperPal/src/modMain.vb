@@ -806,7 +806,7 @@ Public Module modMain
                 ' Days are measured from dtmNow, which may be the test date or be shifted by
                 ' EndDateOffset. The stamp written below uses the real clock.
                 Dim dtp As TimeSpan = dtmNow.Subtract(datFTPBackupLast)
-                iNewDays = CInt(dtp.Days)
+                iNewDays = dtp.Days
             Else
                 ' 90 days forces a backup whenever the interval is 90 days or less. An interval of
                 ' 0 sends on every call.
