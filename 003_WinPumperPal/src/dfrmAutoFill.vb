@@ -12,7 +12,7 @@ Public Class dfrmAutoFill
     Private sPropertyNumbers As String
     Private sPropertyNumbers2 As String
 
-    Private l2 As frmLogViewer
+    Private LogViewer As frmLogViewer
 
     Private Sub dfrmAutoFill_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lstLeases.DataSource = m_dtReportLeases
@@ -68,12 +68,12 @@ Public Class dfrmAutoFill
         End If
 
 
-        l2 = New frmLogViewer
-        l2.Title = "Results of Autofill"
-        l2.LogFileSpec = sUserFolder & "Autofill.txt"
-        l2.EmailAddress = ""
-        l2.EmailSubject = "Results of  Autofill"
-        l2.Show()
+        LogViewer = New frmLogViewer
+        LogViewer.Title = "Results of Autofill"
+        LogViewer.LogFileSpec = sUserFolder & "Autofill.txt"
+        LogViewer.EmailAddress = ""
+        LogViewer.EmailSubject = "Results of  Autofill"
+        LogViewer.Show()
 
         ' Time of day is dropped so the date matches daily records.
         Dim dateAutofill As DateTime = dtpAutofillDate.Value.Date
@@ -89,15 +89,15 @@ Public Class dfrmAutoFill
         Dim LeaseArray() As String
         LeaseArray = sPropertyNumbers2.Split(",")
 
-        l2.LineBlue = "Results of Automatic Autofill for " & dateAutofill.ToString("MM-dd-yyyy")
-        l2.LineBlue = "--------------------------------------------------------------"
+        LogViewer.LineBlue = "Results of Automatic Autofill for " & dateAutofill.ToString("MM-dd-yyyy")
+        LogViewer.LineBlue = "--------------------------------------------------------------"
 
         For Each kLease As String In LeaseArray
             ' A failure on one lease is logged and the loop moves on to the next lease.
             Try
                 ' Get Lease Name for This Lease Table. Get properties 
                 sLeaseName = Util.MNStr(My.Forms.WinPumperPal.prvGetLeaseName(dt2, kLease)).Trim
-                l2.LineBlue = "----- " & sLeaseName & "(" & kLease.Trim & ") -----"
+                LogViewer.LineBlue = "----- " & sLeaseName & "(" & kLease.Trim & ") -----"
 
                 ' Get previous day for this property, return row or Nothing
                 drPrevDay = My.Forms.WinPumperPal.prvGetPrevDayByLease(kLease, dateAutofill)
@@ -146,7 +146,7 @@ Public Class dfrmAutoFill
                         ' A message here means the row was not filled. It is still saved and
                         ' validated below.
                         If kLeaseProperty.Trim.Length > 0 Then
-                            l2.LineGreen = kLeaseProperty
+                            LogViewer.LineGreen = kLeaseProperty
                         End If
 
                         ' A new row must be in the table before Update so the adapter inserts it.
@@ -162,22 +162,22 @@ Public Class dfrmAutoFill
                         bResult = My.Forms.WinPumperPal.prvCalcAndValidate(sMessage2, True, kLease, dateAutofill, False)
 
                         If bResult Then
-                            If kLeaseProperty.Trim.Length = 0 Then l2.LineGreen = "Autofilled successfully"
+                            If kLeaseProperty.Trim.Length = 0 Then LogViewer.LineGreen = "Autofilled successfully"
                         Else
-                            l2.LineRed = "*** " & sMessage2
+                            LogViewer.LineRed = "*** " & sMessage2
                         End If
                     Else
                         kLeaseProperty = "Not Autofilled , not SI"
-                        l2.LineGreen = kLeaseProperty
+                        LogViewer.LineGreen = kLeaseProperty
                     End If
                 End If
             Catch ex As Exception
-                l2.LineRed = "*** " & ex.Message
+                LogViewer.LineRed = "*** " & ex.Message
             End Try
 
         Next
-        l2.LineBlue = "--------------------------------------------------------------"
-        l2.LineBlue = "Autofill completed"
+        LogViewer.LineBlue = "--------------------------------------------------------------"
+        LogViewer.LineBlue = "Autofill completed"
     End Sub
 
     Private Sub lstLeases_ItemCheck(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ItemCheckEventArgs) Handles lstLeases.ItemCheck

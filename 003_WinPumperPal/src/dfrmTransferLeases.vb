@@ -6,7 +6,7 @@ Public Class dfrmTransferLeases
     Private m_dtReportLeases As DataTable
     Private sPropertyNumbers As String
     Private sPropertyNumbers2 As String
-    Private l2 As frmLogViewer
+    Private LogViewer As frmLogViewer
 
     ''' <summary>
     ''' DtReportLeases must be set before the form loads, and its table needs LeaseName and
@@ -128,21 +128,21 @@ Public Class dfrmTransferLeases
                 ErrMsg("Must select a lease", sApp)
                 Exit Sub
             End If
-            ' The Transfer methods write through l2, so it must be set before any of them runs. It
+            ' The Transfer methods write through LogViewer, so it must be set before any of them runs. It
             ' is shown before the backup so the backup result is visible.
-            l2 = New frmLogViewer
-            l2.Title = "Results of Transfer Leases"
-            l2.LogFileSpec = sUserFolder & "TransferLeases.txt"
-            l2.EmailAddress = ""
-            l2.EmailSubject = "Results of  Transfer Leases"
-            l2.Show()
+            LogViewer = New frmLogViewer
+            LogViewer.Title = "Results of Transfer Leases"
+            LogViewer.LogFileSpec = sUserFolder & "TransferLeases.txt"
+            LogViewer.EmailAddress = ""
+            LogViewer.EmailSubject = "Results of  Transfer Leases"
+            LogViewer.Show()
             ' The current route is backed up before any adapter is created, so a failed backup
             ' leaves both databases untouched. Exit Sub here skips Me.Close, so the dialog and the
             ' log stay open.
             If WinPumperPal.prvBackup(sLastRoute, sBackupFolder, True, sTemp, iBackupsToRetain) Then
-                l2.Line = "Database backup successful"
+                LogViewer.Line = "Database backup successful"
             Else
-                l2.Line = "Database backup failed - transfer of leases aborted"
+                LogViewer.Line = "Database backup failed - transfer of leases aborted"
                 Exit Sub
             End If
 
@@ -227,10 +227,10 @@ Public Class dfrmTransferLeases
                 ' Single quotes are doubled in the filter text, so O'Neil becomes 'O''Neil'.
                 sWhere = "PropertyNumber='" & sProperyNumber.Replace("'", "''") & "'"
                 WinPumperPal.prvLoadLeaseWhere(dtLeases, sWhere)
-                l2.LineBlue = ""
+                LogViewer.LineBlue = ""
                 ' Rows(0) needs the load above to have returned a row for this property number.
-                l2.LineBlue = "Transferring " & Util.MNStr(dtLeases.Rows(0)("LeaseName")) & "(" & sProperyNumber & ")"
-                l2.LineBlue = "-------------------------------"
+                LogViewer.LineBlue = "Transferring " & Util.MNStr(dtLeases.Rows(0)("LeaseName")) & "(" & sProperyNumber & ")"
+                LogViewer.LineBlue = "-------------------------------"
                 bResult = TransferLease(dtLeases, taLease2, iLeaseCount)
 
                 ' Child rows are copied, and the source lease deleted, only when the lease row
@@ -283,7 +283,7 @@ Public Class dfrmTransferLeases
 
                     ' The delete runs whether or not every child row was copied. Child copy errors
                     ' are only logged and never change bResult.
-                    l2.Line = "Deleting Lease"
+                    LogViewer.Line = "Deleting Lease"
                     Try
                         ' taLease is the only adapter on the current route's connection, so this
                         ' is the one write made to the source database. A delete error is shown in
@@ -297,9 +297,9 @@ Public Class dfrmTransferLeases
                 ' Keeps the log responsive between leases.
                 Application.DoEvents()
             Next
-            l2.Line = ""
-            l2.Line = "Transfer of leases completed"
-            l2.Line = ""
+            LogViewer.Line = ""
+            LogViewer.Line = "Transfer of leases completed"
+            LogViewer.Line = ""
         Else
             If sTransferToFileSpec.Trim.Length = 0 Then
                 ErrMsg("'Transfer to' route must be selected", sApp)
@@ -402,7 +402,7 @@ Public Class dfrmTransferLeases
                     ' The property number already exists in the target, so nothing is written. The
                     ' conflict is logged in red and False is returned, which keeps this lease, and
                     ' all its rows, on the current route.
-                    l2.LineRed = "Lease with Property Number '" & sPropertyNumber & "' already exists, can not add " & sLeaseName & " lease"
+                    LogViewer.LineRed = "Lease with Property Number '" & sPropertyNumber & "' already exists, can not add " & sLeaseName & " lease"
                     ' Repaints the dialog so the red log line shows before returning.
                     Me.Update()
                     bAdd = False
@@ -424,10 +424,10 @@ Public Class dfrmTransferLeases
                 End If
                 dt.AddLeaseRow(r)
                 taLease2.Update(dt)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " Daily " & sLeaseName & "(" & sPropertyNumber & ")"
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " Daily " & sLeaseName & "(" & sPropertyNumber & ")"
                 Return True
             Catch ex As Exception
-                l2.LineRed = "Error adding lease : " & sLeaseName & "(" & sPropertyNumber & ")" & vbCrLf & ex.Message
+                LogViewer.LineRed = "Error adding lease : " & sLeaseName & "(" & sPropertyNumber & ")" & vbCrLf & ex.Message
             End Try
             Return False
         Next
@@ -460,11 +460,11 @@ Public Class dfrmTransferLeases
                 ' again, so dtDaily can keep growing across the loop. A row whose insert fails
                 ' is dropped from dtDaily so it does not go out again with the next Update.
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -491,11 +491,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddDailyCompressorRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -522,11 +522,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddDailyPlungerRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -553,11 +553,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddDailyTicketRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -584,11 +584,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddDailyWellTestRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -615,11 +615,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddDailyStatusRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -645,11 +645,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddMonthlyRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -675,11 +675,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddDailyDehydratorRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -705,11 +705,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddDailyOtherDailyRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -735,11 +735,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddDailyOtherMonthlyRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -765,11 +765,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddEquipmentDataCollectedRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -795,11 +795,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddEquipmentGasMeterRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -825,11 +825,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddEquipmentOtherRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -855,11 +855,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddEquipmentTankRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -885,11 +885,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddEquipmentCompressorRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -915,11 +915,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddEquipmentPlungerRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -945,11 +945,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddEquipmentPumpingUnitRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -975,11 +975,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddEquipmentSubPumpRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -1005,11 +1005,11 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddEquipmentWellRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
                 dtDaily.RejectChanges()
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -1035,10 +1035,10 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddCompanyRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -1064,10 +1064,10 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddContactRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -1093,10 +1093,10 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddLookupRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -1122,10 +1122,10 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddPumperRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
@@ -1151,10 +1151,10 @@ Public Class dfrmTransferLeases
                 Next
                 dtDaily.AddSettingsRow(r)
                 ta.Update(dtDaily)
-                l2.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.Line = IIf(bAdd, "Added", "Updated") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
             Catch ex As Exception
-                l2.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
-                l2.LineRed = ex.Message
+                LogViewer.LineRed = "Error" & IIf(bAdd, "adding", "updating") & " " & sTable & " on Property Number '" & sPropertyNumber & "' on " & Sd2(dtDate)
+                LogViewer.LineRed = ex.Message
             End Try
         Next
     End Sub
