@@ -584,7 +584,8 @@ Public Module modMain
             Dim aFiles() As String = Util.GetFiles(sAppFolder & "Templates\", "LookupV*.csv")
             Dim iVersion As Integer
             If aFiles.Length > 0 Then
-                Array.Sort(aFiles)
+                ' Sorted by version number, so LookupV10 comes after LookupV9.
+                Array.Sort(aFiles.Select(Function(f) CInt(Util.GetFileNameWithoutExtension(f).Substring(7))).ToArray, aFiles)
                 sLookupFile = aFiles(aFiles.Length - 1)
                 ' The version is the text after the 7-character "LookupV" prefix, so
                 ' "LookupV12.csv" gives 12. Only the last file in sorted order is considered.

@@ -99,4 +99,25 @@ Public Class CheckDBTests
         Next
     End Sub
 
+    ' The newest lookup file is the highest version number, not the last name in text order.
+    <Fact>
+    Public Sub LookupFilesV9AndV10_Version10IsLoaded()
+        Dim sTemplates As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates")
+        Dim aAdded() As String = {Path.Combine(sTemplates, "LookupV9.csv"), Path.Combine(sTemplates, "LookupV10.csv")}
+        Try
+            For Each sFile As String In aAdded
+                File.Copy(Path.Combine(sTemplates, "LookupV1.csv"), sFile)
+            Next
+            Using p As New RouteRun()
+                Dim sRoute As String = p.NewRoute("ACME", 7)
+                p.Start(sRoute, #8/5/2009#)
+                Assert.Equal(10, CInt(p.Scalar(sRoute, "SELECT LookupVersion FROM Settings")))
+            End Using
+        Finally
+            For Each sFile As String In aAdded
+                File.Delete(sFile)
+            Next
+        End Try
+    End Sub
+
 End Class
