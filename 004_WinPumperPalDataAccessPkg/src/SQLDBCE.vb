@@ -59,7 +59,11 @@ Public Class SqlDBCE
     'close a previously opened connection
 
     Public Function CloseConnection() As Boolean
+        ' The error of a statement run before this close is kept for the caller to see. A close
+        ' that fails records its own error instead.
+        Dim StatementError As SqlCeException = _ErrorException
         ClearErrors()
+        _ErrorException = StatementError
         If IsNothing(cn) Then
             Return True
         Else

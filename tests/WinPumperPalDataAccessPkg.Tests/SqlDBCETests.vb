@@ -67,4 +67,20 @@ Public Class SqlDBCETests
         End Using
     End Sub
 
+    ' With ThrowErrors off, a failed statement or schema query is recorded in ErrorException, and
+    ' the close in their Finally keeps it.
+    <Fact>
+    Public Sub ClosingAfterAFailedStatementKeepsItsError()
+        Using route As New RouteDatabase()
+            Dim sdb As New SqlDBCE(route.ConnectionString)
+            sdb.ThrowErrors = False
+            Assert.Equal(0, sdb.ExecuteNonQuery("DELETE FROM NoSuchTable", False))
+            Assert.True(sdb.ErrorOccurred)
+        End Using
+        Dim missing As New SqlDBCE("Data Source=" & Path.Combine(Path.GetTempPath(), "NoSuchRoute.sdf"))
+        missing.ThrowErrors = False
+        Assert.Null(missing.GetColumns("Lease"))
+        Assert.True(missing.ErrorOccurred)
+    End Sub
+
 End Class
