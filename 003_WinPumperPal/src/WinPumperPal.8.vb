@@ -105,6 +105,9 @@ Partial Public Class WinPumperPal
         ElseIf m_bIsDailyWaterHaulsSelected Then
             prvDailyWaterHaulsDeselected()
             m_bIsDailyWaterHaulsSelected = True
+        ElseIf m_bIsDailyWaterMeterSelected Then
+            prvDailyWaterMeterDeselected()
+            m_bIsDailyWaterMeterSelected = True
         ElseIf m_bIsDailyCompressorSelected Then
             prvDailyCompressorDeselected()
             m_bIsDailyCompressorSelected = True

@@ -207,6 +207,27 @@ Public Class DailyTests
         Assert.Equal("MECH|pump noisy", dr.Comments)
     End Sub
 
+    ' On the demo route with lease 42-001's water meter ticked, a reading typed on the Water Meter page
+    ' and F2 (ShortcutKeys.txt's Save key) pressed within a tenth of a second of the last calculation,
+    ' so that F2's own calculation (which saves the row too) is skipped: the meter row is in the route.
+    <Fact>
+    Public Sub WaterMeterPage_SaveKey_SavesTheReading()
+        Using p As New RouteRun()
+            Dim sRoute As String = p.UserFolder & "Data\DEMO_0001.sdf"
+            File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Templates", "DEMO_0001.sdf"), sRoute)
+            p.Sql(sRoute, "UPDATE EquipmentDataCollected SET EquipDatWaterMeter = @p1", True)
+            p.Start(sRoute, m_dtmDay)
+            p.SelectTab("m_tbDaily", 5)
+            p.Do(Sub(w)
+                     RouteRun.SetText(w, "txtDailyWaterMeterReading", "1234")
+                     RouteRun.SetGlobal("dtmLastCalcTime", Date.Now)
+                     GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(w, New Object() {New KeyEventArgs(Keys.F2)})
+                 End Sub)
+
+            Assert.Equal(1234.0, CDbl(p.Scalar(sRoute, "SELECT MtrReading FROM DailyTicket WHERE DispositionCode = 'WTRMTR' AND [Date] = @p1", m_dtmDay)))
+        End Using
+    End Sub
+
 #Region "Helpers"
 
     ' The equipment record of 8/1/2009 with the given Daily pages on.
