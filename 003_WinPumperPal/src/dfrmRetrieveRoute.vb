@@ -32,7 +32,7 @@ Public Class dfrmRetrieveRoute
         Dim RetrieveRouteName1, RetrieveRouteName2 As String, sLocalFileSpec As String
 
         If IsNothing2(cboCompanyName.Text) Then Msg2.ErrMsg("Company Name is required", sApp) : Exit Sub
-        If IsNothing2(txtPumperNo.Text) Then Msg2.ErrMsg("Pumper No is required", sApp) : Exit Sub
+        If IsNothing2(txtPumperNo.Text) OrElse Not IsNumeric(txtPumperNo.Text) Then Msg2.ErrMsg("Pumper No is required", sApp) : Exit Sub
         RetrieveRouteName1 = String.Format("{0}_{1:0000}", UCase(cboCompanyName.Text.Trim), CInt(txtPumperNo.Text))
         RetrieveRouteName2 = String.Format("{0}_*_{1:0000}.zip", UCase(cboCompanyName.Text.Trim), CInt(txtPumperNo.Text))
         FTP.Title = "Retrieve Route -> " & RetrieveRouteName1

@@ -157,6 +157,22 @@ Public Class RouteJobsTests
         End Using
     End Sub
 
+    ' The Pumper No field's key filter lets a lone minus sign through.
+    <Fact>
+    Public Sub RetrieveRoute_PumperNoNotANumber_PumperNoIsRequired()
+        Using p As New RouteRun()
+            p.Start(p.NewRoute("ACME", 7), Today)
+            p.Answer(Of dfrmRetrieveRoute)(Sub(d)
+                                               RouteRun.SetText(d, "txtPumperNo", "-")
+                                               RouteRun.PerformClick(d, "btnRetrieveRoute")
+                                               RouteRun.PerformClick(d, "btnCancel")
+                                           End Sub)
+            p.Click("tsRetrieveRoute")
+
+            Assert.True(p.Said("Pumper No is required"), String.Join(" | ", p.Messages))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub TransferLeases_MovesTheLeaseWithItsDailyRowsToTheOtherRoute()
         Using p As New RouteRun()
