@@ -268,10 +268,10 @@ Module SqlDBCE3
                     sCriteria &= sAnd & "[" & dc.ColumnName & "] = '" & Replace(dr(dc.ColumnName).ToString, "'", "''") & "'"
                 Case "System.DateTime"
                     'or the Date is ok
-                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = '" & dr(dc.ColumnName) & "'"
+                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = '" & CDate(dr(dc.ColumnName)).ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Case "System.Single", "System.Int16", "System.Int32", "System.Int64", "System.Double", "System.Decimal"
                     'or you can be a number, and just so you know, the value doesn't need to be in quotes 
-                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = " & dr(dc.ColumnName).ToString
+                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = " & Convert.ToString(dr(dc.ColumnName), System.Globalization.CultureInfo.InvariantCulture)
                 Case Else
 
             End Select
@@ -307,10 +307,10 @@ Module SqlDBCE3
                     sCriteria &= sAnd & "[" & dc.ColumnName & "] = '" & Replace(dr(dc.ColumnName, DataRowVersion.Original).ToString, "'", "''") & "'"
                 Case "System.DateTime"
                     'or the Date is ok
-                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = '" & dr(dc.ColumnName, DataRowVersion.Original) & "'"
+                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = '" & CDate(dr(dc.ColumnName, DataRowVersion.Original)).ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 Case "System.Single", "System.Int16", "System.Int32", "System.Int64", "System.Double", "System.Decimal"
                     'or you can be a number, and just so you know, the value doesn't need to be in quotes 
-                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = " & dr(dc.ColumnName, DataRowVersion.Original).ToString
+                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = " & Convert.ToString(dr(dc.ColumnName, DataRowVersion.Original), System.Globalization.CultureInfo.InvariantCulture)
                 Case Else
 
             End Select

@@ -4,7 +4,7 @@ Imports WinPumperPal
 
 ' Rows the program adds and values its code sets on bound editors, from the program's start on the
 ' demo route (lease 42-001 with tanks 1 and 2 of 1.67 bbl/in, day 8/5/2009), read back from the
-' route file.
+' route file; and rows SqlDBCE3.UpdateDataTable writes by key to the demo route, with no start.
 Public Class RowsAndValuesTests
 
     Private Shared ReadOnly Today As Date = #8/5/2009#
@@ -371,6 +371,38 @@ Public Class RowsAndValuesTests
         End Using
     End Sub
 
+    ' Under a culture with a comma decimal separator and d.M.yyyy dates, rows are still found by their
+    ' keys: the Daily row of 42-001 on 8/5 (key PropertyNumber and Date) is updated, and the row of a
+    ' float key is deleted.
+    <Fact>
+    Public Sub UpdateDataTable_GermanCulture_DateAndNumberKeysFindTheirRows()
+        Using p As New RouteRun()
+            Dim sRoute As String = prvDemo(p)
+            Dim iDays As Integer = CInt(p.Scalar(sRoute, "SELECT COUNT(*) FROM Daily"))
+            p.Sql(sRoute, "CREATE TABLE [Reading] ([Value] float NOT NULL PRIMARY KEY)")
+            For Each dbl As Double In {1.5, 2.5}
+                p.Sql(sRoute, "INSERT INTO [Reading] ([Value]) VALUES (@p1)", dbl)
+            Next
+            Dim dtDaily As DataTable = p.Table(sRoute, "SELECT * FROM Daily WHERE PropertyNumber = @p1 AND [Date] = @p2", "42-001", Today)
+            dtDaily.Rows(0)("Comments") = "Checked"
+            Dim dtReading As DataTable = p.Table(sRoute, "SELECT * FROM [Reading] WHERE [Value] = @p1", 1.5)
+            dtReading.Rows(0).Delete()
+            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+            Dim sErrors As String = ""
+            Try
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                Assert.True(prvUpdateDataTable(sRoute, dtDaily, "Daily", sErrors), sErrors)
+                Assert.True(prvUpdateDataTable(sRoute, dtReading, "Reading", sErrors), sErrors)
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
+
+            Assert.Equal({"Checked"}, prvRows(p, sRoute, "SELECT Comments FROM Daily WHERE PropertyNumber = @p1 AND [Date] = @p2", "42-001", Today))
+            Assert.Equal(iDays, CInt(p.Scalar(sRoute, "SELECT COUNT(*) FROM Daily")))
+            Assert.Equal({"2.5"}, prvRows(p, sRoute, "SELECT [Value] FROM [Reading]"))
+        End Using
+    End Sub
+
 #Region "Helpers"
 
     ' The demo route in the user folder.
@@ -413,6 +445,15 @@ Public Class RowsAndValuesTests
     Private Shared Function prvRows(ByVal p As RouteRun, ByVal sRoute As String, ByVal sSql As String, ByVal ParamArray values() As Object) As String()
         Return p.Table(sRoute, sSql, values).Rows.Cast(Of DataRow)().Select(Function(dr) String.Join(" ", dr.ItemArray.Where(Function(o) Not IsDBNull(o) AndAlso Not "".Equals(o)) _
             .Select(Function(o) If(TypeOf o Is Date, CDate(o).ToString("M/d"), If(TypeOf o Is Double, CDbl(o).ToString("0.0##"), o.ToString()))))).ToArray()
+    End Function
+
+    ' SqlDBCE3.UpdateDataTable (a module the tests can't name) writing dt's rows to the route's table by
+    ' key, rows not found added; sErrors gets what it reports.
+    Private Shared Function prvUpdateDataTable(ByVal sRoute As String, ByVal dt As DataTable, ByVal sTable As String, ByRef sErrors As String) As Boolean
+        Dim args() As Object = {dt, New WinPumperPal_DataAccessPkg.SqlDBCE("Data Source=" & sRoute), sTable, "", False}
+        Dim bDone As Boolean = CBool(RouteRun.CallModule("SqlDBCE3", "UpdateDataTable", args))
+        sErrors = CStr(args(3))
+        Return bDone
     End Function
 
 #End Region
