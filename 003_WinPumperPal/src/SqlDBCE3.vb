@@ -272,8 +272,12 @@ Module SqlDBCE3
                 Case "System.Single", "System.Int16", "System.Int32", "System.Int64", "System.Double", "System.Decimal"
                     'or you can be a number, and just so you know, the value doesn't need to be in quotes 
                     sCriteria &= sAnd & "[" & dc.ColumnName & "] = " & Convert.ToString(dr(dc.ColumnName), System.Globalization.CultureInfo.InvariantCulture)
+                Case "System.Boolean"
+                    'or a bit, which takes 1 or 0
+                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = " & IIf(dr(dc.ColumnName), 1, 0)
                 Case Else
-
+                    'any other key (a Guid, say) is quoted like text
+                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = '" & Replace(dr(dc.ColumnName).ToString, "'", "''") & "'"
             End Select
 
             ' The separator is set after the first key, so " AND " only appears between
@@ -311,8 +315,12 @@ Module SqlDBCE3
                 Case "System.Single", "System.Int16", "System.Int32", "System.Int64", "System.Double", "System.Decimal"
                     'or you can be a number, and just so you know, the value doesn't need to be in quotes 
                     sCriteria &= sAnd & "[" & dc.ColumnName & "] = " & Convert.ToString(dr(dc.ColumnName, DataRowVersion.Original), System.Globalization.CultureInfo.InvariantCulture)
+                Case "System.Boolean"
+                    'or a bit, which takes 1 or 0
+                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = " & IIf(dr(dc.ColumnName, DataRowVersion.Original), 1, 0)
                 Case Else
-
+                    'any other key (a Guid, say) is quoted like text
+                    sCriteria &= sAnd & "[" & dc.ColumnName & "] = '" & Replace(dr(dc.ColumnName, DataRowVersion.Original).ToString, "'", "''") & "'"
             End Select
 
             sAnd = " AND "

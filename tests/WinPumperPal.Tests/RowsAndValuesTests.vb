@@ -403,6 +403,30 @@ Public Class RowsAndValuesTests
         End Using
     End Sub
 
+    ' Rows are found by every column of their key, a bit or a uniqueidentifier too: of two rows that
+    ' share the int, the one deleted goes and the one updated stays, updated.
+    <Theory>
+    <InlineData("bit", "1", "0")>
+    <InlineData("uniqueidentifier", "'0f8fad5b-d9cb-469f-a165-70867728950e'", "'7c9e6679-7425-40de-944b-e07fc1f90ae7'")>
+    Public Sub UpdateDataTable_KeyedByBitOrGuid_DeletesAndUpdatesOnlyItsRow(ByVal sType As String, ByVal sDeleted As String, ByVal sKept As String)
+        Using p As New RouteRun()
+            Dim sRoute As String = prvDemo(p)
+            p.Sql(sRoute, "CREATE TABLE [Keyed] ([Id] " & sType & " NOT NULL, [No] int NOT NULL, [Note] nvarchar(10), PRIMARY KEY ([Id], [No]))")
+            For Each sId As String In {sDeleted, sKept}
+                p.Sql(sRoute, "INSERT INTO [Keyed] ([Id], [No]) VALUES (" & sId & ", 5)")
+            Next
+            Dim dtDeleted As DataTable = p.Table(sRoute, "SELECT * FROM [Keyed] WHERE [Id] = " & sDeleted)
+            dtDeleted.Rows(0).Delete()
+            Dim dtKept As DataTable = p.Table(sRoute, "SELECT * FROM [Keyed] WHERE [Id] = " & sKept)
+            dtKept.Rows(0)("Note") = "Kept"
+            Dim sErrors As String = ""
+
+            Assert.True(prvUpdateDataTable(sRoute, dtDeleted, "Keyed", sErrors), sErrors)
+            Assert.True(prvUpdateDataTable(sRoute, dtKept, "Keyed", sErrors), sErrors)
+            Assert.Equal({"Kept"}, prvRows(p, sRoute, "SELECT [Note] FROM [Keyed]"))
+        End Using
+    End Sub
+
 #Region "Helpers"
 
     ' The demo route in the user folder.
